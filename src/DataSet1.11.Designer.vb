@@ -1,0 +1,713 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DataSet1
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class QrySalesMasterDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnFirmId = New Global.System.Data.DataColumn("FirmId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirmId)
+            Me.columnSeries = New Global.System.Data.DataColumn("Series", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSeries)
+            Me.columnPackSlipNo = New Global.System.Data.DataColumn("PackSlipNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPackSlipNo)
+            Me.columnInvNo = New Global.System.Data.DataColumn("InvNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvNo)
+            Me.columnInvNo2 = New Global.System.Data.DataColumn("InvNo2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvNo2)
+            Me.columnDated = New Global.System.Data.DataColumn("Dated", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDated)
+            Me.columnDueDate = New Global.System.Data.DataColumn("DueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDueDate)
+            Me.columnInvMode = New Global.System.Data.DataColumn("InvMode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvMode)
+            Me.columnPermitNo = New Global.System.Data.DataColumn("PermitNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPermitNo)
+            Me.columnLrNo = New Global.System.Data.DataColumn("LrNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLrNo)
+            Me.columnLrDate = New Global.System.Data.DataColumn("LrDate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLrDate)
+            Me.columnTransport = New Global.System.Data.DataColumn("Transport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransport)
+            Me.columnCases = New Global.System.Data.DataColumn("Cases", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCases)
+            Me.columnStation = New Global.System.Data.DataColumn("Station", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStation)
+            Me.columnSalesMan = New Global.System.Data.DataColumn("SalesMan", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalesMan)
+            Me.columnA1 = New Global.System.Data.DataColumn("A1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA1)
+            Me.columnA2 = New Global.System.Data.DataColumn("A2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA2)
+            Me.columnA3 = New Global.System.Data.DataColumn("A3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA3)
+            Me.columnA4 = New Global.System.Data.DataColumn("A4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA4)
+            Me.columnA5 = New Global.System.Data.DataColumn("A5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnA5)
+            Me.columnAccountNo = New Global.System.Data.DataColumn("AccountNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountNo)
+            Me.columnAccountName = New Global.System.Data.DataColumn("AccountName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccountName)
+            Me.columnAddress = New Global.System.Data.DataColumn("Address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAddress)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnDL = New Global.System.Data.DataColumn("DL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDL)
+            Me.columnTIN = New Global.System.Data.DataColumn("TIN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTIN)
+            Me.columnItems = New Global.System.Data.DataColumn("Items", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnItems)
+            Me.columnRemarks = New Global.System.Data.DataColumn("Remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemarks)
+            Me.columnTotal = New Global.System.Data.DataColumn("Total", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotal)
+            Me.columnCstOnAmt = New Global.System.Data.DataColumn("CstOnAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCstOnAmt)
+            Me.columnCstAmt = New Global.System.Data.DataColumn("CstAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCstAmt)
+            Me.columnSurchargeOnAmt = New Global.System.Data.DataColumn("SurchargeOnAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSurchargeOnAmt)
+            Me.columnSurchargeAmt = New Global.System.Data.DataColumn("SurchargeAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSurchargeAmt)
+            Me.columnExiceOnAmt = New Global.System.Data.DataColumn("ExiceOnAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExiceOnAmt)
+            Me.columnExiceAmt = New Global.System.Data.DataColumn("ExiceAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExiceAmt)
+            Me.columnVatOnAmt = New Global.System.Data.DataColumn("VatOnAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatOnAmt)
+            Me.columnVatAmt = New Global.System.Data.DataColumn("VatAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatAmt)
+            Me.columnCustomerDisc = New Global.System.Data.DataColumn("CustomerDisc", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomerDisc)
+            Me.columnDiscOnAmt = New Global.System.Data.DataColumn("DiscOnAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiscOnAmt)
+            Me.columnDiscAmt = New Global.System.Data.DataColumn("DiscAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiscAmt)
+            Me.columnSplDiscOnAmt = New Global.System.Data.DataColumn("SplDiscOnAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSplDiscOnAmt)
+            Me.columnSplDiscAmt = New Global.System.Data.DataColumn("SplDiscAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSplDiscAmt)
+            Me.columnLessAny = New Global.System.Data.DataColumn("LessAny", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLessAny)
+            Me.columnLessAmt = New Global.System.Data.DataColumn("LessAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLessAmt)
+            Me.columnAddAny = New Global.System.Data.DataColumn("AddAny", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAddAny)
+            Me.columnAddAmt = New Global.System.Data.DataColumn("AddAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAddAmt)
+            Me.columnRoundOff = New Global.System.Data.DataColumn("RoundOff", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRoundOff)
+            Me.columnProfitAmount = New Global.System.Data.DataColumn("ProfitAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProfitAmount)
+            Me.columnPayableAmount = New Global.System.Data.DataColumn("PayableAmount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPayableAmount)
+            Me.columnInWords = New Global.System.Data.DataColumn("InWords", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInWords)
+            Me.columnType = New Global.System.Data.DataColumn("Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnType)
+            Me.columnCurrBal = New Global.System.Data.DataColumn("CurrBal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurrBal)
+            Me.columnVATDescription = New Global.System.Data.DataColumn("VATDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVATDescription)
+            Me.columnVatOnAmt1 = New Global.System.Data.DataColumn("VatOnAmt1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatOnAmt1)
+            Me.columnVatAmt1 = New Global.System.Data.DataColumn("VatAmt1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatAmt1)
+            Me.columnVatOnAmt2 = New Global.System.Data.DataColumn("VatOnAmt2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatOnAmt2)
+            Me.columnVatAmt2 = New Global.System.Data.DataColumn("VatAmt2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatAmt2)
+            Me.columnVatOnAmt3 = New Global.System.Data.DataColumn("VatOnAmt3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatOnAmt3)
+            Me.columnVatAmt3 = New Global.System.Data.DataColumn("VatAmt3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatAmt3)
+            Me.columnVatOnAmt4 = New Global.System.Data.DataColumn("VatOnAmt4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatOnAmt4)
+            Me.columnVatAmt4 = New Global.System.Data.DataColumn("VatAmt4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatAmt4)
+            Me.columnVatOnAmt5 = New Global.System.Data.DataColumn("VatOnAmt5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatOnAmt5)
+            Me.columnVatAmt5 = New Global.System.Data.DataColumn("VatAmt5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatAmt5)
+            Me.columnFirmId.MaxLength = 50
+            Me.columnSeries.MaxLength = 50
+            Me.columnPackSlipNo.MaxLength = 50
+            Me.columnInvNo.MaxLength = 255
+            Me.columnInvNo2.MaxLength = 255
+            Me.columnInvMode.MaxLength = 50
+            Me.columnPermitNo.MaxLength = 50
+            Me.columnLrNo.MaxLength = 50
+            Me.columnLrDate.MaxLength = 50
+            Me.columnTransport.MaxLength = 50
+            Me.columnCases.MaxLength = 50
+            Me.columnStation.MaxLength = 50
+            Me.columnSalesMan.MaxLength = 50
+            Me.columnA1.MaxLength = 255
+            Me.columnA2.MaxLength = 255
+            Me.columnA3.MaxLength = 255
+            Me.columnA4.MaxLength = 255
+            Me.columnA5.MaxLength = 255
+            Me.columnAccountNo.MaxLength = 50
+            Me.columnAccountName.MaxLength = 50
+            Me.columnAddress.MaxLength = 50
+            Me.columnCity.MaxLength = 50
+            Me.columnDL.MaxLength = 255
+            Me.columnTIN.MaxLength = 255
+            Me.columnItems.MaxLength = 50
+            Me.columnRemarks.MaxLength = 255
+            Me.columnLessAny.MaxLength = 50
+            Me.columnAddAny.MaxLength = 50
+            Me.columnInWords.MaxLength = 255
+            Me.columnType.MaxLength = 50
+            Me.columnCurrBal.MaxLength = 255
+            Me.columnVATDescription.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewQrySalesMasterRow() As QrySalesMasterRow
+            Return CType(Me.NewRow,QrySalesMasterRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New QrySalesMasterRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(QrySalesMasterRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent QrySalesMasterRowChanged(Me, New QrySalesMasterRowChangeEvent(CType(e.Row,QrySalesMasterRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent QrySalesMasterRowChanging(Me, New QrySalesMasterRowChangeEvent(CType(e.Row,QrySalesMasterRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent QrySalesMasterRowDeleted(Me, New QrySalesMasterRowChangeEvent(CType(e.Row,QrySalesMasterRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent QrySalesMasterRowDeleting(Me, New QrySalesMasterRowChangeEvent(CType(e.Row,QrySalesMasterRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveQrySalesMasterRow(ByVal row As QrySalesMasterRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As DataSet1 = New DataSet1
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "QrySalesMasterDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class QryStockMasterDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnFirmId As Global.System.Data.DataColumn
+        
+        Private columnUserIdNew As Global.System.Data.DataColumn
+        
+        Private columnUserIdUpdate As Global.System.Data.DataColumn
+        
+        Private columnDetailsFrom As Global.System.Data.DataColumn
+        
+        Private columnPurNo As Global.System.Data.DataColumn
+        
+        Private columnSl As Global.System.Data.DataColumn
+        
+        Private columnBatchId As Global.System.Data.DataColumn
+        
+        Private columnM As Global.System.Data.DataColumn
+        
+        Private columnCompany As Global.System.Data.DataColumn
+        
+        Private columnProductId As Global.System.Data.DataColumn
+        
+        Private columnProductName As Global.System.Data.DataColumn
+        
+        Private columnBatchNo1 As Global.System.Data.DataColumn
+        
+        Private columnBatchNo2 As Global.System.Data.DataColumn
+        
+        Private columnExp As Global.System.Data.DataColumn
+        
+        Private columnOpeningQty As Global.System.Data.DataColumn
+        
+        Private columnMRP As Global.System.Data.DataColumn
+        
+        Private columnSRateA As Global.System.Data.DataColumn
+        
+        Private columnSRateB As Global.System.Data.DataColumn
+        
+        Private columnSRateC As Global.System.Data.DataColumn
+        
+        Private columnPurchaseRate As Global.System.Data.DataColumn
+        
+        Private columnMarzine As Global.System.Data.DataColumn
+        
+        Private columnScheme1 As Global.System.Data.DataColumn
+        
+        Private columnScheme2 As Global.System.Data.DataColumn
+        
+        Private columnSalesDisc As Global.System.Data.DataColumn
+        
+        Private columnSalesScheme1 As Global.System.Data.DataColumn
+        
+        Private columnSalesScheme2 As Global.System.Data.DataColumn
+        
+        Private columnCst As Global.System.Data.DataColumn
+        
+        Private columnSurcharge As Global.System.Data.DataColumn
+        
+        Private columnExice As Global.System.Data.DataColumn
+        
+        Private columnNetRate As Global.System.Data.DataColumn
+        
+        Private columnGodown As Global.System.Data.DataColumn
+        
+        Private columnBatchInInv As Global.System.Data.DataColumn
+        
+        Private columnOpeningDate As Global.System.Data.DataColumn
+        
+        Private columnFullSale As Global.System.Data.DataColumn
+        
+        Private columnFullSale2 As Global.System.Data.DataColumn
+        
+        Private columnDisc As Global.System.Data.DataColumn
+        
+        Private columnCQty As Global.System.Data.DataColumn
+        
+        Private columnCVAlue As Global.System.Data.DataColumn
+        
+        Private columnNearExp As Global.System.Data.DataColumn
+        
+        Private columnDeleteMode As Global.System.Data.DataColumn
+        
+        Private columnDateTime1 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "QryStockMaster"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirmIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirmId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UserIdNewColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserIdNew
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UserIdUpdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUserIdUpdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DetailsFromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDetailsFrom
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PurNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPurNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SlColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BatchIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CompanyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompany
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ProductIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProductId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ProductNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProductName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BatchNo1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchNo1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BatchNo2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchNo2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ExpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OpeningQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOpeningQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MRPColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMRP
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SRateAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSRateA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SRateBColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSRateB
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SRateCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSRateC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PurchaseRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPurchaseRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MarzineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarzine
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Scheme1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnScheme1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Scheme2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnScheme2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SalesDiscColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalesDisc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SalesScheme1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalesScheme1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SalesScheme2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalesScheme2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CstColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCst
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property SurchargeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSurcharge
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ExiceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NetRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNetRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property GodownColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGodown
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property BatchInInvColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBatchInInv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property OpeningDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOpeningDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FullSaleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFullSale
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FullSale2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFullSale2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DiscColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDisc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CQtyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCQty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CVAlueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCVAlue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NearExpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNearExp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DeleteModeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeleteMode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateTime1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateTime1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As QryStockMasterRow
+            Get
+                Return CType(Me.Rows(index),QryStockMasterRow)
+            End Get
+        End Property
+        
+        Public Event QryStockMasterRowChanging As QryStockMasterRowChangeEventHandler
+        
+    End Class
+    
+End Class

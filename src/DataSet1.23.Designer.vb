@@ -1,0 +1,679 @@
+Partial Public Class DataSet1
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class QryProductMasterRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UNameNew() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.UNameNewColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UNameNew' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.UNameNewColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UIdUpdate() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.UIdUpdateColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UIdUpdate' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.UIdUpdateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UNameUpdate() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.UNameUpdateColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UNameUpdate' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.UNameUpdateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UIdDelete() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.UIdDeleteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UIdDelete' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.UIdDeleteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property UNameDelete() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.UNameDeleteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UNameDelete' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.UNameDeleteColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Groupp() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.GrouppColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Groupp' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.GrouppColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ProductId() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.ProductIdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProductId' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.ProductIdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ProductCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.ProductCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProductCode' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.ProductCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ProductName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.ProductNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProductName' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.ProductNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Company() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.CompanyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Company' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.CompanyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Composition() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.CompositionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Composition' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.CompositionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Unit() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.UnitColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unit' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.UnitColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Packing() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.PackingColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Packing' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.PackingColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DiscAllow() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.DiscAllowColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiscAllow' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.DiscAllowColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Status() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.StatusColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Status' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MinMarzine() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.MinMarzineColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MinMarzine' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.MinMarzineColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RackNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.RackNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RackNo' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.RackNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CBPack() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.CBPackColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CBPack' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.CBPackColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Highlight() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.HighlightColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Highlight' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.HighlightColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SalesVAT() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.SalesVATColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SalesVAT' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.SalesVATColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PurchaseVAT() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.PurchaseVATColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PurchaseVAT' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.PurchaseVATColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MinQty() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.MinQtyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MinQty' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.MinQtyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MaxQty() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.MaxQtyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MaxQty' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.MaxQtyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property AllowInInv() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.AllowInInvColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AllowInInv' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.AllowInInvColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property OpeningDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.OpeningDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OpeningDate' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.OpeningDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DeleteMode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.DeleteModeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DeleteMode' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.DeleteModeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DateTime1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.DateTime1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DateTime1' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.DateTime1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CQty() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.CQtyColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CQty' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.CQtyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CValue() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.CValueColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CValue' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.CValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ShortList() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryProductMaster.ShortListColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShortList' in table 'QryProductMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryProductMaster.ShortListColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsFirmIdNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.FirmIdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetFirmIdNull()
+            Me(Me.tableQryProductMaster.FirmIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUIdNewNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.UIdNewColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUIdNewNull()
+            Me(Me.tableQryProductMaster.UIdNewColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUNameNewNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.UNameNewColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUNameNewNull()
+            Me(Me.tableQryProductMaster.UNameNewColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUIdUpdateNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.UIdUpdateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUIdUpdateNull()
+            Me(Me.tableQryProductMaster.UIdUpdateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUNameUpdateNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.UNameUpdateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUNameUpdateNull()
+            Me(Me.tableQryProductMaster.UNameUpdateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUIdDeleteNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.UIdDeleteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUIdDeleteNull()
+            Me(Me.tableQryProductMaster.UIdDeleteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUNameDeleteNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.UNameDeleteColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUNameDeleteNull()
+            Me(Me.tableQryProductMaster.UNameDeleteColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsGrouppNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.GrouppColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetGrouppNull()
+            Me(Me.tableQryProductMaster.GrouppColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsProductIdNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.ProductIdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetProductIdNull()
+            Me(Me.tableQryProductMaster.ProductIdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsProductCodeNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.ProductCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetProductCodeNull()
+            Me(Me.tableQryProductMaster.ProductCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsProductNameNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.ProductNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetProductNameNull()
+            Me(Me.tableQryProductMaster.ProductNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCompanyNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.CompanyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCompanyNull()
+            Me(Me.tableQryProductMaster.CompanyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCompositionNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.CompositionColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCompositionNull()
+            Me(Me.tableQryProductMaster.CompositionColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsUnitNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.UnitColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetUnitNull()
+            Me(Me.tableQryProductMaster.UnitColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPackingNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.PackingColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPackingNull()
+            Me(Me.tableQryProductMaster.PackingColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDiscAllowNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.DiscAllowColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDiscAllowNull()
+            Me(Me.tableQryProductMaster.DiscAllowColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsStatusNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.StatusColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetStatusNull()
+            Me(Me.tableQryProductMaster.StatusColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMinMarzineNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.MinMarzineColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMinMarzineNull()
+            Me(Me.tableQryProductMaster.MinMarzineColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsRackNoNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.RackNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetRackNoNull()
+            Me(Me.tableQryProductMaster.RackNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCBPackNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.CBPackColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCBPackNull()
+            Me(Me.tableQryProductMaster.CBPackColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsHighlightNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.HighlightColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetHighlightNull()
+            Me(Me.tableQryProductMaster.HighlightColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSalesVATNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.SalesVATColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSalesVATNull()
+            Me(Me.tableQryProductMaster.SalesVATColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPurchaseVATNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.PurchaseVATColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPurchaseVATNull()
+            Me(Me.tableQryProductMaster.PurchaseVATColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMinQtyNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.MinQtyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMinQtyNull()
+            Me(Me.tableQryProductMaster.MinQtyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMaxQtyNull() As Boolean
+            Return Me.IsNull(Me.tableQryProductMaster.MaxQtyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMaxQtyNull()
+            Me(Me.tableQryProductMaster.MaxQtyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+End Class

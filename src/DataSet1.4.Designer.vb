@@ -1,0 +1,581 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DataSet1
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class QryCompanyDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddQryCompanyRow( _
+                    ByVal FirmId As String,  _
+                    ByVal FirmName As String,  _
+                    ByVal FPrefix As String,  _
+                    ByVal FProprietor As String,  _
+                    ByVal FAddress1 As String,  _
+                    ByVal FAddress2 As String,  _
+                    ByVal FCity As String,  _
+                    ByVal FTINNo As String,  _
+                    ByVal FCSTNo As String,  _
+                    ByVal FMobileNo1 As String,  _
+                    ByVal FMobileNo2 As String,  _
+                    ByVal FDLNo As String,  _
+                    ByVal FEmailId As String,  _
+                    ByVal CAEmail As String,  _
+                    ByVal FWebsite As String,  _
+                    ByVal FNature As String,  _
+                    ByVal FStatus As String,  _
+                    ByVal FYear1 As Date,  _
+                    ByVal FYear2 As Date,  _
+                    ByVal Logo1() As Byte,  _
+                    ByVal Signature1() As Byte,  _
+                    ByVal Signature2() As Byte,  _
+                    ByVal Background1() As Byte,  _
+                    ByVal FH1 As String,  _
+                    ByVal FH2 As String,  _
+                    ByVal FH3 As String,  _
+                    ByVal FH4 As String,  _
+                    ByVal FH5 As String,  _
+                    ByVal FF1 As String,  _
+                    ByVal FF2 As String,  _
+                    ByVal FF3 As String,  _
+                    ByVal FF4 As String,  _
+                    ByVal FF5 As String) As QryCompanyRow
+            Dim rowQryCompanyRow As QryCompanyRow = CType(Me.NewRow,QryCompanyRow)
+            Dim columnValuesArray() As Object = New Object() {FirmId, FirmName, FPrefix, FProprietor, FAddress1, FAddress2, FCity, FTINNo, FCSTNo, FMobileNo1, FMobileNo2, FDLNo, FEmailId, CAEmail, FWebsite, FNature, FStatus, FYear1, FYear2, Logo1, Signature1, Signature2, Background1, FH1, FH2, FH3, FH4, FH5, FF1, FF2, FF3, FF4, FF5}
+            rowQryCompanyRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQryCompanyRow)
+            Return rowQryCompanyRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As QryCompanyDataTable = CType(MyBase.Clone,QryCompanyDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New QryCompanyDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnFirmId = MyBase.Columns("FirmId")
+            Me.columnFirmName = MyBase.Columns("FirmName")
+            Me.columnFPrefix = MyBase.Columns("FPrefix")
+            Me.columnFProprietor = MyBase.Columns("FProprietor")
+            Me.columnFAddress1 = MyBase.Columns("FAddress1")
+            Me.columnFAddress2 = MyBase.Columns("FAddress2")
+            Me.columnFCity = MyBase.Columns("FCity")
+            Me.columnFTINNo = MyBase.Columns("FTINNo")
+            Me.columnFCSTNo = MyBase.Columns("FCSTNo")
+            Me.columnFMobileNo1 = MyBase.Columns("FMobileNo1")
+            Me.columnFMobileNo2 = MyBase.Columns("FMobileNo2")
+            Me.columnFDLNo = MyBase.Columns("FDLNo")
+            Me.columnFEmailId = MyBase.Columns("FEmailId")
+            Me.columnCAEmail = MyBase.Columns("CAEmail")
+            Me.columnFWebsite = MyBase.Columns("FWebsite")
+            Me.columnFNature = MyBase.Columns("FNature")
+            Me.columnFStatus = MyBase.Columns("FStatus")
+            Me.columnFYear1 = MyBase.Columns("FYear1")
+            Me.columnFYear2 = MyBase.Columns("FYear2")
+            Me.columnLogo1 = MyBase.Columns("Logo1")
+            Me.columnSignature1 = MyBase.Columns("Signature1")
+            Me.columnSignature2 = MyBase.Columns("Signature2")
+            Me.columnBackground1 = MyBase.Columns("Background1")
+            Me.columnFH1 = MyBase.Columns("FH1")
+            Me.columnFH2 = MyBase.Columns("FH2")
+            Me.columnFH3 = MyBase.Columns("FH3")
+            Me.columnFH4 = MyBase.Columns("FH4")
+            Me.columnFH5 = MyBase.Columns("FH5")
+            Me.columnFF1 = MyBase.Columns("FF1")
+            Me.columnFF2 = MyBase.Columns("FF2")
+            Me.columnFF3 = MyBase.Columns("FF3")
+            Me.columnFF4 = MyBase.Columns("FF4")
+            Me.columnFF5 = MyBase.Columns("FF5")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnFirmId = New Global.System.Data.DataColumn("FirmId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirmId)
+            Me.columnFirmName = New Global.System.Data.DataColumn("FirmName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFirmName)
+            Me.columnFPrefix = New Global.System.Data.DataColumn("FPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFPrefix)
+            Me.columnFProprietor = New Global.System.Data.DataColumn("FProprietor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFProprietor)
+            Me.columnFAddress1 = New Global.System.Data.DataColumn("FAddress1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFAddress1)
+            Me.columnFAddress2 = New Global.System.Data.DataColumn("FAddress2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFAddress2)
+            Me.columnFCity = New Global.System.Data.DataColumn("FCity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFCity)
+            Me.columnFTINNo = New Global.System.Data.DataColumn("FTINNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFTINNo)
+            Me.columnFCSTNo = New Global.System.Data.DataColumn("FCSTNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFCSTNo)
+            Me.columnFMobileNo1 = New Global.System.Data.DataColumn("FMobileNo1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFMobileNo1)
+            Me.columnFMobileNo2 = New Global.System.Data.DataColumn("FMobileNo2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFMobileNo2)
+            Me.columnFDLNo = New Global.System.Data.DataColumn("FDLNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFDLNo)
+            Me.columnFEmailId = New Global.System.Data.DataColumn("FEmailId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFEmailId)
+            Me.columnCAEmail = New Global.System.Data.DataColumn("CAEmail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCAEmail)
+            Me.columnFWebsite = New Global.System.Data.DataColumn("FWebsite", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFWebsite)
+            Me.columnFNature = New Global.System.Data.DataColumn("FNature", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFNature)
+            Me.columnFStatus = New Global.System.Data.DataColumn("FStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFStatus)
+            Me.columnFYear1 = New Global.System.Data.DataColumn("FYear1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFYear1)
+            Me.columnFYear2 = New Global.System.Data.DataColumn("FYear2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFYear2)
+            Me.columnLogo1 = New Global.System.Data.DataColumn("Logo1", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLogo1)
+            Me.columnSignature1 = New Global.System.Data.DataColumn("Signature1", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSignature1)
+            Me.columnSignature2 = New Global.System.Data.DataColumn("Signature2", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSignature2)
+            Me.columnBackground1 = New Global.System.Data.DataColumn("Background1", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBackground1)
+            Me.columnFH1 = New Global.System.Data.DataColumn("FH1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFH1)
+            Me.columnFH2 = New Global.System.Data.DataColumn("FH2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFH2)
+            Me.columnFH3 = New Global.System.Data.DataColumn("FH3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFH3)
+            Me.columnFH4 = New Global.System.Data.DataColumn("FH4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFH4)
+            Me.columnFH5 = New Global.System.Data.DataColumn("FH5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFH5)
+            Me.columnFF1 = New Global.System.Data.DataColumn("FF1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFF1)
+            Me.columnFF2 = New Global.System.Data.DataColumn("FF2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFF2)
+            Me.columnFF3 = New Global.System.Data.DataColumn("FF3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFF3)
+            Me.columnFF4 = New Global.System.Data.DataColumn("FF4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFF4)
+            Me.columnFF5 = New Global.System.Data.DataColumn("FF5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFF5)
+            Me.columnFirmId.MaxLength = 50
+            Me.columnFirmName.MaxLength = 50
+            Me.columnFPrefix.MaxLength = 50
+            Me.columnFProprietor.MaxLength = 50
+            Me.columnFAddress1.MaxLength = 50
+            Me.columnFAddress2.MaxLength = 50
+            Me.columnFCity.MaxLength = 50
+            Me.columnFTINNo.MaxLength = 50
+            Me.columnFCSTNo.MaxLength = 50
+            Me.columnFMobileNo1.MaxLength = 50
+            Me.columnFMobileNo2.MaxLength = 50
+            Me.columnFDLNo.MaxLength = 50
+            Me.columnFEmailId.MaxLength = 50
+            Me.columnCAEmail.MaxLength = 255
+            Me.columnFWebsite.MaxLength = 50
+            Me.columnFNature.MaxLength = 50
+            Me.columnFStatus.MaxLength = 50
+            Me.columnFH1.MaxLength = 255
+            Me.columnFH2.MaxLength = 255
+            Me.columnFH3.MaxLength = 255
+            Me.columnFH4.MaxLength = 255
+            Me.columnFH5.MaxLength = 255
+            Me.columnFF1.MaxLength = 255
+            Me.columnFF2.MaxLength = 255
+            Me.columnFF3.MaxLength = 255
+            Me.columnFF4.MaxLength = 255
+            Me.columnFF5.MaxLength = 255
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewQryCompanyRow() As QryCompanyRow
+            Return CType(Me.NewRow,QryCompanyRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New QryCompanyRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(QryCompanyRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent QryCompanyRowChanged(Me, New QryCompanyRowChangeEvent(CType(e.Row,QryCompanyRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent QryCompanyRowChanging(Me, New QryCompanyRowChangeEvent(CType(e.Row,QryCompanyRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent QryCompanyRowDeleted(Me, New QryCompanyRowChangeEvent(CType(e.Row,QryCompanyRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent QryCompanyRowDeleting(Me, New QryCompanyRowChangeEvent(CType(e.Row,QryCompanyRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveQryCompanyRow(ByVal row As QryCompanyRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As DataSet1 = New DataSet1
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "QryCompanyDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class QryLetterDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnFirmId As Global.System.Data.DataColumn
+        
+        Private columnUIdNew As Global.System.Data.DataColumn
+        
+        Private columnUNameNew As Global.System.Data.DataColumn
+        
+        Private columnUIdUpdate As Global.System.Data.DataColumn
+        
+        Private columnUNameUpdate As Global.System.Data.DataColumn
+        
+        Private columnUIdDelete As Global.System.Data.DataColumn
+        
+        Private columnUNameDelete As Global.System.Data.DataColumn
+        
+        Private columnRefNo As Global.System.Data.DataColumn
+        
+        Private columnLetterNo As Global.System.Data.DataColumn
+        
+        Private columnDated As Global.System.Data.DataColumn
+        
+        Private columnTo1 As Global.System.Data.DataColumn
+        
+        Private columnMatter As Global.System.Data.DataColumn
+        
+        Private columnDeleteMode As Global.System.Data.DataColumn
+        
+        Private columnDateTime1 As Global.System.Data.DataColumn
+        
+        Private columnEmail As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "QryLetter"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property FirmIdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFirmId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UIdNewColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUIdNew
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UNameNewColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUNameNew
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UIdUpdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUIdUpdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UNameUpdateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUNameUpdate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UIdDeleteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUIdDelete
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property UNameDeleteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUNameDelete
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property RefNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRefNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property LetterNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLetterNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property To1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTo1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property MatterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMatter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DeleteModeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeleteMode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property DateTime1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateTime1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As QryLetterRow
+            Get
+                Return CType(Me.Rows(index),QryLetterRow)
+            End Get
+        End Property
+        
+        Public Event QryLetterRowChanging As QryLetterRowChangeEventHandler
+        
+        Public Event QryLetterRowChanged As QryLetterRowChangeEventHandler
+        
+        Public Event QryLetterRowDeleting As QryLetterRowChangeEventHandler
+        
+        Public Event QryLetterRowDeleted As QryLetterRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddQryLetterRow(ByVal row As QryLetterRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddQryLetterRow( _
+                    ByVal FirmId As String,  _
+                    ByVal UIdNew As String,  _
+                    ByVal UNameNew As String,  _
+                    ByVal UIdUpdate As String,  _
+                    ByVal UNameUpdate As String,  _
+                    ByVal UIdDelete As String,  _
+                    ByVal UNameDelete As String,  _
+                    ByVal RefNo As String,  _
+                    ByVal LetterNo As String,  _
+                    ByVal Dated As Date,  _
+                    ByVal To1 As String,  _
+                    ByVal Matter As String,  _
+                    ByVal DeleteMode As String,  _
+                    ByVal DateTime1 As String,  _
+                    ByVal Email As String) As QryLetterRow
+            Dim rowQryLetterRow As QryLetterRow = CType(Me.NewRow,QryLetterRow)
+            Dim columnValuesArray() As Object = New Object() {FirmId, UIdNew, UNameNew, UIdUpdate, UNameUpdate, UIdDelete, UNameDelete, RefNo, LetterNo, Dated, To1, Matter, DeleteMode, DateTime1, Email}
+            rowQryLetterRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowQryLetterRow)
+            Return rowQryLetterRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As QryLetterDataTable = CType(MyBase.Clone,QryLetterDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New QryLetterDataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnFirmId = MyBase.Columns("FirmId")
+            Me.columnUIdNew = MyBase.Columns("UIdNew")
+            Me.columnUNameNew = MyBase.Columns("UNameNew")
+            Me.columnUIdUpdate = MyBase.Columns("UIdUpdate")
+            Me.columnUNameUpdate = MyBase.Columns("UNameUpdate")
+            Me.columnUIdDelete = MyBase.Columns("UIdDelete")
+            Me.columnUNameDelete = MyBase.Columns("UNameDelete")
+            Me.columnRefNo = MyBase.Columns("RefNo")
+            Me.columnLetterNo = MyBase.Columns("LetterNo")
+            Me.columnDated = MyBase.Columns("Dated")
+            Me.columnTo1 = MyBase.Columns("To1")
+            Me.columnMatter = MyBase.Columns("Matter")
+            Me.columnDeleteMode = MyBase.Columns("DeleteMode")
+            Me.columnDateTime1 = MyBase.Columns("DateTime1")
+            Me.columnEmail = MyBase.Columns("Email")
+        End Sub
+        
+    End Class
+    
+End Class

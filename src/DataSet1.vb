@@ -1,0 +1,6 @@
+Partial Class DataSet1
+    Partial Class QryAccountMasterDataTable
+
+    End Class
+
+End Class

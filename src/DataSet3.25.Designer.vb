@@ -1,0 +1,619 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+
+Partial Public Class DataSet3
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class QryPurchaseMasterRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property AccountNo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.AccountNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AccountNo' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.AccountNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property AccountName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.AccountNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AccountName' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.AccountNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Address() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.AddressColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Address' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.AddressColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property City() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.CityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'City' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.CityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DL() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.DLColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DL' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.DLColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TIN() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.TINColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TIN' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.TINColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property A1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.A1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'A1' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.A1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property A2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.A2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'A2' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.A2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property A3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.A3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'A3' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.A3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property A4() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.A4Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'A4' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.A4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property A5() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.A5Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'A5' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.A5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Items() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.ItemsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Items' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.ItemsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Remarks() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.RemarksColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Remarks' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.RemarksColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Total() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.TotalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.TotalColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CstOnAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.CstOnAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CstOnAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.CstOnAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CstAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.CstAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CstAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.CstAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SurchargeOnAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.SurchargeOnAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SurchargeOnAmt' in table 'QryPurchaseMaster' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.SurchargeOnAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SurchargeAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.SurchargeAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SurchargeAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.SurchargeAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ExiceOnAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.ExiceOnAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ExiceOnAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.ExiceOnAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ExiceAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.ExiceAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ExiceAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.ExiceAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property STaxOnAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.STaxOnAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'STaxOnAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.STaxOnAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property STaxAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.STaxAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'STaxAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.STaxAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatOnAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatOnAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatOnAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatOnAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CustomerDisc() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.CustomerDiscColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CustomerDisc' in table 'QryPurchaseMaster' is DBNull."& _ 
+                            "", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.CustomerDiscColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DiscOnAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.DiscOnAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiscOnAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.DiscOnAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DiscAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.DiscAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiscAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.DiscAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SplDiscOnAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.SplDiscOnAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SplDiscOnAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.SplDiscOnAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SplDiscAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.SplDiscAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SplDiscAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.SplDiscAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property LessAny() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.LessAnyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LessAny' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.LessAnyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property LessAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.LessAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LessAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.LessAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property AddAny() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.AddAnyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AddAny' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.AddAnyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property AddAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.AddAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AddAmt' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.AddAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property RoundOff() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.RoundOffColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RoundOff' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.RoundOffColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PayableAmount() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.PayableAmountColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayableAmount' in table 'QryPurchaseMaster' is DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.PayableAmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property InWords() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.InWordsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InWords' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.InWordsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatOnAmt1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatOnAmt1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatOnAmt1' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatOnAmt1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatAmt1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatAmt1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatAmt1' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatAmt1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatOnAmt2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatOnAmt2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatOnAmt2' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatOnAmt2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatAmt2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatAmt2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatAmt2' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatAmt2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatOnAmt3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatOnAmt3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatOnAmt3' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatOnAmt3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatAmt3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatAmt3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatAmt3' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatAmt3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VatOnAmt4() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableQryPurchaseMaster.VatOnAmt4Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VatOnAmt4' in table 'QryPurchaseMaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableQryPurchaseMaster.VatOnAmt4Column) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class

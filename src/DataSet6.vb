@@ -1,0 +1,5 @@
+Partial Class DataSet6
+    Partial Class QryBiltyDataTable
+    End Class
+
+End Class

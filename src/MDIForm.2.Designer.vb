@@ -1,0 +1,56 @@
+Partial Class MDIForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuFeeNotice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHeadWiseFeeCollection As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAdmNoWiseFeeDetails As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNewAdmissionFeeRevised As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAdmitCard As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCrossList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMarksPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClassTeacherSignatureToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAccounts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLedger As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBalanceSheet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPrintingMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSMSMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmailMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBackupOnline As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuImportData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDeleteAllData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dtpToday As System.Windows.Forms.DateTimePicker
+    Friend WithEvents mnuGeneralMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLiabrary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSoftwareUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPasswordReset As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCompanyProfile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents mnuStudentDetails As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelExpire As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents cmdActivationNow As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblDays As System.Windows.Forms.Label
+    Friend WithEvents cmdGeneral As System.Windows.Forms.Button
+    Friend WithEvents cmdAdmission As System.Windows.Forms.Button
+    Friend WithEvents cmdFeeCollection As System.Windows.Forms.Button
+    Friend WithEvents cmdProduct As System.Windows.Forms.Button
+    Friend WithEvents cmdStock As System.Windows.Forms.Button
+    Friend WithEvents cmdDayBook As System.Windows.Forms.Button
+    Friend WithEvents cmdCashBook As System.Windows.Forms.Button
+    Friend WithEvents cmdCreditNote As System.Windows.Forms.Button
+    Friend WithEvents cmdDebitNote As System.Windows.Forms.Button
+    Friend WithEvents cmdLetterHead As System.Windows.Forms.Button
+    Friend WithEvents cmdUser As System.Windows.Forms.Button
+    Friend WithEvents cmdLedger As System.Windows.Forms.Button
+    Friend WithEvents cmdOutstanding As System.Windows.Forms.Button
+    Friend WithEvents cmdRegister As System.Windows.Forms.Button
+    Friend WithEvents mnuSchoolLeavingCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCharacterCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuFeeCertificate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmployeeAttendance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSalaryPreparation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSMSPanel As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,57 @@
+Partial Class MDIForm2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuHelpGST As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCompanyProfile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuDownload As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBackup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSales As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPurchase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuProductMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAccountMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGeneralMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRemarksSetting As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuControlRoom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCloseYear As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRestore As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCompanyInformation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdSales As System.Windows.Forms.Button
+    Friend WithEvents cmdPurchase As System.Windows.Forms.Button
+    Friend WithEvents cmdAccount As System.Windows.Forms.Button
+    Friend WithEvents cmdProduct As System.Windows.Forms.Button
+    Friend WithEvents cmdCashBook As System.Windows.Forms.Button
+    Friend WithEvents cmdUser As System.Windows.Forms.Button
+    Friend WithEvents cmdLetterHead As System.Windows.Forms.Button
+    Friend WithEvents cmdDebitNote As System.Windows.Forms.Button
+    Friend WithEvents cmdCreditNote As System.Windows.Forms.Button
+    Friend WithEvents lnkFirm As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkTime As System.Windows.Forms.LinkLabel
+    Friend WithEvents TimerBackup As System.Windows.Forms.Timer
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TimerTimeOver As System.Windows.Forms.Timer
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents mnuStock As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdStock As System.Windows.Forms.Button
+    Friend WithEvents mnuDeleteAllData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUpdation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimerScroll As System.Windows.Forms.Timer
+    Friend WithEvents lblScroll1 As System.Windows.Forms.Label
+    Friend WithEvents mnuRecycleBin As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdGeneral As System.Windows.Forms.Button
+    Friend WithEvents dtpFYear2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpFYear1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents mnuSales2 As System.Windows.Forms.ToolStripMenuItem
+End Class

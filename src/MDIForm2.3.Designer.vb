@@ -1,0 +1,51 @@
+Partial Class MDIForm2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuDaySheet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAccounts As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDataTransfer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSoftwareUpdate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCashBook As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCreditNote As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDebitNote As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLetterHead As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCashInHand As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuProfitLoss As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBalanceSheet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSalesPurchase As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRegister As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDetails As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOutstanding As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuLedger As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVatReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAnalysisReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuProfitReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOrderBook As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuInterest As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTrailBalance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPrintingMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVATMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBatchClosing As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuUserMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSummary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSMSMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmailMaster As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSMSPanel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuImportData As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPrintBarCode As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCashBookRegister As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBackupOnline As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBackupEmailToCompany As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuQuotation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAdjustment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkFastTrack As System.Windows.Forms.CheckBox
+    Friend WithEvents mnuSales3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuGodownTransfer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmployee As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmployeeAttendance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmployeeSalary As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStockStatement As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuEmployeeLeave As System.Windows.Forms.ToolStripMenuItem
+End Class

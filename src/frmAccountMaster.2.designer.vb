@@ -1,0 +1,55 @@
+Partial Class frmAccountMaster
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents cmdGrid As System.Windows.Forms.Button
+    Friend WithEvents cmdDelete As System.Windows.Forms.Button
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdUpdate As System.Windows.Forms.Button
+    Friend WithEvents cmdNew As System.Windows.Forms.Button
+    Friend WithEvents txtRemarks As System.Windows.Forms.TextBox
+    Friend WithEvents txtCredit As System.Windows.Forms.TextBox
+    Friend WithEvents txtDebit As System.Windows.Forms.TextBox
+    Friend WithEvents txtInvNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblOpeningDate2 As System.Windows.Forms.Label
+    Friend WithEvents lblRemarks As System.Windows.Forms.Label
+    Friend WithEvents lblCredit As System.Windows.Forms.Label
+    Friend WithEvents lblDebit As System.Windows.Forms.Label
+    Friend WithEvents lblDueDate As System.Windows.Forms.Label
+    Friend WithEvents lblDated As System.Windows.Forms.Label
+    Friend WithEvents lblInvNo As System.Windows.Forms.Label
+    Friend WithEvents dtpOpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtMobileNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtRefrenceBy As System.Windows.Forms.TextBox
+    Friend WithEvents txtAddress2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAddress1 As System.Windows.Forms.TextBox
+    Friend WithEvents cboSearch As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents gridDues As System.Windows.Forms.DataGrid
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
+    Friend WithEvents cmdModify As System.Windows.Forms.Button
+    Friend WithEvents cmdOk As System.Windows.Forms.Button
+    Friend WithEvents txtNameToPrint As System.Windows.Forms.TextBox
+    Friend WithEvents txtAcName As System.Windows.Forms.TextBox
+    Friend WithEvents cboBillingOn As System.Windows.Forms.ComboBox
+    Friend WithEvents txtCode As System.Windows.Forms.TextBox
+    Friend WithEvents txtAcNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblAddress As System.Windows.Forms.Label
+    Friend WithEvents lblCreditDisc As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lblMobileNo As System.Windows.Forms.Label
+    Friend WithEvents lblTINNo As System.Windows.Forms.Label
+    Friend WithEvents lblCashDisc As System.Windows.Forms.Label
+    Friend WithEvents lblDLNO As System.Windows.Forms.Label
+    Friend WithEvents lblNameToPrint As System.Windows.Forms.Label
+    Friend WithEvents lblAcName As System.Windows.Forms.Label
+    Friend WithEvents lblOpeningDate As System.Windows.Forms.Label
+    Friend WithEvents lblCode As System.Windows.Forms.Label
+    Friend WithEvents lblBillingOn As System.Windows.Forms.Label
+    Friend WithEvents lblAcNo As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents dtpOpDate2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txt As System.Windows.Forms.Label
+End Class

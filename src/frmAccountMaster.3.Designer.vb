@@ -1,0 +1,51 @@
+Partial Public Class frmAccountMaster
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cboGroup As System.Windows.Forms.ComboBox
+    Friend WithEvents lblGroup As System.Windows.Forms.Label
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents cboStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSalesMan As System.Windows.Forms.ComboBox
+    Friend WithEvents lblSalesMan As System.Windows.Forms.Label
+    Friend WithEvents txtCreditDisc As System.Windows.Forms.TextBox
+    Friend WithEvents txtCashDisc As System.Windows.Forms.TextBox
+    Friend WithEvents txtTinNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtDLNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblCity As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtDistric As System.Windows.Forms.TextBox
+    Friend WithEvents txtContact2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPinCode As System.Windows.Forms.TextBox
+    Friend WithEvents txtContact3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtEmail As System.Windows.Forms.TextBox
+    Friend WithEvents lblEmailId As System.Windows.Forms.Label
+    Friend WithEvents txtFaxNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtCreditLimit As System.Windows.Forms.TextBox
+    Friend WithEvents lblCreditLimit As System.Windows.Forms.Label
+    Friend WithEvents txtBillsForLocking As System.Windows.Forms.TextBox
+    Friend WithEvents lblBillsForLocking As System.Windows.Forms.Label
+    Friend WithEvents txtLockingDays As System.Windows.Forms.TextBox
+    Friend WithEvents lblLockingDays As System.Windows.Forms.Label
+    Friend WithEvents txtCreditDays As System.Windows.Forms.TextBox
+    Friend WithEvents lblCreditDays As System.Windows.Forms.Label
+    Friend WithEvents txtBank As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents txtContactNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents txtTransport As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents txtVehicleNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents cboStation As System.Windows.Forms.ComboBox
+    Friend WithEvents lblStation As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtPartner As System.Windows.Forms.TextBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents txtProprietor As System.Windows.Forms.TextBox
+    Friend WithEvents lblCreditAllow As System.Windows.Forms.Label
+    Friend WithEvents txtCST As System.Windows.Forms.TextBox
+    Friend WithEvents lblCSTNo As System.Windows.Forms.Label
+    Friend WithEvents gridView As System.Windows.Forms.DataGrid
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmAccountMaster
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdHistory As System.Windows.Forms.Button
+    Friend WithEvents grpHistory As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdOut As System.Windows.Forms.Button
+    Friend WithEvents txtHistory As System.Windows.Forms.TextBox
+    Friend WithEvents cmdOut2 As System.Windows.Forms.Button
+    Friend WithEvents cboType As System.Windows.Forms.ComboBox
+    Friend WithEvents txtPrefix As System.Windows.Forms.TextBox
+    Friend WithEvents lblPrefix As System.Windows.Forms.Label
+    Friend WithEvents dtpDueDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpDated As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtLastRate As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents txtMarzine As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents txtAreaSl As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents lblMsg As System.Windows.Forms.TextBox
+    Friend WithEvents cboCity As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCreditAllow As System.Windows.Forms.ComboBox
+    Friend WithEvents lblSearch As System.Windows.Forms.Label
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents cmdHolds As System.Windows.Forms.Button
+    Friend WithEvents PicVideoHelpline As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHelpline As System.Windows.Forms.PictureBox
+    Friend WithEvents PicRefresh As System.Windows.Forms.PictureBox
+    Friend WithEvents PicControlRoom As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents txtOCr As System.Windows.Forms.TextBox
+    Friend WithEvents lblOCr As System.Windows.Forms.Label
+    Friend WithEvents txtODr As System.Windows.Forms.TextBox
+    Friend WithEvents lblODr As System.Windows.Forms.Label
+    Friend WithEvents cboMode As System.Windows.Forms.ComboBox
+    Friend WithEvents lblWages As System.Windows.Forms.Label
+    Friend WithEvents txtWages As System.Windows.Forms.TextBox
+    Friend WithEvents lblMode As System.Windows.Forms.Label
+    Friend WithEvents cboDuesAdjust As System.Windows.Forms.ComboBox
+    Friend WithEvents lblDuesAdjust As System.Windows.Forms.Label
+    Friend WithEvents cboState As System.Windows.Forms.ComboBox
+    Friend WithEvents lblState As System.Windows.Forms.Label
+    Friend WithEvents lblGSTIN As System.Windows.Forms.Label
+    Friend WithEvents txtGSTIN As System.Windows.Forms.TextBox
+    Friend WithEvents lblStateCode As System.Windows.Forms.Label
+    Friend WithEvents txtStateCode As System.Windows.Forms.TextBox
+    Friend WithEvents lblPAN As System.Windows.Forms.Label
+    Friend WithEvents txtPAN As System.Windows.Forms.TextBox
+    Friend WithEvents lblAadhaar As System.Windows.Forms.Label
+    Friend WithEvents txtAadhaar As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+End Class

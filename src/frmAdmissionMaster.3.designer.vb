@@ -1,0 +1,56 @@
+Partial Class frmAdmissionMaster
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdSearch As System.Windows.Forms.Button
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents cboCategory As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCategory As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtAge As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtBPLNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtAadhaarNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtSecurityMoney As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents txtBSAdmissionNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtCaste As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents txtPreviousSchool As System.Windows.Forms.TextBox
+    Friend WithEvents cboArea As System.Windows.Forms.ComboBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents lblMsg As System.Windows.Forms.TextBox
+    Friend WithEvents txtAdmNo2 As System.Windows.Forms.TextBox
+    Friend WithEvents cboMOccupation As System.Windows.Forms.ComboBox
+    Friend WithEvents cboReligion As System.Windows.Forms.ComboBox
+    Friend WithEvents cboFOccupation As System.Windows.Forms.ComboBox
+    Friend WithEvents cboTransport As System.Windows.Forms.ComboBox
+    Friend WithEvents lblBus As System.Windows.Forms.Label
+    Friend WithEvents cboStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents cboHostel As System.Windows.Forms.ComboBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents cmdCommaRemove As System.Windows.Forms.Button
+    Friend WithEvents lblRebateHostel As System.Windows.Forms.Label
+    Friend WithEvents txtRebateHostel As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents txtRebateTransport As System.Windows.Forms.TextBox
+    Friend WithEvents cmdBulkUpdate As System.Windows.Forms.Button
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents txtWhatsAppNo As System.Windows.Forms.TextBox
+    Friend WithEvents cboAdmissionStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents cmdPrint As System.Windows.Forms.Button
+    Friend WithEvents chkPreview As System.Windows.Forms.CheckBox
+    Friend WithEvents dtpToday As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txtBusNo As System.Windows.Forms.TextBox
+    Friend WithEvents cmdDeleteResult As System.Windows.Forms.Button
+    Friend WithEvents cmdIDCard As System.Windows.Forms.Button
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+End Class

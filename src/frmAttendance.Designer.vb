@@ -1,0 +1,438 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmAttendance
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAttendance))
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.txtRemarks = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.cboEmployeeName = New System.Windows.Forms.ComboBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.DtpDate = New System.Windows.Forms.DateTimePicker()
+        Me.txtDays = New System.Windows.Forms.TextBox()
+        Me.lblDays = New System.Windows.Forms.Label()
+        Me.txtId = New System.Windows.Forms.TextBox()
+        Me.lblId = New System.Windows.Forms.Label()
+        Me.cboGroup = New System.Windows.Forms.ComboBox()
+        Me.lblPages = New System.Windows.Forms.Label()
+        Me.lblHeader = New System.Windows.Forms.Label()
+        Me.cmdGrid = New System.Windows.Forms.Button()
+        Me.cmdDelete = New System.Windows.Forms.Button()
+        Me.cmdSave = New System.Windows.Forms.Button()
+        Me.cmdUpdate = New System.Windows.Forms.Button()
+        Me.cmdNew = New System.Windows.Forms.Button()
+        Me.cmdOut = New System.Windows.Forms.Button()
+        Me.cmdExit = New System.Windows.Forms.Button()
+        Me.gridView = New System.Windows.Forms.DataGrid()
+        Me.lblMsg = New System.Windows.Forms.TextBox()
+        Me.cmdClose = New System.Windows.Forms.Button()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.lblSearch = New System.Windows.Forms.Label()
+        Me.cboSearch = New System.Windows.Forms.ComboBox()
+        Me.Panel1.SuspendLayout()
+        CType(Me.gridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.txtRemarks)
+        Me.Panel1.Controls.Add(Me.Label2)
+        Me.Panel1.Controls.Add(Me.cboEmployeeName)
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.Label41)
+        Me.Panel1.Controls.Add(Me.DtpDate)
+        Me.Panel1.Controls.Add(Me.txtDays)
+        Me.Panel1.Controls.Add(Me.lblDays)
+        Me.Panel1.Controls.Add(Me.txtId)
+        Me.Panel1.Controls.Add(Me.lblId)
+        Me.Panel1.Controls.Add(Me.cboGroup)
+        Me.Panel1.Controls.Add(Me.lblPages)
+        Me.Panel1.Location = New System.Drawing.Point(157, 62)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(641, 222)
+        Me.Panel1.TabIndex = 47
+        '
+        'txtRemarks
+        '
+        Me.txtRemarks.BackColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.txtRemarks.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtRemarks.Location = New System.Drawing.Point(219, 178)
+        Me.txtRemarks.Name = "txtRemarks"
+        Me.txtRemarks.ReadOnly = True
+        Me.txtRemarks.Size = New System.Drawing.Size(310, 24)
+        Me.txtRemarks.TabIndex = 143
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Label2.Location = New System.Drawing.Point(82, 179)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(71, 17)
+        Me.Label2.TabIndex = 142
+        Me.Label2.Text = "Remarks"
+        '
+        'cboEmployeeName
+        '
+        Me.cboEmployeeName.BackColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.cboEmployeeName.DropDownHeight = 200
+        Me.cboEmployeeName.Enabled = False
+        Me.cboEmployeeName.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cboEmployeeName.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboEmployeeName.FormattingEnabled = True
+        Me.cboEmployeeName.IntegralHeight = False
+        Me.cboEmployeeName.Location = New System.Drawing.Point(219, 116)
+        Me.cboEmployeeName.Name = "cboEmployeeName"
+        Me.cboEmployeeName.Size = New System.Drawing.Size(310, 26)
+        Me.cboEmployeeName.TabIndex = 140
+        Me.cboEmployeeName.TabStop = False
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Label1.Location = New System.Drawing.Point(82, 119)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(78, 17)
+        Me.Label1.TabIndex = 141
+        Me.Label1.Text = "Employee"
+        '
+        'Label41
+        '
+        Me.Label41.AutoSize = True
+        Me.Label41.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label41.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Label41.Location = New System.Drawing.Point(82, 55)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(41, 16)
+        Me.Label41.TabIndex = 134
+        Me.Label41.Text = "Date"
+        '
+        'DtpDate
+        '
+        Me.DtpDate.CustomFormat = "dd-MMM-yy"
+        Me.DtpDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DtpDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DtpDate.Location = New System.Drawing.Point(219, 55)
+        Me.DtpDate.Name = "DtpDate"
+        Me.DtpDate.Size = New System.Drawing.Size(159, 23)
+        Me.DtpDate.TabIndex = 135
+        Me.DtpDate.Value = New Date(2010, 1, 5, 0, 0, 0, 0)
+        '
+        'txtDays
+        '
+        Me.txtDays.BackColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.txtDays.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDays.Location = New System.Drawing.Point(219, 148)
+        Me.txtDays.Name = "txtDays"
+        Me.txtDays.ReadOnly = True
+        Me.txtDays.Size = New System.Drawing.Size(149, 24)
+        Me.txtDays.TabIndex = 127
+        '
+        'lblDays
+        '
+        Me.lblDays.AutoSize = True
+        Me.lblDays.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDays.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblDays.Location = New System.Drawing.Point(82, 149)
+        Me.lblDays.Name = "lblDays"
+        Me.lblDays.Size = New System.Drawing.Size(44, 17)
+        Me.lblDays.TabIndex = 126
+        Me.lblDays.Text = "Days"
+        '
+        'txtId
+        '
+        Me.txtId.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.txtId.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtId.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtId.Location = New System.Drawing.Point(219, 22)
+        Me.txtId.Name = "txtId"
+        Me.txtId.ReadOnly = True
+        Me.txtId.Size = New System.Drawing.Size(149, 17)
+        Me.txtId.TabIndex = 117
+        Me.txtId.TabStop = False
+        '
+        'lblId
+        '
+        Me.lblId.AutoSize = True
+        Me.lblId.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblId.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblId.Location = New System.Drawing.Point(82, 23)
+        Me.lblId.Name = "lblId"
+        Me.lblId.Size = New System.Drawing.Size(21, 16)
+        Me.lblId.TabIndex = 116
+        Me.lblId.Text = "Id"
+        '
+        'cboGroup
+        '
+        Me.cboGroup.BackColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.cboGroup.DropDownHeight = 200
+        Me.cboGroup.Enabled = False
+        Me.cboGroup.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cboGroup.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboGroup.FormattingEnabled = True
+        Me.cboGroup.IntegralHeight = False
+        Me.cboGroup.Items.AddRange(New Object() {"Attendance", "Leave", "Incentive"})
+        Me.cboGroup.Location = New System.Drawing.Point(219, 84)
+        Me.cboGroup.Name = "cboGroup"
+        Me.cboGroup.Size = New System.Drawing.Size(159, 26)
+        Me.cboGroup.TabIndex = 3
+        Me.cboGroup.TabStop = False
+        '
+        'lblPages
+        '
+        Me.lblPages.AutoSize = True
+        Me.lblPages.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPages.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblPages.Location = New System.Drawing.Point(82, 87)
+        Me.lblPages.Name = "lblPages"
+        Me.lblPages.Size = New System.Drawing.Size(53, 17)
+        Me.lblPages.TabIndex = 34
+        Me.lblPages.Text = "Group"
+        '
+        'lblHeader
+        '
+        Me.lblHeader.AutoSize = True
+        Me.lblHeader.Font = New System.Drawing.Font("Microsoft Sans Serif", 16.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblHeader.ForeColor = System.Drawing.Color.Maroon
+        Me.lblHeader.Location = New System.Drawing.Point(149, 18)
+        Me.lblHeader.Name = "lblHeader"
+        Me.lblHeader.Size = New System.Drawing.Size(245, 26)
+        Me.lblHeader.TabIndex = 33
+        Me.lblHeader.Text = "Employee Attendance"
+        '
+        'cmdGrid
+        '
+        Me.cmdGrid.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdGrid.Location = New System.Drawing.Point(587, 653)
+        Me.cmdGrid.Name = "cmdGrid"
+        Me.cmdGrid.Size = New System.Drawing.Size(46, 29)
+        Me.cmdGrid.TabIndex = 92
+        Me.cmdGrid.Text = "&Grid"
+        Me.cmdGrid.UseVisualStyleBackColor = True
+        Me.cmdGrid.Visible = False
+        '
+        'cmdDelete
+        '
+        Me.cmdDelete.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdDelete.Location = New System.Drawing.Point(428, 299)
+        Me.cmdDelete.Name = "cmdDelete"
+        Me.cmdDelete.Size = New System.Drawing.Size(58, 29)
+        Me.cmdDelete.TabIndex = 91
+        Me.cmdDelete.Text = "&Delete"
+        Me.cmdDelete.UseVisualStyleBackColor = True
+        '
+        'cmdSave
+        '
+        Me.cmdSave.Enabled = False
+        Me.cmdSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdSave.Location = New System.Drawing.Point(491, 299)
+        Me.cmdSave.Name = "cmdSave"
+        Me.cmdSave.Size = New System.Drawing.Size(54, 29)
+        Me.cmdSave.TabIndex = 4
+        Me.cmdSave.Text = "&Save"
+        Me.cmdSave.UseVisualStyleBackColor = True
+        '
+        'cmdUpdate
+        '
+        Me.cmdUpdate.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdUpdate.Location = New System.Drawing.Point(363, 299)
+        Me.cmdUpdate.Name = "cmdUpdate"
+        Me.cmdUpdate.Size = New System.Drawing.Size(59, 29)
+        Me.cmdUpdate.TabIndex = 89
+        Me.cmdUpdate.Text = "&Update"
+        Me.cmdUpdate.UseVisualStyleBackColor = True
+        '
+        'cmdNew
+        '
+        Me.cmdNew.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdNew.Location = New System.Drawing.Point(308, 299)
+        Me.cmdNew.Name = "cmdNew"
+        Me.cmdNew.Size = New System.Drawing.Size(50, 29)
+        Me.cmdNew.TabIndex = 1
+        Me.cmdNew.Text = "&New"
+        Me.cmdNew.UseVisualStyleBackColor = True
+        '
+        'cmdOut
+        '
+        Me.cmdOut.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdOut.Location = New System.Drawing.Point(551, 299)
+        Me.cmdOut.Name = "cmdOut"
+        Me.cmdOut.Size = New System.Drawing.Size(42, 29)
+        Me.cmdOut.TabIndex = 531
+        Me.cmdOut.Text = "&Out"
+        Me.cmdOut.UseVisualStyleBackColor = True
+        '
+        'cmdExit
+        '
+        Me.cmdExit.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdExit.Location = New System.Drawing.Point(599, 299)
+        Me.cmdExit.Name = "cmdExit"
+        Me.cmdExit.Size = New System.Drawing.Size(36, 29)
+        Me.cmdExit.TabIndex = 5
+        Me.cmdExit.Text = "E&xit"
+        Me.cmdExit.UseVisualStyleBackColor = True
+        '
+        'gridView
+        '
+        Me.gridView.BackColor = System.Drawing.SystemColors.Control
+        Me.gridView.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.gridView.CaptionFont = New System.Drawing.Font("Arial", 9.75!)
+        Me.gridView.CaptionVisible = False
+        Me.gridView.DataMember = ""
+        Me.gridView.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.gridView.HeaderForeColor = System.Drawing.SystemColors.ControlText
+        Me.gridView.Location = New System.Drawing.Point(147, 359)
+        Me.gridView.Name = "gridView"
+        Me.gridView.PreferredRowHeight = 30
+        Me.gridView.ReadOnly = True
+        Me.gridView.RowHeadersVisible = False
+        Me.gridView.RowHeaderWidth = 15
+        Me.gridView.Size = New System.Drawing.Size(651, 256)
+        Me.gridView.TabIndex = 522
+        Me.gridView.Visible = False
+        '
+        'lblMsg
+        '
+        Me.lblMsg.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.lblMsg.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblMsg.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMsg.ForeColor = System.Drawing.Color.Red
+        Me.lblMsg.Location = New System.Drawing.Point(285, 337)
+        Me.lblMsg.Name = "lblMsg"
+        Me.lblMsg.ReadOnly = True
+        Me.lblMsg.Size = New System.Drawing.Size(375, 16)
+        Me.lblMsg.TabIndex = 612
+        Me.lblMsg.Text = "lblMsg"
+        Me.lblMsg.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'cmdClose
+        '
+        Me.cmdClose.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdClose.Location = New System.Drawing.Point(433, 653)
+        Me.cmdClose.Name = "cmdClose"
+        Me.cmdClose.Size = New System.Drawing.Size(131, 35)
+        Me.cmdClose.TabIndex = 611
+        Me.cmdClose.Text = "&Close"
+        Me.cmdClose.UseVisualStyleBackColor = True
+        Me.cmdClose.Visible = False
+        '
+        'Panel3
+        '
+        Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel3.Location = New System.Drawing.Point(990, 6)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(2, 10)
+        Me.Panel3.TabIndex = 613
+        '
+        'lblSearch
+        '
+        Me.lblSearch.AutoSize = True
+        Me.lblSearch.Enabled = False
+        Me.lblSearch.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSearch.ForeColor = System.Drawing.Color.Red
+        Me.lblSearch.Location = New System.Drawing.Point(590, 26)
+        Me.lblSearch.Name = "lblSearch"
+        Me.lblSearch.Size = New System.Drawing.Size(57, 16)
+        Me.lblSearch.TabIndex = 615
+        Me.lblSearch.Text = "Search"
+        Me.lblSearch.Visible = False
+        '
+        'cboSearch
+        '
+        Me.cboSearch.DropDownHeight = 220
+        Me.cboSearch.DropDownWidth = 300
+        Me.cboSearch.Enabled = False
+        Me.cboSearch.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboSearch.FormattingEnabled = True
+        Me.cboSearch.IntegralHeight = False
+        Me.cboSearch.Location = New System.Drawing.Point(653, 21)
+        Me.cboSearch.Name = "cboSearch"
+        Me.cboSearch.Size = New System.Drawing.Size(314, 26)
+        Me.cboSearch.TabIndex = 614
+        Me.cboSearch.Visible = False
+        '
+        'frmAttendance
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CancelButton = Me.cmdExit
+        Me.ClientSize = New System.Drawing.Size(1362, 742)
+        Me.Controls.Add(Me.gridView)
+        Me.Controls.Add(Me.lblSearch)
+        Me.Controls.Add(Me.cboSearch)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.cmdOut)
+        Me.Controls.Add(Me.cmdExit)
+        Me.Controls.Add(Me.lblMsg)
+        Me.Controls.Add(Me.cmdClose)
+        Me.Controls.Add(Me.cmdGrid)
+        Me.Controls.Add(Me.cmdDelete)
+        Me.Controls.Add(Me.cmdSave)
+        Me.Controls.Add(Me.cmdUpdate)
+        Me.Controls.Add(Me.cmdNew)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.lblHeader)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmAttendance"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Employee Attendance"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        CType(Me.gridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblHeader As System.Windows.Forms.Label
+    Friend WithEvents cboGroup As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPages As System.Windows.Forms.Label
+    Friend WithEvents cmdGrid As System.Windows.Forms.Button
+    Friend WithEvents cmdDelete As System.Windows.Forms.Button
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdUpdate As System.Windows.Forms.Button
+    Friend WithEvents cmdNew As System.Windows.Forms.Button
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents gridView As System.Windows.Forms.DataGrid
+    Friend WithEvents cmdOut As System.Windows.Forms.Button
+    Friend WithEvents lblMsg As System.Windows.Forms.TextBox
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents txtId As System.Windows.Forms.TextBox
+    Friend WithEvents lblId As System.Windows.Forms.Label
+    Friend WithEvents lblSearch As System.Windows.Forms.Label
+    Friend WithEvents cboSearch As System.Windows.Forms.ComboBox
+    Friend WithEvents txtDays As System.Windows.Forms.TextBox
+    Friend WithEvents lblDays As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents DtpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents cboEmployeeName As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtRemarks As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class

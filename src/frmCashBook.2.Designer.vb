@@ -1,0 +1,4 @@
+Partial Class frmCashBook
+    Inherits System.Windows.Forms.Form
+
+End Class

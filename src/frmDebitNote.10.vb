@@ -1,0 +1,58 @@
+Partial Public Class frmDebitNote
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Save()
+        Dim SchemePlus As String
+        Try
+            If GST = "True" Then
+                cboVat.Text = Format(CDec(Val(cboVat.Text)), "0.00")
+            End If
+            PackMark = ""
+            If txtSize2.Text <> "" Then
+                SizeMark = "x"
+            Else : SizeMark = ""
+            End If
+            If txtFree.Text = "0" Then
+                Plus = ""
+            ElseIf txtFree.Text = "" Then
+                txtFree.Text = "0" : Plus = ""
+            End If
+            If txtRpl.Text = "" Then txtRpl.Text = "0"
+            If NetRate = "" Then NetRate = "0.00"
+            If NetAmount = "" Then NetAmount = "0.00"
+            If DiscValue = "" Then DiscValue = "0.00"
+            If Not Val(txtBonus2.Text) = "0" Then SchemePlus = "+"
+            If dtpEXP.Visible = False Then
+                dtpEXP.Visible = True
+                flagDate = True
+            End If
+            cboBatchNo1.Text = StrConv(cboBatchNo1.Text, VbStrConv.Uppercase, 3)
+            If flagSave = True Then
+                var2 = AutoCodeSl()
+                strQuery = "insert into tblDebitNoteDetails(DetailsFrom,InvNo,Dated,AccountNo,AccountName,Sl,Groupp,Company,Composition,Unit,City,Station,SalesMan,ProductCode,ProductId,ProductName,BatchId,BatchNo1,BatchNo2,Exp,Mrp,Rate,Qty,Free,Plus,Rpl,RackNo,Size1,Size2,CbPack,CB,Highlight,Bonus1,Bonus2,SchemeDisc,Amount,Godown,Cst,CstOn,Cstvalue,Surcharge,SurchargeOn,SurchargeValue,Exice,ExiceOn,ExiceValue,Vat,VatOn,VatValue,DiscValue,SplDisc,SplDiscOn,SplDiscValue,BatchToPrint,NetRate,NetAmount,Profit,VatOn1,VatValue1,VatOn2,VatValue2,VatOn3,VatValue3,VatOn4,VatValue4,VatOn5,VatValue5,VatMark,PackMark,BatchMark,SchemePlus,C1,C2,C3,C4,C5,Disc1,Disc2,Disc3,DiscMark,SizeMark,Category,HSNCode,Commodity,Cess,CessOn,CessValue,SchemeValue,Packing,Cess2,Cess2On,Cess2Value) values('" & cboDetailsFrom.Text & "','" & txtInvNo.Text & "','" & DtpDate.Text & "','" & txtAccountNo.Text & "','" & cboAccountName.Text & "'," & var2 & ",'" & Groupp & "','" & Company & "','" & cboComposition.Text & "','" & Unit & "','" & City & "','" & Station & "','" & cboSalesMan.Text & "','" & txtCode.Text & "','" & ProductId & "', '" & cboProductName.Text & "','" & BatchId & "','" & cboBatchNo1.Text & "','" & cboBatchNo2.Text & "','" & dtpEXP.Text & "','" & txtMrp.Text & "','" & txtRate.Text & "','" & txtQty.Text & "','" & txtFree.Text & "','" & Plus & "','" & txtRpl.Text & "','" & RackNo & "','" & txtSize1.Text & "','" & txtSize2.Text & "','" & CbPack & "','" & txtCB.Text & "','" & Highlight & "','" & txtBonus1.Text & "','" & txtBonus2.Text & "','" & txtSchemeDisc.Text & "','" & txtAmount.Text & "','" & cboGodown.Text & "','" & txtCst.Text & "','" & CstOn & "','" & CstValue & "','" & txtSurcharge.Text & "','" & SurchargeOn & "','" & SurchargeValue & "','" & txtExice.Text & "','" & ExiceOn & "','" & ExiceValue & "','" & cboVat.Text & "','" & VatOn & "','" & VatValue & "','" & DiscValue & "','" & txtDisc.Text & "','" & SplDiscOn & "','" & SplDiscValue & "','" & txtBatchToPrint.Text & "','" & FlatRate & "','" & NetAmount & "','" & Profit & "','" & VatOn1 & "','" & VatValue1 & "','" & VatOn2 & "','" & VatValue2 & "','" & VatOn3 & "','" & VatValue3 & "','" & VatOn4 & "','" & VatValue4 & "','" & VatOn5 & "','" & VatValue5 & "','" & VatMark & "','" & PackMark & "','" & BatchMark & "','" & SchemePlus & "','" & cboC1.Text & "','" & txtC2.Text & "','" & txtC3.Text & "','" & txtC4.Text & "','" & txtC5.Text & "','" & txtDisc1.Text & "','" & txtDisc2.Text & "','" & txtDisc3.Text & "','" & DiscMark & "','" & SizeMark & "','" & Category & "','" & HSNCode & "','" & Commodity & "','" & Cess & "','" & CessOn & "','" & CessValue & "','" & SchemeValue & "','" & Packing & "','" & Cess2 & "','" & Cess2On & "','" & Cess2Value & "')"
+            ElseIf flagSaveUpdate = True Then
+                strQuery = "update tblDebitNoteDetails set AccountNo='" & txtAccountNo.Text & "',AccountName='" & cboAccountName.Text & "',Groupp='" & Groupp & "',Company='" & Company & "',Composition='" & cboComposition.Text & "',Unit='" & Unit & "',City='" & City & "',Station='" & Station & "',SalesMan='" & cboSalesMan.Text & "',ProductCode='" & txtCode.Text & "',ProductId='" & ProductId & "',ProductName='" & cboProductName.Text & "',BatchId='" & BatchId & "',BatchNo1='" & cboBatchNo1.Text & "',BatchNo2='" & cboBatchNo2.Text & "',Exp='" & dtpEXP.Text & "',Mrp='" & txtMrp.Text & "',Rate='" & txtRate.Text & "',Qty='" & txtQty.Text & "',Free='" & txtFree.Text & "',Plus='" & Plus & "',Rpl='" & txtRpl.Text & "',RackNo='" & RackNo & "',Size1='" & txtSize1.Text & "',Size2='" & txtSize2.Text & "',CBPack='" & CbPack & "',CB='" & txtCB.Text & "',Highlight='" & Highlight & "',Bonus1='" & txtBonus1.Text & "',Bonus2='" & txtBonus2.Text & "',SchemeDisc='" & txtSchemeDisc.Text & "',Amount='" & txtAmount.Text & "',Godown='" & cboGodown.Text & "',Cst='" & txtCst.Text & "',CstOn='" & CstOn & "',CstValue='" & CstValue & "',Surcharge='" & txtSurcharge.Text & "',SurchargeOn='" & SurchargeOn & "',SurchargeValue='" & SurchargeValue & "',Exice='" & txtExice.Text & "',ExiceOn='" & ExiceOn & "',ExiceValue='" & ExiceValue & "',Vat='" & cboVat.Text & "',vatOn='" & VatOn & "',VatValue='" & VatValue & "',DiscValue='" & DiscValue & "',SplDisc='" & txtDisc.Text & "',SplDiscOn='" & SplDiscOn & "',SplDiscValue='" & SplDiscValue & "',BatchToPrint='" & txtBatchToPrint.Text & "',NetRate='" & FlatRate & "',NetAmount='" & NetAmount & "',Profit='" & Profit & "',VatOn1='" & VatOn1 & "',VatValue1='" & VatValue1 & "',VatOn2='" & VatOn2 & "',VatValue2='" & VatValue2 & "',VatOn3='" & VatOn3 & "',VatValue3='" & VatValue3 & "',VatOn4='" & VatOn4 & "',VatValue4='" & VatValue4 & "',VatOn5='" & VatOn5 & "',VatValue5='" & VatValue5 & "',VatMark='" & VatMark & "',PackMark='" & PackMark & "',BatchMark='" & BatchMark & "',SchemePlus='" & SchemePlus & "',C1='" & cboC1.Text & "',C2='" & txtC2.Text & "',C3='" & txtC3.Text & "',C4='" & txtC4.Text & "',C5='" & txtC5.Text & "',Disc1='" & txtDisc1.Text & "',Disc2='" & txtDisc2.Text & "',Disc3='" & txtDisc3.Text & "',DiscMark='" & DiscMark & "',SizeMark='" & SizeMark & "',Category='" & Category & "',HSNCode='" & HSNCode & "',Commodity='" & Commodity & "',Cess='" & Cess & "',CessOn='" & CessOn & "',CessValue='" & CessValue & "',SchemeValue='" & SchemeValue & "',Packing='" & Packing & "',Cess2='" & Cess2 & "',Cess2On='" & Cess2On & "',Cess2Value='" & Cess2Value & "' where InvNo= '" & txtInvNo.Text & "'  and sl = " & Sl & " "
+            End If
+            getSQLResult(strQuery, False)
+            If flagDate = True Then
+                dtpEXP.Visible = False
+                flagDate = False
+            End If
+            fillgrid()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        var2 = ""
+    End Sub
+
+    Private Sub SaveFullSaleBatch()
+        Try
+            If cboC1.Text = "Return" Then
+                getSQLResult("update tblStockMaster set Fullsale='N' where BatchNo1= '" & cboBatchNo1.Text & "' and ProductId='" & ProductId & "'  ", False)
+                getSQLResult("update tblStockMaster set Fullsale2='N' where BatchNo2= '" & cboBatchNo2.Text & "' and ProductId='" & ProductId & "'  ", False)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+End Class

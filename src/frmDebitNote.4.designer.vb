@@ -1,0 +1,57 @@
+Partial Class frmDebitNote
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdLastInv As System.Windows.Forms.Button
+    Friend WithEvents cmdOk As System.Windows.Forms.Button
+    Friend WithEvents cmdOut As System.Windows.Forms.Button
+    Friend WithEvents gridBatch As System.Windows.Forms.DataGrid
+    Friend WithEvents cmdVisible As System.Windows.Forms.Button
+    Friend WithEvents cboDetailsFrom As System.Windows.Forms.ComboBox
+    Friend WithEvents txtPermitNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents gridLastSaleDetails As System.Windows.Forms.DataGrid
+    Friend WithEvents cmdUpdateAc As System.Windows.Forms.Button
+    Friend WithEvents lblCompany As System.Windows.Forms.Label
+    Private WithEvents lblGroup As System.Windows.Forms.Label
+    Friend WithEvents cboBatchNo1 As System.Windows.Forms.ComboBox
+    Friend WithEvents dtpEXP As System.Windows.Forms.DateTimePicker
+    Friend WithEvents cboBatchNo2 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtCB As System.Windows.Forms.TextBox
+    Friend WithEvents lblCB As System.Windows.Forms.Label
+    Friend WithEvents txtSchemeDisc As System.Windows.Forms.TextBox
+    Friend WithEvents lblSchemeDisc As System.Windows.Forms.Label
+    Friend WithEvents PicControlRoom As System.Windows.Forms.PictureBox
+    Friend WithEvents txtCode As System.Windows.Forms.TextBox
+    Friend WithEvents lblCode As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents txtA1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA1 As System.Windows.Forms.Label
+    Friend WithEvents txtC5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblC5 As System.Windows.Forms.Label
+    Friend WithEvents txtC4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblC4 As System.Windows.Forms.Label
+    Friend WithEvents txtC3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblC3 As System.Windows.Forms.Label
+    Friend WithEvents txtC2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblC2 As System.Windows.Forms.Label
+    Friend WithEvents lblC1 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents txtSize2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblSizePlus As System.Windows.Forms.Label
+    Friend WithEvents txtSize1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblSize As System.Windows.Forms.Label
+    Friend WithEvents lblComposition As System.Windows.Forms.Label
+    Friend WithEvents cboComposition As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCompany2 As System.Windows.Forms.Label
+    Friend WithEvents cboCompany As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtInvNo2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtA5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA5 As System.Windows.Forms.Label
+    Friend WithEvents txtA4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA4 As System.Windows.Forms.Label
+    Friend WithEvents txtA3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA3 As System.Windows.Forms.Label
+    Friend WithEvents txtA2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,211 @@
+Public Class frmDownload
+    Dim RemoteVerson, LocalVerson As String
+    Dim Input As String
+    Dim RemoteFile As String, LocalFile As String
+    Dim inputZip As String
+    Dim outputFolder As String
+    Dim FileName As String
+    Dim shObj As Object = Activator.CreateInstance(Type.GetTypeFromProgID("Shell.Application"))
+    Private Sub frmDownload_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lblMsg.Text = ""
+    End Sub
+
+    Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
+        Me.Close()
+        Me.Dispose()
+    End Sub
+
+    Private Sub cmdDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDownload.Click
+        PanelSoftware.Visible = False
+        If cboCategory.Text = "Software" Then
+            frmSoftwareDownload.ShowDialog()
+            Me.Close()
+            Me.Dispose()
+        ElseIf cboCategory.Text = "Downloader" Then
+            Downloader()
+        ElseIf cboCategory.Text = "Video Files" Then
+        ElseIf cboCategory.Text = "Audio Files" Then
+            AudioFiles()
+        ElseIf cboCategory.Text = "GSTR1 2022" Then
+            GSTR1_2022()
+        ElseIf cboCategory.Text = "GSTR1 2025" Then
+            GSTR1_2025()
+        End If
+    End Sub
+    Private Sub AudioFiles()
+        RemoteFile = "https://media.example/Audio/Business/"
+        DownloadFile = Application.StartupPath + "\Files\Audio\"
+        FileName = "AccountGroupS"
+        AudioDownload()
+        FileName = "AccountMaster"
+        AudioDownload()
+        FileName = "AccountNameS"
+        AudioDownload()
+        FileName = "AccountNameT"
+        AudioDownload()
+        FileName = "AddressT"
+        AudioDownload()
+        FileName = "BatchEscape"
+        AudioDownload()
+        FileName = "BatchNoT"
+        AudioDownload()
+        FileName = "BillingOnS"
+        AudioDownload()
+        FileName = "CashCreditModeS"
+        AudioDownload()
+        FileName = "CBPackT"
+        AudioDownload()
+        FileName = "CompanyNameS"
+        AudioDownload()
+        FileName = "CreditAmountT"
+        AudioDownload()
+        FileName = "DataDelete"
+        AudioDownload()
+        FileName = "DataSave"
+        AudioDownload()
+        FileName = "DataUpdate"
+        AudioDownload()
+        FileName = "DateT"
+        AudioDownload()
+        FileName = "DebitAmountT"
+        AudioDownload()
+        FileName = "DiscT"
+        AudioDownload()
+        FileName = "DLNoT"
+        AudioDownload()
+        FileName = "DueDateT"
+        AudioDownload()
+        FileName = "EmailIdT"
+        AudioDownload()
+        FileName = "FreeQtyT"
+        AudioDownload()
+        FileName = "GeneralMaster"
+        AudioDownload()
+        FileName = "GroupS"
+        AudioDownload()
+        FileName = "GSTNoT"
+        AudioDownload()
+        FileName = "GSTT"
+        AudioDownload()
+        FileName = "HSNCodeS"
+        AudioDownload()
+        FileName = "InvoiceNoT"
+        AudioDownload()
+        FileName = "LotNoT"
+        AudioDownload()
+        FileName = "MobileNoT"
+        AudioDownload()
+        FileName = "ModeS"
+        AudioDownload()
+        FileName = "MRPT"
+        AudioDownload()
+        FileName = "OpeningQtyT"
+        AudioDownload()
+        FileName = "PcsT"
+        AudioDownload()
+        FileName = "ProductMaster"
+        AudioDownload()
+        FileName = "ProductNameS"
+        AudioDownload()
+        FileName = "ProductNameT"
+        AudioDownload()
+        FileName = "PurchaseRateT"
+        AudioDownload()
+        FileName = "QtyT"
+        AudioDownload()
+        FileName = "RemarksT"
+        AudioDownload()
+        FileName = "Sales"
+        AudioDownload()
+        FileName = "SalesManS"
+        AudioDownload()
+        FileName = "SalesQtyT"
+        AudioDownload()
+        FileName = "SalesRateT"
+        AudioDownload()
+        FileName = "SchemeT"
+        AudioDownload()
+        FileName = "SizeT"
+        AudioDownload()
+        FileName = "StateS"
+        AudioDownload()
+        FileName = "StationS"
+        AudioDownload()
+        FileName = "TypeT"
+        AudioDownload()
+        Me.Close()
+        Me.Dispose()
+    End Sub
+    Private Sub AudioDownload()
+        Var1 = AppStartupPath + "\Files\Audio\" + FileName + ".mp3"
+        If IO.File.Exists(Var1) Then Exit Sub
+        Var1 = RemoteFile + FileName + ".mp3"
+        Var2 = DownloadFile + FileName + ".mp3"
+        My.Computer.Network.DownloadFile(Var1, Var2, Nothing, Nothing, True, 5000, True)
+    End Sub
+    Private Sub GSTR1_2022()
+        Try
+            Var1 = "http://downloads.example/Download/GSTR1_2022.xlsx"
+            Var2 = AppStartupPath + "\GST Reports\GSTR1_2022.xlsx"
+            My.Computer.Network.DownloadFile(Var1, Var2, Nothing, Nothing, True, 5000, True)
+            lblMsg.Text = "Success"
+        Catch
+            MsgBox(Err.Description)
+        End Try
+    End Sub
+    Private Sub GSTR1_2025()
+        Try
+            Var1 = "http://downloads.example/Download/GSTR1_2025.xlsx"
+            Var2 = AppStartupPath + "\GST Reports\GSTR1_2025.xlsx"
+            My.Computer.Network.DownloadFile(Var1, Var2, Nothing, Nothing, True, 5000, True)
+            lblMsg.Text = "Success"
+        Catch
+            MsgBox(Err.Description)
+        End Try
+    End Sub
+    Private Sub Downloader()
+        RemoteFile = "http://downloads.example/Update/Update.zip"
+        Dim mf As String = Application.StartupPath + "\Download"
+        If Not mf.EndsWith("\") Then mf = mf + "\"
+        LocalFile = mf + "Update.zip"
+        LocalVerson = Application.StartupPath + "\Download\Version.txt"
+        Input = System.Windows.Forms.Application.StartupPath + "\Download"
+        If System.IO.Directory.Exists(Input) = True Then ' Directory Exists 
+        Else ' Directory does not exists 
+            MkDir(Input)
+        End If
+        My.Computer.Network.DownloadFile(RemoteFile, LocalFile, Nothing, Nothing, True, 5000, True)
+        inputZip = Input + "\Update.zip"
+        outputFolder = Input
+        UnZip()
+        PasteFiles()
+    End Sub
+    Sub UnZip()
+        System.IO.Directory.CreateDirectory(outputFolder)
+        shObj.NameSpace(outputFolder).CopyHere(shObj.NameSpace(inputZip).Items, 4)
+    End Sub
+    Private Sub PasteFiles()
+        On Error Resume Next
+        Dim Sourcepath As String = Application.StartupPath + "\Download\"
+        Dim DestinationPath As String = Application.StartupPath + "\"
+        Dim Di As New IO.DirectoryInfo(Application.StartupPath + "\Download\")
+        Dim aryFi As IO.FileInfo() = Di.GetFiles()
+        Dim FI As IO.FileInfo
+        ListBox1.Items.Clear()
+        For Each FI In aryFi
+            ListBox1.Items.Add(FI)
+        Next
+        For i = 0 To ListBox1.Items.Count - 1
+            Dim destinationFile As String = DestinationPath & ListBox1.Items(i).ToString()
+            Dim sourceFile As String = Sourcepath & ListBox1.Items(i).ToString()
+            FileCopy(sourceFile, destinationFile)
+            Kill(sourceFile)
+        Next
+        Kill(DestinationPath + "Update.zip")
+        MessageBox.Show("Update Successfully.")
+    End Sub
+    Private Sub cboCategory_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCategory.GotFocus
+        cboCategory.DroppedDown = True
+    End Sub
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmFeeStructure
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmdGrid As System.Windows.Forms.Button
+    Friend WithEvents cmdDelete As System.Windows.Forms.Button
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdUpdate As System.Windows.Forms.Button
+    Friend WithEvents cmdNew As System.Windows.Forms.Button
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents gridView As System.Windows.Forms.DataGrid
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
+    Friend WithEvents cmdOut2 As System.Windows.Forms.Button
+    Friend WithEvents cboUpdate As System.Windows.Forms.ComboBox
+    Friend WithEvents txtEntryNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents cboClass As System.Windows.Forms.ComboBox
+    Friend WithEvents txtHead13 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead13 As System.Windows.Forms.Label
+    Friend WithEvents txtHead11 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead11 As System.Windows.Forms.Label
+    Friend WithEvents txtHead09 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead09 As System.Windows.Forms.Label
+    Friend WithEvents txtHead03 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead03 As System.Windows.Forms.Label
+    Friend WithEvents txtHead01 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead01 As System.Windows.Forms.Label
+    Friend WithEvents txtHead07 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead07 As System.Windows.Forms.Label
+    Friend WithEvents txtHead05 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead05 As System.Windows.Forms.Label
+    Friend WithEvents txtHead16 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead16 As System.Windows.Forms.Label
+    Friend WithEvents txtHead14 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead14 As System.Windows.Forms.Label
+    Friend WithEvents txtHead12 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead12 As System.Windows.Forms.Label
+    Friend WithEvents txtHead10 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead10 As System.Windows.Forms.Label
+    Friend WithEvents txtHead02 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead02 As System.Windows.Forms.Label
+    Friend WithEvents txtHead17 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead17 As System.Windows.Forms.Label
+    Friend WithEvents txtHead08 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead08 As System.Windows.Forms.Label
+    Friend WithEvents txtDonation As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtHead15 As System.Windows.Forms.TextBox
+    Friend WithEvents lblHead15 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,204 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMarksReady
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        MyBase.New()
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+        If Disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(Disposing)
+    End Sub
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMarksReady))
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.cmdGo = New System.Windows.Forms.Button
+        Me.cboTerm = New System.Windows.Forms.ComboBox
+        Me.cmdExit = New System.Windows.Forms.Button
+        Me.cboClass = New System.Windows.Forms.ComboBox
+        Me.lblMsg = New System.Windows.Forms.TextBox
+        Me.cboSection = New System.Windows.Forms.ComboBox
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.cmdRepair = New System.Windows.Forms.Button
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Maroon
+        Me.Label1.Location = New System.Drawing.Point(193, 58)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(150, 25)
+        Me.Label1.TabIndex = 33
+        Me.Label1.Text = "Marks Ready"
+        '
+        'cmdGo
+        '
+        Me.cmdGo.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.cmdGo.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdGo.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdGo.Location = New System.Drawing.Point(319, 278)
+        Me.cmdGo.Name = "cmdGo"
+        Me.cmdGo.Size = New System.Drawing.Size(217, 70)
+        Me.cmdGo.TabIndex = 1006
+        Me.cmdGo.Text = "Go"
+        Me.cmdGo.UseVisualStyleBackColor = False
+        '
+        'cboTerm
+        '
+        Me.cboTerm.DropDownWidth = 250
+        Me.cboTerm.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboTerm.FormattingEnabled = True
+        Me.cboTerm.Items.AddRange(New Object() {"1st Terminal", "2nd Terminal", "Final"})
+        Me.cboTerm.Location = New System.Drawing.Point(438, 149)
+        Me.cboTerm.Name = "cboTerm"
+        Me.cboTerm.Size = New System.Drawing.Size(225, 24)
+        Me.cboTerm.TabIndex = 0
+        '
+        'cmdExit
+        '
+        Me.cmdExit.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdExit.Location = New System.Drawing.Point(563, 278)
+        Me.cmdExit.Name = "cmdExit"
+        Me.cmdExit.Size = New System.Drawing.Size(100, 70)
+        Me.cmdExit.TabIndex = 1034
+        Me.cmdExit.Text = "E&xit"
+        Me.cmdExit.UseVisualStyleBackColor = True
+        '
+        'cboClass
+        '
+        Me.cboClass.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboClass.FormattingEnabled = True
+        Me.cboClass.Location = New System.Drawing.Point(438, 185)
+        Me.cboClass.Name = "cboClass"
+        Me.cboClass.Size = New System.Drawing.Size(225, 24)
+        Me.cboClass.TabIndex = 1036
+        '
+        'lblMsg
+        '
+        Me.lblMsg.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.lblMsg.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.lblMsg.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMsg.ForeColor = System.Drawing.Color.Red
+        Me.lblMsg.Location = New System.Drawing.Point(307, 402)
+        Me.lblMsg.Name = "lblMsg"
+        Me.lblMsg.ReadOnly = True
+        Me.lblMsg.Size = New System.Drawing.Size(375, 16)
+        Me.lblMsg.TabIndex = 1038
+        Me.lblMsg.Text = "lblMsg"
+        Me.lblMsg.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'cboSection
+        '
+        Me.cboSection.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboSection.FormattingEnabled = True
+        Me.cboSection.Location = New System.Drawing.Point(438, 220)
+        Me.cboSection.Name = "cboSection"
+        Me.cboSection.Size = New System.Drawing.Size(54, 24)
+        Me.cboSection.TabIndex = 1040
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Label10.Location = New System.Drawing.Point(316, 220)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(60, 16)
+        Me.Label10.TabIndex = 1041
+        Me.Label10.Text = "Section"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Label2.Location = New System.Drawing.Point(316, 185)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(47, 16)
+        Me.Label2.TabIndex = 1039
+        Me.Label2.Text = "Class"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Label7.Location = New System.Drawing.Point(316, 149)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(44, 16)
+        Me.Label7.TabIndex = 1042
+        Me.Label7.Text = "Term"
+        Me.Label7.UseWaitCursor = True
+        '
+        'cmdRepair
+        '
+        Me.cmdRepair.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.cmdRepair.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdRepair.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdRepair.Location = New System.Drawing.Point(716, 149)
+        Me.cmdRepair.Name = "cmdRepair"
+        Me.cmdRepair.Size = New System.Drawing.Size(217, 70)
+        Me.cmdRepair.TabIndex = 1043
+        Me.cmdRepair.Text = "Repair"
+        Me.cmdRepair.UseVisualStyleBackColor = False
+        '
+        'frmMarksReady
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CancelButton = Me.cmdExit
+        Me.ClientSize = New System.Drawing.Size(1364, 742)
+        Me.Controls.Add(Me.cmdRepair)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.cboSection)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.lblMsg)
+        Me.Controls.Add(Me.cboClass)
+        Me.Controls.Add(Me.cmdExit)
+        Me.Controls.Add(Me.cboTerm)
+        Me.Controls.Add(Me.cmdGo)
+        Me.Controls.Add(Me.Label1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmMarksReady"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Marks Ready"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmdGo As System.Windows.Forms.Button
+    Friend WithEvents cboTerm As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents cboClass As System.Windows.Forms.ComboBox
+    Friend WithEvents lblMsg As System.Windows.Forms.TextBox
+    Friend WithEvents cboSection As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents cmdRepair As System.Windows.Forms.Button
+#End Region
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmProduct
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblHeader As System.Windows.Forms.Label
+    Friend WithEvents lblProductId As System.Windows.Forms.Label
+    Friend WithEvents lblComposition As System.Windows.Forms.Label
+    Friend WithEvents lblCode As System.Windows.Forms.Label
+    Friend WithEvents lblOpeningDate As System.Windows.Forms.Label
+    Friend WithEvents lblProductName As System.Windows.Forms.Label
+    Friend WithEvents lblCompany As System.Windows.Forms.Label
+    Friend WithEvents lblUnit As System.Windows.Forms.Label
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents lblDiscountAllow As System.Windows.Forms.Label
+    Friend WithEvents lblPacking As System.Windows.Forms.Label
+    Friend WithEvents lblMinMarzine As System.Windows.Forms.Label
+    Friend WithEvents lblSalesVAT As System.Windows.Forms.Label
+    Friend WithEvents lblAllowInInv As System.Windows.Forms.Label
+    Friend WithEvents lblMaxQty As System.Windows.Forms.Label
+    Friend WithEvents lblMinQty As System.Windows.Forms.Label
+    Friend WithEvents lblPurchaseVAT As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents txtId As System.Windows.Forms.TextBox
+    Friend WithEvents txtCode As System.Windows.Forms.TextBox
+    Friend WithEvents cboCompany As System.Windows.Forms.ComboBox
+    Friend WithEvents cboComposition As System.Windows.Forms.ComboBox
+    Friend WithEvents txtName As System.Windows.Forms.TextBox
+    Friend WithEvents txtPacking As System.Windows.Forms.TextBox
+    Friend WithEvents cboUnit As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSalesVAT As System.Windows.Forms.ComboBox
+    Friend WithEvents cboPurchaseVAT As System.Windows.Forms.ComboBox
+    Friend WithEvents txtMinimumMarzine As System.Windows.Forms.TextBox
+    Friend WithEvents txtMinimumQty As System.Windows.Forms.TextBox
+    Friend WithEvents txtMaximumQty As System.Windows.Forms.TextBox
+    Friend WithEvents dtpOpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblBatchNo As System.Windows.Forms.Label
+    Friend WithEvents lblMRP As System.Windows.Forms.Label
+    Friend WithEvents lblSRateA As System.Windows.Forms.Label
+    Friend WithEvents lblSRateB As System.Windows.Forms.Label
+    Friend WithEvents lblSRateC As System.Windows.Forms.Label
+    Friend WithEvents lblPurchaseRate As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents lblCST As System.Windows.Forms.Label
+    Friend WithEvents lblExice As System.Windows.Forms.Label
+    Friend WithEvents lblSurcharge As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents lblOpeningDate2 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents dtpOpDate2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtBatchNo1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtMRP As System.Windows.Forms.TextBox
+    Friend WithEvents txtSalesRateA As System.Windows.Forms.TextBox
+    Friend WithEvents txtSalesRateB As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmProduct
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtCBPack As System.Windows.Forms.TextBox
+    Friend WithEvents lblHighlight As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents txtDisc As System.Windows.Forms.TextBox
+    Friend WithEvents cmdFullSaleY As System.Windows.Forms.Button
+    Friend WithEvents cmdFullSaleN As System.Windows.Forms.Button
+    Friend WithEvents lblMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents lblSearch As System.Windows.Forms.Label
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents lblOpeningQty As System.Windows.Forms.Label
+    Friend WithEvents dtpEXP As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblExp As System.Windows.Forms.Label
+    Friend WithEvents cboDiscAllow As System.Windows.Forms.ComboBox
+    Friend WithEvents cboHighlight As System.Windows.Forms.ComboBox
+    Friend WithEvents cboStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAllowInInv As System.Windows.Forms.ComboBox
+    Friend WithEvents txtBatchNo2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblMsg2 As System.Windows.Forms.TextBox
+    Friend WithEvents PicVideoHelpline As System.Windows.Forms.PictureBox
+    Friend WithEvents PicHelpline As System.Windows.Forms.PictureBox
+    Friend WithEvents PicRefresh As System.Windows.Forms.PictureBox
+    Friend WithEvents PicControlRoom As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents cmdFullSaleY2 As System.Windows.Forms.Button
+    Friend WithEvents cmdFullSaleN2 As System.Windows.Forms.Button
+    Friend WithEvents lblHSNCode As System.Windows.Forms.Label
+    Friend WithEvents cboHSNCode As System.Windows.Forms.ComboBox
+    Friend WithEvents lblCategory As System.Windows.Forms.Label
+    Friend WithEvents cboCategory As System.Windows.Forms.ComboBox
+    Friend WithEvents lblGST As System.Windows.Forms.Label
+    Friend WithEvents lblCess As System.Windows.Forms.Label
+    Friend WithEvents txtCess As System.Windows.Forms.TextBox
+    Friend WithEvents lblCommodity As System.Windows.Forms.Label
+    Friend WithEvents txtCommodity As System.Windows.Forms.TextBox
+    Friend WithEvents txtGST As System.Windows.Forms.TextBox
+    Friend WithEvents lblSearchBatch As System.Windows.Forms.Label
+    Friend WithEvents cboSearchBatchNo As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdStockUpdate As System.Windows.Forms.Button
+    Friend WithEvents lblGodown As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents txtC3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtC2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtC1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtC4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+End Class

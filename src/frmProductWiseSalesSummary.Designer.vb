@@ -1,0 +1,189 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmProductWiseSalesSummary
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.gridRegister = New System.Windows.Forms.DataGrid
+        Me.cmdGo = New System.Windows.Forms.Button
+        Me.DtpDate1 = New System.Windows.Forms.DateTimePicker
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.dtpDate2 = New System.Windows.Forms.DateTimePicker
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.cmdExit = New System.Windows.Forms.Button
+        Me.lblProfit = New System.Windows.Forms.Label
+        Me.lblPayble = New System.Windows.Forms.Label
+        Me.cmdPrint = New System.Windows.Forms.Button
+        CType(Me.gridRegister, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'gridRegister
+        '
+        Me.gridRegister.BackColor = System.Drawing.SystemColors.Control
+        Me.gridRegister.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.gridRegister.CaptionFont = New System.Drawing.Font("Arial", 9.75!)
+        Me.gridRegister.CaptionVisible = False
+        Me.gridRegister.DataMember = ""
+        Me.gridRegister.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.gridRegister.HeaderForeColor = System.Drawing.SystemColors.ControlText
+        Me.gridRegister.Location = New System.Drawing.Point(228, 122)
+        Me.gridRegister.Name = "gridRegister"
+        Me.gridRegister.PreferredRowHeight = 30
+        Me.gridRegister.ReadOnly = True
+        Me.gridRegister.RowHeadersVisible = False
+        Me.gridRegister.RowHeaderWidth = 15
+        Me.gridRegister.Size = New System.Drawing.Size(670, 315)
+        Me.gridRegister.TabIndex = 524
+        '
+        'cmdGo
+        '
+        Me.cmdGo.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdGo.Location = New System.Drawing.Point(703, 62)
+        Me.cmdGo.Name = "cmdGo"
+        Me.cmdGo.Size = New System.Drawing.Size(61, 36)
+        Me.cmdGo.TabIndex = 523
+        Me.cmdGo.Text = "Go"
+        Me.cmdGo.UseVisualStyleBackColor = True
+        '
+        'DtpDate1
+        '
+        Me.DtpDate1.CustomFormat = "dd-MMM-yy"
+        Me.DtpDate1.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DtpDate1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.DtpDate1.Location = New System.Drawing.Point(451, 76)
+        Me.DtpDate1.MaxDate = New Date(2040, 3, 31, 0, 0, 0, 0)
+        Me.DtpDate1.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
+        Me.DtpDate1.Name = "DtpDate1"
+        Me.DtpDate1.Size = New System.Drawing.Size(100, 23)
+        Me.DtpDate1.TabIndex = 525
+        Me.DtpDate1.Value = New Date(2010, 4, 1, 0, 0, 0, 0)
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.Maroon
+        Me.Label1.Location = New System.Drawing.Point(223, 26)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(322, 25)
+        Me.Label1.TabIndex = 526
+        Me.Label1.Text = "Product Wise Sales Summary"
+        '
+        'dtpDate2
+        '
+        Me.dtpDate2.CustomFormat = "dd-MMM-yy"
+        Me.dtpDate2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtpDate2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpDate2.Location = New System.Drawing.Point(577, 75)
+        Me.dtpDate2.MaxDate = New Date(2040, 3, 31, 0, 0, 0, 0)
+        Me.dtpDate2.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
+        Me.dtpDate2.Name = "dtpDate2"
+        Me.dtpDate2.Size = New System.Drawing.Size(105, 23)
+        Me.dtpDate2.TabIndex = 527
+        Me.dtpDate2.Value = New Date(2010, 4, 1, 0, 0, 0, 0)
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Label2.Location = New System.Drawing.Point(333, 80)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(55, 17)
+        Me.Label2.TabIndex = 528
+        Me.Label2.Text = "Period"
+        '
+        'cmdExit
+        '
+        Me.cmdExit.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdExit.Location = New System.Drawing.Point(837, 63)
+        Me.cmdExit.Name = "cmdExit"
+        Me.cmdExit.Size = New System.Drawing.Size(61, 36)
+        Me.cmdExit.TabIndex = 529
+        Me.cmdExit.Text = "E&xit"
+        Me.cmdExit.UseVisualStyleBackColor = True
+        '
+        'lblProfit
+        '
+        Me.lblProfit.AutoSize = True
+        Me.lblProfit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblProfit.ForeColor = System.Drawing.Color.Red
+        Me.lblProfit.Location = New System.Drawing.Point(804, 440)
+        Me.lblProfit.Name = "lblProfit"
+        Me.lblProfit.Size = New System.Drawing.Size(50, 13)
+        Me.lblProfit.TabIndex = 530
+        Me.lblProfit.Text = "lblProfit"
+        Me.lblProfit.Visible = False
+        '
+        'lblPayble
+        '
+        Me.lblPayble.AutoSize = True
+        Me.lblPayble.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPayble.ForeColor = System.Drawing.Color.Red
+        Me.lblPayble.Location = New System.Drawing.Point(692, 440)
+        Me.lblPayble.Name = "lblPayble"
+        Me.lblPayble.Size = New System.Drawing.Size(58, 13)
+        Me.lblPayble.TabIndex = 531
+        Me.lblPayble.Text = "lblPayble"
+        '
+        'cmdPrint
+        '
+        Me.cmdPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdPrint.Location = New System.Drawing.Point(770, 63)
+        Me.cmdPrint.Name = "cmdPrint"
+        Me.cmdPrint.Size = New System.Drawing.Size(61, 36)
+        Me.cmdPrint.TabIndex = 532
+        Me.cmdPrint.Text = "Print"
+        Me.cmdPrint.UseVisualStyleBackColor = True
+        '
+        'frmProductWiseSalesSummary
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.cmdExit
+        Me.ClientSize = New System.Drawing.Size(1364, 742)
+        Me.Controls.Add(Me.cmdPrint)
+        Me.Controls.Add(Me.lblPayble)
+        Me.Controls.Add(Me.lblProfit)
+        Me.Controls.Add(Me.cmdExit)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.dtpDate2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.DtpDate1)
+        Me.Controls.Add(Me.gridRegister)
+        Me.Controls.Add(Me.cmdGo)
+        Me.Name = "frmProductWiseSalesSummary"
+        Me.Text = "Product Wise Sales Summary"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        CType(Me.gridRegister, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents gridRegister As System.Windows.Forms.DataGrid
+    Friend WithEvents cmdGo As System.Windows.Forms.Button
+    Friend WithEvents DtpDate1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents dtpDate2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents lblProfit As System.Windows.Forms.Label
+    Friend WithEvents lblPayble As System.Windows.Forms.Label
+    Friend WithEvents cmdPrint As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,52 @@
+Imports System.IO
+
+Public Class frmRestore
+
+    Private Sub DriveListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DriveListBox1.SelectedIndexChanged
+        Me.DirListBox1.Path = Me.DriveListBox1.Drive
+    End Sub
+
+    Private Sub DirListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DirListBox1.SelectedIndexChanged
+        Me.FileListBox1.Path = Me.DirListBox1.Path
+    End Sub
+
+    Private Sub CmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdExit.Click
+        Me.Close()
+        Me.Dispose()
+    End Sub
+
+    Private Sub cmdRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRestore.Click
+        Restore()
+    End Sub
+
+    Private Sub DirListBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DirListBox1.TextChanged
+        Me.FileListBox1.Path = Me.DirListBox1.Path
+    End Sub
+
+    Private Sub DriveListBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DriveListBox1.TextChanged
+        Me.DirListBox1.Path = Me.DriveListBox1.Drive
+    End Sub
+
+    Private Sub FileListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileListBox1.SelectedIndexChanged
+        ' Only the name is kept; the source is always read from the Backup folder, whichever
+        ' folder is browsed.
+        txtRestoreName.Text = Me.FileListBox1.Text
+
+    End Sub
+
+    Private Sub Restore()
+        ' An empty name leaves the source as the Backup folder itself, and FileCopy then throws.
+        Dim SRcFile As String = System.Windows.Forms.Application.StartupPath & "\Backup\" & txtRestoreName.Text
+        Dim TRGFILE As String = System.Windows.Forms.Application.StartupPath & "\"
+        ' The target is dbname with .mdb appended, so any folder must come from dbname.
+        TRGFILE = dbname & ".mdb"
+        FileCopy(SRcFile, TRGFILE)
+        ' Reached only when the copy did not throw.
+        lblMsg.Text = "Restore successfully."
+    End Sub
+    Private Sub frmRestore_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Clears the designer placeholder text.
+        lblMsg.Text = ""
+
+    End Sub
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmSales1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents cmdModify As System.Windows.Forms.Button
+    Friend WithEvents cmdAdd As System.Windows.Forms.Button
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents cmdDelete As System.Windows.Forms.Button
+    Friend WithEvents cmdUpdate As System.Windows.Forms.Button
+    Friend WithEvents cmdNew As System.Windows.Forms.Button
+    Friend WithEvents txtBonus1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtRpl As System.Windows.Forms.TextBox
+    Friend WithEvents txtFree As System.Windows.Forms.TextBox
+    Friend WithEvents lblBonus As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents lblFree As System.Windows.Forms.Label
+    Friend WithEvents lblQty As System.Windows.Forms.Label
+    Friend WithEvents lblRate As System.Windows.Forms.Label
+    Friend WithEvents lblMRP As System.Windows.Forms.Label
+    Friend WithEvents lblExpiry As System.Windows.Forms.Label
+    Friend WithEvents lblBatchNo As System.Windows.Forms.Label
+    Friend WithEvents txtMrp As System.Windows.Forms.TextBox
+    Friend WithEvents txtQty As System.Windows.Forms.TextBox
+    Friend WithEvents txtRate As System.Windows.Forms.TextBox
+    Friend WithEvents lblProductName As System.Windows.Forms.Label
+    Friend WithEvents lblInvNo As System.Windows.Forms.Label
+    Friend WithEvents DtpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents cboSalesMan As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSeries As System.Windows.Forms.ComboBox
+    Friend WithEvents cboAccountName As System.Windows.Forms.ComboBox
+    Friend WithEvents txtAddress1 As System.Windows.Forms.TextBox
+    Friend WithEvents cboMode As System.Windows.Forms.ComboBox
+    Friend WithEvents txtAccountNo As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents lblSalesMan As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblAcName As System.Windows.Forms.Label
+    Friend WithEvents lblMode As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents dtpDated As System.Windows.Forms.Panel
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents txtInvNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblBonusPlus As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents dtpDueDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtCurrentBalance As System.Windows.Forms.TextBox
+    Friend WithEvents lblCurrentBalance As System.Windows.Forms.Label
+    Friend WithEvents txtLrDate As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtTransport As System.Windows.Forms.TextBox
+    Friend WithEvents lblTransport As System.Windows.Forms.Label
+    Friend WithEvents txtCases As System.Windows.Forms.TextBox
+    Friend WithEvents lblLRDate As System.Windows.Forms.Label
+    Friend WithEvents txtLrNo As System.Windows.Forms.TextBox
+End Class

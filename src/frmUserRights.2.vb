@@ -1,0 +1,4 @@
+Partial Public Class frmUserRights
+    Inherits System.Windows.Forms.Form
+
+End Class
