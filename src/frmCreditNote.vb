@@ -21,18 +21,6 @@ Partial Public Class frmCreditNote
     Friend WithEvents cmdNew As System.Windows.Forms.Button
 
 
-    Dim flagSave As Boolean
-    Dim flagSaveUpdate As Boolean
-    Dim PrintPrev As Boolean
-    Dim flagFocus As Boolean
-    Dim flagSubmit As Boolean
-    Dim FlagAutoBatch As Boolean
-    Dim FlagVaccantInvNo As Boolean
-    Dim flagGridClick As Boolean
-    Dim flagDelete As Boolean
-    Dim AcceptLastRate As Boolean
-    Dim FlagcomboAccount As Boolean
-    Dim FlagcomboProduct As Boolean
     ''' <summary>
     ''' This adapter and command are fields, not locals, so they persist between calls. Whatever
     ''' connection, command text and parameters one use leaves on them stays until it is

@@ -48,13 +48,6 @@ Imports System.Drawing.Printing
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents cboGroupp As System.Windows.Forms.ComboBox
 
-    ''' <summary>
-    ''' In VB.NET the As clause applies to every name in the list, so both flags are Boolean. The
-    ''' same holds for the other multi-name declarations below, such as B and C, which are both
-    ''' String.
-    ''' </summary>
-    Dim flagSave, flagSaveUpdate As Boolean
-    Dim PrintPrev As Boolean
     Dim reportdaStudent As OleDbDataAdapter
     Dim dbSqlCommand As OleDbCommand
     ''' <summary>
