@@ -1,0 +1,15 @@
+'''<summary>
+'''CryC_018 - the class generated from the report layout CryC_018.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryC_018
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryC_018.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

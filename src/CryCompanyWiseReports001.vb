@@ -1,0 +1,15 @@
+'''<summary>
+'''CryCompanyWiseReports001 - the class generated from the report layout CryCompanyWiseReports001.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryCompanyWiseReports001
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryCompanyWiseReports001.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryFeeCollection002 - the class generated from the report layout CryFeeCollection002.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryFeeCollection002
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryFeeCollection002.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryFeeCollection003 - the class generated from the report layout CryFeeCollection003.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryFeeCollection003
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryFeeCollection003.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryFeeNewS1 - the class generated from the report layout CryFeeNewS1.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryFeeNewS1
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryFeeNewS1.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

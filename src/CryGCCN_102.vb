@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGCCN_102 - the class generated from the report layout CryGCCN_102.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGCCN_102
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGCCN_102.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGC_101 - the class generated from the report layout CryGC_101.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGC_101
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGC_101.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGC_103A - the class generated from the report layout CryGC_103A.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGC_103A
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGC_103A.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGS_101I - the class generated from the report layout CryGS_101I.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGS_101I
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGS_101I.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

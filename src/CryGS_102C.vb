@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGS_102C - the class generated from the report layout CryGS_102C.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGS_102C
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGS_102C.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

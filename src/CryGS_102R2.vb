@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGS_102R2 - the class generated from the report layout CryGS_102R2.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGS_102R2
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGS_102R2.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

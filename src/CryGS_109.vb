@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGS_109 - the class generated from the report layout CryGS_109.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGS_109
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGS_109.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGS_110A - the class generated from the report layout CryGS_110A.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGS_110A
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGS_110A.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGS_110B - the class generated from the report layout CryGS_110B.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGS_110B
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGS_110B.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

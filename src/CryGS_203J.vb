@@ -1,0 +1,15 @@
+'''<summary>
+'''CryGS_203J - the class generated from the report layout CryGS_203J.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryGS_203J
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryGS_203J.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryIncentive001 - the class generated from the report layout CryIncentive001.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryIncentive001
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryIncentive001.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryOrder003 - the class generated from the report layout CryOrder003.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryOrder003
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryOrder003.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

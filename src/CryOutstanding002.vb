@@ -1,0 +1,15 @@
+'''<summary>
+'''CryOutstanding002 - the class generated from the report layout CryOutstanding002.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryOutstanding002
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryOutstanding002.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryPRegister001 - the class generated from the report layout CryPRegister001.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryPRegister001
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryPRegister001.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

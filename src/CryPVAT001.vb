@@ -1,0 +1,15 @@
+'''<summary>
+'''CryPVAT001 - the class generated from the report layout CryPVAT001.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryPVAT001
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryPVAT001.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

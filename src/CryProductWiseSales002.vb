@@ -1,0 +1,15 @@
+'''<summary>
+'''CryProductWiseSales002 - the class generated from the report layout CryProductWiseSales002.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryProductWiseSales002
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryProductWiseSales002.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

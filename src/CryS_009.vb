@@ -1,0 +1,15 @@
+'''<summary>
+'''CryS_009 - the class generated from the report layout CryS_009.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryS_009
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryS_009.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

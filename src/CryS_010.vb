@@ -1,0 +1,15 @@
+'''<summary>
+'''CryS_010 - the class generated from the report layout CryS_010.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryS_010
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryS_010.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

@@ -1,0 +1,15 @@
+'''<summary>
+'''CryStockBatchWise004 - the class generated from the report layout CryStockBatchWise004.rpt (the layout itself is not in the repository)
+'''</summary>
+Public Class CryStockBatchWise004
+    Inherits Global.CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CryStockBatchWise004.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class
