@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports System.IO.File
 Partial Public Class frmSales1
     Inherits System.Windows.Forms.Form
 

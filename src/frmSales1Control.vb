@@ -18,7 +18,7 @@ Partial Public Class frmSales1Control
     ''' The settings table holds one row per Desc value: 'Show' for visible fields, 'Stop' for
     ''' cursor stops and 'Text' for captions. Each row has the same set of field columns.
     ''' </summary>
-    Private Sub frmSales1Control_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmSales1Control_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call LoadShow("Select * from tblSalesControl where Desc='Show'")
         Call LoadStop("Select * from tblSalesControl where Desc='Stop'")
         Call LoadText("Select * from tblSalesControl where Desc='Text'")

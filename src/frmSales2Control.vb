@@ -95,7 +95,7 @@ Partial Public Class frmSales2Control
 	''' <summary>
 	''' Reads the shown, stop and caption settings from tblSales2Control, one query for each kind.
 	''' </summary>
-	Private Sub frmSales2Control_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub frmSales2Control_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		' The Desc value is the only thing that tells the three groups apart in the one table. A
 		' row whose Desc is not 'Show', 'Stop' or 'Text' is never read by this form.
 		Call LoadShow("Select * from tblSales2Control where Desc='Show'")

@@ -96,7 +96,7 @@ Partial Public Class frmSales3Control
     Friend WithEvents txtComposition As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
 
-    Private Sub frmSales3Control_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmSales3Control_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' One table holds all three setting groups, and the Desc column tells them apart: 'Show',
         ' 'Stop' or 'Text'. Each loader gets only its own group's rows.
         LoadShow("Select * from tblSales3Control where Desc='Show'")
