@@ -65,6 +65,7 @@ Namespace CrystalDecisions.Windows.Forms
                 grid.AllowUserToDeleteRows = False
                 grid.DataSource = dt
                 Dim page As New TabPage(dt.TableName)
+                page.Name = dt.TableName
                 page.Controls.Add(grid)
                 tabTables.TabPages.Add(page)
             Next
