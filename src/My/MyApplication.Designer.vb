@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.frmUpdateNow2
+            Me.MainForm = My.Forms.frmLogin2
         End Sub
     End Class
 End Namespace

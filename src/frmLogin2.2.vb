@@ -1,0 +1,3 @@
+Partial Class frmLogin2
+    Dim HDDId, UserMobileNo As String
+End Class
