@@ -11,7 +11,7 @@ Partial Public Class frmAccountMaster
     Friend WithEvents lblCompany As System.Windows.Forms.Label
     Friend WithEvents cmdBulkUpdate As System.Windows.Forms.Button
 
-    Private Sub frmAccountMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAccountMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCombo(cboGroup, conSoft, "select Name from tblGroupMaster where Groupp='Account' and Status='Show' order by SL", "Name", "")
         FillCombo(cboBillingOn, conSoft, "select Name from tblGroupMaster where Groupp='Billing On' and Status='Show' order by SL", "Name", "")
         FillCombo(cboStation, conSoft, "select Name from tblGeneralMaster where Groupp='Station' order by Name", "Name", "")

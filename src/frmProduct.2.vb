@@ -33,7 +33,7 @@ Partial Public Class frmProduct
 
     Dim flagInsert As Boolean
 
-    Private Sub frmProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmProduct_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Empty settings fall back to these defaults; a saved value, even "0", is kept.
         If PurVat = "" Then
             PurVat = "5"

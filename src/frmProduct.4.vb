@@ -90,13 +90,14 @@ Partial Public Class frmProduct
     ''' Fills the product fields from the first row of the query. Extra rows are ignored, and no row
     ''' clears the product fields.
     ''' </summary>
-    Private Sub load(ByVal strsql As String)
+    Private Sub load(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim adp As OleDbDataAdapter
             Dim ds1 As DataSet = New DataSet
             Dim dr As DataRow
             ds1.Clear()
             adp = New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(adp.SelectCommand, values)
             adp.Fill(ds1, "tblProductMaster")
             If ds1.Tables("tblProductMaster").Rows.Count > 0 Then
                 dr = ds1.Tables("tblProductMaster").Rows(0)
@@ -193,7 +194,7 @@ Partial Public Class frmProduct
     ''' Fills the batch fields from the first stock row for the query. No row clears only the batch
     ''' fields and state.
     ''' </summary>
-    Private Sub loadBatch(ByVal strsql As String)
+    Private Sub loadBatch(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim adp As OleDbDataAdapter
             Dim ds1 As DataSet = New DataSet
@@ -201,6 +202,7 @@ Partial Public Class frmProduct
             ds1.Clear()
 
             adp = New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(adp.SelectCommand, values)
             adp.Fill(ds1, "tblStockMaster")
             If ds1.Tables("tblStockMaster").Rows.Count > 0 Then
                 dr = ds1.Tables("tblStockMaster").Rows(0)

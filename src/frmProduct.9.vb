@@ -413,10 +413,10 @@ Partial Public Class frmProduct
     Private Sub cboSearch_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSearch.SelectedIndexChanged
         ' Single quotes are doubled so a product name containing an apostrophe stays inside the
         ' SQL literal.
-        load("select * from tblProductMaster where ProductName='" & Replace(cboSearch.Text, "'", "''") & "' ")
+        load("select * from tblProductMaster where ProductName='" & Strings.Replace(cboSearch.Text, "'", "''") & "' ")
         ' load runs first, and the batch lookup then uses MaxBatchCode as it stands after that
         ' call.
-        loadBatch("Select * from tblstockMaster where BatchId='" & Replace(MaxBatchCode, "'", "''") & "'")
+        loadBatch("Select * from tblstockMaster where BatchId='" & Strings.Replace(MaxBatchCode, "'", "''") & "'")
         Call fillgridbatch()
     End Sub
 
