@@ -1,6 +1,5 @@
 Imports System.Data.OleDb
 Imports System.Object
-Imports System.String
 Partial Public Class frmFeeCollection
     Inherits System.Windows.Forms.Form
 

@@ -15,7 +15,7 @@ Partial Public Class frmMarksExportImport
     ''' sheets from it. Every later select reads tblReports with no filter, so the steps must stay
     ''' in this order: clear, fill, then export.
     ''' </summary>
-    Private Sub cmdExportExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdExportExcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExportExcel.Click
         Dim intRow As Integer
         Dim intCol As Integer
 
