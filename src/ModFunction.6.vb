@@ -382,7 +382,7 @@ Partial Module ModFunction
         Dim client As New System.Net.WebClient
         If My.Computer.Network.IsAvailable = True Then
             If SMSDemo = "True" Then
-                URL = "http://www.smsjust.com/sms/user/urlsms.php?username=YOUR_USERNAME&pass=YOUR_PASSWORD&senderid=YOUR_SENDERID&message=" & SMSMessage & "&dest_mobileno=" & SMSMobileNo & "&response=Y"
+                URL = My.Settings.SMSGateway & "/sms/user/urlsms.php?username=YOUR_USERNAME&pass=YOUR_PASSWORD&senderid=YOUR_SENDERID&message=" & SMSMessage & "&dest_mobileno=" & SMSMobileNo & "&response=Y"
 
                 SMSDemo = "False"
             Else
@@ -393,7 +393,7 @@ Partial Module ModFunction
         End If
     End Sub
     Public Sub SendSMSToMobile()
-        URL = "http://www.smsjust.com/blank/sms/user/urlsms.php?username=" & SMSUserName & "&pass=" & SMSPassword & "&senderid=" & SMSHeader & "&dest_mobileno=" & SMSMobileNo & "&message=" & SMSMessage & "&dltentityid=" & SMSEntitityId & "&tmid=" & SMSTeleMarketerId & "&dltheaderid=" & SMSHeaderId & "&dlttempid=" & SMSTempId & "&response=Y"
+        URL = My.Settings.SMSGateway & "/blank/sms/user/urlsms.php?username=" & SMSUserName & "&pass=" & SMSPassword & "&senderid=" & SMSHeader & "&dest_mobileno=" & SMSMobileNo & "&message=" & SMSMessage & "&dltentityid=" & SMSEntitityId & "&tmid=" & SMSTeleMarketerId & "&dltheaderid=" & SMSHeaderId & "&dlttempid=" & SMSTempId & "&response=Y"
         Dim client As New System.Net.WebClient
         Dim stream As System.IO.Stream = client.OpenRead(URL)
         Dim sread As New System.IO.StreamReader(stream)

@@ -93,7 +93,7 @@ Partial Module ModFunction
             SMSPassword = mytable.Rows(0)("Pass").ToString
         End If
 
-        URL = "http://www.smsjust.com/sms/user/balance_check.php?username=" & SMSUserName & "&pass=" & SMSPassword
+        URL = My.Settings.SMSGateway & "/sms/user/balance_check.php?username=" & SMSUserName & "&pass=" & SMSPassword
         Dim webclient As New System.Net.WebClient
         Dim reader As System.IO.Stream = webclient.OpenRead(URL)
         Dim streamreader As System.IO.StreamReader

@@ -137,6 +137,15 @@ Namespace My
                 Return CType(Me("SQLPassword"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:14380")>  _
+        Public ReadOnly Property SMSGateway() As String
+            Get
+                Return CType(Me("SMSGateway"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
