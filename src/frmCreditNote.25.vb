@@ -110,7 +110,7 @@ Partial Public Class frmCreditNote
                 ' Rows(0) relies on the count check above having found the batch.
                 ProductId = mytable.Rows(0)(0).ToString
                 loadindividualProductId("select * from tblProductMaster where ProductId='" & ProductId & "' ")
-                loadindividualBatch("select * from tblProductMaster where BatchId='" & Replace(BatchId, "'", "''") & "' ")
+                loadindividualBatch("select * from tblStockMaster where BatchId='" & Replace(BatchId, "'", "''") & "' ")
                 ' The product and batch must be loaded before this call, so that CurrQty shown
                 ' next belongs to this batch.
                 CurrentQtyBatchWiseNew()

@@ -89,7 +89,7 @@ Partial Public Class frmCreditNoteControl
     Friend WithEvents txtComposition As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
 
-    Private Sub frmCreditNoteControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmCreditNoteControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The table keeps each kind of setting as separate rows told apart by the Desc column:
         ' 'Show' for visible fields, 'Stop' for cursor stops and 'Text' for default text. Each
         ' loader is given only the rows of its own kind.

@@ -88,7 +88,7 @@ Partial Public Class frmDebitNoteControl
     Friend WithEvents txtComposition As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
 
-    Private Sub frmDebitNoteControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmDebitNoteControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' All three kinds of setting share tblDebitNoteControl and are told apart only by the Desc
         ' value, so each query reads just the rows for one kind.
         LoadShow("Select * from tblDebitNoteControl where Desc='Show'")

@@ -55,7 +55,7 @@ Partial Public Class frmPurchaseControl
     ''' Reads the three rows of tblPurchaseControl, one per Desc value: 'Show' for which fields
     ''' appear, 'Stop' for which are locked, and 'Text' for their default text.
     ''' </summary>
-    Private Sub frmPurchaseControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPurchaseControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadShow("Select * from tblPurchaseControl where Desc='Show'")
         LoadStop("Select * from tblPurchaseControl where Desc='Stop'")
         LoadText("Select * from tblPurchaseControl where Desc='Text'")
