@@ -134,7 +134,7 @@ Partial Public Class frmSales2Jewelry
             End If
             ' The sale is flagged as printed before any layout is bound or shown. If a later
             ' step throws, the flag stays set.
-            getSQLResult("update tblSalesMaster set Print='Y' where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "' ", False)
+            getSQLResult("update tblSalesMaster2 set Print='Y' where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "' ", False)
 
             ' Exact text comparison. A section name outside these invoice names and the
             ' challan names falls to the final Else and uses s101.
