@@ -17,7 +17,8 @@ Partial Module ModFunction
     Public AdmPrefix As String
     Public NoofBookAllow As String
     Public LateFineLibrary As String
-    Public LateFineLibraryDays As String
+    ''' <summary>The days a book may be kept before the library's late fine runs.</summary>
+    Public LateFineLibraryDays As Integer
     Public PassingMarks As String
     Public PassingSubject As String
     Public DemotedStudent As String

@@ -1,0 +1,4 @@
+''' <summary>Demoted List: opened from the school menu (MDIForm); it holds no entries of its own in this edition.</summary>
+Public Class frmDemotedList
+
+End Class

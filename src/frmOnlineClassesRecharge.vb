@@ -1,0 +1,4 @@
+''' <summary>Online Classes Recharge: opened from the school menu (MDIForm); it holds no entries of its own in this edition.</summary>
+Public Class frmOnlineClassesRecharge
+
+End Class

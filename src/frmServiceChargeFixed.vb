@@ -1,0 +1,4 @@
+''' <summary>Service Charge (Fixed): opened from the school menu (MDIForm); it holds no entries of its own in this edition.</summary>
+Public Class frmServiceChargeFixed
+
+End Class

@@ -1,0 +1,4 @@
+''' <summary>Toppers List: opened from the school menu (MDIForm); it holds no entries of its own in this edition.</summary>
+Public Class frmToppersList
+
+End Class

@@ -1,0 +1,4 @@
+''' <summary>Visitors: opened from the school menu (MDIForm); it holds no entries of its own in this edition.</summary>
+Public Class frmVisitors
+
+End Class
