@@ -213,6 +213,8 @@ Partial Public Class MDIForm1
 
     Private Sub mnuCreditNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCreditNote.Click
         If CreditNote = "True" Then
+            frmCreditNote.MdiParent = Me
+            frmCreditNote.Show()
         Else
             MsgPermision()
         End If
@@ -220,6 +222,8 @@ Partial Public Class MDIForm1
 
     Private Sub mnuDebitNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDebitNote.Click
         If DebitNote = "True" Then
+            frmDebitNote.MdiParent = Me
+            frmDebitNote.Show()
         Else
             MsgPermision()
         End If
