@@ -21,7 +21,7 @@ Public Class frmOrderReports
         Return Replace(value, "'", "''")
     End Function
 
-    Private Sub cmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
+    Private Sub cmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click, cmdPrint.Click
         ' The text must match one of the three designer items exactly. Any other text does
         ' nothing.
         If cboCategory.Text = "Account and Product Wise" Then
