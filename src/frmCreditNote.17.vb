@@ -118,7 +118,7 @@ Partial Public Class frmCreditNote
     Private Sub cmdLastInv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLastInv.Click
         ' The account number is put in quotes with any single quote doubled, so a name containing
         ' an apostrophe still gives valid SQL.
-        strQuery = "Select max(Id) from tblCreditNoteDetails where AccountNo= '" & txtAccountNo.Text.Replace("'", "''") & "'  "
+        strQuery = "Select max(InvNo) from tblCreditNoteDetails where Id=(Select max(Id) from tblCreditNoteDetails where AccountNo= '" & txtAccountNo.Text.Replace("'", "''") & "')"
         mytable = getSQLResult(strQuery, False)
         ' An aggregate query always returns one row. When the account has no detail rows the value
         ' is DBNull, which ToString turns into an empty string.

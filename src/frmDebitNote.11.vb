@@ -47,13 +47,14 @@ Partial Public Class frmDebitNote
             MsgBox(Err.Description)
         End Try
     End Sub
-    Private Sub loadindividualProductId(ByVal strsql As String)
+    Private Sub loadindividualProductId(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim MyTableProductid As New DataSet
             Dim MydataAdapter6 As OleDbDataAdapter
             Dim MydataRow As DataRow
             MyTableProductid.Clear()
             MydataAdapter6 = New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(MydataAdapter6.SelectCommand, values)
             MydataAdapter6.Fill(MyTableProductid, "tblProductMaster")
             If MyTableProductid.Tables("tblProductMaster").Rows.Count > 0 Then
                 MydataRow = MyTableProductid.Tables("tblProductMaster").Rows(0)

@@ -96,7 +96,7 @@ Partial Public Class frmDebitNote
         ' Doubling single quotes keeps the account number inside the SQL string literal. Max over
         ' no rows still returns one row holding DBNull, so Rows(0) exists and ToString gives ""
         ' for an account with no notes.
-        strQuery = "Select max(Id) from tblDebitNoteDetails where AccountNo= '" & txtAccountNo.Text.Replace("'", "''") & "'  "
+        strQuery = "Select max(InvNo) from tblDebitNoteDetails where Id=(Select max(Id) from tblDebitNoteDetails where AccountNo= '" & txtAccountNo.Text.Replace("'", "''") & "')"
         mytable = getSQLResult(strQuery, False)
         LastInvNo = mytable.Rows(0).Item(0).ToString
         ' An empty result means the account has no debit-note lines, so nothing is loaded.

@@ -15,12 +15,40 @@ Partial Public Class frmDebitNote
             End If
             Time1 = Format(Now, "hh:mm tt")
             InWords = StrConv(InWords, VbStrConv.ProperCase, 3)
-            If isidexist("select count(InvNo) from tblDebitNoteMaster where InvNo = '" & txtInvNo.Text & "' ") = False Then
-                strQuery = "insert into tblDebitNoteMaster(UIdNew,UNameNew,UNameUpdate,UNameDelete,DetailsFrom,Series,InvNo,InvNo2,Dated,DueDate,InvMode,PermitNo,LrNo,LrDate,Transport,Cases,Billingon,CreditAllow,CreditLimit,LockingDays ,Station,SalesMan,A1,A2,A3,A4,A5,AccountNo,AccountName,Address,City,Items,Remarks,Total,CstOnAmt,CstAmt,SurchargeOnAmt,SurchargeAmt,ExiceOnAmt,ExiceAmt,VatOnAmt,VatAmt,CustomerDisc,DiscOnAmt,DiscAmt,SplDiscOnAmt,SplDiscAmt,LessAny,LessAmt,AddAny,AddAmt,RoundOff,ProfitAmount,PayableAmount,InWords,VatOnAmt1,VatAmt1,VatOnAmt2,VatAmt2,VatOnAmt3,VatAmt3,VatOnAmt4,VatAmt4,VatOnAmt5,VatAmt5,Type,CurrBal,DL,Tin,Time1,VATDescription,InvCategory,InvType,InvStatus,DealerType,State,StateCode,CessOnAmt,CessAmt,SchemeAmt,TotalCB,TotalQty, Cess2OnAmt,Cess2Amt,GST1,GST2,GST3,GST4,GST5,GST6,IGST1,IGST2,IGST3,IGST4,IGST5,IGST6,IGSTTotal,CGST1,CGST2,CGST3,CGST4,CGST5,CGST6,CGSTTotal,SGST1,SGST2,SGST3,SGST4,SGST5,SGST6,SGSTTotal,GSTTotal1,GSTTotal2,GSTTotal3,GSTTotal4,GSTTotal5,GSTTotal6,GSTTotal) values('" & UserId & "','" & UserName & "','','','" & cboDetailsFrom.Text & "','" & cboSeries.Text & "','" & txtInvNo.Text & "','" & txtInvNo2.Text & "','" & DtpDate.Text & "','" & dtpDueDate.Text & "','" & cboMode.Text & "','" & txtPermitNo.Text & "','" & txtLrNo.Text & "','" & txtLrDate.Text & "','" & txtTransport.Text & "','" & txtCases.Text & "','" & BillingOn & "','" & CreditAllow & "','" & CreditLimit & "','" & LockingDays & "','" & Station & "','" & cboSalesMan.Text & "','" & txtA1.Text & "','" & txtA2.Text & "','" & txtA3.Text & "','" & txtA4.Text & "','" & txtA5.Text & "','" & txtAccountNo.Text & "','" & cboAccountName.Text & "','" & txtAddress1.Text & "','" & City & "','" & txtItems.Text & "','" & txtRemarks.Text & "','" & txtTotal.Text & "','" & txtCstOn.Text & "','" & txtCstAmount.Text & "','" & txtSurOn.Text & "','" & txtSurAmount.Text & "','" & txtExiceOn.Text & "','" & txtExiceAmount.Text & "','" & txtVatOn.Text & "','" & txtVatAmount.Text & "','" & txtDiscPercent.Text & "','" & txtDiscOn.Text & "','" & txtDiscAmount.Text & "','" & txtSplDiscOn.Text & "','" & txtSplDiscAmount.Text & "','" & txtLess.Text & "','" & txtLessAmount.Text & "','" & txtAdd.Text & "','" & txtAddAmount.Text & "','" & RoundOff & "','" & ProfitAmount & "','" & txtPayableAmount.Text & "','" & InWords & "','" & VatOnAmt1 & "','" & VatAmt1 & "','" & VatOnAmt2 & "','" & VatAmt2 & "','" & VatOnAmt3 & "','" & VatAmt3 & "','" & VatOnAmt4 & "','" & VatAmt4 & "','" & VatOnAmt5 & "','" & VatAmt5 & "','" & Type & "','" & txtCurrentBalance.Text & "','" & DL & "','" & TinNo & "','" & Time1 & "','" & VATDescription & "','" & InvCategory & "','" & InvType & "','" & InvStatus & "','" & DealerType & "','" & State & "','" & StateCode & "','" & CessOnAmt & "','" & CessAmt & "','" & SchemeAmt & "','" & TotalCB & "','" & TotalQty & "','" & Cess2OnAmt & "','" & Cess2Amt & "','" & GST1 & "','" & GST2 & "','" & GST3 & "','" & GST4 & "','" & GST5 & "','" & GST6 & "','" & IGST1 & "','" & IGST2 & "','" & IGST3 & "','" & IGST4 & "','" & IGST5 & "','" & IGST6 & "','" & IGSTTotal & "','" & CGST1 & "','" & CGST2 & "','" & CGST3 & "','" & CGST4 & "','" & CGST5 & "','" & CGST6 & "','" & CGSTTotal & "','" & SGST1 & "','" & SGST2 & "','" & SGST3 & "','" & SGST4 & "','" & SGST5 & "','" & SGST6 & "','" & SGSTTotal & "','" & GSTTotal1 & "','" & GSTTotal2 & "','" & GSTTotal3 & "','" & GSTTotal4 & "','" & GSTTotal5 & "','" & GSTTotal6 & "','" & GSTTotal & "')"
+            If RecordExists("select count(InvNo) from tblDebitNoteMaster where InvNo = ?", txtInvNo.Text) = False Then
+                ExecuteWithParameters("insert into tblDebitNoteMaster(UIdNew,UNameNew,UNameUpdate,UNameDelete,DetailsFrom,Series,InvNo,InvNo2,Dated,DueDate,InvMode,PermitNo,LrNo,LrDate,Transport,Cases,Billingon,CreditAllow,CreditLimit,LockingDays ,Station,SalesMan,A1,A2,A3,A4,A5,AccountNo,AccountName,Address,City,Items,Remarks,Total,CstOnAmt,CstAmt,SurchargeOnAmt,SurchargeAmt,ExiceOnAmt,ExiceAmt,VatOnAmt,VatAmt,CustomerDisc,DiscOnAmt,DiscAmt,SplDiscOnAmt,SplDiscAmt,LessAny,LessAmt,AddAny,AddAmt,RoundOff,ProfitAmount,PayableAmount,InWords,VatOnAmt1,VatAmt1,VatOnAmt2,VatAmt2,VatOnAmt3,VatAmt3,VatOnAmt4,VatAmt4,VatOnAmt5,VatAmt5,Type,CurrBal,DL,Tin,Time1,VATDescription,InvCategory,InvType,InvStatus,DealerType,State,StateCode,CessOnAmt,CessAmt,SchemeAmt,TotalCB,TotalQty, Cess2OnAmt,Cess2Amt,GST1,GST2,GST3,GST4,GST5,GST6,IGST1,IGST2,IGST3,IGST4,IGST5,IGST6,IGSTTotal,CGST1,CGST2,CGST3,CGST4,CGST5,CGST6,CGSTTotal,SGST1,SGST2,SGST3,SGST4,SGST5,SGST6,SGSTTotal,GSTTotal1,GSTTotal2,GSTTotal3,GSTTotal4,GSTTotal5,GSTTotal6,GSTTotal) values(?,?,'','',?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", _
+                        UserId, UserName, cboDetailsFrom.Text, cboSeries.Text, txtInvNo.Text, txtInvNo2.Text, DtpDate.Text, dtpDueDate.Text,  _
+                        cboMode.Text, txtPermitNo.Text, txtLrNo.Text, txtLrDate.Text, txtTransport.Text, txtCases.Text, BillingOn, CreditAllow,  _
+                        CreditLimit, LockingDays, Station, cboSalesMan.Text, txtA1.Text, txtA2.Text, txtA3.Text, txtA4.Text,  _
+                        txtA5.Text, txtAccountNo.Text, cboAccountName.Text, txtAddress1.Text, City, txtItems.Text, txtRemarks.Text, txtTotal.Text,  _
+                        txtCstOn.Text, txtCstAmount.Text, txtSurOn.Text, txtSurAmount.Text, txtExiceOn.Text, txtExiceAmount.Text, txtVatOn.Text, txtVatAmount.Text,  _
+                        txtDiscPercent.Text, txtDiscOn.Text, txtDiscAmount.Text, txtSplDiscOn.Text, txtSplDiscAmount.Text, txtLess.Text, txtLessAmount.Text, txtAdd.Text,  _
+                        txtAddAmount.Text, RoundOff, ProfitAmount, txtPayableAmount.Text, InWords, VatOnAmt1, VatAmt1, VatOnAmt2,  _
+                        VatAmt2, VatOnAmt3, VatAmt3, VatOnAmt4, VatAmt4, VatOnAmt5, VatAmt5, Type,  _
+                        txtCurrentBalance.Text, DL, TinNo, Time1, VATDescription, InvCategory, InvType, InvStatus,  _
+                        DealerType, State, StateCode, CessOnAmt, CessAmt, SchemeAmt, TotalCB, TotalQty,  _
+                        Cess2OnAmt, Cess2Amt, GST1, GST2, GST3, GST4, GST5, GST6,  _
+                        IGST1, IGST2, IGST3, IGST4, IGST5, IGST6, IGSTTotal, CGST1,  _
+                        CGST2, CGST3, CGST4, CGST5, CGST6, CGSTTotal, SGST1, SGST2,  _
+                        SGST3, SGST4, SGST5, SGST6, SGSTTotal, GSTTotal1, GSTTotal2, GSTTotal3,  _
+                        GSTTotal4, GSTTotal5, GSTTotal6, GSTTotal)
             Else
-                strQuery = "update tblDebitNoteMaster set UIdUpdate='" & UserId & "',UNameUpdate='" & UserName & "',Series='" & cboSeries.Text & "',InvNo='" & txtInvNo.Text & "',InvNo2='" & txtInvNo2.Text & "',Dated='" & DtpDate.Text & "',DueDate='" & dtpDueDate.Text & "',InvMode='" & cboMode.Text & "',PermitNo='" & txtPermitNo.Text & "',LrNo='" & txtLrNo.Text & "',LrDate='" & txtLrDate.Text & "',Transport='" & txtTransport.Text & "',Cases='" & txtCases.Text & "',BillingOn='" & BillingOn & "',CreditAllow='" & CreditAllow & "',CreditLimit='" & CreditLimit & "',LockingDays='" & LockingDays & "',Station='" & Station & "',SalesMan='" & cboSalesMan.Text & "',A1='" & txtA1.Text & "',A2='" & txtA2.Text & "',A3='" & txtA3.Text & "',A4='" & txtA4.Text & "',A5='" & txtA5.Text & "',AccountNo='" & txtAccountNo.Text & "',AccountName='" & cboAccountName.Text & "',Address='" & txtAddress1.Text & "',City='" & City & "',Items='" & txtItems.Text & "',Remarks='" & txtRemarks.Text & "',Total='" & txtTotal.Text & "',CstOnAmt='" & txtCstOn.Text & "',CstAmt='" & txtCstAmount.Text & "',SurchargeOnAmt='" & txtSurOn.Text & "',SurchargeAmt='" & txtSurAmount.Text & "',ExiceOnAmt='" & txtExiceOn.Text & "',ExiceAmt='" & txtExiceAmount.Text & "',VatOnAmt='" & txtVatOn.Text & "',VatAmt='" & txtVatAmount.Text & "',CustomerDisc='" & txtDiscPercent.Text & "',DiscOnAmt='" & txtDiscOn.Text & "',DiscAmt='" & txtDiscAmount.Text & "',SplDiscOnAmt='" & txtSplDiscOn.Text & "',SplDiscAmt='" & txtSplDiscAmount.Text & "',LessAny='" & txtLess.Text & "',LessAmt='" & txtLessAmount.Text & "',AddAny='" & txtAdd.Text & "',AddAmt='" & txtAddAmount.Text & "',RoundOff='" & RoundOff & "',ProfitAmount='" & ProfitAmount & "',PayableAmount='" & txtPayableAmount.Text & "',InWords='" & InWords & "',VatOnAmt1='" & VatOnAmt1 & "',VatAmt1='" & VatAmt1 & "',VatOnAmt2='" & VatOnAmt2 & "',VatAmt2='" & VatAmt2 & "',VatOnAmt3='" & VatOnAmt3 & "',VatAmt3='" & VatAmt3 & "',VatOnAmt4='" & VatOnAmt4 & "',VatAmt4='" & VatAmt4 & "',VatOnAmt5='" & VatOnAmt5 & "',VatAmt5='" & VatAmt5 & "',Type='" & Type & "',DL='" & DL & "',Tin='" & TinNo & "',VATDescription='" & VATDescription & "',State='" & State & "',StateCode='" & StateCode & "',CessOnAmt='" & CessOnAmt & "',CessAmt='" & CessAmt & "',SchemeAmt='" & SchemeAmt & "',TotalCB='" & TotalCB & "',TotalQty='" & TotalQty & "',Cess2OnAmt='" & Cess2OnAmt & "',Cess2Amt='" & Cess2Amt & "',GST1='" & GST1 & "',GST2='" & GST2 & "',GST3='" & GST3 & "',GST4='" & GST4 & "',GST5='" & GST5 & "',GST6='" & GST6 & "',IGST1='" & IGST1 & "',IGST2='" & IGST2 & "',IGST3='" & IGST3 & "',IGST4='" & IGST4 & "',IGST5='" & IGST5 & "',IGST6='" & IGST6 & "',IGSTTotal='" & IGSTTotal & "',CGST1='" & CGST1 & "',CGST2='" & CGST2 & "',CGST3='" & CGST3 & "',CGST4='" & CGST4 & "',CGST5='" & CGST5 & "',CGST6='" & CGST6 & "',CGSTTotal='" & CGSTTotal & "',SGST1='" & SGST1 & "',SGST2='" & SGST2 & "',SGST3='" & SGST3 & "',SGST4='" & SGST4 & "',SGST5='" & SGST5 & "',SGST6='" & SGST6 & "',SGSTTotal='" & SGSTTotal & "',GSTTotal1='" & GSTTotal1 & "',GSTTotal2='" & GSTTotal2 & "',GSTTotal3='" & GSTTotal3 & "',GSTTotal4='" & GSTTotal4 & "',GSTTotal5='" & GSTTotal5 & "',GSTTotal6='" & GSTTotal6 & "',GSTTotal='" & GSTTotal & "' where InvNo='" & txtInvNo.Text & "'  "
+                ExecuteWithParameters("update tblDebitNoteMaster set UIdUpdate=?,UNameUpdate=?,Series=?,InvNo=?,InvNo2=?,Dated=?,DueDate=?,InvMode=?,PermitNo=?,LrNo=?,LrDate=?,Transport=?,Cases=?,BillingOn=?,CreditAllow=?,CreditLimit=?,LockingDays=?,Station=?,SalesMan=?,A1=?,A2=?,A3=?,A4=?,A5=?,AccountNo=?,AccountName=?,Address=?,City=?,Items=?,Remarks=?,Total=?,CstOnAmt=?,CstAmt=?,SurchargeOnAmt=?,SurchargeAmt=?,ExiceOnAmt=?,ExiceAmt=?,VatOnAmt=?,VatAmt=?,CustomerDisc=?,DiscOnAmt=?,DiscAmt=?,SplDiscOnAmt=?,SplDiscAmt=?,LessAny=?,LessAmt=?,AddAny=?,AddAmt=?,RoundOff=?,ProfitAmount=?,PayableAmount=?,InWords=?,VatOnAmt1=?,VatAmt1=?,VatOnAmt2=?,VatAmt2=?,VatOnAmt3=?,VatAmt3=?,VatOnAmt4=?,VatAmt4=?,VatOnAmt5=?,VatAmt5=?,Type=?,DL=?,Tin=?,VATDescription=?,State=?,StateCode=?,CessOnAmt=?,CessAmt=?,SchemeAmt=?,TotalCB=?,TotalQty=?,Cess2OnAmt=?,Cess2Amt=?,GST1=?,GST2=?,GST3=?,GST4=?,GST5=?,GST6=?,IGST1=?,IGST2=?,IGST3=?,IGST4=?,IGST5=?,IGST6=?,IGSTTotal=?,CGST1=?,CGST2=?,CGST3=?,CGST4=?,CGST5=?,CGST6=?,CGSTTotal=?,SGST1=?,SGST2=?,SGST3=?,SGST4=?,SGST5=?,SGST6=?,SGSTTotal=?,GSTTotal1=?,GSTTotal2=?,GSTTotal3=?,GSTTotal4=?,GSTTotal5=?,GSTTotal6=?,GSTTotal=? where InvNo=?", _
+                        UserId, UserName, cboSeries.Text, txtInvNo.Text, txtInvNo2.Text, DtpDate.Text, dtpDueDate.Text, cboMode.Text,  _
+                        txtPermitNo.Text, txtLrNo.Text, txtLrDate.Text, txtTransport.Text, txtCases.Text, BillingOn, CreditAllow, CreditLimit,  _
+                        LockingDays, Station, cboSalesMan.Text, txtA1.Text, txtA2.Text, txtA3.Text, txtA4.Text, txtA5.Text,  _
+                        txtAccountNo.Text, cboAccountName.Text, txtAddress1.Text, City, txtItems.Text, txtRemarks.Text, txtTotal.Text, txtCstOn.Text,  _
+                        txtCstAmount.Text, txtSurOn.Text, txtSurAmount.Text, txtExiceOn.Text, txtExiceAmount.Text, txtVatOn.Text, txtVatAmount.Text, txtDiscPercent.Text,  _
+                        txtDiscOn.Text, txtDiscAmount.Text, txtSplDiscOn.Text, txtSplDiscAmount.Text, txtLess.Text, txtLessAmount.Text, txtAdd.Text, txtAddAmount.Text,  _
+                        RoundOff, ProfitAmount, txtPayableAmount.Text, InWords, VatOnAmt1, VatAmt1, VatOnAmt2, VatAmt2,  _
+                        VatOnAmt3, VatAmt3, VatOnAmt4, VatAmt4, VatOnAmt5, VatAmt5, Type, DL,  _
+                        TinNo, VATDescription, State, StateCode, CessOnAmt, CessAmt, SchemeAmt, TotalCB,  _
+                        TotalQty, Cess2OnAmt, Cess2Amt, GST1, GST2, GST3, GST4, GST5,  _
+                        GST6, IGST1, IGST2, IGST3, IGST4, IGST5, IGST6, IGSTTotal,  _
+                        CGST1, CGST2, CGST3, CGST4, CGST5, CGST6, CGSTTotal, SGST1,  _
+                        SGST2, SGST3, SGST4, SGST5, SGST6, SGSTTotal, GSTTotal1, GSTTotal2,  _
+                        GSTTotal3, GSTTotal4, GSTTotal5, GSTTotal6, GSTTotal, txtInvNo.Text)
             End If
-            getSQLResult(strQuery, False)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -35,18 +63,19 @@ Partial Public Class frmDebitNote
                 If result = DialogResult.No Then : Exit Sub : End If
             End If
             DateTime1 = Now
-            getSQLResult("Update tblDebitNoteMaster set DeleteMode='Y',DateTime1='" & DateTime1 & "' where InvNo='" & txtInvNo.Text & "'  ", False)
-            getSQLResult("Update tblDebitNoteDetails set DeleteMode='Y' where InvNo='" & txtInvNo.Text & "'  ", False)
+            ExecuteWithParameters("Update tblDebitNoteMaster set DeleteMode='Y',DateTime1=? where InvNo=?", DateTime1, txtInvNo.Text)
+            ExecuteWithParameters("Update tblDebitNoteDetails set DeleteMode='Y' where InvNo=?", txtInvNo.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
 
-    Private Sub loadindividualSave(ByVal strsql As String)
+    Private Sub loadindividualSave(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim dsSub As New DataSet
             dsSub.Clear()
             Dim adpSub As New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(adpSub.SelectCommand, values)
             adpSub.Fill(dsSub, "tblDebitNoteDetails")
             If dsSub.Tables("tblDebitNoteDetails").Rows.Count > 0 Then
                 Dim drSub As DataRow = dsSub.Tables("tblDebitNoteDetails").Rows(0)
@@ -119,7 +148,7 @@ Partial Public Class frmDebitNote
         End Try
     End Sub
 
-    Private Sub loadindividualSubmit(ByVal strsql As String)
+    Private Sub loadindividualSubmit(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim myData As OleDbDataAdapter
             Dim myDataSet As DataSet
@@ -127,6 +156,7 @@ Partial Public Class frmDebitNote
             myDataSet = New DataSet
             myDataSet.Clear()
             myData = New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(myData.SelectCommand, values)
             myData.Fill(myDataSet, "tblDebitNoteMaster")
             If myDataSet.Tables("tblDebitNoteMaster").Rows.Count > 0 Then
                 dt = myDataSet.Tables("tblDebitNoteMaster").Rows(0)
@@ -256,15 +286,15 @@ Partial Public Class frmDebitNote
         Dim iWidth() As Integer
         Try
             If SalesGridBatch = "True" Then
-                strQuery = "select Sl, ProductName,BatchNo1 as [" & lblBatchNo.Text & "],MRP ,Rate ,Qty,Free,SplDisc as [Disc] ,Amount,VATMark as [GST],C1 as [" & lblC1.Text & "] from tblDebitNoteDetails where InvNo = '" & Replace(txtInvNo.Text, "'", "''") & "' order by sl desc"
-                mytable = getSQLResult(strQuery, False)
+                strQuery = "select Sl, ProductName,BatchNo1 as [" & lblBatchNo.Text & "],MRP ,Rate ,Qty,Free,SplDisc as [Disc] ,Amount,VATMark as [GST],C1 as [" & lblC1.Text & "] from tblDebitNoteDetails where InvNo = ? order by sl desc"
+                mytable = ParamTable(conSoft, strQuery, txtInvNo.Text)
                 Me.gridDetails.DataSource = mytable
                 iWidth = New Integer() {35, 180, 85, 100, 100, 80, 60, 70, 110, 60, 100}
                 SetGridColWidth(mytable, Me.gridDetails, iWidth, "Kiran")
                 Me.gridDetails.ReadOnly = True
             Else
-                strQuery = "select Sl, ProductName,MRP ,Rate ,Qty,Free,SplDisc as [Disc] ,Amount,VATMark as [GST],C1 as [" & lblC1.Text & "] from tblDebitNoteDetails where InvNo = '" & Replace(txtInvNo.Text, "'", "''") & "' order by sl desc"
-                mytable = getSQLResult(strQuery, False)
+                strQuery = "select Sl, ProductName,MRP ,Rate ,Qty,Free,SplDisc as [Disc] ,Amount,VATMark as [GST],C1 as [" & lblC1.Text & "] from tblDebitNoteDetails where InvNo = ? order by sl desc"
+                mytable = ParamTable(conSoft, strQuery, txtInvNo.Text)
                 Me.gridDetails.DataSource = mytable
                 iWidth = New Integer() {35, 265, 100, 100, 80, 60, 70, 110, 60, 100}
                 SetGridColWidth(mytable, Me.gridDetails, iWidth, "Kiran")
@@ -278,8 +308,8 @@ Partial Public Class frmDebitNote
     Private Sub fillLastSalesF2()
         Dim iWidth() As Integer
         Try
-            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblDebitNoteDetails where (AccountNo='" & Replace(txtAccountNo.Text, "'", "''") & "' and ProductId = '" & Replace(ProductId, "'", "''") & "') order by Dated desc"
-            mytable = getSQLResult(strQuery, False)
+            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblDebitNoteDetails where (AccountNo=? and ProductId = ?) order by Dated desc"
+            mytable = ParamTable(conSoft, strQuery, txtAccountNo.Text, ProductId)
             Me.gridLastSaleDetails.DataSource = mytable
             iWidth = New Integer() {90, 90, 100, 100, 80, 80, 70, 70, 60, 60, 60}
             SetGridColWidth(mytable, Me.gridLastSaleDetails, iWidth, "Kiran")
@@ -296,8 +326,8 @@ Partial Public Class frmDebitNote
     Private Sub fillLastSalesF3()
         Dim iWidth() As Integer
         Try
-            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,Disc from tblLS where AccountNo='" & Replace(txtAccountNo.Text, "'", "''") & "' and ProductId = '" & Replace(ProductId, "'", "''") & "'  order by Dated desc"
-            mytable = getSQLResult1(strQuery, False)
+            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,Disc from tblLS where AccountNo=? and ProductId = ?  order by Dated desc"
+            mytable = ParamTable(conSoft1, strQuery, txtAccountNo.Text, ProductId)
             Me.gridLastSaleDetails.DataSource = mytable
             iWidth = New Integer() {90, 90, 100, 100, 80, 80, 70, 70, 60, 60, 60}
             SetGridColWidth(mytable, Me.gridLastSaleDetails, iWidth, "Kiran")
@@ -314,8 +344,8 @@ Partial Public Class frmDebitNote
     Private Sub fillLastSalesF4()
         Dim iWidth() As Integer
         Try
-            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblDebitNoteDetails where  ProductId = '" & Replace(ProductId, "'", "''") & "' order by Dated desc"
-            mytable = getSQLResult(strQuery, False)
+            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblDebitNoteDetails where  ProductId = ? order by Dated desc"
+            mytable = ParamTable(conSoft, strQuery, ProductId)
             Me.gridLastSaleDetails.DataSource = mytable
             iWidth = New Integer() {90, 90, 100, 100, 80, 80, 70, 70, 60, 60, 60}
             SetGridColWidth(mytable, Me.gridLastSaleDetails, iWidth, "Kiran")
@@ -332,8 +362,8 @@ Partial Public Class frmDebitNote
     Private Sub fillLastSalesF5()
         Dim iWidth() As Integer
         Try
-            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,Disc from tblLS where   ProductId = '" & Replace(ProductId, "'", "''") & "'  order by Dated desc"
-            mytable = getSQLResult1(strQuery, False)
+            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,Disc from tblLS where   ProductId = ?  order by Dated desc"
+            mytable = ParamTable(conSoft1, strQuery, ProductId)
             Me.gridLastSaleDetails.DataSource = mytable
             iWidth = New Integer() {90, 90, 100, 100, 80, 80, 70, 70, 60, 60, 60}
             SetGridColWidth(mytable, Me.gridLastSaleDetails, iWidth, "Kiran")
@@ -350,8 +380,8 @@ Partial Public Class frmDebitNote
     Private Sub fillLastPurchaseF7()
         Dim iWidth() As Integer
         Try
-            strQuery = "select Prefix,PurNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblPurchaseDetails where ProductId = '" & Replace(ProductId, "'", "''") & "' Order by Dated  desc"
-            mytable = getSQLResult(strQuery, False)
+            strQuery = "select Prefix,PurNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblPurchaseDetails where ProductId = ? Order by Dated  desc"
+            mytable = ParamTable(conSoft, strQuery, ProductId)
             Me.gridLastPurDetails.DataSource = mytable
             iWidth = New Integer() {100, 80, 80, 100, 100, 70, 70, 50, 50, 60, 60, 60}
             SetGridColWidth(mytable, Me.gridLastPurDetails, iWidth, "Kiran")
@@ -368,8 +398,8 @@ Partial Public Class frmDebitNote
     Private Sub fillLastPurchaseF9()
         Dim iWidth() As Integer
         Try
-            strQuery = "select Prefix,PurNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,Disc from tblLP where ProductId = '" & Replace(ProductId, "'", "''") & "' Order by Id  desc"
-            mytable = getSQLResult1(strQuery, False)
+            strQuery = "select Prefix,PurNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,Disc from tblLP where ProductId = ? Order by Id  desc"
+            mytable = ParamTable(conSoft1, strQuery, ProductId)
             Me.gridLastPurDetails.DataSource = mytable
             iWidth = New Integer() {100, 80, 80, 100, 100, 70, 70, 50, 50, 60, 60, 60}
             SetGridColWidth(mytable, Me.gridLastPurDetails, iWidth, "Kiran")
@@ -392,8 +422,8 @@ Partial Public Class frmDebitNote
             Else
                 Oderby = "desc"
             End If
-            strQuery = "select BatchNo1 as [" & lblBatchNo.Text & "],MRP ,SRateA as [SalesRate],PurchaseRate,NetRate  from tblStockMaster where  ProductId='" & Replace(ProductId, "'", "''") & "'  order by BatchId " & Oderby
-            mytable = getSQLResult(strQuery, False)
+            strQuery = "select BatchNo1 as [" & lblBatchNo.Text & "],MRP ,SRateA as [SalesRate],PurchaseRate,NetRate  from tblStockMaster where  ProductId=?  order by BatchId " & Oderby
+            mytable = ParamTable(conSoft, strQuery, ProductId)
             Me.gridBatch.DataSource = mytable
             iWidth = New Integer() {200, 100, 100, 100, 100, 100, 100, 100}
             SetGridColWidth(mytable, Me.gridBatch, iWidth, "Kiran")
@@ -436,33 +466,36 @@ Partial Public Class frmDebitNote
         Me.AcceptLastRate = False
         Me.FlagcomboProduct = False
         Var1 = ""
+        Dim filterValues As New List(Of Object)
         If Me.cboCompany.Text = "" Then
             Var1 = ""
         Else
-            Var1 = " and Company='" & Replace(Me.cboCompany.Text, "'", "''") & "' "
+            Var1 = " and Company=? "
+            filterValues.Add(Me.cboCompany.Text)
         End If
         If Me.cboComposition.Text <> "" Then
-            Var1 = Var1 & " and Composition='" & Replace(Me.cboComposition.Text, "'", "''") & "' "
+            Var1 = Var1 & " and Composition=? "
+            filterValues.Add(Me.cboComposition.Text)
         End If
         If SecurityAlert = "Yes" Then
             If Me.cboDetailsFrom.Text = "Retail Invoice" Or Me.cboDetailsFrom.Text = "Tax Invoice" Then
-                FillCombo(cboProductName, conSoft, "select ProductName from tblProductMaster where AllowInInv='Yes' and  DeleteMode='N' and Status<>'Hide' and Status<>'Close' " & Var1 & "  order by ProductName ", "ProductName", "")
+                FillComboWithParameters(cboProductName, "select ProductName from tblProductMaster where AllowInInv='Yes' and  DeleteMode='N' and Status<>'Hide' and Status<>'Close' " & Var1 & "  order by ProductName ", "ProductName", filterValues.ToArray())
             Else
-                FillCombo(cboProductName, conSoft, "select ProductName from tblProductMaster where  DeleteMode='N'  and Status<>'Hide' and Status<>'Close'  " & Var1 & "   order by ProductName ", "ProductName", "")
+                FillComboWithParameters(cboProductName, "select ProductName from tblProductMaster where  DeleteMode='N'  and Status<>'Hide' and Status<>'Close'  " & Var1 & "   order by ProductName ", "ProductName", filterValues.ToArray())
             End If
         Else
             If Me.cboDetailsFrom.Text = "Retail Invoice" Or Me.cboDetailsFrom.Text = "Tax Invoice" Then
                 strQuery = "select ProductName from tblProductMaster where AllowInInv='Yes' and  DeleteMode='N'  and Status<>'Close'  " & Var1 & "   order by ProductName "
-                FillCombo(cboProductName, conSoft, strQuery, "ProductName", "")
+                FillComboWithParameters(cboProductName, strQuery, "ProductName", filterValues.ToArray())
             Else
-                FillCombo(cboProductName, conSoft, "select ProductName from tblProductMaster where  DeleteMode='N'    and Status<>'Close'  " & Var1 & "   order by ProductName ", "ProductName", "")
+                FillComboWithParameters(cboProductName, "select ProductName from tblProductMaster where  DeleteMode='N'    and Status<>'Close'  " & Var1 & "   order by ProductName ", "ProductName", filterValues.ToArray())
             End If
         End If
         Me.FlagcomboProduct = True
         Me.cboProductName.DroppedDown = True
     End Sub
 
-    Private Sub loadindividualProduct(ByVal strsql As String)
+    Private Sub loadindividualProduct(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim myData As OleDbDataAdapter
             Dim myDataSet As DataSet
@@ -470,6 +503,7 @@ Partial Public Class frmDebitNote
             myDataSet = New DataSet
             myDataSet.Clear()
             myData = New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(myData.SelectCommand, values)
             myData.Fill(myDataSet, "tblStockMaster")
             If myDataSet.Tables("tblStockMaster").Rows.Count > 0 Then
                 dt = myDataSet.Tables("tblStockMaster").Rows(0)
@@ -486,13 +520,14 @@ Partial Public Class frmDebitNote
         End Try
     End Sub
 
-    Private Sub loadindividualBatch(ByVal strsql As String)
+    Private Sub loadindividualBatch(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim Ds As DataSet
             Ds = New DataSet
             Ds.Clear()
             Dim da As OleDbDataAdapter
             da = New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(da.SelectCommand, values)
             da.Fill(Ds, "tblStockMaster")
             If Ds.Tables("tblStockMaster").Rows.Count > 0 Then
                 Dim row As DataRow
@@ -630,20 +665,20 @@ Partial Public Class frmDebitNote
     Private Sub txtCode_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCode.TextChanged
         If txtCode.Text <> "" Then
             BatchId = "B00" & txtCode.Text
-            If isidexist("select count(BatchId) from tblStockMaster where BatchId = '" & Replace(BatchId, "'", "''") & "'  ") = True Then
-                mytable = getSQLResult("Select ProductId from tblStockMaster where BatchId='" & Replace(BatchId, "'", "''") & "'", False)
+            If RecordExists("select count(BatchId) from tblStockMaster where BatchId = ?", BatchId) = True Then
+                mytable = ParamTable(conSoft, "Select ProductId from tblStockMaster where BatchId=?", BatchId)
                 ProductId = mytable.Rows(0)(0).ToString
-                loadindividualProductId("select * from tblProductMaster where ProductId='" & ProductId & "' ")
-                loadindividualBatch("select * from tblStockMaster where BatchId='" & Replace(BatchId, "'", "''") & "' ")
+                loadindividualProductId("select * from tblProductMaster where ProductId=?", ProductId)
+                loadindividualBatch("select * from tblStockMaster where BatchId=?", BatchId)
                 CurrentQtyBatchWiseNew()
                 txtCurrentQty.Text = CurrQty
                 txtQty.Text = "1"
                 txtQty.Focus()
-            ElseIf isidexist("select count(ProductCode) from tblProductMaster where ProductCode = '" & Replace(txtCode.Text, "'", "''") & "'  ") = True Then
-                loadindividualProductId("select * from tblProductMaster where ProductCode='" & Replace(txtCode.Text, "'", "''") & "' ")
-                mytable = getSQLResult("Select Max(BatchId) from tblStockMaster where ProductId= '" & ProductId & "' ", False)
+            ElseIf RecordExists("select count(ProductCode) from tblProductMaster where ProductCode = ?", txtCode.Text) = True Then
+                loadindividualProductId("select * from tblProductMaster where ProductCode=?", txtCode.Text)
+                mytable = ParamTable(conSoft, "Select Max(BatchId) from tblStockMaster where ProductId= ?", ProductId)
                 BatchId = mytable.Rows(0)(0).ToString
-                loadindividualBatch("select * from tblStockMaster where BatchId='" & Replace(BatchId, "'", "''") & "' ")
+                loadindividualBatch("select * from tblStockMaster where BatchId=?", BatchId)
                 CurrentQtyBatchWiseNew()
                 txtCurrentQty.Text = CurrQty
                 txtQty.Text = "1"
@@ -735,7 +770,7 @@ Partial Public Class frmDebitNote
             MsgBox("Please select Type")
             cboAdjustType.Focus()
             Exit Sub
-        ElseIf isidexist("select count(Adjust) from tblDebitNoteMaster where  InvNo = '" & Replace(txtInvNo.Text, "'", "''") & "' and Adjust='Y' ") = True Then
+        ElseIf RecordExists("select count(Adjust) from tblDebitNoteMaster where  InvNo = ? and Adjust='Y'", txtInvNo.Text) = True Then
             Result = MessageBox.Show("This Debit Note is already adjust. Do you want to update this adjust?", "Valrador", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If Result = DialogResult.No Then
                 Exit Sub
@@ -743,8 +778,7 @@ Partial Public Class frmDebitNote
         End If
         If cboAdjustType.Text = "Adjust in A/c" Then
             txtAdjInvNo.Text = ""
-            strQuery = "update tblDebitNoteMaster set Adjust ='Y', AdjustType ='" & Replace(cboAdjustType.Text, "'", "''") & "',BillNo='',BillDate=''  where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  "
-            getSQLResult(strQuery, False)
+            ExecuteWithParameters("update tblDebitNoteMaster set Adjust ='Y', AdjustType =?,BillNo='',BillDate='' where InvNo=?", cboAdjustType.Text, txtInvNo.Text)
         ElseIf cboAdjustType.Text = "Adjust in Inv" Then
             If txtAdjInvNo.Text = "" Then
                 MsgBox("Please enter Inv No for adjust.")
@@ -752,15 +786,14 @@ Partial Public Class frmDebitNote
                 Exit Sub
             End If
             txtAdjInvNo.Text = UCase(txtAdjInvNo.Text)
-            If isidexist("select count(PurNo) from tblPurchaseMaster where  PurNo = '" & Replace(txtAdjInvNo.Text, "'", "''") & "' ") = False Then
+            If RecordExists("select count(PurNo) from tblPurchaseMaster where  PurNo = ?", txtAdjInvNo.Text) = False Then
                 MsgBox("This Inv No is not valid")
                 Exit Sub
-            ElseIf isidexist("select count(PurNo) from tblPurchaseMaster where  PurNo = '" & Replace(txtAdjInvNo.Text, "'", "''") & "' and AccountNo='" & Replace(txtAccountNo.Text, "'", "''") & "' ") = False Then
+            ElseIf RecordExists("select count(PurNo) from tblPurchaseMaster where  PurNo = ? and AccountNo=?", txtAdjInvNo.Text, txtAccountNo.Text) = False Then
                 MsgBox("This Inv No of this Account is not valid")
                 Exit Sub
             End If
-            strQuery = "update tblDebitNoteMaster set Adjust ='Y', AdjustType ='" & Replace(cboAdjustType.Text, "'", "''") & "',BillNo='" & Replace(txtAdjInvNo.Text, "'", "''") & "', BillDate='" & Replace(dtpAdjDate.Text, "'", "''") & "'  where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  "
-            getSQLResult(strQuery, False)
+            ExecuteWithParameters("update tblDebitNoteMaster set Adjust ='Y', AdjustType =?,BillNo=?, BillDate=? where InvNo=?", cboAdjustType.Text, txtAdjInvNo.Text, dtpAdjDate.Text, txtInvNo.Text)
         End If
         MsgBox("Adjust successfully.")
     End Sub
@@ -771,4 +804,42 @@ Partial Public Class frmDebitNote
         End If
     End Sub
 
+    'Values go to the SQL as parameters, in the order of its ? marks
+    Private Sub AddParameters(ByVal cmd As OleDbCommand, ByVal values() As Object)
+        For Each value As Object In values
+            cmd.Parameters.AddWithValue("?", If(value, CObj(String.Empty)))
+        Next
+    End Sub
+
+    Private Function ParamTable(ByVal con As OleDbConnection, ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim table As New DataTable
+        Using dd As New OleDbDataAdapter(sql, con)
+            AddParameters(dd.SelectCommand, values)
+            dd.Fill(table)
+        End Using
+        Return table
+    End Function
+
+    Private Function RecordExists(ByVal sql As String, ByVal ParamArray values() As Object) As Boolean
+        Dim table As DataTable = ParamTable(conSoft, sql, values)
+        Return table.Rows.Count > 0 AndAlso Val(table.Rows(0)(0).ToString) > 0
+    End Function
+
+    Private Sub ExecuteWithParameters(ByVal sql As String, ByVal ParamArray values() As Object)
+        If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+        Using cmd As New OleDbCommand(sql, conSoft)
+            AddParameters(cmd, values)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    'As FillCombo, with the filter values as parameters
+    Private Sub FillComboWithParameters(ByVal Combo As ComboBox, ByVal sql As String, ByVal DisplayMember As String, ByVal ParamArray values() As Object)
+        Try
+            Dim dt As DataTable = ParamTable(conSoft, sql, values)
+            Combo.DataSource = dt
+            Combo.DisplayMember = DisplayMember
+        Catch ex As Exception
+        End Try
+    End Sub
 End Class
