@@ -5,7 +5,7 @@ Public Class frmDownload
     Dim inputZip As String
     Dim outputFolder As String
     Dim FileName As String
-    Dim shObj As Object = Activator.CreateInstance(Type.GetTypeFromProgID("Shell.Application"))
+    Dim shObj As Object = CreateObject("Shell.Application")
     Private Sub frmDownload_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblMsg.Text = ""
     End Sub

@@ -141,10 +141,9 @@ Namespace Global.Microsoft.Office.Interop.Excel
                              Optional Editable As Object = Nothing, Optional Notify As Object = Nothing, Optional Converter As Object = Nothing,
                              Optional AddToMru As Object = Nothing, Optional Local As Object = Nothing, Optional CorruptLoad As Object = Nothing) As Workbook
             Dim path As String = Workbook.LocalPath(Filename)
-            Dim xl As CX.XLWorkbook
-            Using fs As New FileStream(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-                xl = New CX.XLWorkbook(fs)
-            End Using
+            ' Read from a copy in memory that stays open: ClosedXML goes back to the stream it loaded
+            ' from when it saves, and the file itself is left free.
+            Dim xl As New CX.XLWorkbook(New MemoryStream(File.ReadAllBytes(path)))
             Return Activate(New Workbook(_app, xl, path))
         End Function
 
@@ -392,7 +391,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
         ''' <summary>The rectangle from the first to the last cell that holds a value or a format; A1 when the sheet is empty.</summary>
         Public ReadOnly Property UsedRange As Range
             Get
-                Dim used As CX.IXLRange = Xl.RangeUsed(CX.XLCellsUsedOptions.All)
+                Dim used As CX.IXLRange = Xl.RangeUsed(CX.XLCellsUsedOptions.AllContents)
                 If used Is Nothing Then Return New Range(Me, 1, 1, 1, 1, RangeKind.Cells)
                 Return New Range(Me, used.RangeAddress.FirstAddress.RowNumber, used.RangeAddress.FirstAddress.ColumnNumber,
                                  used.RangeAddress.LastAddress.RowNumber, used.RangeAddress.LastAddress.ColumnNumber, RangeKind.Cells)
@@ -478,6 +477,16 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Private ReadOnly Property XlRange As CX.IXLRange
             Get
                 Return _ws.Xl.Range(R1, C1, R2, C2)
+            End Get
+        End Property
+
+        ''' <summary>The style of the rectangle: whole columns and whole rows are styled as such.</summary>
+        Private ReadOnly Property XlStyle As CX.IXLStyle
+            Get
+                If R1 = 1 AndAlso R2 = CX.XLHelper.MaxRowNumber Then Return _ws.Xl.Columns(C1, C2).Style
+                If C1 = 1 AndAlso C2 = CX.XLHelper.MaxColumnNumber Then Return _ws.Xl.Rows(R1, R2).Style
+                If R1 = R2 AndAlso C1 = C2 Then Return FirstCell.Style
+                Return XlRange.Style
             End Get
         End Property
 
@@ -660,24 +669,33 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Set
         End Property
 
+        Public Property WrapText As Object
+            Get
+                Return FirstCell.Style.Alignment.WrapText
+            End Get
+            Set(value As Object)
+                XlStyle.Alignment.WrapText = CBool(value)
+            End Set
+        End Property
+
         Public Property NumberFormat As Object
             Get
                 Return FirstCell.Style.NumberFormat.Format
             End Get
             Set(value As Object)
-                XlRange.Style.NumberFormat.Format = CStr(value)
+                XlStyle.NumberFormat.Format = CStr(value)
             End Set
         End Property
 
         Public ReadOnly Property Font As Font
             Get
-                Return New Font(Function() XlRange.Style.Font)
+                Return New Font(Function() XlStyle.Font)
             End Get
         End Property
 
         Public ReadOnly Property Interior As Interior
             Get
-                Return New Interior(Function() XlRange.Style.Fill)
+                Return New Interior(Function() XlStyle.Fill)
             End Get
         End Property
 
@@ -688,7 +706,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
             Set(value As Object)
                 Dim st As Style = If(TypeOf value Is Style, CType(value, Style), _ws.Book.Styles.Item(CStr(value)))
-                st.ApplyTo(XlRange)
+                st.ApplyTo(XlStyle)
             End Set
         End Property
 
@@ -859,12 +877,12 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Friend Sub ApplyTo(target As CX.IXLRange)
-            target.Style.Font.Bold = _holder.Font.Bold
-            target.Style.Font.Italic = _holder.Font.Italic
-            target.Style.Font.FontColor = _holder.Font.FontColor
+        Friend Sub ApplyTo(target As CX.IXLStyle)
+            target.Font.Bold = _holder.Font.Bold
+            target.Font.Italic = _holder.Font.Italic
+            target.Font.FontColor = _holder.Font.FontColor
             If _holder.Fill.BackgroundColor IsNot Nothing AndAlso _holder.Fill.PatternType <> CX.XLFillPatternValues.None Then
-                target.Style.Fill.BackgroundColor = _holder.Fill.BackgroundColor
+                target.Fill.BackgroundColor = _holder.Fill.BackgroundColor
             End If
         End Sub
     End Class
