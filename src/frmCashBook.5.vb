@@ -66,9 +66,10 @@ Partial Public Class frmCashBook
         End If
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicControlRoom.Click
         If CashBookControlRoom = "True" Then
-
+            frmControlRoom.MdiParent = MDIForm2
+            frmControlRoom.Show()
         Else
             MsgPermision()
         End If

@@ -16,6 +16,22 @@ Partial Public Class frmProduct
         MyBase.Dispose(disposing)
     End Sub
 
+    Private Sub PicHelpline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicHelpline.Click
+        FAQPage = "Product Master"
+        frmFAQ.MdiParent = MDIForm2
+        frmFAQ.Show()
+    End Sub
+
+    Private Sub PicVideoHelpline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicVideoHelpline.Click
+        Var1 = Application.StartupPath + "\Files\Video\Product001.wmv"
+        If System.IO.File.Exists(Var1) Then
+            frmVideo.VideoPlayer.URL = Var1
+            frmVideo.ShowDialog()
+        Else
+            MsgBox("Video not available.")
+        End If
+    End Sub
+
     Private Sub Submit()
         Try
             If flagInsert Then
