@@ -24,7 +24,7 @@ Partial Public Class frmAdmissionMaster
     Dim flagInsert As Boolean
     Dim Id As String
 
-    Private Sub frmAdmissionMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAdmissionMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Classes are listed in table Id order rather than alphabetically.
         FillCombo(cboClass, ModConnectivity.conSoft, "select Class from tblClass  order by Id", "Class", "")
