@@ -177,9 +177,9 @@ Namespace Global.System.Management
     End Class
 
     ''' <summary>The facts of this machine behind the WMI classes.</summary>
-    Friend Module Machine
+    Friend NotInheritable Class Machine
 
-        Friend Function Instances(className As String, selected As ICollection(Of String)) As List(Of ManagementObject)
+        Friend Shared Function Instances(className As String, selected As ICollection(Of String)) As List(Of ManagementObject)
             Dim rows As New List(Of Dictionary(Of String, Object))
             Select Case className.ToLowerInvariant()
                 Case "win32_processor"
@@ -204,7 +204,7 @@ Namespace Global.System.Management
             Return rows.Select(Function(r) New ManagementObject(className, r, selected)).ToList()
         End Function
 
-        Private Function ReadFact(file As String) As String
+        Private Shared Function ReadFact(file As String) As String
             Try
                 If IO.File.Exists(file) Then Return IO.File.ReadAllText(file).Trim()
             Catch ex As Exception
@@ -213,7 +213,7 @@ Namespace Global.System.Management
         End Function
 
         ''' <summary>The first /proc/cpuinfo block of each physical processor.</summary>
-        Private Function Processors() As List(Of Dictionary(Of String, String))
+        Private Shared Function Processors() As List(Of Dictionary(Of String, String))
             Dim result As New List(Of Dictionary(Of String, String))
             Dim text As String = ReadFact("/proc/cpuinfo")
             If text = "" Then Return result
@@ -231,11 +231,11 @@ Namespace Global.System.Management
             Return result
         End Function
 
-        Private ReadOnly EdxFlags As String() = {"fpu", "vme", "de", "pse", "tsc", "msr", "pae", "mce", "cx8", "apic", "", "sep", "mtrr", "pge", "mca", "cmov",
+        Private Shared ReadOnly EdxFlags As String() = {"fpu", "vme", "de", "pse", "tsc", "msr", "pae", "mce", "cx8", "apic", "", "sep", "mtrr", "pge", "mca", "cmov",
                                                  "pat", "pse36", "pn", "clflush", "", "dts", "acpi", "mmx", "fxsr", "sse", "sse2", "ss", "ht", "tm", "ia64", "pbe"}
 
         ''' <summary>CPUID(1) EDX and EAX as Windows shows them; empty when cpuinfo lacks them (not an x86 processor).</summary>
-        Private Function ProcessorId(cpu As Dictionary(Of String, String)) As String
+        Private Shared Function ProcessorId(cpu As Dictionary(Of String, String)) As String
             Dim family, model, stepping As Integer
             If Not cpu.ContainsKey("flags") OrElse Not cpu.ContainsKey("cpu family") OrElse Not cpu.ContainsKey("model") OrElse Not cpu.ContainsKey("stepping") Then Return ""
             If Not Integer.TryParse(cpu("cpu family"), family) OrElse Not Integer.TryParse(cpu("model"), model) OrElse Not Integer.TryParse(cpu("stepping"), stepping) Then Return ""
@@ -249,6 +249,6 @@ Namespace Global.System.Management
             If family >= 15 Then eax = eax Or (CUInt((family - 15) And &HFF) << 20)
             Return edx.ToString("X8") & eax.ToString("X8")
         End Function
-    End Module
+    End Class
 
 End Namespace
