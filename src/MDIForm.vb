@@ -93,23 +93,23 @@ Partial Public Class MDIForm
         frmCompany.Show()
     End Sub
 
-    Private Sub MDIForm_Click(sender As Object, e As EventArgs)
+    Private Sub MDIForm_Click(sender As Object, e As EventArgs) Handles Me.Click
         ' A mouse click or input language change resets kount. Key events reset Kount1 instead, so
         ' the two counters are tracked separately.
         kount = 0
     End Sub
 
-    Private Sub MDIForm_InputLanguageChanged(sender As Object, e As InputLanguageChangedEventArgs)
+    Private Sub MDIForm_InputLanguageChanged(sender As Object, e As InputLanguageChangedEventArgs) Handles Me.InputLanguageChanged
         kount = 0
     End Sub
 
-    Private Sub MDIForm_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub MDIForm_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Both KeyDown and KeyPress reset Kount1, so a single keystroke resets it once from each
         ' event.
         Kount1 = 0
     End Sub
 
-    Private Sub MDIForm_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub MDIForm_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Kount1 = 0
     End Sub
 

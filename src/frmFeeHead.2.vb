@@ -189,85 +189,85 @@ Partial Public Class frmFeeHead
     Private Sub cboPayMode01_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode01.GotFocus
         cboPayMode01.DroppedDown = True
     End Sub
-    Private Sub cboPayMode02_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode02_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode02.GotFocus
         cboPayMode02.DroppedDown = True
     End Sub
-    Private Sub cboPayMode03_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode03_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode03.GotFocus
         cboPayMode03.DroppedDown = True
     End Sub
-    Private Sub cboPayMode04_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode04_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode04.GotFocus
         cboPayMode04.DroppedDown = True
     End Sub
-    Private Sub cboPayMode05_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode05_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode05.GotFocus
         cboPayMode05.DroppedDown = True
     End Sub
-    Private Sub cboPayMode06_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode06_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode06.GotFocus
         cboPayMode06.DroppedDown = True
     End Sub
-    Private Sub cboPayMode07_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode07_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode07.GotFocus
         cboPayMode07.DroppedDown = True
     End Sub
-    Private Sub cboPayMode08_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode08_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode08.GotFocus
         cboPayMode08.DroppedDown = True
     End Sub
-    Private Sub cboPayMode09_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode09_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode09.GotFocus
         cboPayMode09.DroppedDown = True
     End Sub
-    Private Sub cboPayMode10_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode10_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode10.GotFocus
         cboPayMode10.DroppedDown = True
     End Sub
-    Private Sub cboPayMode11_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode11_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode11.GotFocus
         cboPayMode11.DroppedDown = True
     End Sub
-    Private Sub cboPayMode12_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode12_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode12.GotFocus
         cboPayMode12.DroppedDown = True
     End Sub
-    Private Sub cboPayMode13_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode13_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode13.GotFocus
         cboPayMode13.DroppedDown = True
     End Sub
-    Private Sub cboPayMode14_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode14_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode14.GotFocus
         cboPayMode14.DroppedDown = True
     End Sub
-    Private Sub cboPayMode15_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode15_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode15.GotFocus
         cboPayMode15.DroppedDown = True
     End Sub
-    Private Sub cboPayMode16_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode16_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode16.GotFocus
         cboPayMode16.DroppedDown = True
     End Sub
-    Private Sub cboPayMode17_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode17_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode17.GotFocus
         cboPayMode17.DroppedDown = True
     End Sub
-    Private Sub cboPayMode18_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode18_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode18.GotFocus
         cboPayMode18.DroppedDown = True
     End Sub
-    Private Sub cboPayMode19_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode19_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode19.GotFocus
         cboPayMode19.DroppedDown = True
     End Sub
-    Private Sub cboPayMode20_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode20_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode20.GotFocus
         cboPayMode20.DroppedDown = True
     End Sub
-    Private Sub cboPayMode21_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode21_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode21.GotFocus
         cboPayMode21.DroppedDown = True
     End Sub
-    Private Sub cboPayMode22_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode22_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode22.GotFocus
         cboPayMode22.DroppedDown = True
     End Sub
-    Private Sub cboPayMode23_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode23_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode23.GotFocus
         cboPayMode23.DroppedDown = True
     End Sub
-    Private Sub cboPayMode24_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode24_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode24.GotFocus
         cboPayMode24.DroppedDown = True
     End Sub
-    Private Sub cboPayMode25_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode25_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode25.GotFocus
         cboPayMode25.DroppedDown = True
     End Sub
-    Private Sub cboPayMode26_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode26_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode26.GotFocus
         cboPayMode26.DroppedDown = True
     End Sub
-    Private Sub cboPayMode27_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode27_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode27.GotFocus
         cboPayMode27.DroppedDown = True
     End Sub
-    Private Sub cboPayMode28_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboPayMode28_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode28.GotFocus
         cboPayMode28.DroppedDown = True
     End Sub
     Private Sub cboPayMode29_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboPayMode29.GotFocus
