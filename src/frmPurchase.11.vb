@@ -310,7 +310,7 @@ Partial Public Class frmPurchase
         Dim CmdAuto As OleDbCommand
         Dim DaAuto As OleDbDataAdapter
         CmdAuto = New OleDbCommand(ModFunction.strQuery, ModConnectivity.conSoft)
-        CmdAuto.Parameters.AddWithValue("@PurNo", txtPurNo.Text & " ")
+        CmdAuto.Parameters.AddWithValue("@PurNo", txtPurNo.Text)
         DaAuto = New OleDbDataAdapter(CmdAuto)
         DaAuto.Fill(DrAuto)
         RsAuto = IIf(IsDBNull(CmdAuto.ExecuteScalar), "", CmdAuto.ExecuteScalar)

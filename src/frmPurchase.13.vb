@@ -10,7 +10,7 @@ Partial Public Class frmPurchase
     ''' "0.00". Any error is shown in a message box and the fields filled so far keep their new
     ''' values.
     ''' </summary>
-    Private Sub loadindividualSubmit(ByVal strsql As String)
+    Private Sub loadindividualSubmit(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim da As OleDbDataAdapter
             Dim ds As DataSet
@@ -18,6 +18,7 @@ Partial Public Class frmPurchase
             ds = New DataSet
             ds.Clear()
             da = New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(da.SelectCommand, values)
             da.Fill(ds, "tblPurchaseMaster")
             If ds.Tables("tblPurchaseMaster").Rows.Count > 0 Then
                 dtrow = ds.Tables("tblPurchaseMaster").Rows(0)
@@ -367,7 +368,7 @@ Partial Public Class frmPurchase
     ''' row is found, the purchase tax boxes are reset to "0". When no row is found, they are
     ''' cleared and BatchInInv defaults to "Y".
     ''' </summary>
-    Private Sub loadindividualProduct(ByVal strsql As String)
+    Private Sub loadindividualProduct(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
 
             Dim da As OleDbDataAdapter
@@ -376,6 +377,7 @@ Partial Public Class frmPurchase
             ds = New DataSet
             ds.Clear()
             da = New OleDbDataAdapter(strsql, conSoft)
+            AddParameters(da.SelectCommand, values)
             da.Fill(ds, "tblStockMaster")
             If ds.Tables("tblStockMaster").Rows.Count > 0 Then
                 dtrow = ds.Tables("tblStockMaster").Rows(0)

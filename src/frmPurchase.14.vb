@@ -116,7 +116,7 @@ Partial Public Class frmPurchase
             ' The grid is refilled before the totals are rebuilt, so the counts and tax below see
             ' only the remaining lines.
             fillgrid()
-            If mytable.Rows.Count < 0 Then
+            If mytable.Rows.Count = 0 Then
                 Delete()
                 DeleteDues()
             Else
