@@ -1,0 +1,267 @@
+' Masters, cash book, accounts, stock and account reports: each job through its screen's own code,
+' and the rules they rest on (current stock, party balance, cash in hand, trial balance, interest).
+Imports CrystalDecisions.Windows.Forms
+Imports VeldeTra
+
+Public Class MastersTests
+    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(f As Control, name As String)
+        Find(Of Button)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Sub SetText(f As Control, name As String, text As String)
+        f.Controls.Find(name, True)(0).Text = text
+    End Sub
+
+    Private Shared Sub CloseAll()
+        For Each w In Application.OpenForms.OfType(Of Form)().ToList() : w.Close() : Next
+    End Sub
+
+    Private Shared ReadOnly Day As String = Format(Today, "dd-MMM-yy")
+
+    Private Shared Sub Account(no As String, name As String, group As String, Optional odr As String = "0", Optional ocr As String = "0")
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,ODr,OCr,DeleteMode,Address1) values('" & no & "','" & name & "','" & group & "','" & odr & "','" & ocr & "','N','Main Road')", False)
+    End Sub
+
+    <Fact>
+    Public Sub ProductIsSavedWithItsBatch()
+        FreshCompany()
+        ProductNew = "True" : ProductBatchNew = "True" : AutoBatch = "False" : DisplayLastEntry = "False"
+        Dim f As New frmProduct
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "txtName", "PARACETAMOL 500")
+        SetText(f, "txtGST", "12")
+        Find(Of ComboBox)(f, "cboSalesVAT").Visible = False
+        Find(Of ComboBox)(f, "cboPurchaseVAT").Visible = False
+        Click(f, "cmdSave")
+        Dim id = CStr(Scalar("Select ProductId from tblProductMaster where ProductName='PARACETAMOL 500'"))
+        Assert.Equal("P0000001", id)
+        Click(f, "cmdAdd")
+        SetText(f, "txtBatchNo1", "A1")
+        SetText(f, "txtMRP", "20")
+        SetText(f, "txtSalesRateA", "15")
+        SetText(f, "txtPurchaseRate", "10")
+        SetText(f, "txtOpeningQty", "50")
+        Click(f, "cmdOk")
+        Assert.Equal(50D, CDec(Scalar("Select OpeningQty from tblStockMaster where ProductId='P0000001' and BatchNo1='A1'")))
+        Assert.Equal(500D, CDec(Scalar("Select OpeningValue from tblStockMaster where ProductId='P0000001'")))
+        Assert.Equal(1, CType(Find(Of DataGrid)(f, "gridBatch").DataSource, DataTable).Rows.Count)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub ProductIsRenamedAndDeleted()
+        FreshCompany()
+        ProductUpdate = "True" : ProductDelete = "True" : ProductGrid = "True" : UseRecycleBin = "False" : DeleteAlert = "False"
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode,Status) values('P0000001','SOAP','N','Show')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode,Status) values('P0000002','AAA','N','Show')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,OpeningQty,DeleteMode) values('B0000001','P0000001','SOAP','1','5','N')", False)
+        Dim f As New frmProduct
+        f.Show()
+        Click(f, "cmdGrid")
+        Find(Of DataGrid)(f, "gridView").CurrentRowIndex = 1
+        Assert.Equal("SOAP", Find(Of TextBox)(f, "txtName").Text)
+        Click(f, "cmdUpdate")
+        SetText(f, "txtName", "BATH SOAP")
+        SetText(f, "txtGST", "18")
+        Find(Of ComboBox)(f, "cboSalesVAT").Visible = False
+        Find(Of ComboBox)(f, "cboPurchaseVAT").Visible = False
+        Click(f, "cmdSave")
+        Assert.Equal("BATH SOAP", Scalar("Select ProductName from tblProductMaster where ProductId='P0000001'"))
+        Assert.Equal("BATH SOAP", Scalar("Select ProductName from tblStockMaster where BatchId='B0000001'"))
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblProductMaster where ProductId='P0000001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblStockMaster")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub AccountControlSettingsAreSaved()
+        FreshCompany()
+        Dim f As New frmAccountControl
+        f.Show()
+        Find(Of CheckBox)(f, "chkShowGSTIN").Checked = False
+        Find(Of CheckBox)(f, "chkShowDebit").Checked = True
+        SetText(f, "txtGSTIN", "GST No")
+        Click(f, "cmdSave")
+        Assert.Equal("False", getSQLResult1("Select GSTIN from tblAccountControl where Desc='Show'", False).Rows(0)(0).ToString)
+        Assert.Equal("True", getSQLResult1("Select Debit from tblAccountControl where Desc='Show'", False).Rows(0)(0).ToString)
+        Assert.Equal("GST No", getSQLResult1("Select GSTIN from tblAccountControl where Desc='Text'", False).Rows(0)(0).ToString)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub GeneralMasterValueIsAddedAndRenamedWhereUsed()
+        FreshCompany()
+        GeneralNew = "True" : GeneralUpdate = "True" : GeneralGrid = "True"
+        Dim f As New frmGeneralMaster
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "cboGroup", "Company")
+        SetText(f, "txtName", "ACME")
+        Click(f, "cmdSave")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblGeneralMaster where Name='ACME' and Groupp='Company'")))
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,Company,DeleteMode) values('P0000001','SOAP','ACME','N')", False)
+        Click(f, "cmdGrid")
+        Dim grid = Find(Of DataGrid)(f, "gridView")
+        Dim rows = CType(grid.DataSource, DataTable).Rows
+        Dim idx = rows.IndexOf(rows.Cast(Of DataRow)().First(Function(r) r("Name").ToString = "ACME"))
+        grid.CurrentRowIndex = If(idx = 0, 1, 0)
+        grid.CurrentRowIndex = idx
+        Click(f, "cmdUpdate")
+        SetText(f, "txtName", "ACME LTD")
+        Click(f, "cmdSave")
+        Assert.Equal("ACME LTD", Scalar("Select Company from tblProductMaster where ProductId='P0000001'"))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub LetterIsWrittenAndPrinted()
+        FreshCompany()
+        LetterHeadNew = "True" : LetterHeadPrint = "True"
+        Dim f As New frmLetter
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "txtTo", "The Manager")
+        SetText(f, "txtMatter", "Please send the price list.")
+        Click(f, "cmdSave")
+        Assert.Equal("Please send the price list.", Scalar("Select Matter from tblLetter where To1='The Manager'"))
+        Click(f, "CmdPrint")
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Dim rows = CType(CType(Find(Of TabPage)(viewer, "QryLetter").Controls(0), DataGridView).DataSource, DataTable).Rows
+        Assert.Equal("The Manager", rows(0)("To1").ToString)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CurrentStockFollowsOpeningPurchasesSalesNotesAndAdjustments()
+        FreshCompany()
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,DeleteMode) values('B0000001','P0000001','1','10','N')", False)
+        getSQLResult("Insert into tblPurchaseDetails(PurNo,ProductId,BatchId,Qty,Free,Transfer,DeleteMode,Dated) values('1','P0000001','B0000001','20','2','N','N','" & Day & "')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,ProductId,BatchId,Qty,Free,Transfer,DeleteMode,Dated) values('1','P0000001','B0000001','5','1','N','N','" & Day & "')", False)
+        getSQLResult("Insert into tblCreditNoteDetails(InvNo,ProductId,BatchId,Qty,Free,DeleteMode,Dated) values('1','P0000001','B0000001','3','0','N','" & Day & "')", False)
+        getSQLResult("Insert into tblDebitNoteDetails(InvNo,ProductId,BatchId,Qty,Free,DeleteMode,Dated) values('1','P0000001','B0000001','4','0','N','" & Day & "')", False)
+        getSQLResult("Insert into tblAdjustment(AdjNo,ProductId,BatchId,Category,Qty,Dated) values('A0000001','P0000001','B0000001','Damage','2','" & Day & "')", False)
+        ProductId = "P0000001" : BatchId = "B0000001" : StockOnDate = "" : StockOnDateOp = ""
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        CurrentQtyBatchWiseNew()
+        ' 10 + 22 purchased + 3 returned in - 6 sold - 4 returned out - 2 damaged
+        Assert.Equal(23D, CDec(CurrQty))
+        Assert.Equal(23D, CDec(Scalar("Select CQty from tblStockMaster where BatchId='B0000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub AdjustmentTakesStockOffItsBatch()
+        FreshCompany()
+        AdjustmentNew = "True"
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000001','SOAP','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,DeleteMode) values('B0000001','P0000001','1','10','N')", False)
+        Dim f As New frmAdjustment
+        f.Show()
+        SetText(f, "cboProductName", "SOAP")
+        SetText(f, "cboBatchNo", "1")
+        SetText(f, "cboCategory", "Sortage")
+        SetText(f, "txtQty", "3")
+        Click(f, "cmdSave")
+        Assert.Equal(3D, CDec(Scalar("Select Qty from tblAdjustment where BatchId='B0000001' and Category='Sortage'")))
+        Assert.Equal(7D, CDec(Scalar("Select CQty from tblStockMaster where BatchId='B0000001'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PartyBalanceOfADebtor()
+        FreshCompany()
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors", "100")
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,Credit) values('D1','A0000001','1','" & Day & "','1000','0')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,Dated,Debit,Credit,Disc,Interest,Mode,ChequeReturn) values('1','A0000001','" & Day & "','0','300','20','0','Cash',False)", False)
+        getSQLResult("Insert into tblCreditNoteMaster(InvNo,AccountNo,Dated,PayableAmount,Adjust,AdjustType) values('1','A0000001','" & Day & "','50','Y','Adjust in A/c')", False)
+        AccountNo = "A0000001" : Groupp = "Sundry Debtors" : AcSummaryWhere = ""
+        CurrentBalance()
+        ' 100 opening + 1000 billed - 300 received - 20 discount - 50 credit note
+        Assert.Equal("730.00", CBalance)
+        Assert.Equal(" Dr", DrCr)
+    End Sub
+
+    <Fact>
+    Public Sub LedgerRunsTheBalanceOfAnAccount()
+        FreshCompany()
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors", "100")
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,DF,Dated,Debit,Credit) values('D1','A0000001','S1','Sales','" & Day & "','1000','0')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,Dated,Debit,Credit,Disc,Mode) values('1','A0000001','" & Day & "','0','300','0','Cash')", False)
+        Dim f As New frmLedger
+        f.Show()
+        Find(Of DateTimePicker)(f, "dtpFrom").Value = Today.AddDays(-1)
+        Find(Of DateTimePicker)(f, "dtpTo").Value = Today
+        SetText(f, "cboAcName", "RAM TRADERS")
+        Click(f, "cmdGo")
+        Assert.Equal(3, CInt(Scalar("Select count(*) from tblLedger")))
+        Assert.Equal("800.00 Dr", Find(Of Label)(f, "lblBalance").Text)
+        Assert.Equal("800.00 Dr", Scalar("Select CurrBalance from tblLedger where AreaSL='00003'"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CashInHandCountsCashSalesPurchasesAndCashBook()
+        FreshCompany()
+        Account("A0000001", "RAM TRADERS", "Sundry Creditors")
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode) values('1','" & Day & "','500','500','CASH')", False)
+        getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode) values('1','" & Day & "','120','120','CASH')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,AcGroup,Dated,Debit,Credit,Disc,Interest,Mode,ChequeReturn) values('1','A0000001','Sundry Creditors','" & Day & "','80','0','0','0','Cash',False)", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmCashInHand
+        f.Show()
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        Assert.Equal("300.00 Dr", Find(Of Label)(f, "lblDr").Text)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub TrialBalanceTotalsAgree()
+        FreshCompany()
+        Account("A0000001", "SHYAM & CO", "Sundry Creditors")
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','100','100','CASH','0','0')", False)
+        getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','500','500','CREDIT','0','0')", False)
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,Credit) values('D1','A0000001','1','" & Day & "','0','500')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,AcGroup,Dated,Debit,Credit,Disc,Interest,BankCharges,Mode,ChequeReturn) values('1','A0000001','Sundry Creditors','" & Day & "','200','0','0','0','0','Cash',False)", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmTrailBalance
+        f.Show()
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        Assert.Equal("500.00", Find(Of Label)(f, "lblDr").Text)
+        Assert.Equal(Find(Of Label)(f, "lblDr").Text, Find(Of Label)(f, "lblCr").Text)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub InterestIsChargedAfterTheGraceDays()
+        FreshCompany()
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        getSQLResult("Insert into tblSalesMaster(InvNo,AccountNo,Dated,PayableAmount,InvMode) values('1','A0000001','" & Day & "','100000','CREDIT')", False)
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,DrDays,DrProduct,Credit,CrDays,CrProduct) values('D1','A0000001','1','" & Day & "','100000','365','36500000','0','0','0')", False)
+        Dim f As New frmInterest
+        f.Show()
+        Find(Of DateTimePicker)(f, "dtpFrom").Value = Today.AddDays(-1)
+        Find(Of DateTimePicker)(f, "dtpTo").Value = Today
+        SetText(f, "txtInterest", "12")
+        SetText(f, "txtGDays", "30")
+        SetText(f, "cboAcName", "RAM TRADERS")
+        Click(f, "cmdGo")
+        ' 12% a year on the average balance of 100000 is 12000; the 30 grace days on the sales of
+        ' 100000 are worth 986.30, which is not charged.
+        Dim r = getSQLResultReports("Select T8,T3,T4 from tblReports", False).Rows(0)
+        Assert.Equal("12000.00", r("T8").ToString)
+        Assert.Equal("986.30", r("T3").ToString)
+        Assert.Equal("11013.70", r("T4").ToString)
+        CloseAll()
+    End Sub
+End Class
