@@ -189,8 +189,8 @@ Public Class frmInterest
         mytable = getSQLResult("select Sum(PayableAmount) from tblCreditNoteMaster where AdjustType='Adjust in A/c'  and AccountNo='" & AccountNo.Replace("'", "''") & "' ", False)
         CreditNote = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         mytable = getSQLResult("select Sum(PayableAmount) from tblDebitNoteMaster where AdjustType='Adjust in A/c'  and AccountNo='" & AccountNo.Replace("'", "''") & "' ", False)
-        CreditNote = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
-        Balance = Val(NetSales) - Val(CreditNote)
+        DebitNote = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
+        Balance = Val(NetSales) - Val(CreditNote) - Val(DebitNote)
         If rdoDebtor.Checked = True Then
             ' For a debtor the outstanding product is debit minus credit; for a creditor it is the
             ' reverse.
