@@ -74,8 +74,9 @@ Namespace Global.System.Data.OleDb
             Dim file As String = DataSource
             If file = "" Then Throw New InvalidOperationException("The ConnectionString property has not been initialized.")
             ' Jet opens an existing file only; it never makes an empty one.
-            If Not IO.File.Exists(file) Then Throw New OleDbException("Could not find file '" & Path.GetFullPath(file) & "'.")
-            Dim con As New SqliteConnection("Data Source=" & file & ";Pooling=False;Synchronous=Off;Default Timeout=30")
+            Dim found As String = OnDisk(Path.GetFullPath(file))
+            If found Is Nothing Then Throw New OleDbException("Could not find file '" & Path.GetFullPath(file) & "'.")
+            Dim con As New SqliteConnection("Data Source=" & found & ";Pooling=False;Synchronous=Off;Default Timeout=30;FailIfMissing=True")
             Try
                 con.Open()
                 Using cmd As New SqliteCommand("PRAGMA busy_timeout=30000; SELECT count(*) FROM sqlite_master", con)
@@ -90,6 +91,26 @@ Namespace Global.System.Data.OleDb
             _state = ConnectionState.Open
             OnStateChange(New StateChangeEventArgs(ConnectionState.Closed, ConnectionState.Open))
         End Sub
+
+        ''' <summary>The file as it is named on disk, or Nothing; names match without case, as on Windows.</summary>
+        Private Shared Function OnDisk(ByVal full As String) As String
+            If Path.DirectorySeparatorChar = "\"c Then Return If(IO.File.Exists(full), full, Nothing)
+            Dim cur As String = "/"
+            For Each part As String In full.Split("/"c)
+                If part = "" Then Continue For
+                Dim entries As String()
+                Try
+                    entries = Directory.GetFileSystemEntries(cur)
+                Catch ex As Exception
+                    Return Nothing
+                End Try
+                Dim match As String = entries.FirstOrDefault(Function(e) Path.GetFileName(e) = part)
+                If match Is Nothing Then match = entries.FirstOrDefault(Function(e) String.Equals(Path.GetFileName(e), part, StringComparison.OrdinalIgnoreCase))
+                If match Is Nothing Then Return Nothing
+                cur = match
+            Next
+            Return If(IO.File.Exists(cur), cur, Nothing)
+        End Function
 
         Public Overrides Sub Close()
             If Db IsNot Nothing Then
