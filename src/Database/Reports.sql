@@ -1,9 +1,10 @@
 -- Reports.Accdb: the reports scratch database (conSoftReports, Database\Reports.Accdb beside
 -- the program): tblReports, the copy of tblCompany, tblRecycleBin.
 -- The file is SQLite; the program opens it through System.Data.OleDb's stand-in (stubs/OleDb),
--- which reads the declared types back as Jet's: TEXT/VARCHAR Text, DATETIME Date/Time (kept as
+-- which reads the declared types back as Jet's: TEXT Text, DATETIME Date/Time (kept as
 -- 'yyyy-MM-dd HH:mm:ss'), BIT Yes/No (-1/0), DOUBLE Double, LONG Long Integer, LONGBINARY OLE
--- Object, INTEGER PRIMARY KEY AUTOINCREMENT AutoNumber. Text compares without case, as Jet's does.
+-- Object, INTEGER PRIMARY KEY AUTOINCREMENT AutoNumber. Numbers default to 0, as Access makes
+-- them; text compares without case, as Jet's does.
 -- The build makes the .Accdb from this file with sqlite3 when the file is missing.
 
 BEGIN;
@@ -56,30 +57,30 @@ CREATE TABLE [tblRecycleBin] (
   [DeleteFrom] TEXT COLLATE NOCASE,
   [Id] TEXT COLLATE NOCASE,
   [Name] TEXT COLLATE NOCASE,
-  [RNo] DOUBLE,
+  [RNo] DOUBLE DEFAULT 0,
   [TableName] TEXT COLLATE NOCASE
 );
 CREATE TABLE [tblReports] (
   [SL] INTEGER PRIMARY KEY AUTOINCREMENT,
-  [C1] DOUBLE,
-  [C2] DOUBLE,
-  [C3] DOUBLE,
-  [C4] DOUBLE,
-  [C5] DOUBLE,
-  [C6] DOUBLE,
-  [C7] DOUBLE,
-  [C8] DOUBLE,
-  [C9] DOUBLE,
+  [C1] DOUBLE DEFAULT 0,
+  [C2] DOUBLE DEFAULT 0,
+  [C3] DOUBLE DEFAULT 0,
+  [C4] DOUBLE DEFAULT 0,
+  [C5] DOUBLE DEFAULT 0,
+  [C6] DOUBLE DEFAULT 0,
+  [C7] DOUBLE DEFAULT 0,
+  [C8] DOUBLE DEFAULT 0,
+  [C9] DOUBLE DEFAULT 0,
   [D1] DATETIME,
   [D2] DATETIME,
   [D3] DATETIME,
   [D4] DATETIME,
   [D5] DATETIME,
-  [N1] LONG,
-  [N2] LONG,
-  [N3] LONG,
-  [N4] LONG,
-  [N5] LONG,
+  [N1] LONG DEFAULT 0,
+  [N2] LONG DEFAULT 0,
+  [N3] LONG DEFAULT 0,
+  [N4] LONG DEFAULT 0,
+  [N5] LONG DEFAULT 0,
   [P1] LONGBINARY,
   [T1] TEXT COLLATE NOCASE,
   [T10] TEXT COLLATE NOCASE,

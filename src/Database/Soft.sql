@@ -3,9 +3,10 @@
 -- update by Desc: 'Show' (fields shown, 'True'/'False' text), 'Stop' (cursor stops) and 'Text'
 -- (captions).
 -- The file is SQLite; the program opens it through System.Data.OleDb's stand-in (stubs/OleDb),
--- which reads the declared types back as Jet's: TEXT/VARCHAR Text, DATETIME Date/Time (kept as
+-- which reads the declared types back as Jet's: TEXT Text, DATETIME Date/Time (kept as
 -- 'yyyy-MM-dd HH:mm:ss'), BIT Yes/No (-1/0), DOUBLE Double, LONG Long Integer, LONGBINARY OLE
--- Object, INTEGER PRIMARY KEY AUTOINCREMENT AutoNumber. Text compares without case, as Jet's does.
+-- Object, INTEGER PRIMARY KEY AUTOINCREMENT AutoNumber. Numbers default to 0, as Access makes
+-- them; text compares without case, as Jet's does.
 -- The build makes the .Accdb from this file with sqlite3 when the file is missing.
 
 BEGIN;
@@ -164,15 +165,15 @@ CREATE TABLE [tblLP] (
   [Bonus1] TEXT COLLATE NOCASE,
   [Bonus2] TEXT COLLATE NOCASE,
   [Dated] DATETIME,
-  [Disc] DOUBLE,
+  [Disc] DOUBLE DEFAULT 0,
   [Exp] DATETIME,
-  [Free] DOUBLE,
-  [Mrp] DOUBLE,
+  [Free] DOUBLE DEFAULT 0,
+  [Mrp] DOUBLE DEFAULT 0,
   [Prefix] TEXT COLLATE NOCASE,
   [ProductId] TEXT COLLATE NOCASE,
   [PurNo] TEXT COLLATE NOCASE,
-  [Qty] DOUBLE,
-  [Rate] DOUBLE
+  [Qty] DOUBLE DEFAULT 0,
+  [Rate] DOUBLE DEFAULT 0
 );
 CREATE TABLE [tblLS] (
   [Id] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -181,15 +182,15 @@ CREATE TABLE [tblLS] (
   [Bonus1] TEXT COLLATE NOCASE,
   [Bonus2] TEXT COLLATE NOCASE,
   [Dated] DATETIME,
-  [Disc] DOUBLE,
+  [Disc] DOUBLE DEFAULT 0,
   [DiscMark] TEXT COLLATE NOCASE,
   [Exp] DATETIME,
-  [Free] DOUBLE,
+  [Free] DOUBLE DEFAULT 0,
   [InvNo] TEXT COLLATE NOCASE,
-  [Mrp] DOUBLE,
+  [Mrp] DOUBLE DEFAULT 0,
   [ProductId] TEXT COLLATE NOCASE,
-  [Qty] DOUBLE,
-  [Rate] DOUBLE,
+  [Qty] DOUBLE DEFAULT 0,
+  [Rate] DOUBLE DEFAULT 0,
   [Rpl] TEXT COLLATE NOCASE
 );
 CREATE TABLE [tblProductControl] (

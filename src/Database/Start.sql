@@ -5,9 +5,10 @@
 -- and the first user U0000001 with all rights.
 -- First user: user name "Admin" (the company creation renames it to the firm), password "admin".
 -- The file is SQLite; the program opens it through System.Data.OleDb's stand-in (stubs/OleDb),
--- which reads the declared types back as Jet's: TEXT/VARCHAR Text, DATETIME Date/Time (kept as
+-- which reads the declared types back as Jet's: TEXT Text, DATETIME Date/Time (kept as
 -- 'yyyy-MM-dd HH:mm:ss'), BIT Yes/No (-1/0), DOUBLE Double, LONG Long Integer, LONGBINARY OLE
--- Object, INTEGER PRIMARY KEY AUTOINCREMENT AutoNumber. Text compares without case, as Jet's does.
+-- Object, INTEGER PRIMARY KEY AUTOINCREMENT AutoNumber. Numbers default to 0, as Access makes
+-- them; text compares without case, as Jet's does.
 -- The build makes the .Accdb from this file with sqlite3 when the file is missing.
 
 BEGIN;

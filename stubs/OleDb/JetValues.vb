@@ -56,6 +56,7 @@ Namespace Global.System.Data.OleDb
             If hashLiteral AndAlso DateTime.TryParseExact(s, HashForms, Culture, st, d) Then Return d
             If DateTime.TryParseExact(s, TextForms, Culture, st, d) Then Return d
             If DateTime.TryParse(s, Culture, st, d) Then Return d
+            If DateTime.TryParse(s, CultureInfo.CurrentCulture, st, d) Then Return d
             Return Nothing
         End Function
 
