@@ -787,7 +787,7 @@ Public Class frmGSTR1_2022
     ''' <summary>
     ''' Builds rows for credit and debit notes whose TIN is empty, one row per note and rate.
     ''' </summary>
-    Private Sub FillSales_cdnur()
+    Friend Sub FillSales_cdnur()
         Try
             getSQLResultReports("Delete from tblReports", False)
             Where = " and DetailsFrom ='Invoice'"
@@ -1019,7 +1019,7 @@ Public Class frmGSTR1_2022
     ''' across all rates. Last it adds one row for lines with no HSN code. Each pass sums
     ''' tblSalesDetails and tblSalesDetails3 together.
     ''' </summary>
-    Private Sub FillSales_HsnUnitWiseNew()
+    Friend Sub FillSales_HsnUnitWiseNew()
         Try
             getSQLResultReports("Delete from tblReports", False)
             Where = " and DetailsFrom ='Invoice'"

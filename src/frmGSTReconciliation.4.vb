@@ -1,7 +1,7 @@
 Partial Public Class frmGSTReconciliation
     Inherits System.Windows.Forms.Form
 
-    Private Sub FillSales_b2cl()
+    Friend Sub FillSales_b2cl()
         Try
 
             ' Every fill starts by emptying tblReports, so the table holds only one summary at a
@@ -81,7 +81,7 @@ Partial Public Class frmGSTReconciliation
     End Sub
 
 
-    Private Sub FillSales_b2cs()
+    Friend Sub FillSales_b2cs()
         Try
 
             getSQLResultReports("Delete from tblReports", False)

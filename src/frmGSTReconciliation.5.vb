@@ -5,7 +5,7 @@ Partial Public Class frmGSTReconciliation
     ''' Writes one row to tblReports: the lowest and highest invoice numbers in the chosen range,
     ''' the invoice count, and a figure for how many numbers in that span have no invoice.
     ''' </summary>
-    Private Sub FillSales_docs()
+    Friend Sub FillSales_docs()
 
         Try
 
@@ -53,7 +53,7 @@ Partial Public Class frmGSTReconciliation
     ''' C2 to C5 the tax columns, in the order CSTValue, ExiceValue, SurchargeValue, and the two
     ''' cess values added together.
     ''' </summary>
-    Private Sub FillGSTR3B_3_1()
+    Friend Sub FillGSTR3B_3_1()
 
         Try
 
@@ -187,7 +187,7 @@ Partial Public Class frmGSTReconciliation
     ''' Writes one row per state other than the firm's own. C1 and C2 total sales with an empty TIN,
     ''' C5 and C6 total sales with a TIN, and C3 and C4 are always zero.
     ''' </summary>
-    Private Sub FillGSTR3B_3_2()
+    Friend Sub FillGSTR3B_3_2()
 
         Try
 

@@ -68,7 +68,7 @@ Partial Public Class frmGSTReconciliation
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub FillPurchase_b2b()
+    Friend Sub FillPurchase_b2b()
         Try
             getSQLResultReports("Delete from tblReports", False)
             If cboDetailsFrom.Text = "All" Then
@@ -151,7 +151,7 @@ Partial Public Class frmGSTReconciliation
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub FillPurchase_b2bRiceMeal()
+    Friend Sub FillPurchase_b2bRiceMeal()
         Try
             getSQLResultReports("Delete from tblReports", False)
             If cboDetailsFrom.Text = "All" Then
