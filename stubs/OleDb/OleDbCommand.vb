@@ -80,7 +80,7 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Function ExecuteNonQuery() As Integer
             Dim n As Integer = 0
-            Using r As OleDbDataReader = ExecuteReader()
+            Using r As OleDbDataReader = Run(CommandBehavior.Default, "ExecuteNonQuery")
                 n = r.RecordsAffected
             End Using
             Return n
@@ -88,7 +88,7 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>The first column of the first row; Nothing when there is no row.</summary>
         Public Overrides Function ExecuteScalar() As Object
-            Using r As OleDbDataReader = ExecuteReader()
+            Using r As OleDbDataReader = Run(CommandBehavior.Default, "ExecuteScalar")
                 If r.FieldCount > 0 AndAlso r.Read() Then Return r.GetValue(0)
             End Using
             Return Nothing
@@ -99,8 +99,12 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Shadows Function ExecuteReader(ByVal behavior As CommandBehavior) As OleDbDataReader
-            If _connection Is Nothing Then Throw New InvalidOperationException("ExecuteReader: Connection property has not been initialized.")
-            _connection.CheckOpen("ExecuteReader")
+            Return Run(behavior, "ExecuteReader")
+        End Function
+
+        Private Function Run(ByVal behavior As CommandBehavior, ByVal what As String) As OleDbDataReader
+            If _connection Is Nothing Then Throw New InvalidOperationException(what & ": Connection property has not been initialized.")
+            _connection.CheckOpen(what)
             Dim statements As List(Of JetStatement)
             statements = JetSql.Translate(CommandText, AddressOf _connection.Table)
             For i As Integer = 0 To statements.Count - 1

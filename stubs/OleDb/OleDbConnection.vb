@@ -142,7 +142,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Friend Sub CheckOpen(ByVal what As String)
-            If _state <> ConnectionState.Open Then Throw New InvalidOperationException(what & " requires an open and available Connection. The connection's current state is closed.")
+            If _state <> ConnectionState.Open Then Throw New InvalidOperationException(what & " requires an open and available Connection. The connection's current state is Closed.")
         End Sub
 
         ''' <summary>A table of the file with its columns and their types, or Nothing.</summary>
