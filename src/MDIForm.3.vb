@@ -7,6 +7,10 @@ Partial Public Class MDIForm
     Private components As System.ComponentModel.IContainer
 
     Dim BackupName As String
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
     Dim dbSqlCommand As OleDbCommand
 
     ''' <summary>

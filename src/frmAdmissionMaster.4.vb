@@ -5,6 +5,10 @@ Partial Public Class frmAdmissionMaster
 
     Dim nonNumberEntered As Boolean = False
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     ''' <summary>Shows the first student strsql returns; none clears the form.</summary>
     Private Sub loadindividual(ByVal strsql As String)
         Try

@@ -2,6 +2,11 @@ Imports System.Data.OleDb
 Partial Public Class frmFeeHead
     Inherits System.Windows.Forms.Form
 
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Private Sub frmFeeHead_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddItems()
         LoadHead("Select * from tblFeeHead")

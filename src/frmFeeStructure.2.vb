@@ -4,6 +4,10 @@ Partial Public Class frmFeeStructure
 
     Dim nonNumberEntered As Boolean = False
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     ''' <summary>
     ''' Shows the fee heads in use (tblFeeHead) and the latest class structure, as frmFeeCollection
     ''' opens on its latest receipt; the grid and its Close button stay hidden until Grid is pressed.
