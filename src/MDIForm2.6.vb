@@ -483,8 +483,9 @@ Partial Public Class MDIForm2
     End Sub
 
     Private Sub mnuGSTFilling_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGSTFilling.Click
-        frmGSTR1_2022.MdiParent = Me
-        frmGSTR1_2022.Show()
+        frmGSTReports.MdiParent = Me
+        frmGSTReports.Show()
+        frmGSTReports.cmdDownloadGSTR1_2022.PerformClick()
     End Sub
 
     Private Sub mnuVersion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVersion.Click
