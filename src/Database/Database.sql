@@ -1368,8 +1368,8 @@ CREATE TABLE [tblGroupMaster] (
   [Status] TEXT COLLATE NOCASE
 );
 CREATE TABLE [tblInfo] (
-  [CPU] TEXT COLLATE NOCASE,
-  [MB] TEXT COLLATE NOCASE
+  [MB] TEXT COLLATE NOCASE,
+  [CPU] TEXT COLLATE NOCASE
 );
 CREATE TABLE [tblLabor] (
   [AccountNo] TEXT COLLATE NOCASE,
@@ -3145,5 +3145,5 @@ CREATE TABLE [tblVatMaster] (
   [VatPlan] TEXT COLLATE NOCASE
 );
 INSERT INTO [tblCompany] ([FirmId]) VALUES ('1');
-INSERT INTO [tblControl] ([Id]) VALUES (1);
+INSERT INTO [tblControl] ([Id],[BackupMinute]) VALUES (1,'60');
 COMMIT;

@@ -1,0 +1,136 @@
+' The start: the login (the program's main form) on a new machine creates the first company through
+' frmCompanyCreate, then logs in to the main menu MDIForm2; a wrong password is refused.
+Imports System.IO
+Imports System.Reflection
+Imports VeldeTra
+
+Public Class StartTests
+    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>The form's default instance (My.Forms.X), the one the program's own code opens.</summary>
+    Private Shared Function DefaultInstance(Of T As Form)() As T
+        Dim forms = GetType(frmLogin2).Assembly.GetType("VeldeTra.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    ''' <summary>Runs each step, in order, from the message loop once its form is open (modal forms included).</summary>
+    Private Class Driver
+        Private ReadOnly Steps As New Queue(Of Func(Of Boolean))
+        Private WithEvents Tick As New Timer With {.Interval = 100}
+        Private Busy As Boolean
+        Sub New(ParamArray s() As Func(Of Boolean))
+            For Each x In s : Steps.Enqueue(x) : Next
+            Tick.Start()
+        End Sub
+        Private Sub OnTick(sender As Object, e As EventArgs) Handles Tick.Tick
+            If Busy OrElse Steps.Count = 0 Then Return
+            Busy = True
+            Try
+                If Steps.Peek()() Then Steps.Dequeue()
+            Finally
+                Busy = False
+            End Try
+        End Sub
+        Sub [Stop]()
+            Tick.Stop()
+        End Sub
+    End Class
+
+    Private Shared Function Open(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+    End Function
+
+    ''' <summary>Clicks a button from the message loop, so a modal form it opens runs its own loop.</summary>
+    Private Shared Sub Later(f As Form, button As String)
+        f.BeginInvoke(New Action(Sub() Find(Of Button)(f, button).PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartCreatesTheCompanyThenLoginOpensTheMainMenu()
+        FirstStart()
+        Dim created = False
+        Dim drive As New Driver(
+            Function()
+                Dim c = Open(Of frmCompanyCreate)()
+                If c Is Nothing Then Return False
+                Find(Of TextBox)(c, "txtCompany").Text = "Star Traders"
+                Find(Of TextBox)(c, "txtCity").Text = "Patna"
+                Find(Of TextBox)(c, "txtMobileNo1").Text = "9876543210"
+                Find(Of ComboBox)(c, "cboNature").Text = "FMCG Retail"
+                Find(Of ComboBox)(c, "cboState").Text = "Bihar"
+                Find(Of ComboBox)(c, "cboMode").Text = "Professional"
+                Find(Of TextBox)(c, "txtFDate12").Text = "26"
+                Find(Of TextBox)(c, "txtFDate22").Text = "27"
+                Find(Of ComboBox)(c, "cboDatabaseDrive").Text = "Application path"
+                Later(c, "cmdCreateCompany")
+                Return True
+            End Function,
+            Function()
+                Dim a = Open(Of frmActivation)()
+                If a Is Nothing Then Return False
+                created = True
+                Later(a, "cmdRegisteredLater")
+                Return True
+            End Function,
+            Function()
+                If Open(Of frmActivation)() IsNot Nothing Then Return False
+                Open(Of frmCompanyCreate)().Close()
+                Return True
+            End Function)
+        Dim login = DefaultInstance(Of frmLogin2)()
+        login.Show()
+        drive.Stop()
+        Assert.True(created)
+        Assert.Contains("Company create successfully. Please register software", Seen)
+        Assert.True(File.Exists(Path.Combine(BinDir, "Database", "Soft1 2627.Accdb")))
+        Assert.Equal("2627", getSQLResultStart("Select YearCode from tblUser", False).Rows(0)(0).ToString)
+        Assert.Equal(1, getSQLResultStart("Select * from tblFinancialYear where DBName='Soft1 2627'", False).Rows.Count)
+        Assert.Equal("STAR TRADERS", getSQLResult("Select FirmName from tblCompany", False).Rows(0)(0).ToString)
+        login.Close()
+
+        ' The next start: the login now knows the company; its user logs in to the main menu (not yet open in a new process).
+        MdiShow = False
+        Dim title = "", firm = ""
+        drive = New Driver(
+            Function()
+                Dim m = Open(Of MDIForm2)()
+                If m Is Nothing Then Return False
+                title = m.Text
+                firm = Find(Of LinkLabel)(m, "lnkFirm").Text
+                m.Close()
+                Return True
+            End Function)
+        Dim logs = getSQLResultStart("Select * from tblUserLog", False).Rows.Count
+        login = DefaultInstance(Of frmLogin2)()
+        login.Show()
+        Assert.Equal("2627", Find(Of TextBox)(login, "txtYearCode").Text)
+        Find(Of TextBox)(login, "txtUserName").Text = "Star Traders"
+        Find(Of TextBox)(login, "txtPassword").Text = getSQLResultStart("Select Password1 from tblUserMaster where UserId='U0000001'", False).Rows(0)(0).ToString
+        Find(Of Button)(login, "cmdLogin").PerformClick()
+        drive.Stop()
+        Assert.EndsWith(":: Soft1 2627 (Trail Version.)", title)
+        Assert.Equal("STAR TRADERS", firm)
+        Assert.Equal(logs + 1, getSQLResultStart("Select * from tblUserLog", False).Rows.Count)
+        For Each w In Application.OpenForms.OfType(Of Form)().ToList() : w.Close() : Next
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordIsRefused()
+        FreshCompany()
+        getSQLResultStart("Update tblUser set YearCode='2627'", False)
+        Dim user = getSQLResultStart("Select UserName from tblUserMaster where UserId='U0000001'", False).Rows(0)(0).ToString
+        Dim logs = getSQLResultStart("Select * from tblUserLog", False).Rows.Count
+        Dim login = DefaultInstance(Of frmLogin2)()
+        login.Show()
+        Find(Of TextBox)(login, "txtUserName").Text = user
+        Find(Of TextBox)(login, "txtPassword").Text = "not the password"
+        Find(Of Button)(login, "cmdLogin").PerformClick()
+        Assert.Contains("Invalid Password", Seen)
+        Assert.Empty(Application.OpenForms.OfType(Of MDIForm2)())
+        Assert.Equal(logs, getSQLResultStart("Select * from tblUserLog", False).Rows.Count)
+        Assert.True(login.Visible)
+        login.Close()
+    End Sub
+End Class
