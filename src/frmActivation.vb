@@ -30,6 +30,10 @@ Public Class frmActivation
     ''' the main menu is not open.
     ''' </summary>
     Private Sub frmActivation_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        If MdiShow = False Then frmLogin2.Opacity = 1
+        If MdiShow = False Then
+            For Each f As frmLogin2 In Application.OpenForms.OfType(Of frmLogin2)().ToList()
+                f.Opacity = 1
+            Next
+        End If
     End Sub
 End Class

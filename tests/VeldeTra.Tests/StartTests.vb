@@ -51,10 +51,12 @@ Public Class StartTests
     Public Sub FirstStartCreatesTheCompanyThenLoginOpensTheMainMenu()
         FirstStart()
         Dim created = False
+        Dim dialogs As New List(Of Form)
         Dim drive As New Driver(
             Function()
                 Dim c = Open(Of frmCompanyCreate)()
                 If c Is Nothing Then Return False
+                dialogs.Add(c)
                 Find(Of TextBox)(c, "txtCompany").Text = "Star Traders"
                 Find(Of TextBox)(c, "txtCity").Text = "Patna"
                 Find(Of TextBox)(c, "txtMobileNo1").Text = "9876543210"
@@ -70,6 +72,7 @@ Public Class StartTests
             Function()
                 Dim a = Open(Of frmActivation)()
                 If a Is Nothing Then Return False
+                dialogs.Add(a)
                 created = True
                 Later(a, "cmdRegisteredLater")
                 Return True
@@ -97,6 +100,7 @@ Public Class StartTests
             Function()
                 Dim m = Open(Of MDIForm2)()
                 If m Is Nothing Then Return False
+                dialogs.Add(m)
                 title = m.Text
                 firm = Find(Of LinkLabel)(m, "lnkFirm").Text
                 m.Close()
@@ -113,7 +117,8 @@ Public Class StartTests
         Assert.EndsWith(":: Soft1 2627 (Trail Version.)", title)
         Assert.Equal("STAR TRADERS", firm)
         Assert.Equal(logs + 1, getSQLResultStart("Select * from tblUserLog", False).Rows.Count)
-        For Each w In Application.OpenForms.OfType(Of Form)().ToList() : w.Close() : Next
+        ' Forms shown with ShowDialog stay undisposed after they close.
+        For Each d In dialogs : d.Dispose() : Next
     End Sub
 
     <Fact>
@@ -132,5 +137,50 @@ Public Class StartTests
         Assert.Equal(logs, getSQLResultStart("Select * from tblUserLog", False).Rows.Count)
         Assert.True(login.Visible)
         login.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ActivationAcceptsNoKey()
+        FreshCompany()
+        Dim a As New frmActivation
+        a.Show()
+        Find(Of TextBox)(a, "txtProductKey").Text = "ABCD-EFGH-JKMN-PQRS"
+        Find(Of Button)(a, "cmdRegisteredNow").PerformClick()
+        Assert.Contains("Invalid Product Key.", Seen)
+        Assert.Equal("", getSQLResultStart("Select RNo from tblUser", False).Rows(0)(0).ToString)
+        Assert.True(a.Visible)
+        a.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExpiredTrialLocksTheLogin()
+        FreshCompany()
+        getSQLResultStart("Update tblUser set YearCode='2627',Mode='Professional'", False)
+        Dim login = DefaultInstance(Of frmLogin2)()
+        login.Show()
+        login.Close()
+        ' The first start recorded this machine and began the trial; its validity has now passed.
+        getSQLResultStart("Update tblUser set ADate='" & Format(Today.AddDays(-40), "dd-MMM-yy") & "',VDate='" & Format(Today.AddDays(-10), "dd-MMM-yy") & "'", False)
+        login = DefaultInstance(Of frmLogin2)()
+        login.Show()
+        Assert.True(Find(Of Panel)(login, "Panel1").Visible)
+        Assert.True(Find(Of Button)(login, "cmdActivate").Visible)
+        Assert.Equal("Y", getSQLResultStart("Select Lock from tblUser", False).Rows(0)(0).ToString)
+        login.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ControlRoomTakesTheDefaultsOfTheBusinessNature()
+        FreshCompany()
+        Dim c As New frmCompany
+        c.Show()
+        Find(Of ComboBox)(c, "cboNature").Text = "Medicine Retail"
+        Find(Of Button)(c, "cmdUpdateControlRoom").PerformClick()
+        Assert.Contains("Update successfully.", Seen)
+        Assert.Equal(True, CBool(Scalar("Select BatchNoDropDown from tblControl")))
+        Assert.Equal(False, CBool(Scalar("Select AutoBatch from tblControl")))
+        Assert.Equal("True", getSQLResult1("Select Expiry from tblSalesControl where Desc='Show'", False).Rows(0)(0).ToString)
+        Assert.Equal("True", getSQLResult1("Select BatchNo1 from tblPurchaseControl where Desc='Show'", False).Rows(0)(0).ToString)
+        c.Close()
     End Sub
 End Class
