@@ -1,0 +1,265 @@
+' Purchase, paddy purchase, credit note and debit note: each job through its screen's own code, and
+' the rules the jobs rest on (a batch stays while a sale uses it, the dues of a credit purchase, the
+' tax totals of a bill).
+Imports System.Reflection
+Imports CrystalDecisions.Windows.Forms
+Imports VeldeTra
+
+Public Class PurchaseTests
+    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(f As Control, name As String)
+        Find(Of Button)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Sub SetText(f As Control, name As String, text As String)
+        f.Controls.Find(name, True)(0).Text = text
+    End Sub
+
+    ''' <summary>Runs one of the form's own routines or handlers, as the event or caller that the program joins it to would.</summary>
+    Private Shared Sub Run(f As Form, name As String, ParamArray args() As Object)
+        f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
+    Private Shared Sub Raise(f As Form, handler As String)
+        Run(f, handler, f, EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub Press(f As Form, handler As String, key As Keys)
+        Run(f, handler, f, New KeyEventArgs(key))
+    End Sub
+
+    Private Shared Sub CloseAll()
+        For Each w In Application.OpenForms.OfType(Of Form)().Where(Function(x) Not TypeOf x Is MDIForm2).ToList() : w.Close() : Next
+    End Sub
+
+    Private Shared Function DefaultInstance(Of T As Form)() As T
+        Dim forms = GetType(frmPurchase).Assembly.GetType("VeldeTra.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    Private Shared ReadOnly Day As String = Format(Today, "dd-MMM-yy")
+
+    ''' <summary>A company of this year with a supplier, a customer and two GST products, and the rights the screens ask for.</summary>
+    Private Shared Sub Company()
+        FreshCompany()
+        Dim m = DefaultInstance(Of MDIForm2)()
+        Find(Of DateTimePicker)(m, "dtpFYear1").Value = Today.AddMonths(-6)
+        Find(Of DateTimePicker)(m, "dtpFYear2").Value = Today.AddMonths(6)
+        Find(Of DateTimePicker)(m, "dtpToday").Value = Today
+        FYear = "2627" : GST = "True" : PDF = "Purchase" : DisplayLastEntry = "False" : AutoBatch = "False"
+        PurchaseNew = "True" : PurchaseUpdate = "True" : PurchaseDelete = "True" : PurchasePrint = "True" : PurchaseSearch = "True"
+        UseRecycleBin = "False" : DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False"
+        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Purchase','Purchase','Show')", False)
+        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Invoice','Purchase','Show')", False)
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr) values('A0000001','RAM SUPPLIERS','Sundry Creditors','N','Show','Main Road','Patna','Local','Bihar','Yes','0','0')", False)
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr) values('A0000002','SHYAM STORES','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,PurchaseVat,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000001','PARACETAMOL','12','12','CIPLA','Medicine','10','N','Show','Yes')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,PurchaseVat,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000002','COUGH SYRUP','5','5','CIPLA','Medicine','10','N','Show','Yes')", False)
+    End Sub
+
+    Private Shared Sub Line(f As frmPurchase, product As String, batch As String, rate As String, qty As String)
+        Raise(f, "cboProductName_GotFocus")
+        SetText(f, "cboProductName", product)
+        Raise(f, "cboProductName_SelectedIndexChanged")
+        SetText(f, "cboBatchNo1", batch)
+        SetText(f, "txtMrp", "20")
+        SetText(f, "txtRate", rate)
+        SetText(f, "txtQty", qty)
+        SetText(f, "txtSRateA", "18")
+        Click(f, "cmdOk")
+    End Sub
+
+    ''' <summary>Enters a credit bill of two items on new batches, as the user does on the purchase screen.</summary>
+    Private Shared Function Bill(Optional invNo As String = "RS-101") As frmPurchase
+        Dim f As New frmPurchase
+        f.Show()
+        Click(f, "cmdNew")
+        Raise(f, "cboAccountName_GotFocus")
+        SetText(f, "cboAccountName", "RAM SUPPLIERS")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        Raise(f, "cboAccountName_LostFocus")
+        SetText(f, "cboMode", "CREDIT")
+        SetText(f, "txtInvNo", invNo)
+        Line(f, "PARACETAMOL", "A1", "10", "10")
+        Click(f, "cmdAdd")
+        Line(f, "COUGH SYRUP", "B1", "20", "5")
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub PurchaseBillOfTwoItemsIsSavedWithItsBatchesStockAndDues()
+        Company()
+        Dim f = Bill()
+        Assert.Equal("P00001", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='P00001'")))
+        Assert.Equal("2", CStr(Scalar("Select Items from tblPurchaseMaster where PurNo='P00001'")))
+        Assert.Equal("RS-101", CStr(Scalar("Select InvNo from tblPurchaseMaster where PurNo='P00001'")))
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblStockMaster where PurNo='P00001' and DetailsFrom='Purchase'")))
+        Assert.Equal(10D, CDec(Scalar("Select PurchaseRate from tblStockMaster where BatchNo1='A1' and ProductId='P0000001'")))
+        ProductId = "P0000001" : StockOnDate = ""
+        CurrentQtyNew()
+        Assert.Equal(10D, CDec(Val(CurrQty)))
+        Assert.Equal(CDec(Scalar("Select PayableAmount from tblPurchaseMaster where PurNo='P00001'")), CDec(Scalar("Select Credit from tblDuesMaster where DF='Purchase' and InvNo='P00001'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillTaxTotalsFollowItsGstSlabs()
+        Company()
+        Bill()
+        Dim m = getSQLResult("Select Total,VatOnAmt,VatAmt,GST2,GST3,CGST2,SGST2,CGST3,SGST3,GSTTotal2,GSTTotal3,CGSTTotal,PayableAmount,RoundOff from tblPurchaseMaster where PurNo='P00001'", False).Rows(0)
+        Assert.Equal(200D, CDec(m("Total")))
+        Assert.Equal(200D, CDec(m("VatOnAmt")))
+        Assert.Equal(17D, CDec(m("VatAmt")))
+        Assert.Equal(100D, CDec(m("GST2")))
+        Assert.Equal(100D, CDec(m("GST3")))
+        Assert.Equal(2.5D, CDec(m("CGST2")))
+        Assert.Equal(2.5D, CDec(m("SGST2")))
+        Assert.Equal(6D, CDec(m("CGST3")))
+        Assert.Equal(6D, CDec(m("SGST3")))
+        Assert.Equal(5D, CDec(m("GSTTotal2")))
+        Assert.Equal(12D, CDec(m("GSTTotal3")))
+        Assert.Equal(8.5D, CDec(m("CGSTTotal")))
+        Assert.Equal(217D, CDec(m("PayableAmount")))
+        Assert.Equal(0D, CDec(m("RoundOff")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseDuesFollowTheBillAndGoWhenItIsPaidInCash()
+        Company()
+        Dim f = Bill()
+        SetText(f, "txtLessAmount", "7")
+        Press(f, "txtLessAmount_KeyDown", Keys.Enter)
+        Assert.Equal(210D, CDec(Scalar("Select Credit from tblDuesMaster where DF='Purchase' and InvNo='P00001'")))
+        SetText(f, "cboMode", "CASH")
+        SetText(f, "txtLessAmount", "8")
+        Press(f, "txtLessAmount_KeyDown", Keys.Enter)
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='P00001'")))
+        Assert.Equal("CASH", CStr(Scalar("Select InvMode from tblPurchaseMaster where PurNo='P00001'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillIsFoundBySupplierInvoiceNo()
+        Company()
+        Bill()
+        CloseAll()
+        Dim f As New frmPurchase
+        f.Show()
+        SetText(f, "txtSearch", "RS-101")
+        Click(f, "cmdSearch")
+        Assert.Equal("P00001", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal("RAM SUPPLIERS", Find(Of ComboBox)(f, "cboAccountName").Text)
+        Assert.Equal(217D, CDec(Find(Of TextBox)(f, "txtPayableAmount").Text))
+        Assert.Equal(2, CType(Find(Of DataGrid)(f, "gridDetails").DataSource, DataTable).Rows.Count)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillsAreSteppedThrough()
+        Company()
+        Bill("RS-101")
+        CloseAll()
+        Bill("RS-102")
+        CloseAll()
+        Dim f As New frmPurchase
+        f.Show()
+        Click(f, "cmdLast")
+        Assert.Equal("RS-102", Find(Of TextBox)(f, "txtInvNo").Text)
+        Click(f, "cmdPrev")
+        Assert.Equal("P00001", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal("RS-101", Find(Of TextBox)(f, "txtInvNo").Text)
+        Click(f, "cmdNext")
+        Assert.Equal("P00002", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseLineIsUpdated()
+        Company()
+        Dim f = Bill()
+        Click(f, "cmdUpdate")
+        Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
+        Run(f, "GridClick")
+        Assert.Equal("PARACETAMOL", Find(Of ComboBox)(f, "cboProductName").Text)
+        Click(f, "cmdModify")
+        SetText(f, "txtQty", "20")
+        Click(f, "cmdOk")
+        Assert.Equal(20D, CDec(Scalar("Select Qty from tblPurchaseDetails where PurNo='P00001' and Sl=1")))
+        Assert.Equal(300D, CDec(Scalar("Select Total from tblPurchaseMaster where PurNo='P00001'")))
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblStockMaster")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillIsPrinted()
+        Company()
+        Dim f = Bill()
+        Click(f, "CmdPrint")
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Dim master = CType(CType(Find(Of TabPage)(viewer, "QrySalesMaster").Controls(0), DataGridView).DataSource, DataTable)
+        Assert.Equal("P00001", CStr(master.Rows(0)("PurNo")))
+        Assert.Equal("Purchase", CStr(master.Rows(0)("FH1")))
+        Dim lines = CType(CType(Find(Of TabPage)(viewer, "QrySalesDetails").Controls(0), DataGridView).DataSource, DataTable)
+        Assert.Equal(2, lines.Rows.Count)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillMovesToAnotherVoucherType()
+        Company()
+        Dim f = Bill()
+        Click(f, "cmdTransfer")
+        SetText(f, "cboDetailsFrom2", "Invoice")
+        Click(f, "cmdTransfer")
+        Assert.Equal("Invoice", CStr(Scalar("Select DF from tblPurchaseMaster where PurNo='I00001'")))
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='I00001'")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='I00001' and DF='Purchase'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblPurchaseMaster where PurNo='P00001'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillIsDeletedWithItsBatchesAndDues()
+        Company()
+        Dim f = Bill()
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblPurchaseMaster")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblPurchaseDetails")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblStockMaster")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBatchStaysWhileASaleUsesIt()
+        Company()
+        Dim f = Bill()
+        Dim a1 = CStr(Scalar("Select BatchId from tblStockMaster where BatchNo1='A1'"))
+        getSQLResult("Insert into tblSalesDetails(InvNo,Sl,ProductId,BatchId,Qty,DeleteMode) values('I00001',1,'P0000001','" & a1 & "',2,'N')", False)
+        Click(f, "cmdUpdate")
+        Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
+        Run(f, "GridClick")
+        Click(f, "cmdCancel")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='P00001'")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblStockMaster where BatchId='" & a1 & "'")))
+        Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 0
+        Run(f, "GridClick")
+        Click(f, "cmdCancel")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblStockMaster where BatchNo1='B1'")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblStockMaster")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblPurchaseMaster")))
+        CloseAll()
+    End Sub
+End Class
