@@ -183,4 +183,39 @@ Public Class StartTests
         Assert.Equal("True", getSQLResult1("Select BatchNo1 from tblPurchaseControl where Desc='Show'", False).Rows(0)(0).ToString)
         c.Close()
     End Sub
+
+    <Fact>
+    Public Sub ForgottenPasswordIsSentByTextMessage()
+        FreshCompany()
+        getSQLResultStart("Update tblUserMaster set MobileNo='9876543210',Password2='hs-secret' where UserId='U0000001'", False)
+        Dim user = getSQLResultStart("Select UserName from tblUserMaster where UserId='U0000001'", False).Rows(0)(0).ToString
+        ' The SMS gateway the setting names, on this machine.
+        Dim sent = ""
+        Dim gateway As New Net.HttpListener
+        gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
+        gateway.Start()
+        Dim serve = Threading.Tasks.Task.Run(
+            Sub()
+                Dim c = gateway.GetContext()
+                sent = Uri.UnescapeDataString(c.Request.Url.Query)
+                Dim ok = Text.Encoding.ASCII.GetBytes("OK")
+                c.Response.OutputStream.Write(ok, 0, ok.Length)
+                c.Response.Close()
+            End Sub)
+        Dim f As New frmForgotPassword
+        f.Show()
+        Dim users = Find(Of ComboBox)(f, "cboUserName")
+        users.SelectedIndex = users.FindStringExact(user)
+        Find(Of Button)(f, "cmdSave").PerformClick()
+        If My.Computer.Network.IsAvailable Then
+            serve.Wait(5000)
+            Assert.Contains("dest_mobileno=9876543210", sent)
+            Assert.Contains("Your password is hs-secret", sent)
+            Assert.Contains("SMS Send successfully. ", Seen)
+        Else
+            Assert.Contains("Please connect Internet", Seen)
+        End If
+        gateway.Close()
+        f.Close()
+    End Sub
 End Class
