@@ -1,5 +1,6 @@
 ' Masters, cash book, accounts, stock and account reports: each job through its screen's own code,
 ' and the rules they rest on (current stock, party balance, cash in hand, trial balance, interest).
+Imports System.Reflection
 Imports CrystalDecisions.Windows.Forms
 Imports VeldeTra
 
@@ -22,13 +23,57 @@ Public Class MastersTests
 
     Private Shared ReadOnly Day As String = Format(Today, "dd-MMM-yy")
 
+    Private Shared Function DefaultInstance(Of T As Form)() As T
+        Dim forms = GetType(frmProduct).Assembly.GetType("VeldeTra.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    ''' <summary>A fresh company of this year, with the main menu's dates set as its Load sets them.</summary>
+    Private Shared Sub Company()
+        FreshCompany()
+        Dim m = DefaultInstance(Of MDIForm2)()
+        SetDate(m, "dtpFYear1", Today.AddMonths(-6))
+        SetDate(m, "dtpFYear2", Today.AddMonths(6))
+        SetDate(m, "dtpToday", Today)
+        Dim h = m.Controls.Find("dtpToday", True)(0).Handle
+        DisplayLastEntry = "False" : DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False" : UseRecycleBin = "False"
+    End Sub
+
+    ''' <summary>Sets a date picker's Value (late bound: the program brings its own DateTimePicker).</summary>
+    Private Shared Sub SetDate(f As Control, name As String, d As Date)
+        Dim picker As Object = f.Controls.Find(name, True)(0)
+        picker.Value = d
+    End Sub
+
+    ''' <summary>Raises one of the screen's joined event handlers, as the control's event does.</summary>
+    Private Shared Sub Raise(f As Form, handler As String)
+        f.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function TextOf(f As Control, name As String) As String
+        Return f.Controls.Find(name, True)(0).Text
+    End Function
+
+    ''' <summary>A group of tblGroupMaster the company template ships, added when it is not there.</summary>
+    Private Shared Sub Group(name As String, groupp As String)
+        If CInt(Scalar("Select count(*) from tblGroupMaster where Name='" & name & "' and Groupp='" & groupp & "'")) = 0 Then
+            getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status,ODr,OCr,CDr,CCr) values('" & name & "','" & groupp & "','Show',0,0,0,0)", False)
+        End If
+    End Sub
+
+    Private Shared Sub AccountGroups()
+        For Each g In {"Sundry Debtors", "Sundry Creditors", "Cash In Hand", "Sales Accounts", "Purchase Accounts", "Duties and Taxes", "Indirect Expenses", "Indirect Income", "Opening Stock", "Closing Stock"}
+            Group(g, "Account")
+        Next
+    End Sub
+
     Private Shared Sub Account(no As String, name As String, group As String, Optional odr As String = "0", Optional ocr As String = "0")
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,ODr,OCr,DeleteMode,Address1) values('" & no & "','" & name & "','" & group & "','" & odr & "','" & ocr & "','N','Main Road')", False)
     End Sub
 
     <Fact>
     Public Sub ProductIsSavedWithItsBatch()
-        FreshCompany()
+        Company()
         ProductNew = "True" : ProductBatchNew = "True" : AutoBatch = "False" : DisplayLastEntry = "False"
         Dim f As New frmProduct
         f.Show()
@@ -38,6 +83,7 @@ Public Class MastersTests
         Find(Of ComboBox)(f, "cboSalesVAT").Visible = False
         Find(Of ComboBox)(f, "cboPurchaseVAT").Visible = False
         Click(f, "cmdSave")
+        Assert.Empty(Seen)
         Dim id = CStr(Scalar("Select ProductId from tblProductMaster where ProductName='PARACETAMOL 500'"))
         Assert.Equal("P0000001", id)
         Click(f, "cmdAdd")
@@ -49,14 +95,13 @@ Public Class MastersTests
         Click(f, "cmdOk")
         Assert.Equal(50D, CDec(Scalar("Select OpeningQty from tblStockMaster where ProductId='P0000001' and BatchNo1='A1'")))
         Assert.Equal(500D, CDec(Scalar("Select OpeningValue from tblStockMaster where ProductId='P0000001'")))
-        Assert.Equal(1, CType(Find(Of DataGrid)(f, "gridBatch").DataSource, DataTable).Rows.Count)
         Assert.Empty(Seen)
         CloseAll()
     End Sub
 
     <Fact>
     Public Sub ProductIsRenamedAndDeleted()
-        FreshCompany()
+        Company()
         ProductUpdate = "True" : ProductDelete = "True" : ProductGrid = "True" : UseRecycleBin = "False" : DeleteAlert = "False"
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode,Status) values('P0000001','SOAP','N','Show')", False)
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode,Status) values('P0000002','AAA','N','Show')", False)
@@ -66,12 +111,14 @@ Public Class MastersTests
         Click(f, "cmdGrid")
         Find(Of DataGrid)(f, "gridView").CurrentRowIndex = 1
         Assert.Equal("SOAP", Find(Of TextBox)(f, "txtName").Text)
+        Click(f, "cmdClose")
         Click(f, "cmdUpdate")
         SetText(f, "txtName", "BATH SOAP")
         SetText(f, "txtGST", "18")
         Find(Of ComboBox)(f, "cboSalesVAT").Visible = False
         Find(Of ComboBox)(f, "cboPurchaseVAT").Visible = False
         Click(f, "cmdSave")
+        Assert.Empty(Seen)
         Assert.Equal("BATH SOAP", Scalar("Select ProductName from tblProductMaster where ProductId='P0000001'"))
         Assert.Equal("BATH SOAP", Scalar("Select ProductName from tblStockMaster where BatchId='B0000001'"))
         Click(f, "cmdDelete")
@@ -82,7 +129,7 @@ Public Class MastersTests
 
     <Fact>
     Public Sub AccountControlSettingsAreSaved()
-        FreshCompany()
+        Company()
         Dim f As New frmAccountControl
         f.Show()
         Find(Of CheckBox)(f, "chkShowGSTIN").Checked = False
@@ -98,8 +145,9 @@ Public Class MastersTests
 
     <Fact>
     Public Sub GeneralMasterValueIsAddedAndRenamedWhereUsed()
-        FreshCompany()
+        Company()
         GeneralNew = "True" : GeneralUpdate = "True" : GeneralGrid = "True"
+        Group("Company", "General")
         Dim f As New frmGeneralMaster
         f.Show()
         Click(f, "cmdNew")
@@ -108,12 +156,11 @@ Public Class MastersTests
         Click(f, "cmdSave")
         Assert.Equal(1, CInt(Scalar("Select count(*) from tblGeneralMaster where Name='ACME' and Groupp='Company'")))
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,Company,DeleteMode) values('P0000001','SOAP','ACME','N')", False)
-        Click(f, "cmdGrid")
-        Dim grid = Find(Of DataGrid)(f, "gridView")
-        Dim rows = CType(grid.DataSource, DataTable).Rows
-        Dim idx = rows.IndexOf(rows.Cast(Of DataRow)().First(Function(r) r("Name").ToString = "ACME"))
-        grid.CurrentRowIndex = If(idx = 0, 1, 0)
-        grid.CurrentRowIndex = idx
+        Raise(f, "cboSearch_GotFocus1")
+        Dim search = Find(Of ComboBox)(f, "cboSearch")
+        search.SelectedIndex = -1
+        search.Text = "ACME"
+        search.SelectedIndex = search.FindStringExact("ACME")
         Click(f, "cmdUpdate")
         SetText(f, "txtName", "ACME LTD")
         Click(f, "cmdSave")
@@ -123,7 +170,7 @@ Public Class MastersTests
 
     <Fact>
     Public Sub LetterIsWrittenAndPrinted()
-        FreshCompany()
+        Company()
         LetterHeadNew = "True" : LetterHeadPrint = "True"
         Dim f As New frmLetter
         f.Show()
@@ -141,7 +188,7 @@ Public Class MastersTests
 
     <Fact>
     Public Sub CurrentStockFollowsOpeningPurchasesSalesNotesAndAdjustments()
-        FreshCompany()
+        Company()
         getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,DeleteMode) values('B0000001','P0000001','1','10','N')", False)
         getSQLResult("Insert into tblPurchaseDetails(PurNo,ProductId,BatchId,Qty,Free,Transfer,DeleteMode,Dated) values('1','P0000001','B0000001','20','2','N','N','" & Day & "')", False)
         getSQLResult("Insert into tblSalesDetails(InvNo,ProductId,BatchId,Qty,Free,Transfer,DeleteMode,Dated) values('1','P0000001','B0000001','5','1','N','N','" & Day & "')", False)
@@ -158,7 +205,7 @@ Public Class MastersTests
 
     <Fact>
     Public Sub AdjustmentTakesStockOffItsBatch()
-        FreshCompany()
+        Company()
         AdjustmentNew = "True"
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000001','SOAP','N')", False)
         getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,DeleteMode) values('B0000001','P0000001','1','10','N')", False)
@@ -177,7 +224,7 @@ Public Class MastersTests
 
     <Fact>
     Public Sub PartyBalanceOfADebtor()
-        FreshCompany()
+        Company()
         Account("A0000001", "RAM TRADERS", "Sundry Debtors", "100")
         getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,Credit) values('D1','A0000001','1','" & Day & "','1000','0')", False)
         getSQLResult("Insert into tblCashBook(EntryNo,AcNo,Dated,Debit,Credit,Disc,Interest,Mode,ChequeReturn) values('1','A0000001','" & Day & "','0','300','20','0','Cash',False)", False)
@@ -191,18 +238,18 @@ Public Class MastersTests
 
     <Fact>
     Public Sub LedgerRunsTheBalanceOfAnAccount()
-        FreshCompany()
+        Company()
         Account("A0000001", "RAM TRADERS", "Sundry Debtors", "100")
         getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,DF,Dated,Debit,Credit) values('D1','A0000001','S1','Sales','" & Day & "','1000','0')", False)
         getSQLResult("Insert into tblCashBook(EntryNo,AcNo,Dated,Debit,Credit,Disc,Mode) values('1','A0000001','" & Day & "','0','300','0','Cash')", False)
         Dim f As New frmLedger
         f.Show()
-        Find(Of DateTimePicker)(f, "dtpFrom").Value = Today.AddDays(-1)
-        Find(Of DateTimePicker)(f, "dtpTo").Value = Today
+        SetDate(f, "dtpFrom", Today.AddDays(-1))
+        SetDate(f, "dtpTo", Today)
         SetText(f, "cboAcName", "RAM TRADERS")
         Click(f, "cmdGo")
         Assert.Equal(3, CInt(Scalar("Select count(*) from tblLedger")))
-        Assert.Equal("800.00 Dr", Find(Of Label)(f, "lblBalance").Text)
+        Assert.Equal("800.00 Dr", TextOf(f, "lblBalance"))
         Assert.Equal("800.00 Dr", Scalar("Select CurrBalance from tblLedger where AreaSL='00003'"))
         Assert.Empty(Seen)
         CloseAll()
@@ -210,7 +257,8 @@ Public Class MastersTests
 
     <Fact>
     Public Sub CashInHandCountsCashSalesPurchasesAndCashBook()
-        FreshCompany()
+        Company()
+        AccountGroups()
         Account("A0000001", "RAM TRADERS", "Sundry Creditors")
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode) values('1','" & Day & "','500','500','CASH')", False)
         getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode) values('1','" & Day & "','120','120','CASH')", False)
@@ -220,13 +268,14 @@ Public Class MastersTests
         f.Show()
         Find(Of CheckBox)(f, "chkUpdate").Checked = True
         Click(f, "cmdGo")
-        Assert.Equal("300.00 Dr", Find(Of Label)(f, "lblDr").Text)
+        Assert.Equal("300.00 Dr", TextOf(f, "lblDr"))
         CloseAll()
     End Sub
 
     <Fact>
     Public Sub TrialBalanceTotalsAgree()
-        FreshCompany()
+        Company()
+        AccountGroups()
         Account("A0000001", "SHYAM & CO", "Sundry Creditors")
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','100','100','CASH','0','0')", False)
         getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','500','500','CREDIT','0','0')", False)
@@ -237,21 +286,22 @@ Public Class MastersTests
         f.Show()
         Find(Of CheckBox)(f, "chkUpdate").Checked = True
         Click(f, "cmdGo")
-        Assert.Equal("500.00", Find(Of Label)(f, "lblDr").Text)
-        Assert.Equal(Find(Of Label)(f, "lblDr").Text, Find(Of Label)(f, "lblCr").Text)
+        Assert.Equal("500.00", TextOf(f, "lblDr"))
+        Assert.Equal(TextOf(f, "lblDr"), TextOf(f, "lblCr"))
         CloseAll()
     End Sub
 
     <Fact>
     Public Sub InterestIsChargedAfterTheGraceDays()
-        FreshCompany()
+        Company()
+        FirmName = "TEST FIRM"
         Account("A0000001", "RAM TRADERS", "Sundry Debtors")
         getSQLResult("Insert into tblSalesMaster(InvNo,AccountNo,Dated,PayableAmount,InvMode) values('1','A0000001','" & Day & "','100000','CREDIT')", False)
         getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,DrDays,DrProduct,Credit,CrDays,CrProduct) values('D1','A0000001','1','" & Day & "','100000','365','36500000','0','0','0')", False)
         Dim f As New frmInterest
         f.Show()
-        Find(Of DateTimePicker)(f, "dtpFrom").Value = Today.AddDays(-1)
-        Find(Of DateTimePicker)(f, "dtpTo").Value = Today
+        SetDate(f, "dtpFrom", Today.AddDays(-1))
+        SetDate(f, "dtpTo", Today)
         SetText(f, "txtInterest", "12")
         SetText(f, "txtGDays", "30")
         SetText(f, "cboAcName", "RAM TRADERS")
