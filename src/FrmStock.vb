@@ -471,14 +471,14 @@ Public Class FrmStock
     ''' in effect during UpdateStock.
     ''' </summary>
     Private Sub cmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
+        UpdateStock()
         If cboCompany.Text = "" Then
             Where = ""
         ElseIf cboCompany.Text <> "" Then
             Where = " where Company='" & Replace(cboCompany.Text, "'", "''") & "' "
         End If
-        ' The stock is recalculated before the grid and totals are read, so both show the updated
-        ' CQty and CValue.
-        UpdateStock()
+        ' The stock is recalculated (above, since UpdateStock clears Where) before the grid and
+        ' totals are read, so both show the updated CQty and CValue.
         fillGrid()
         Total()
     End Sub
