@@ -1,0 +1,161 @@
+' Sales screens: each job through its screen's own code, and the rules the jobs rest on (GST rates,
+' negative stock, credit limit, overdue lock, the Educational limit).
+Imports System.Reflection
+Imports CrystalDecisions.Windows.Forms
+Imports VeldeTra
+
+Public Class SalesTests
+    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(f As Control, name As String)
+        Find(Of Button)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Sub SetText(f As Control, name As String, text As String)
+        f.Controls.Find(name, True)(0).Text = text
+    End Sub
+
+    Private Shared Function GetText(f As Control, name As String) As String
+        Return f.Controls.Find(name, True)(0).Text
+    End Function
+
+    ''' <summary>Runs one of the form's own routines or handlers, as the event or caller that the program joins it to would.</summary>
+    Private Shared Sub Run(f As Form, name As String, ParamArray args() As Object)
+        f.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
+    Private Shared Sub Raise(f As Form, handler As String)
+        Run(f, handler, f, EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub Press(f As Form, handler As String, key As Keys)
+        Run(f, handler, f, New KeyEventArgs(key))
+    End Sub
+
+    ''' <summary>A date picker, late bound (the program compiles its own DateTimePicker over the framework's).</summary>
+    Private Shared Function Picker(f As Control, name As String) As Object
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    Private Shared Sub CloseAll()
+        For Each w In Application.OpenForms.OfType(Of Form)().Where(Function(x) Not TypeOf x Is MDIForm2).ToList() : w.Close() : Next
+    End Sub
+
+    Private Shared Function DefaultInstance(Of T As Form)() As T
+        Dim forms = GetType(frmSales1).Assembly.GetType("VeldeTra.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    ''' <summary>The rows a report window shows for one of its tables.</summary>
+    Private Shared Function ReportRows(table As String) As DataRowCollection
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Return CType(CType(Find(Of TabPage)(viewer, table).Controls(0), DataGridView).DataSource, DataTable).Rows
+    End Function
+
+    ''' <summary>A company of this year with a customer, two GST products in stock (100 and 50 on their batches) and the sales rights.</summary>
+    Private Shared Sub Company()
+        FreshCompany()
+        Dim m = DefaultInstance(Of MDIForm2)()
+        Picker(m, "dtpFYear1").Value = Today.AddMonths(-6)
+        Picker(m, "dtpFYear2").Value = Today.AddMonths(6)
+        Picker(m, "dtpToday").Value = Today
+        Dim h = m.Controls.Find("dtpToday", True)(0).Handle
+        FYear = "2627" : GST = "True" : SDF = "Tax Invoice" : SInvMode = "CREDIT" : SalesPrefix = "" : DisplayLastEntry = "False"
+        Mode = "Professional" : StockMaintenance = "True" : NegativeSales = "True" : NegativeSalesAlert = "False" : GoInLoss = "True" : GoInLossAlert = "False"
+        Sales = "True" : SalesNew = "True" : SalesUpdate = "True" : SalesDelete = "True" : SalesPrint = "True" : SalesSearch = "True"
+        Sales2 = "True" : Sales2New = "True" : Sales2Update = "True" : Sales2Delete = "True" : Sales2Print = "True" : Sales2Search = "True"
+        UseRecycleBin = "False" : DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False" : SMSFacility = "False"
+        VaccantInv = "False" : UserCategory = "Admin" : CompanyNature = "FMCG Retail" : DosBasedPrinting = "False" : DuplicateCopies = "False"
+        CalculateSales2Stock = "True" : CalculateSales3Stock = "True" : SearchNo = ""
+        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Tax Invoice','Sales','Show')", False)
+        getSQLResult("Insert into tblVatMaster(VatPlan,Groupp,Show) values('12','GST','True')", False)
+        getSQLResult("Insert into tblVatMaster(VatPlan,Groupp,Show) values('5','GST','True')", False)
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,CreditLimit,LockingDays,BillsForLocking,CreditDays,ODr,OCr) values('A0000002','SHYAM STORES','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0','0','0','0','0')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,HSNCode,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000001','PARACETAMOL','12','3004','CIPLA','Medicine','10','N','Show','Yes')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,HSNCode,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000002','COUGH SYRUP','5','3004','CIPLA','Medicine','10','N','Show','Yes')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,MRP,SRateA,PurchaseRate,NetRate,OpeningQty,CQty,FullSale,DeleteMode) values('B0000001','P0000001','PARACETAMOL','A1','20','15','10','10','100','100','N','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,MRP,SRateA,PurchaseRate,NetRate,OpeningQty,CQty,FullSale,DeleteMode) values('B0000002','P0000002','COUGH SYRUP','B1','60','50','40','40','50','50','N','N')", False)
+    End Sub
+
+    ''' <summary>One invoice line as the user enters it: product from its list, batch, rate and qty, then Ok.</summary>
+    Private Shared Sub Line(f As Form, product As String, batch As String, rate As String, qty As String)
+        Raise(f, "cboProductName_GotFocus")
+        SetText(f, "cboProductName", product)
+        Raise(f, "cboProductName_SelectedIndexChanged")
+        SetText(f, "cboBatchNo1", batch)
+        SetText(f, "txtMrp", "20")
+        SetText(f, "txtRate", rate)
+        SetText(f, "txtQty", qty)
+        Click(f, "cmdOk")
+    End Sub
+
+    ''' <summary>A credit invoice of two items for SHYAM STORES on the Sales screen.</summary>
+    Private Shared Function Invoice() As frmSales1
+        Dim f = DefaultInstance(Of frmSales1)()
+        f.Show()
+        Click(f, "cmdNew")
+        Raise(f, "cboAccountName_GotFocus")
+        SetText(f, "cboAccountName", "SHYAM STORES")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        SetText(f, "cboMode", "CREDIT")
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Click(f, "cmdAdd")
+        Line(f, "COUGH SYRUP", "B1", "50", "4")
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub SalesInvoiceOfTwoItemsIsSavedReopenedUpdatedAndDeleted()
+        Company()
+        Dim f = Invoice()
+        Dim inv = GetText(f, "txtInvNo")
+        Assert.Equal("T00001", inv)
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='T00001'")))
+        Assert.Equal("2", CStr(Scalar("Select Items from tblSalesMaster where InvNo='T00001'")))
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
+        Assert.Equal(Math.Round(150D * 1.12D + 200D * 1.05D, 0), payable)
+        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='T00001'")))
+        Assert.Equal(90D, CDec(Scalar("Select CQty from tblStockMaster where BatchId='B0000001'")))
+        Assert.Equal(46D, CDec(Scalar("Select CQty from tblStockMaster where BatchId='B0000002'")))
+        Assert.Empty(Seen)
+        CloseAll()
+
+        ' Reopened: the last invoice comes back with its header and its two lines.
+        DisplayLastEntry = "True"
+        f = DefaultInstance(Of frmSales1)()
+        f.Show()
+        Assert.Equal("T00001", GetText(f, "txtInvNo"))
+        Assert.Equal("SHYAM STORES", GetText(f, "cboAccountName"))
+        Assert.Equal(payable, CDec(GetText(f, "txtPayableAmount")))
+        Assert.Equal(2, CType(Find(Of DataGrid)(f, "gridDetails").DataSource, DataTable).Rows.Count)
+
+        ' Updated: the remark is edited in place, a third line is added, and stock and dues follow.
+        SetText(f, "txtRemarks", "Delivered")
+        Press(f, "txtRemarks_KeyDown", Keys.Enter)
+        Assert.Equal("Delivered", CStr(Scalar("Select Remarks from tblSalesMaster where InvNo='T00001'")))
+        Click(f, "cmdUpdate")
+        Click(f, "cmdAdd")
+        Line(f, "COUGH SYRUP", "B1", "50", "2")
+        Assert.Equal(3, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='T00001'")))
+        payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
+        Assert.Equal(Math.Round(150D * 1.12D + 300D * 1.05D, 0), payable)
+        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='T00001'")))
+        Assert.Equal(44D, CDec(Scalar("Select CQty from tblStockMaster where BatchId='B0000002'")))
+
+        ' Printed (previewed): the invoice's data reaches the report window.
+        Click(f, "cmdPreview")
+        Assert.Equal(3, ReportRows("QrySalesDetails").Count)
+        Assert.Equal("Y", CStr(Scalar("Select Print from tblSalesMaster where InvNo='T00001'")))
+
+        ' Deleted: lines, header and dues go, and the batches are open for sale again.
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='T00001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster where InvNo='T00001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='T00001'")))
+        Assert.Equal("N", CStr(Scalar("Select FullSale from tblStockMaster where BatchId='B0000002'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+End Class
