@@ -314,4 +314,140 @@ Public Class MastersTests
         Assert.Equal("11013.70", r("T4").ToString)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub CashReceiptIsSavedAndAdjustedAgainstTheInvoice()
+        Company()
+        CashBookNew = "True" : CashBookUpdate = "True" : SMSFacility = "False"
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        getSQLResult("Update tblAccountMaster set DuesAdjust='Manual' where AccountNo='A0000001'", False)
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,AccountName,InvNo,Dated,Debit,Credit,FYear) values('D1','A0000001','RAM TRADERS','S1','" & Day & "','1000','0','" & FYear & "')", False)
+        Dim f As New frmCashBook
+        f.Show()
+        Click(f, "CmdNew")
+        SetText(f, "cboAccountName", "RAM TRADERS")
+        SetText(f, "txtCredit", "1000")
+        SetText(f, "cboAdjustInvNo", "S1")
+        Click(f, "cmdSave")
+        Assert.Equal(1000D, CDec(Scalar("Select Credit from tblCashBook where AcNo='A0000001' and AdjustInvNo='S1'")))
+        ' The next receipt's invoice list marks the paid bill and leaves it out.
+        Click(f, "CmdNew")
+        SetText(f, "cboAccountName", "RAM TRADERS")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        Raise(f, "cboAdjustInvNo_GotFocus")
+        Assert.Equal("Y", Scalar("Select FullPaid from tblDuesMaster where InvNo='S1'"))
+        Assert.Equal(0, CType(Find(Of ComboBox)(f, "cboAdjustInvNo").DataSource, DataTable).Rows.Count)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub StockReportOfACompany()
+        Company()
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,Company,DeleteMode) values('P0000001','SOAP','ACME','N')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,Company,DeleteMode) values('P0000002','OIL','ZETA','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,OpeningDate,PurchaseRate,NetRate2,DeleteMode) values('B0000001','P0000001','1','10','" & Day & "','5','5','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,OpeningDate,PurchaseRate,NetRate2,DeleteMode) values('B0000002','P0000002','1','4','" & Day & "','50','50','N')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,ProductId,BatchId,Qty,Free,Transfer,DeleteMode,Dated) values('1','P0000001','B0000001','3','0','N','N','" & Day & "')", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New FrmStock
+        f.Show()
+        SetText(f, "cboCategory", "Product Wise")
+        SetText(f, "cboCompany", "ACME")
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdPrint")
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Dim rows = CType(CType(Find(Of TabPage)(viewer, "QryProductMaster").Controls(0), DataGridView).DataSource, DataTable).Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal("SOAP", rows(0)("ProductName").ToString)
+        Assert.Equal(7D, CDec(rows(0)("CQty")))
+        Assert.Equal(35D, CDec(rows(0)("CValue")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub TradingAccountShowsTheGrossProfit()
+        Company()
+        AccountGroups()
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','900','900','CASH','0','0')", False)
+        getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','600','600','CASH','0','0')", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmTradingAccount
+        f.Show()
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        Assert.Equal("900.00", TextOf(f, "lblSalesAccountAmount"))
+        Assert.Equal("600.00", TextOf(f, "lblPurchaseAccountAmount"))
+        Assert.Equal("300.00", TextOf(f, "lblGrossProfitAmount"))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub DaySheetListsTheDaysVouchers()
+        Company()
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        getSQLResult("Insert into tblSalesMaster(InvNo,AccountName,Dated,PayableAmount,InvMode) values('1','CASH','" & Day & "','250','CASH')", False)
+        getSQLResult("Insert into tblPurchaseMaster(InvNo,AccountName,Dated,PayableAmount,InvMode) values('7','RAM','" & Day & "','400','CREDIT')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcName,Dated,Debit,Credit,Mode) values('1','RAM','" & Day & "','100','0','Cash')", False)
+        Dim f As New frmDaySheet
+        f.Show()
+        Click(f, "cmdGo")
+        Assert.Equal(3, CType(Find(Of DataGrid)(f, "GridDaySheet").DataSource, DataTable).Rows.Count)
+        Assert.Equal("350.00", TextOf(f, "lblDr"))
+        Assert.Equal("400.00", TextOf(f, "lblCr"))
+        Assert.Equal("250.00", TextOf(f, "lblCashReceipt"))
+        Assert.Equal("100.00", TextOf(f, "lblCashPayment"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub DetailsListTheSalesLinesOfAnAccount()
+        Company()
+        getSQLResult("Insert into tblSalesDetails(InvNo,Sl,Dated,AccountName,ProductName,Qty,Free,Rate,Amount,DeleteMode) values('1','1','" & Day & "','RAM','SOAP','2','0','10','20','N')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,Sl,Dated,AccountName,ProductName,Qty,Free,Rate,Amount,DeleteMode) values('2','1','" & Day & "','SHYAM','OIL','1','0','50','50','N')", False)
+        Dim f As New frmDetails
+        f.Show()
+        SetText(f, "cboAcName", "RAM")
+        Click(f, "cmdGo")
+        Assert.Equal(1, CType(Find(Of DataGrid)(f, "GridDetails").DataSource, DataTable).Rows.Count)
+        Assert.Equal("20.00", TextOf(f, "lblAmount"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub ProfitReportSumsTheProfitOfTheSales()
+        Company()
+        getSQLResult("Insert into tblSalesDetails(InvNo,Sl,Dated,AccountName,ProductName,Qty,Rate,Amount,Profit,DeleteMode) values('1','1','" & Day & "','RAM','SOAP','2','10','20','6','N')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,Sl,Dated,AccountName,ProductName,Qty,Rate,Amount,Profit,DeleteMode) values('1','2','" & Day & "','RAM','OIL','1','50','50','8','N')", False)
+        Dim f As New frmProfit
+        f.Show()
+        Click(f, "cmdGo")
+        Assert.Equal(1, CType(Find(Of DataGrid)(f, "GridProfit").DataSource, DataTable).Rows.Count)
+        Assert.Equal("70.00", TextOf(f, "lblAmount"))
+        Assert.Equal("14.00", TextOf(f, "lblProfit"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub QuotationIsPrintedOnTheOrderLayout()
+        Company()
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode,Status) values('P0000001','SOAP','N','Show')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,SRateA,DeleteMode) values('B0000001','P0000001','1','12.5','N')", False)
+        Dim f As New frmQuotation
+        f.Show()
+        SetText(f, "cboAccountName", "RAM TRADERS")
+        SetText(f, "cboProductName", "SOAP")
+        SetText(f, "txtQty", "4")
+        Click(f, "cmdAdd")
+        Assert.Equal("50.00", TextOf(f, "lblTotal"))
+        Click(f, "cmdPrint")
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Dim rows = CType(CType(Find(Of TabPage)(viewer, "QryOrderDetails").Controls(0), DataGridView).DataSource, DataTable).Rows
+        Assert.Equal("SOAP", rows(0)("ProductName").ToString)
+        Assert.Equal(50D, CDec(rows(0)("Amount")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
