@@ -17,7 +17,7 @@ Public Class frmBackupEmail
     Private Sub frmBackupEmail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The database file is always the first attachment unless Clear files removes it.
         ListBox1.Items.Add(DBLocation & dbname & ".Accdb")
-        txtBody.Text = "From - " & CompName
+        txtBody.Text = "From - " & FirmName
     End Sub
 
     Private Sub cmdSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSend.Click
