@@ -584,7 +584,6 @@ Partial Class frmSales1
         Me.dtpDate1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpDate1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDate1.Location = New System.Drawing.Point(836, 205)
-        Me.dtpDate1.MaxDate = New Date(2020, 4, 1, 0, 0, 0, 0)
         Me.dtpDate1.MinDate = New Date(2010, 1, 1, 0, 0, 0, 0)
         Me.dtpDate1.Name = "dtpDate1"
         Me.dtpDate1.Size = New System.Drawing.Size(180, 22)
@@ -600,7 +599,6 @@ Partial Class frmSales1
         Me.dtpDate2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpDate2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDate2.Location = New System.Drawing.Point(836, 237)
-        Me.dtpDate2.MaxDate = New Date(2020, 4, 1, 0, 0, 0, 0)
         Me.dtpDate2.MinDate = New Date(2010, 1, 1, 0, 0, 0, 0)
         Me.dtpDate2.Name = "dtpDate2"
         Me.dtpDate2.Size = New System.Drawing.Size(180, 22)

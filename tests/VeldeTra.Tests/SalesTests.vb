@@ -91,8 +91,8 @@ Public Class SalesTests
         Click(f, "cmdOk")
     End Sub
 
-    ''' <summary>A credit invoice of two items for SHYAM STORES on the Sales screen.</summary>
-    Private Shared Function Invoice() As frmSales1
+    ''' <summary>A new credit invoice for SHYAM STORES on the Sales screen, before its lines.</summary>
+    Private Shared Function NewInvoice() As frmSales1
         Dim f = DefaultInstance(Of frmSales1)()
         f.Show()
         Click(f, "cmdNew")
@@ -100,6 +100,12 @@ Public Class SalesTests
         SetText(f, "cboAccountName", "SHYAM STORES")
         Raise(f, "cboAccountName_SelectedIndexChanged")
         SetText(f, "cboMode", "CREDIT")
+        Return f
+    End Function
+
+    ''' <summary>A credit invoice of two items for SHYAM STORES on the Sales screen.</summary>
+    Private Shared Function Invoice() As frmSales1
+        Dim f = NewInvoice()
         Line(f, "PARACETAMOL", "A1", "15", "10")
         Click(f, "cmdAdd")
         Line(f, "COUGH SYRUP", "B1", "50", "4")
@@ -156,6 +162,71 @@ Public Class SalesTests
         Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='T00001'")))
         Assert.Equal("N", CStr(Scalar("Select FullSale from tblStockMaster where BatchId='B0000002'")))
         Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+    <Fact>
+    Public Sub EducationalVersionStopsNewInvoicesAtOneHundred()
+        Company()
+        Mode = "Educational"
+        For i = 1 To 100
+            getSQLResult("Insert into tblSalesMaster(InvNo,DetailsFrom) values('E" & i & "','Tax Invoice')", False)
+        Next
+        Dim f = DefaultInstance(Of frmSales1)()
+        f.Show()
+        Click(f, "cmdNew")
+        Assert.Equal({"Sorry! You exceed limit Education Version."}, Seen.ToArray())
+        Assert.True(Find(Of Button)(f, "cmdNew").Enabled)
+        Assert.Equal("", GetText(f, "txtInvNo"))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub GstRateOutsideTheSlabsIsRefusedAndTheFortySlabAccepted()
+        Company()
+        getSQLResult("Update tblProductMaster set GST='7' where ProductId='P0000001'", False)
+        Dim f = NewInvoice()
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Equal({"Invalid GST %"}, Seen.ToArray())
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails")))
+        getSQLResult("Update tblProductMaster set GST='40' where ProductId='P0000001'", False)
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblSalesDetails where Vat='40.00'")))
+        Assert.Equal(1, Seen.Count)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub SaleBeyondTheStockIsCutToTheStockWhenNegativeSalesAreOff()
+        Company()
+        NegativeSales = "False"
+        Dim f = NewInvoice()
+        Line(f, "PARACETAMOL", "A1", "15", "150")
+        Assert.Equal({"Negative Sales not allowed."}, Seen.ToArray())
+        Assert.Equal(100D, CDec(Val(GetText(f, "txtQty"))))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CreditSaleBeyondTheCreditLimitIsRefused()
+        Company()
+        getSQLResult("Update tblAccountMaster set CreditLimit='1000' where AccountNo='A0000002'", False)
+        Dim f = NewInvoice()
+        Line(f, "COUGH SYRUP", "B1", "50", "30")
+        Assert.Equal({"This Customer is going in out of Credit Limit"}, Seen.ToArray())
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CreditSaleIsLockedWhileABillIsOverdue()
+        Company()
+        getSQLResult("Update tblAccountMaster set LockingDays='30' where AccountNo='A0000002'", False)
+        getSQLResult("Insert into tblDuesMaster(FYear,DF,DuesId,InvNo,Dated,DueDate,AccountNo,AccountName,Debit) values('2627','Sales','D0000001','T00099','" & Format(Today.AddDays(-60), "dd-MMM-yy") & "','" & Format(Today.AddDays(-60), "dd-MMM-yy") & "','A0000002','SHYAM STORES','500')", False)
+        Dim f = NewInvoice()
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Equal({"Outstanding over due"}, Seen.ToArray())
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails")))
         CloseAll()
     End Sub
 End Class
