@@ -450,4 +450,46 @@ Public Class MastersTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub AccountIsSavedFromTheAccountMaster()
+        Company()
+        AccountNew = "True" : AccountUpdate = "True" : FStateCode = "10"
+        Group("Sundry Debtors", "Account")
+        Group("Sales Rate A", "Billing On")
+        getSQLResult("Insert into tblGeneralMaster(Id,Name,Groupp,C1) values('G0000001','Bihar','State Code','10')", False)
+        Dim f As New frmAccountMaster
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "cboGroup", "Sundry Debtors")
+        SetText(f, "txtAcName", "RAM TRADERS")
+        SetText(f, "cboState", "Bihar")
+        Click(f, "cmdSave")
+        Assert.Empty(Seen)
+        Dim r = getSQLResult("Select AccountNo,StateCode,BillingType,BillingOn from tblAccountMaster where AccountName='RAM TRADERS'", False).Rows(0)
+        Assert.Equal("10", r("StateCode").ToString)
+        Assert.Equal("Intrastate", r("BillingType").ToString)
+        Assert.Equal("Sales Rate A", r("BillingOn").ToString)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub OutstandingSpreadsReceiptsOverTheOldestBills()
+        Company()
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,DueDate,Debit,Credit) values('D1','A0000001','S1','" & Format(Today.AddDays(-10), "dd-MMM-yy") & "','" & Day & "','1000','0')", False)
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,DueDate,Debit,Credit) values('D2','A0000001','S2','" & Format(Today.AddDays(-5), "dd-MMM-yy") & "','" & Day & "','500','0')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,Dated,Debit,Credit,Disc,Mode,ChequeReturn) values('1','A0000001','" & Day & "','0','1200','0','Cash',False)", False)
+        FirmName = "TEST FIRM"
+        Dim f As New frmOutstanding
+        f.Show()
+        SetText(f, "cboCategory", "All")
+        Click(f, "cmdGo")
+        Dim rows = CType(Find(Of DataGrid)(f, "GridLegder").DataSource, DataTable).Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal("S2", rows(0)("InvNo").ToString)
+        Assert.Equal(200D, CDec(rows(0)("Paid")))
+        Assert.Equal(300D, CDec(rows(0)("Balance")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
