@@ -492,4 +492,39 @@ Public Class MastersTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub SalesRegisterListsTheBillsOfThePeriod()
+        Company()
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,PayableAmount,InvMode,DetailsFrom) values('1','" & Day & "','RAM','250','CASH','Invoice')", False)
+        getSQLResult("Insert into tblSalesMaster3(InvNo,Dated,AccountName,PayableAmount,InvMode,DetailsFrom) values('2','" & Day & "','SHYAM','150','CREDIT','Invoice')", False)
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,PayableAmount,InvMode,DetailsFrom) values('3','" & Format(Today.AddDays(-40), "dd-MMM-yy") & "','RAM','999','CASH','Invoice')", False)
+        Dim f As New frmRegisterNew
+        f.Show()
+        Find(Of RadioButton)(f, "rdoSales").Checked = True
+        SetDate(f, "DtpDate1", Today.AddDays(-1))
+        SetDate(f, "dtpDate2", Today)
+        Click(f, "cmdGo")
+        Assert.Equal(2, CType(Find(Of DataGrid)(f, "gridSales").DataSource, DataTable).Rows.Count)
+        Assert.Equal("400.00", TextOf(f, "lblPayable"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CashBookRegisterTotalsTheEntriesOfAnAccount()
+        Company()
+        getSQLResult("Insert into tblCashBook(EntryNo,AcName,AcGroup,Dated,Debit,Credit,Mode) values('1','RAM','Sundry Debtors','" & Day & "','0','300','Cash')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcName,AcGroup,Dated,Debit,Credit,Mode) values('2','RAM','Sundry Debtors','" & Day & "','50','0','Cash')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcName,AcGroup,Dated,Debit,Credit,Mode) values('3','SHYAM','Sundry Debtors','" & Day & "','0','70','Cash')", False)
+        Dim f As New frmCashBookRegister
+        f.Show()
+        SetText(f, "cboCategory", "Sundry Debtors")
+        SetText(f, "cboAcName", "RAM")
+        Click(f, "cmdGo")
+        Assert.Equal(2, CType(Find(Of DataGrid)(f, "gridPurchase").DataSource, DataTable).Rows.Count)
+        Assert.Equal("50.00", TextOf(f, "lblDebit"))
+        Assert.Equal("300.00", TextOf(f, "lblCredit"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
