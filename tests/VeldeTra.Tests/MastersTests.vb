@@ -527,4 +527,68 @@ Public Class MastersTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub GodownTransferIsRecorded()
+        Company()
+        GodownNew = "True"
+        getSQLResult("Insert into tblGeneralMaster(Id,Name,Groupp) values('G0000001','MAIN','Godown')", False)
+        getSQLResult("Insert into tblGeneralMaster(Id,Name,Groupp) values('G0000002','SHOP','Godown')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000001','SOAP','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,DeleteMode) values('B0000001','P0000001','1','10','N')", False)
+        Dim f As New frmGodown
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "cboGodownFrom", "MAIN")
+        SetText(f, "cboProductName", "SOAP")
+        SetText(f, "cboBatchNo", "1")
+        SetText(f, "cboGodownTo", "SHOP")
+        SetText(f, "txtQty", "4")
+        Click(f, "cmdSave")
+        Assert.Empty(Seen)
+        Dim r = getSQLResult("Select GodownFrom,GodownTo,BatchId,Qty from tblGodown", False).Rows(0)
+        Assert.Equal("MAIN", r("GodownFrom").ToString)
+        Assert.Equal("SHOP", r("GodownTo").ToString)
+        Assert.Equal("B0000001", r("BatchId").ToString)
+        Assert.Equal(4D, CDec(r("Qty")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub ProductControlSettingsAreSaved()
+        Company()
+        Dim f As New frmProductControl
+        f.Show()
+        Find(Of CheckBox)(f, "chkShowHSNCode").Checked = False
+        SetText(f, "txtHSNCode", "HSN/SAC")
+        Click(f, "cmdSave")
+        Assert.Equal("False", getSQLResult1("Select HSNCode from tblProductControl where Desc='Show'", False).Rows(0)(0).ToString)
+        Assert.Equal("HSN/SAC", getSQLResult1("Select HSNCode from tblProductControl where Desc='Text'", False).Rows(0)(0).ToString)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub AccountListIsExportedToExcel()
+        Company()
+        AccountGrid = "True"
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        Dim f As New frmAccountMaster
+        f.Show()
+        Click(f, "cmdGrid")
+        Try
+            Click(f, "cmdExcel")
+        Catch ex As ComponentModel.Win32Exception
+            ' Process.Start finds no program for .xlsx files on this machine; the file is written.
+        End Try
+        Assert.Contains("Export successfully.", Seen)
+        Assert.True(IO.File.Exists(ExcelFileName))
+        Dim xl As New Microsoft.Office.Interop.Excel.Application
+        Dim wb = xl.Workbooks.Open(ExcelFileName)
+        Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Worksheets(1)
+        Assert.Equal("AccountName", CStr(ws.Cells(1, 2).Value))
+        Assert.Equal("RAM TRADERS", CStr(ws.Cells(2, 2).Value))
+        wb.Close()
+        xl.Quit()
+        CloseAll()
+    End Sub
 End Class
