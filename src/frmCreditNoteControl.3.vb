@@ -12,4 +12,8 @@ Partial Public Class frmCreditNoteControl
             lblPage.Text = "Page No.2"
         End If
     End Sub
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 End Class

@@ -18,4 +18,7 @@ Partial Public Class frmDebitNoteControl
         End If
     End Sub
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 End Class

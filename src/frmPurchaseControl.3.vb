@@ -116,4 +116,8 @@ Partial Public Class frmPurchaseControl
             lblPage.Text = "Page No.2"
         End If
     End Sub
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 End Class

@@ -27,6 +27,11 @@ Public Class PurchaseTests
         Run(f, handler, f, EventArgs.Empty)
     End Sub
 
+    ''' <summary>Puts the cursor in a box; its GotFocus handler runs unless the screen's own code already put it there.</summary>
+    Private Shared Sub Focus(f As Form, box As String)
+        If Not f.Controls.Find(box, True)(0).Focused Then Raise(f, box & "_GotFocus")
+    End Sub
+
     Private Shared Sub Press(f As Form, handler As String, key As Keys)
         Run(f, handler, f, New KeyEventArgs(key))
     End Sub
@@ -40,28 +45,35 @@ Public Class PurchaseTests
         Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
     End Function
 
+    ''' <summary>Sets a date picker's Value (late bound: the program brings its own DateTimePicker).</summary>
+    Private Shared Sub SetDate(f As Control, name As String, d As Date)
+        Dim picker As Object = f.Controls.Find(name, True)(0)
+        picker.Value = d
+    End Sub
+
     Private Shared ReadOnly Day As String = Format(Today, "dd-MMM-yy")
 
     ''' <summary>A company of this year with a supplier, a customer and two GST products, and the rights the screens ask for.</summary>
     Private Shared Sub Company()
         FreshCompany()
         Dim m = DefaultInstance(Of MDIForm2)()
-        Find(Of DateTimePicker)(m, "dtpFYear1").Value = Today.AddMonths(-6)
-        Find(Of DateTimePicker)(m, "dtpFYear2").Value = Today.AddMonths(6)
-        Find(Of DateTimePicker)(m, "dtpToday").Value = Today
+        SetDate(m, "dtpFYear1", Today.AddMonths(-6))
+        SetDate(m, "dtpFYear2", Today.AddMonths(6))
+        SetDate(m, "dtpToday", Today)
+        Dim h = m.Controls.Find("dtpToday", True)(0).Handle
         FYear = "2627" : GST = "True" : PDF = "Purchase" : DisplayLastEntry = "False" : AutoBatch = "False"
         PurchaseNew = "True" : PurchaseUpdate = "True" : PurchaseDelete = "True" : PurchasePrint = "True" : PurchaseSearch = "True"
         UseRecycleBin = "False" : DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False"
         getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Purchase','Purchase','Show')", False)
         getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Invoice','Purchase','Show')", False)
-        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr) values('A0000001','RAM SUPPLIERS','Sundry Creditors','N','Show','Main Road','Patna','Local','Bihar','Yes','0','0')", False)
-        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr) values('A0000002','SHYAM STORES','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0')", False)
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr,CreditLimit,CreditDays,LockingDays,BillsForLocking) values('A0000001','RAM SUPPLIERS','Sundry Creditors','N','Show','Main Road','Patna','Local','Bihar','Yes','0','0','0','30','0','0')", False)
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr,CreditLimit,CreditDays,LockingDays,BillsForLocking) values('A0000002','SHYAM STORES','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0','0','30','0','0')", False)
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,PurchaseVat,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000001','PARACETAMOL','12','12','CIPLA','Medicine','10','N','Show','Yes')", False)
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,PurchaseVat,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000002','COUGH SYRUP','5','5','CIPLA','Medicine','10','N','Show','Yes')", False)
     End Sub
 
     Private Shared Sub Line(f As frmPurchase, product As String, batch As String, rate As String, qty As String)
-        Raise(f, "cboProductName_GotFocus")
+        Focus(f, "cboProductName")
         SetText(f, "cboProductName", product)
         Raise(f, "cboProductName_SelectedIndexChanged")
         SetText(f, "cboBatchNo1", batch)
@@ -77,7 +89,7 @@ Public Class PurchaseTests
         Dim f As New frmPurchase
         f.Show()
         Click(f, "cmdNew")
-        Raise(f, "cboAccountName_GotFocus")
+        Focus(f, "cboAccountName")
         SetText(f, "cboAccountName", "RAM SUPPLIERS")
         Raise(f, "cboAccountName_SelectedIndexChanged")
         Raise(f, "cboAccountName_LostFocus")
@@ -262,4 +274,178 @@ Public Class PurchaseTests
         Assert.Equal(0, CInt(Scalar("Select count(*) from tblPurchaseMaster")))
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub PaddyPurchaseIsSavedWithItsDues()
+        Company()
+        AdjustmentNew = "True"
+        Dim f As New frmPurchasePaddy
+        f.Show()
+        SetText(f, "cboDF", "Invoice")
+        Click(f, "cmdNew")
+        SetText(f, "cboAccountName", "RAM SUPPLIERS")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        SetText(f, "cboMode", "CREDIT")
+        SetText(f, "txtLamba", "40")
+        SetText(f, "txtGrossWeight", "5000")
+        SetText(f, "txtTyreWeight", "1000")
+        SetText(f, "txtRate", "20")
+        Press(f, "txtRate_KeyDown", Keys.Enter)
+        Click(f, "cmdSave")
+        Assert.Equal(4000D, CDec(Scalar("Select PaddyWeight from tblPurchasePaddy where InvNo='I00001'")))
+        Assert.Equal(80000D, CDec(Scalar("Select NetPayable from tblPurchasePaddy where InvNo='I00001'")))
+        Assert.Equal(80000D, CDec(Scalar("Select Credit from tblDuesMaster where DF='Purchase' and InvNo='I00001'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    ''' <summary>The notes: their book, a batch of stock and the bills they are set against.</summary>
+    Private Shared Sub Notes(book As String)
+        Company()
+        SDF = "Invoice" : StockMaintenance = "True"
+        CreditNoteNew = "True" : CreditNoteDelete = "True" : CreditNotePrint = "True" : CreditNoteAdjust = "True"
+        DebitNoteNew = "True" : DebitNoteDelete = "True" : DebitNotePrint = "True" : DebitNoteAdjust = "True"
+        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Invoice','" & book & "','Show')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,Mrp,SRateA,PurchaseRate,NetRate,OpeningQty,Cst,Exice,Surcharge) values('B0000001','P0000001','PARACETAMOL','A1','20','15','10','10','50','0','0','0')", False)
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountNo,AccountName,PayableAmount) values('S00001','" & Day & "','A0000002','SHYAM STORES','500')", False)
+        getSQLResult("Insert into tblPurchaseMaster(PurNo,DF,Dated,AccountNo,AccountName,PayableAmount) values('P00001','Purchase','" & Day & "','A0000001','RAM SUPPLIERS','500')", False)
+    End Sub
+
+    ''' <summary>Enters a note of one line on batch A1, as the user does on the note screen.</summary>
+    Private Shared Sub Note(f As Form, account As String)
+        f.Show()
+        Click(f, "cmdNew")
+        Focus(f, "cboAccountName")
+        SetText(f, "cboAccountName", account)
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        SetText(f, "cboMode", "CREDIT")
+        Focus(f, "cboProductName")
+        SetText(f, "cboProductName", "PARACETAMOL")
+        Raise(f, "cboProductName_SelectedIndexChanged")
+        SetText(f, "cboBatchNo1", "A1")
+        Raise(f, "cboBatchNo1_SelectedIndexChanged")
+        SetText(f, "txtQty", "2")
+        Click(f, "cmdOk")
+    End Sub
+
+    Private Shared Function Report(table As String) As DataTable
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Return CType(CType(Find(Of TabPage)(viewer, table).Controls(0), DataGridView).DataSource, DataTable)
+    End Function
+
+    <Fact>
+    Public Sub CreditNoteIsSavedAdjustedPrintedAndDeleted()
+        Notes("Credit Note")
+        Dim f As New frmCreditNote
+        Note(f, "SHYAM STORES")
+        Assert.Equal("I00001", Find(Of TextBox)(f, "txtInvNo").Text)
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblCreditNoteDetails where InvNo='I00001' and BatchId='B0000001'")))
+        Assert.Equal(30D, CDec(Scalar("Select Total from tblCreditNoteMaster where InvNo='I00001'")))
+        Click(f, "cmdAdjust")
+        SetText(f, "cboAdjustType", "Adjust in Inv")
+        SetText(f, "txtAdjInvNo", "s00001")
+        Click(f, "cmdAdjustSure")
+        Assert.Equal("S00001", CStr(Scalar("Select BillNo from tblCreditNoteMaster where InvNo='I00001' and Adjust='Y'")))
+        Click(f, "CmdPrint")
+        Assert.Equal("I00001", CStr(Report("QrySalesMaster").Rows(0)("InvNo")))
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblCreditNoteMaster")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblCreditNoteDetails")))
+        Assert.Equal({"Adjust successfully."}, Seen.ToArray())
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub DebitNoteIsSavedAdjustedPrintedAndDeleted()
+        Notes("Debit Note")
+        Dim f As New frmDebitNote
+        Note(f, "RAM SUPPLIERS")
+        Assert.Equal("I00001", Find(Of TextBox)(f, "txtInvNo").Text)
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDebitNoteDetails where InvNo='I00001' and BatchId='B0000001'")))
+        Assert.Equal(20D, CDec(Scalar("Select Total from tblDebitNoteMaster where InvNo='I00001'")))
+        Click(f, "cmdAdjust")
+        SetText(f, "cboAdjustType", "Adjust in Inv")
+        SetText(f, "txtAdjInvNo", "P00001")
+        Click(f, "cmdAdjustSure")
+        Assert.Equal("P00001", CStr(Scalar("Select BillNo from tblDebitNoteMaster where InvNo='I00001' and Adjust='Y'")))
+        Click(f, "CmdPrint")
+        Assert.Equal("I00001", CStr(Report("QrySalesMaster").Rows(0)("InvNo")))
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDebitNoteMaster")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDebitNoteDetails")))
+        Assert.Equal({"Adjust successfully."}, Seen.ToArray())
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub DebitNoteIsNotAdjustedAgainstAnotherSuppliersBill()
+        Notes("Debit Note")
+        getSQLResult("Insert into tblPurchaseMaster(PurNo,DF,Dated,AccountNo,AccountName) values('P00002','Purchase','" & Day & "','A0000009','OTHER SUPPLIER')", False)
+        Dim f As New frmDebitNote
+        Note(f, "RAM SUPPLIERS")
+        Click(f, "cmdAdjust")
+        SetText(f, "cboAdjustType", "Adjust in Inv")
+        SetText(f, "txtAdjInvNo", "P00002")
+        Click(f, "cmdAdjustSure")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDebitNoteMaster where Adjust='Y'")))
+        Assert.Equal({"This Inv No of this Account is not valid"}, Seen.ToArray())
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseSettingsPanelShowsAndSavesItsSettings()
+        Company()
+        getSQLResult1("Update tblPurchaseControl set Mode='False' where Desc='Show'", False)
+        getSQLResult1("Update tblPurchaseControl set Mode='Pay Mode' where Desc='Text'", False)
+        Dim f As New frmPurchaseControl
+        f.Show()
+        Assert.False(Find(Of CheckBox)(f, "chkMode").Checked)
+        Assert.Equal("Pay Mode", Find(Of TextBox)(f, "txtMode").Text)
+        Find(Of CheckBox)(f, "chkMode").Checked = True
+        Find(Of CheckBox)(f, "chkStopMode").Checked = False
+        SetText(f, "txtMode", "Cash/Credit")
+        Click(f, "cmdSave")
+        Assert.Equal("True", CStr(Scalar1("Select Mode from tblPurchaseControl where Desc='Show'")))
+        Assert.Equal("False", CStr(Scalar1("Select Mode from tblPurchaseControl where Desc='Stop'")))
+        Assert.Equal("Cash/Credit", CStr(Scalar1("Select Mode from tblPurchaseControl where Desc='Text'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CreditNoteSettingsPanelShowsAndSavesItsSettings()
+        Company()
+        getSQLResult1("Update tblCreditNoteControl set Mode='False' where Desc='Show'", False)
+        Dim f As New frmCreditNoteControl
+        f.Show()
+        Assert.False(Find(Of CheckBox)(f, "chkMode").Checked)
+        Find(Of CheckBox)(f, "chkMode").Checked = True
+        Click(f, "cmdSave")
+        Assert.Equal("True", CStr(Scalar1("Select Mode from tblCreditNoteControl where Desc='Show'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub DebitNoteSettingsPanelOpensFromTheNoteAndSavesItsSettings()
+        Company()
+        getSQLResult1("Update tblDebitNoteControl set Mode='False' where Desc='Show'", False)
+        DebitNoteControlRoom = "True"
+        Dim n As New frmDebitNote
+        n.Show()
+        Raise(n, "PicControlRoom_Click")
+        Assert.Same(DefaultInstance(Of MDIForm2)(), DefaultInstance(Of frmDebitNoteControl)().MdiParent)
+        Dim f As New frmDebitNoteControl
+        f.Show()
+        Assert.False(Find(Of CheckBox)(f, "chkMode").Checked)
+        Find(Of CheckBox)(f, "chkMode").Checked = True
+        Click(f, "cmdSave")
+        Assert.Equal("True", CStr(Scalar1("Select Mode from tblDebitNoteControl where Desc='Show'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    Private Shared Function Scalar1(sql As String) As Object
+        Return getSQLResult1(sql, False).Rows(0)(0)
+    End Function
 End Class
