@@ -591,4 +591,23 @@ Public Class MastersTests
         xl.Quit()
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub ProductWiseSalesSummaryTotalsEachProduct()
+        Company()
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000001','SOAP','N')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000002','OIL','N')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,Dated,ProductName,Qty,Amount,DeleteMode) values('1','" & Day & "','SOAP','2','20','N')", False)
+        getSQLResult("Insert into tblSalesDetails3(InvNo,Dated,ProductName,Qty,Amount,DeleteMode) values('2','" & Day & "','SOAP','3','30','N')", False)
+        Dim f As New frmProductWiseSalesSummary
+        f.Show()
+        SetDate(f, "DtpDate1", Today.AddDays(-1))
+        SetDate(f, "dtpDate2", Today)
+        Click(f, "cmdGo")
+        Dim rows = CType(Find(Of DataGrid)(f, "gridRegister").DataSource, DataTable).Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal(5D, CDec(rows(0)("Qty")))
+        Assert.Equal("50.00", TextOf(f, "lblProfit"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
