@@ -18,34 +18,90 @@ Partial Class frmUpdation
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.lblTitle = New System.Windows.Forms.Label
+        Me.chkStock = New System.Windows.Forms.CheckBox
+        Me.chkAccount = New System.Windows.Forms.CheckBox
+        Me.cmdUpdate = New System.Windows.Forms.Button
         Me.cmdExit = New System.Windows.Forms.Button
+        Me.lblMsg = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
         'lblTitle
         '
         Me.lblTitle.AutoSize = True
-        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTitle.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lblTitle.Location = New System.Drawing.Point(20, 15)
         Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.TabIndex = 0
         Me.lblTitle.Text = "Updation"
+        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitle.ForeColor = System.Drawing.Color.Maroon
+        '
+        'chkStock
+        '
+        Me.chkStock.AutoSize = True
+        Me.chkStock.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkStock.Location = New System.Drawing.Point(30, 65)
+        Me.chkStock.Name = "chkStock"
+        Me.chkStock.TabIndex = 1
+        Me.chkStock.Text = "Stock (recalculate current stock of every batch)"
+        Me.chkStock.Checked = True
+        Me.chkStock.CheckState = System.Windows.Forms.CheckState.Checked
+        '
+        'chkAccount
+        '
+        Me.chkAccount.AutoSize = True
+        Me.chkAccount.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkAccount.Location = New System.Drawing.Point(30, 95)
+        Me.chkAccount.Name = "chkAccount"
+        Me.chkAccount.TabIndex = 2
+        Me.chkAccount.Text = "Accounts (recalculate current balance of every account)"
+        Me.chkAccount.Checked = True
+        Me.chkAccount.CheckState = System.Windows.Forms.CheckState.Checked
+        '
+        'cmdUpdate
+        '
+        Me.cmdUpdate.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdUpdate.UseVisualStyleBackColor = True
+        Me.cmdUpdate.Location = New System.Drawing.Point(120, 140)
+        Me.cmdUpdate.Name = "cmdUpdate"
+        Me.cmdUpdate.Size = New System.Drawing.Size(110, 40)
+        Me.cmdUpdate.TabIndex = 3
+        Me.cmdUpdate.Text = "&Update"
         '
         'cmdExit
         '
         Me.cmdExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdExit.Location = New System.Drawing.Point(300, 220)
-        Me.cmdExit.Name = "cmdExit"
-        Me.cmdExit.Size = New System.Drawing.Size(90, 30)
-        Me.cmdExit.TabIndex = 50
-        Me.cmdExit.Text = "Exit"
         Me.cmdExit.UseVisualStyleBackColor = True
+        Me.cmdExit.Location = New System.Drawing.Point(240, 140)
+        Me.cmdExit.Name = "cmdExit"
+        Me.cmdExit.Size = New System.Drawing.Size(110, 40)
+        Me.cmdExit.TabIndex = 4
+        Me.cmdExit.Text = "E&xit"
+        '
+        'lblMsg
+        '
+        Me.lblMsg.AutoSize = True
+        Me.lblMsg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMsg.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblMsg.Location = New System.Drawing.Point(30, 200)
+        Me.lblMsg.Name = "lblMsg"
+        Me.lblMsg.TabIndex = 5
+        Me.lblMsg.Text = ""
+        Me.lblMsg.ForeColor = System.Drawing.Color.Red
         '
         'frmUpdation
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(420, 270)
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CancelButton = Me.cmdExit
+        Me.ClientSize = New System.Drawing.Size(460, 260)
+        Me.Controls.Add(Me.lblMsg)
         Me.Controls.Add(Me.cmdExit)
+        Me.Controls.Add(Me.cmdUpdate)
+        Me.Controls.Add(Me.chkAccount)
+        Me.Controls.Add(Me.chkStock)
         Me.Controls.Add(Me.lblTitle)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -57,5 +113,9 @@ Partial Class frmUpdation
 
     End Sub
     Friend WithEvents lblTitle As System.Windows.Forms.Label
+    Friend WithEvents chkStock As System.Windows.Forms.CheckBox
+    Friend WithEvents chkAccount As System.Windows.Forms.CheckBox
+    Friend WithEvents cmdUpdate As System.Windows.Forms.Button
     Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents lblMsg As System.Windows.Forms.Label
 End Class

@@ -18,44 +18,114 @@ Partial Class frmViewers
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.lblTitle = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.cboUserName = New System.Windows.Forms.ComboBox
+        Me.cmdGo = New System.Windows.Forms.Button
+        Me.lblTotal = New System.Windows.Forms.Label
+        Me.gridView = New System.Windows.Forms.DataGrid
         Me.cmdExit = New System.Windows.Forms.Button
+        CType(Me.gridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'lblTitle
         '
         Me.lblTitle.AutoSize = True
-        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblTitle.ForeColor = System.Drawing.SystemColors.HotTrack
         Me.lblTitle.Location = New System.Drawing.Point(20, 15)
         Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.TabIndex = 0
         Me.lblTitle.Text = "Viewers"
+        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitle.ForeColor = System.Drawing.Color.Maroon
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.Label1.Location = New System.Drawing.Point(20, 57)
+        Me.Label1.Name = "Label1"
+        Me.Label1.TabIndex = 1
+        Me.Label1.Text = "User"
+        '
+        'cboUserName
+        '
+        Me.cboUserName.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboUserName.Location = New System.Drawing.Point(80, 55)
+        Me.cboUserName.Name = "cboUserName"
+        Me.cboUserName.Size = New System.Drawing.Size(220, 24)
+        Me.cboUserName.TabIndex = 2
+        '
+        'cmdGo
+        '
+        Me.cmdGo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdGo.UseVisualStyleBackColor = True
+        Me.cmdGo.Location = New System.Drawing.Point(310, 52)
+        Me.cmdGo.Name = "cmdGo"
+        Me.cmdGo.Size = New System.Drawing.Size(70, 30)
+        Me.cmdGo.TabIndex = 3
+        Me.cmdGo.Text = "&Go"
+        '
+        'lblTotal
+        '
+        Me.lblTotal.AutoSize = True
+        Me.lblTotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTotal.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblTotal.Location = New System.Drawing.Point(400, 57)
+        Me.lblTotal.Name = "lblTotal"
+        Me.lblTotal.TabIndex = 4
+        Me.lblTotal.Text = ""
+        '
+        'gridView
+        '
+        Me.gridView.DataMember = ""
+        Me.gridView.HeaderForeColor = System.Drawing.SystemColors.ControlText
+        Me.gridView.Location = New System.Drawing.Point(20, 90)
+        Me.gridView.Name = "gridView"
+        Me.gridView.Size = New System.Drawing.Size(600, 310)
+        Me.gridView.TabIndex = 5
+        Me.gridView.CaptionVisible = False
         '
         'cmdExit
         '
         Me.cmdExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdExit.Location = New System.Drawing.Point(300, 220)
-        Me.cmdExit.Name = "cmdExit"
-        Me.cmdExit.Size = New System.Drawing.Size(90, 30)
-        Me.cmdExit.TabIndex = 50
-        Me.cmdExit.Text = "Exit"
         Me.cmdExit.UseVisualStyleBackColor = True
+        Me.cmdExit.Location = New System.Drawing.Point(530, 410)
+        Me.cmdExit.Name = "cmdExit"
+        Me.cmdExit.Size = New System.Drawing.Size(90, 35)
+        Me.cmdExit.TabIndex = 6
+        Me.cmdExit.Text = "E&xit"
         '
         'frmViewers
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(420, 270)
+        Me.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.CancelButton = Me.cmdExit
+        Me.ClientSize = New System.Drawing.Size(640, 460)
         Me.Controls.Add(Me.cmdExit)
+        Me.Controls.Add(Me.gridView)
+        Me.Controls.Add(Me.lblTotal)
+        Me.Controls.Add(Me.cmdGo)
+        Me.Controls.Add(Me.cboUserName)
+        Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lblTitle)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmViewers"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Viewers"
+        CType(Me.gridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents lblTitle As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cboUserName As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdGo As System.Windows.Forms.Button
+    Friend WithEvents lblTotal As System.Windows.Forms.Label
+    Friend WithEvents gridView As System.Windows.Forms.DataGrid
     Friend WithEvents cmdExit As System.Windows.Forms.Button
 End Class
