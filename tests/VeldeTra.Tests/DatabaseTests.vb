@@ -1,8 +1,9 @@
 ' The database layer: the program's own helpers (getSQLResult*, isidexist, FillCombo, CurrentQtyNew,
 ' CreateFinancialYear) run their Jet SQL on fresh copies of the shipped databases and get Jet's
 ' results, Jet's value types and Jet's error texts.
-Imports System.Data.OleDb
+Imports System.Data.Common
 Imports System.IO
+Imports System.Reflection
 Imports Mono.Data.Sqlite
 Imports VeldeTra
 
@@ -96,24 +97,24 @@ Public Class DatabaseTests
         getSQLResultReports("Insert into tblReports(T1,T2,C1) values('Invoices for outward supply','INV1','10')", False)
         Dim t = getSQLResultReports("Select T1 as [Nature of Document],T2 as [Sr No From] from tblReports", False)
         Assert.Equal("INV1", t.Rows(0)("Sr No From"))
-        Dim da As New OleDbDataAdapter("SELECT * FROM tblCompany, tblReports order by T1", conSoftReports)
-        Dim ds As New DataSet
-        da.Fill(ds, "QryReports")
-        Assert.Equal("Valrador Traders", ds.Tables("QryReports").Rows(0)("FirmName"))
-        Assert.Equal(10.0, ds.Tables("QryReports").Rows(0)("C1"))
+        Dim q = getSQLResultReports("SELECT * FROM tblCompany, tblReports order by T1", False)
+        Assert.Equal("Valrador Traders", q.Rows(0)("FirmName"))
+        Assert.Equal(10.0, q.Rows(0)("C1"))
         Assert.Empty(Seen)
     End Sub
 
     <Fact>
     Public Sub ParametersAreBoundByPosition()
         FreshCompany()
-        Dim cmd As New OleDbCommand("insert into tblBackup(BackupDateTime,BackUpName) values(?,?)", conSoft)
-        cmd.Parameters.Add("@BackupDateTime", OleDbType.Date).Value = "15-Dec-26 10:30:00 AM"
-        cmd.Parameters.Add("@BackupName", OleDbType.VarWChar).Value = "Soft1 2627 15-Dec-26"
+        ' The program's own parameter helpers (frmProduct, frmAccountMaster...) add every value under "?".
+        Dim cmd As Object = conSoft.CreateCommand()
+        cmd.CommandText = "insert into tblBackup(BackupDateTime,BackUpName) values(?,?)"
+        cmd.Parameters.AddWithValue("?", "15-Dec-26 10:30:00 AM")
+        cmd.Parameters.AddWithValue("?", "Soft1 2627 15-Dec-26")
         cmd.ExecuteNonQuery()
-        Dim upd As New OleDbCommand("Update tblCompany set Logo1= @Logo where FirmId=@FirmId", conSoft)
-        upd.Parameters.Add(New OleDbParameter("@Logo", OleDbType.VarBinary, Integer.MaxValue, "Logo"))
-        upd.Parameters("@Logo").Value = New Byte() {1, 2, 3}
+        Dim upd As Object = conSoft.CreateCommand()
+        upd.CommandText = "Update tblCompany set Logo1= @Logo where FirmId=@FirmId"
+        upd.Parameters.AddWithValue("@Logo", New Byte() {1, 2, 3})
         upd.Parameters.AddWithValue("@FirmId", "1")
         Assert.Equal(1, upd.ExecuteNonQuery())
         Assert.Equal(New Date(2026, 12, 15, 10, 30, 0), Scalar("select BackupDateTime from tblBackup where Sl=1"))
@@ -201,11 +202,19 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub FeeHeadColumnIsFoundInTheSchema()
+    Public Sub FeeHeadMarksTheColumnTheSchemaNames()
         FreshCompany()
-        Dim columns = conSoft.GetOleDbSchemaTable(OleDbSchemaGuid.Columns, New Object() {Nothing, Nothing, "tblFeeStatus", "Paid" & "Apr"})
-        Assert.Equal("PaidApr", columns.Rows(0).Item("COLUMN_NAME").ToString)
-        Assert.Equal(0, conSoft.GetOleDbSchemaTable(OleDbSchemaGuid.Columns, New Object() {Nothing, Nothing, "tblFeeStatus", "PaidExam"}).Rows.Count)
+        getSQLResult("Insert into tblFeeStatus(AdmNo,Name,PaidApr,PaidMay) values('A1','Asha','','')", False)
+        Dim f As New frmFeeCollection
+        CType(f.Controls.Find("txtAdmNo", True)(0), TextBox).Text = "A1"
+        Dim mark = GetType(frmFeeCollection).GetMethod("MarkFeeStatusPaid", BindingFlags.NonPublic Or BindingFlags.Instance)
+        mark.Invoke(f, New Object() {"apr"})
+        mark.Invoke(f, New Object() {"Exam"})
+        Dim row = getSQLResult("select PaidApr,PaidMay from tblFeeStatus where AdmNo='A1'", False).Rows(0)
+        Assert.Equal("Paid", row("PaidApr"))
+        Assert.Equal("", row("PaidMay"))
+        Assert.Empty(Seen)
+        f.Dispose()
     End Sub
 
     <Fact>
@@ -215,12 +224,15 @@ Public Class DatabaseTests
         Dim backup = Path.Combine(BinDir, "Database", "BackUp", dbname & " 15-Dec-26 10-30-00.Accdb")
         Directory.CreateDirectory(Path.GetDirectoryName(backup))
         FileCopy(DBLocation & dbname & ".Accdb", backup)
-        Using c As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & backup.Replace("/", "\"))
+        Using c = CType(Activator.CreateInstance(conSoft.GetType(), "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & backup.Replace("/", "\")), DbConnection)
             c.Open()
-            Assert.Equal("before backup", New OleDbCommand("select BackupName from tblBackup", c).ExecuteScalar())
+            Dim cmd = c.CreateCommand()
+            cmd.CommandText = "select BackupName from tblBackup"
+            Assert.Equal("before backup", cmd.ExecuteScalar())
         End Using
-        Dim missing As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Path.Combine(BinDir, "Database", "Soft9 9999.Accdb"))
-        Dim ex = Assert.Throws(Of OleDbException)(Sub() missing.Open())
+        Dim missing = CType(Activator.CreateInstance(conSoft.GetType(), "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Path.Combine(BinDir, "Database", "Soft9 9999.Accdb")), DbConnection)
+        Dim ex = Record.Exception(Sub() missing.Open())
+        Assert.Equal("OleDbException", ex.GetType().Name)
         Assert.StartsWith("Could not find file", ex.Message)
         Assert.False(File.Exists(Path.Combine(BinDir, "Database", "Soft9 9999.Accdb")))
     End Sub
