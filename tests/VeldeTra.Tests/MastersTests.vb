@@ -610,4 +610,25 @@ Public Class MastersTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub BalanceSheetSidesAgree()
+        Company()
+        AccountGroups()
+        Account("A0000001", "SHYAM & CO", "Sundry Creditors")
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','100','100','CASH','0','0')", False)
+        getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','500','500','CREDIT','0','0')", False)
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,Credit) values('D1','A0000001','1','" & Day & "','0','500')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,AcGroup,Dated,Debit,Credit,Disc,Interest,BankCharges,Mode,ChequeReturn) values('1','A0000001','Sundry Creditors','" & Day & "','200','0','0','0','0','Cash',False)", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmBalanceSheet
+        f.Show()
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        ' Purchases of 500 against sales of 100 are a loss of 400, which the creditor's 300 and
+        ' the 100 paid out of cash in hand beyond what it held stand against.
+        Assert.Equal("400.00", TextOf(f, "lblNetLossAmount"))
+        Assert.Equal("400.00", TextOf(f, "lblTotal1"))
+        Assert.Equal(TextOf(f, "lblTotal1"), TextOf(f, "lblTotal2"))
+        CloseAll()
+    End Sub
 End Class
