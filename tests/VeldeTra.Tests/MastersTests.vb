@@ -631,4 +631,24 @@ Public Class MastersTests
         Assert.Equal(TextOf(f, "lblTotal1"), TextOf(f, "lblTotal2"))
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub StockStatementIsWrittenLineByLine()
+        Company()
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000001','SOAP','N')", False)
+        Dim f As New frmStockStatement
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "txtBankName", "STATE BANK")
+        SetText(f, "txtMonths", "March")
+        SetText(f, "cboProductName", "SOAP")
+        SetText(f, "txtQty", "10")
+        SetText(f, "txtRate", "12")
+        Click(f, "cmdOk")
+        Assert.Empty(Seen)
+        Assert.Equal(120D, CDec(Scalar("Select Amount from tblStockStatDetails where InvNo='S-00001'")))
+        Dim r = getSQLResult("Select BankName,Items,Total from tblStockStatMaster where InvNo='S-00001'", False).Rows(0)
+        Assert.Equal("STATE BANK", r("BankName").ToString)
+        Assert.Equal(120D, CDec(r("Total")))
+        CloseAll()
+    End Sub
 End Class
