@@ -268,14 +268,14 @@ Public Class frmRecycleBin
         rowcounter = i
         ' The RNo is read from the grid before Fillgrid rebinds it, since after the refill the
         ' current row can point at another record.
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     Private Sub RestoreCashBook()
         getSQLResult("Update tblCashBook set DeleteMode='N' where EntryNo = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     ''' <summary>
@@ -286,7 +286,7 @@ Public Class frmRecycleBin
         getSQLResult("Update tblCreditNoteDetails set DeleteMode='N' where InvNo = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     Private Sub RestoreDebitNote()
@@ -294,21 +294,21 @@ Public Class frmRecycleBin
         getSQLResult("Update tblDebitNoteDetails set DeleteMode='N' where InvNo = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     Private Sub RestoreGeneral()
         getSQLResult("Update tblGeneralMaster set DeleteMode='N' where Id = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     Private Sub RestoreLetter()
         getSQLResult("Update tblLetter set DeleteMode='N' where RefNo = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     ''' <summary>
@@ -319,7 +319,7 @@ Public Class frmRecycleBin
         getSQLResult("Update tblStockMaster set DeleteMode='N' where ProductId = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     ''' <summary>
@@ -330,7 +330,7 @@ Public Class frmRecycleBin
         getSQLResult("Update tblPurchaseDetails set DeleteMode='N' where PurNo = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     ''' <summary>
@@ -341,14 +341,14 @@ Public Class frmRecycleBin
         getSQLResult("Update tblSalesDetails set DeleteMode='N' where InvNo = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
     Private Sub RestoreUser()
-        getSQLResult("Update tblUserMaster set DeleteMode='N' where UserId = '" & Replace(ID, "'", "''") & "'", False)
+        getSQLResultStart("Update tblUserMaster set DeleteMode='N' where UserId = '" & Replace(ID, "'", "''") & "'", False)
         i = gridView.CurrentRowIndex
         rowcounter = i
-        getSQLResult("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
+        getSQLResultReports("Delete from tblRecycleBin where RNo =" & gridView.Item(i, 0) & " ", False)
         Fillgrid()
     End Sub
 
