@@ -651,4 +651,19 @@ Public Class MastersTests
         Assert.Equal(120D, CDec(r("Total")))
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub GeneralControlHidesAGroup()
+        Company()
+        getSQLResult("Insert into tblGroupMaster(SL,Name,Groupp,Status) values(1,'Sales Rate A','Billing On','Show')", False)
+        getSQLResult("Insert into tblGroupMaster(SL,Name,Groupp,Status) values(2,'Sales Rate B','Billing On','Show')", False)
+        Dim f As New frmGeneralControl
+        f.Show()
+        Assert.Equal("Sales Rate A", TextOf(f, "txtName"))
+        SetText(f, "cboStatus", "Hide")
+        Click(f, "cmdUpdate")
+        Assert.Equal("Hide", Scalar("Select Status from tblGroupMaster where SL=1"))
+        Assert.Equal("Show", Scalar("Select Status from tblGroupMaster where SL=2"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
