@@ -107,24 +107,23 @@ Partial Public Class frmSales1
         End If
 
         If Var = "" Then
-            ' The starting letter here is chosen from cboDetailsFrom, not cboDetailsFrom2.
-            If cboDetailsFrom.Text = "Tax Invoice" Then
+            If cboDetailsFrom2.Text = "Tax Invoice" Then
                 Var = SalesPrefix & "T00001"
-            ElseIf cboDetailsFrom.Text = "Retail Invoice" Then
+            ElseIf cboDetailsFrom2.Text = "Retail Invoice" Then
                 Var = SalesPrefix & "R00001"
-            ElseIf cboDetailsFrom.Text = "Challan" Then
+            ElseIf cboDetailsFrom2.Text = "Challan" Then
                 Var = SalesPrefix & "C00001"
-            ElseIf cboDetailsFrom.Text = "Net Sales" Then
+            ElseIf cboDetailsFrom2.Text = "Net Sales" Then
                 Var = SalesPrefix & "N00001"
-            ElseIf cboDetailsFrom.Text = "Packing Slip" Then
+            ElseIf cboDetailsFrom2.Text = "Packing Slip" Then
                 Var = SalesPrefix & "P00001"
-            ElseIf cboDetailsFrom.Text = "Mix Sale" Then
+            ElseIf cboDetailsFrom2.Text = "Mix Sale" Then
                 Var = SalesPrefix & "M00001"
-            ElseIf cboDetailsFrom.Text = "Sales" Then
+            ElseIf cboDetailsFrom2.Text = "Sales" Then
                 Var = SalesPrefix & "S00001"
-            ElseIf cboDetailsFrom.Text = "Invoice" Then
+            ElseIf cboDetailsFrom2.Text = "Invoice" Then
                 Var = SalesPrefix & "I00001"
-            ElseIf cboDetailsFrom.Text = "Challan." Then
+            ElseIf cboDetailsFrom2.Text = "Challan." Then
                 Var = SalesPrefix & "H00001"
             End If
 

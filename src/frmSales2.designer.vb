@@ -426,7 +426,6 @@ Partial Class frmSales2
         Me.DtpDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DtpDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DtpDate.Location = New System.Drawing.Point(783, 32)
-        Me.DtpDate.MaxDate = New Date(2020, 4, 1, 0, 0, 0, 0)
         Me.DtpDate.MinDate = New Date(2010, 1, 1, 0, 0, 0, 0)
         Me.DtpDate.Name = "DtpDate"
         Me.DtpDate.Size = New System.Drawing.Size(102, 22)

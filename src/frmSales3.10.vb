@@ -101,23 +101,23 @@ Partial Public Class frmSales3
         Dim check As String
         If id > AutoCodeInvNo2 Then AutoCodeInvNo2 = id
         If AutoCodeInvNo2 = "" Then
-            If cboDetailsFrom.Text = "Tax Invoice" Then
+            If cboDetailsFrom2.Text = "Tax Invoice" Then
                 AutoCodeInvNo2 = SalesPrefix & "T00001"
-            ElseIf cboDetailsFrom.Text = "Retail Invoice" Then
+            ElseIf cboDetailsFrom2.Text = "Retail Invoice" Then
                 AutoCodeInvNo2 = SalesPrefix & "R00001"
-            ElseIf cboDetailsFrom.Text = "Challan" Then
+            ElseIf cboDetailsFrom2.Text = "Challan" Then
                 AutoCodeInvNo2 = SalesPrefix & "C00001"
-            ElseIf cboDetailsFrom.Text = "Net Sales" Then
+            ElseIf cboDetailsFrom2.Text = "Net Sales" Then
                 AutoCodeInvNo2 = SalesPrefix & "N00001"
-            ElseIf cboDetailsFrom.Text = "Packing Slip" Then
+            ElseIf cboDetailsFrom2.Text = "Packing Slip" Then
                 AutoCodeInvNo2 = SalesPrefix & "P00001"
-            ElseIf cboDetailsFrom.Text = "Mix Sale" Then
+            ElseIf cboDetailsFrom2.Text = "Mix Sale" Then
                 AutoCodeInvNo2 = SalesPrefix & "M00001"
-            ElseIf cboDetailsFrom.Text = "Sales" Then
+            ElseIf cboDetailsFrom2.Text = "Sales" Then
                 AutoCodeInvNo2 = SalesPrefix & "S00001"
-            ElseIf cboDetailsFrom.Text = "Invoice" Then
+            ElseIf cboDetailsFrom2.Text = "Invoice" Then
                 AutoCodeInvNo2 = SalesPrefix & "I00001"
-            ElseIf cboDetailsFrom.Text = "Challan." Then
+            ElseIf cboDetailsFrom2.Text = "Challan." Then
                 AutoCodeInvNo2 = SalesPrefix & "H00001"
             End If
         Else

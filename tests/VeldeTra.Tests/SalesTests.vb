@@ -56,6 +56,7 @@ Public Class SalesTests
 
     ''' <summary>A company of this year with a customer, two GST products in stock (100 and 50 on their batches) and the sales rights.</summary>
     Private Shared Sub Company()
+        CloseAll()
         FreshCompany()
         Dim m = DefaultInstance(Of MDIForm2)()
         Picker(m, "dtpFYear1").Value = Today.AddMonths(-6)
@@ -68,7 +69,7 @@ Public Class SalesTests
         Sales2 = "True" : Sales2New = "True" : Sales2Update = "True" : Sales2Delete = "True" : Sales2Print = "True" : Sales2Search = "True"
         UseRecycleBin = "False" : DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False" : SMSFacility = "False"
         VaccantInv = "False" : UserCategory = "Admin" : CompanyNature = "FMCG Retail" : DosBasedPrinting = "False" : DuplicateCopies = "False"
-        CalculateSales2Stock = "True" : CalculateSales3Stock = "True" : SearchNo = ""
+        CalculateSales2Stock = "True" : CalculateSales3Stock = "True" : SearchNo = "" : SchemeDisc = "Rupees on Qty"
         getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Tax Invoice','Sales','Show')", False)
         getSQLResult("Insert into tblVatMaster(VatPlan,Groupp,Show) values('12','GST','True')", False)
         getSQLResult("Insert into tblVatMaster(VatPlan,Groupp,Show) values('5','GST','True')", False)
@@ -93,9 +94,18 @@ Public Class SalesTests
 
     ''' <summary>A new credit invoice for SHYAM STORES on the Sales screen, before its lines.</summary>
     Private Shared Function NewInvoice() As frmSales1
-        Dim f = DefaultInstance(Of frmSales1)()
+        Return NewInvoiceOn(DefaultInstance(Of frmSales1)())
+    End Function
+
+    ''' <summary>A new credit invoice for SHYAM STORES on one of the three sales screens.</summary>
+    Private Shared Function NewInvoiceOn(Of T As Form)(f As T) As T
         f.Show()
-        Click(f, "cmdNew")
+        If Find(Of Button)(f, "cmdNew").Visible Then
+            Click(f, "cmdNew")
+        Else
+            ' Sales - 3 keeps its New button hidden: F11 in the code box prints the invoice on screen and starts a new one.
+            Press(f, "txtCode_KeyDown", Keys.F11)
+        End If
         Raise(f, "cboAccountName_GotFocus")
         SetText(f, "cboAccountName", "SHYAM STORES")
         Raise(f, "cboAccountName_SelectedIndexChanged")
@@ -227,6 +237,82 @@ Public Class SalesTests
         Line(f, "PARACETAMOL", "A1", "15", "10")
         Assert.Equal({"Outstanding over due"}, Seen.ToArray())
         Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails")))
+        CloseAll()
+    End Sub
+    <Fact>
+    Public Sub SalesInvoiceIsMovedToAnotherSeriesWithItsLinesAndDues()
+        Company()
+        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Retail Invoice','Sales','Show')", False)
+        Dim f = Invoice()
+        Click(f, "cmdTransfer")
+        SetText(f, "cboDetailsFrom2", "Retail Invoice")
+        Click(f, "cmdTransfer")
+        Assert.Equal({"Transfer successfully."}, Seen.ToArray())
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster where InvNo='T00001'")))
+        Assert.Equal("Retail Invoice", CStr(Scalar("Select DetailsFrom from tblSalesMaster where InvNo='R00001'")))
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='R00001' and DetailsFrom='Retail Invoice'")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='R00001'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub Sales2InvoiceOfTwoItemsIsSavedPrintedAndDeleted()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Click(f, "cmdAdd")
+        Line(f, "COUGH SYRUP", "B1", "50", "4")
+        Dim inv = GetText(f, "txtInvNo")
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails2 where InvNo='" & inv & "'")))
+        Assert.Equal("2", CStr(Scalar("Select Items from tblSalesMaster2 where InvNo='" & inv & "'")))
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster2 where InvNo='" & inv & "'"))
+        Assert.Equal(Math.Round(150D * 1.12D + 200D * 1.05D, 0), payable)
+        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='" & inv & "'")))
+        ProductId = "P0000002" : StockOnDate = ""
+        CurrentQtyNew()
+        Assert.Equal(46D, CDec(Val(CurrQty)))
+
+        Click(f, "cmdPreview")
+        Assert.Equal(2, ReportRows("QrySalesDetails").Count)
+        Assert.Equal(inv, CStr(ReportRows("QrySalesMaster")(0)("InvNo")))
+        Assert.Equal("Y", CStr(Scalar("Select Print from tblSalesMaster2 where InvNo='" & inv & "'")))
+
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails2 where InvNo='" & inv & "'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster2 where InvNo='" & inv & "'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='" & inv & "'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub Sales3InvoiceIsSavedToItsOwnTablesReopenedAndDeleted()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales3)())
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Click(f, "cmdAdd")
+        Line(f, "COUGH SYRUP", "B1", "50", "4")
+        Dim inv = GetText(f, "txtInvNo")
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails3 where InvNo='" & inv & "'")))
+        Assert.Equal("SHYAM STORES", CStr(Scalar("Select AccountName from tblSalesMaster3 where InvNo='" & inv & "'")))
+        Assert.Equal("2", CStr(Scalar("Select Items from tblSalesMaster3 where InvNo='" & inv & "'")))
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster3 where InvNo='" & inv & "'"))
+        Assert.Equal(Math.Round(150D * 1.12D + 200D * 1.05D, 0), payable)
+        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='" & inv & "'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster")))
+        Assert.Empty(Seen)
+        CloseAll()
+
+        DisplayLastEntry = "True"
+        f = DefaultInstance(Of frmSales3)()
+        f.Show()
+        Assert.Equal(inv, GetText(f, "txtInvNo"))
+        Assert.Equal(payable, CDec(GetText(f, "txtPayableAmount")))
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails3")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster3")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster")))
+        Assert.Empty(Seen)
         CloseAll()
     End Sub
 End Class
