@@ -666,4 +666,25 @@ Public Class MastersTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub AccountSummaryListsTheAccountsWithDues()
+        Company()
+        AccountGroups()
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        Account("A0000002", "SHYAM STORES", "Sundry Debtors")
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,Credit) values('D1','A0000001','S1','" & Day & "','1000','0')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,Dated,Debit,Credit,Disc,Interest,Mode,ChequeReturn) values('1','A0000001','" & Day & "','0','300','0','0','Cash',False)", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmAcWiseSummary1
+        f.Show()
+        SetText(f, "cboCategory", "Sundry Debtors")
+        SetDate(f, "DtpDate1", Today)
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        Dim rows = CType(Find(Of DataGrid)(f, "GridLegder").DataSource, DataTable).Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal("RAM TRADERS", rows(0)("AccountName").ToString)
+        Assert.Equal(700D, CDec(rows(0)("Debit")))
+        CloseAll()
+    End Sub
 End Class
