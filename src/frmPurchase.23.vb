@@ -116,7 +116,7 @@ Partial Public Class frmPurchase
     'A bill moved from another voucher type takes the next number of this one
     Private Sub TransferToPurchaseDetails()
         Try
-            Dim AutoCodePurNoNew As String = AutoCodePurNo2Of(cboDF.Text)
+            Dim AutoCodePurNoNew As String = AutoCodePurNo()
             ExecuteWithParameters("update tblPurchaseDetails set DF=?,PurNo=? where PurNo=?", cboDF.Text, AutoCodePurNoNew, txtSearch.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -125,21 +125,13 @@ Partial Public Class frmPurchase
 
     Private Sub TransferToPurchaseMaster()
         Try
-            Dim AutoCodePurNoNew As String = AutoCodePurNo2Of(cboDF.Text)
+            Dim AutoCodePurNoNew As String = AutoCodePurNo()
             ExecuteWithParameters("update tblDuesMaster set InvNo=? where InvNo=? and DF='Purchase' and FYear=?", AutoCodePurNoNew, txtSearch.Text, FYear)
             ExecuteWithParameters("update tblPurchaseMaster set DF=?,PurNo=? where PurNo=?", cboDF.Text, AutoCodePurNoNew, txtSearch.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
     End Sub
-
-    'The next number of a voucher type, as AutoCodePurNo2 gives it for cboDetailsFrom2
-    Private Function AutoCodePurNo2Of(ByVal DetailsFrom As String) As String
-        Dim keep As String = cboDetailsFrom2.Text
-        cboDetailsFrom2.Text = DetailsFrom
-        AutoCodePurNo2Of = AutoCodePurNo2()
-        cboDetailsFrom2.Text = keep
-    End Function
 
     Private Sub SearchPurNo()
         Try

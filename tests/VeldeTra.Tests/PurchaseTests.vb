@@ -435,6 +435,7 @@ Public Class PurchaseTests
         n.Show()
         Raise(n, "PicControlRoom_Click")
         Assert.Same(DefaultInstance(Of MDIForm2)(), DefaultInstance(Of frmDebitNoteControl)().MdiParent)
+        DefaultInstance(Of frmDebitNoteControl)().Dispose()
         Dim f As New frmDebitNoteControl
         f.Show()
         Assert.False(Find(Of CheckBox)(f, "chkMode").Checked)
