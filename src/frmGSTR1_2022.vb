@@ -70,9 +70,9 @@ Public Class frmGSTR1_2022
             Call cmdb2cl_Click(Me, e)
             Call cmdb2b_Click(Me, e)
             ' The form closes as soon as all sections are written, so opening it performs the
-            ' whole export with no user input.
+            ' whole export with no user input. It is closed, not disposed: ShowDialog, which
+            ' raised this Load, still uses it after Load returns.
             Me.Close()
-            Me.Dispose()
         Catch
             MsgBox(Err.Description)
         End Try

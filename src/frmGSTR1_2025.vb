@@ -336,7 +336,6 @@ Partial Public Class frmGSTR1_2025
             ' error text is shown and the form stays open, with the remaining section buttons
             ' still usable.
             Me.Close()
-            Me.Dispose()
         Catch
             MsgBox(Err.Description)
         End Try

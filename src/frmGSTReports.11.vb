@@ -14,6 +14,7 @@ Partial Public Class frmGSTReports
         Form.DtpDate1.Value = dtpDate1.Value
         Form.dtpDate2.Value = dtpDate2.Value
         Form.cboDetailsFrom.Text = cboDetailsFrom.Text
+        PickersReady(Form.DtpDate1, Form.dtpDate2)
         Return Form
     End Function
 
@@ -22,14 +23,72 @@ Partial Public Class frmGSTReports
         Dim Form As New frmGSTR1_2022
         Form.DtpDate1.Value = dtpDate1.Value
         Form.dtpDate2.Value = dtpDate2.Value
+        PickersReady(Form.DtpDate1, Form.dtpDate2)
         Return Form
     End Function
 
-    Private Sub FillPurchase_b2b()
-        Using Form As frmGSTReconciliation = Reconciliation()
-            Form.FillPurchase_b2b()
-        End Using
+    ''' <summary>
+    ''' The sections read the period from the pickers' Text, which a picker gives only once it has
+    ''' its window: the pickers of the form that is never shown get theirs here.
+    ''' </summary>
+    Private Sub PickersReady(ByVal ParamArray Pickers() As DateTimePicker)
+        For Each Picker As DateTimePicker In Pickers
+            If Picker.Handle = IntPtr.Zero Then Exit Sub
+        Next
     End Sub
+
+    ''' <summary>
+    ''' The GSTR-2 b2b rows in the columns GSTR2 reads: one row per purchase from a registered
+    ''' supplier (a TIN, as GSTR2_Type2 tells B2B) and rate, T1 GSTIN, T2 supplier, T3 invoice no,
+    ''' T4 invoice type, T5 date, T6 place of supply, T7 reverse charge, C1 invoice value, C2 rate,
+    ''' C3 taxable value, C4 IGST (CST columns), C5 CGST (Exice), C6 SGST (Surcharge), C7 cess, D1
+    ''' date. Zero-rated lines count Amount less special discount, as the sales sections do.
+    ''' </summary>
+    Private Sub FillPurchase_b2b()
+        Try
+            getSQLResultReports("Delete from tblReports", False)
+            Dim Sql As String = "select TIN,AccountName,InvNo,Dated,StateCode,State,VatOnAmt,VatAmt,PurNo from tblPurchaseMaster where Dated>=? and Dated<=? and TIN<>''"
+            Dim Values As New List(Of Object) From {dtpDate1.Value.Date, dtpDate2.Value.Date}
+            If cboDetailsFrom.Text <> "All" Then
+                Sql = Sql & " and DF=?"
+                Values.Add(cboDetailsFrom.Text)
+            End If
+            For Each Bill As DataRow In TableWithValues(conSoft, Sql & " order by Dated", Values.ToArray).Rows
+                Dated = Format(CDate(Bill.Item(3).ToString), "dd-MMM-yy")
+                InvValue = Format(CDec(Val(Bill.Item(6).ToString) + Val(Bill.Item(7).ToString)), "0.00")
+                For Each GST In New String() {"0.00", "3.00", "5.00", "12.00", "18.00", "28.00"}
+                    Dim Sum As DataRow = TableWithValues(conSoft, "Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue),Sum(CessValue),Sum(Cess2Value),Sum(Amount),Sum(SplDiscValue) from tblPurchaseDetails where PurNo=? and VAT=?", Bill.Item(8).ToString, GST).Rows(0)
+                    TaxableValue = Format(CDec(Val(Sum.Item(0).ToString)), "0.00")
+                    If GST = "0.00" Then TaxableValue = Format(CDec(Val(Sum.Item(6).ToString) - Val(Sum.Item(7).ToString)), "0.00")
+                    IGSTAmt = Format(CDec(Val(Sum.Item(1).ToString)), "0.00")
+                    CGSTAmt = Format(CDec(Val(Sum.Item(2).ToString)), "0.00")
+                    SGSTAmt = Format(CDec(Val(Sum.Item(3).ToString)), "0.00")
+                    CessAmt = Format(CDec(Val(Sum.Item(4).ToString) + Val(Sum.Item(5).ToString)), "0.00")
+                    If Val(TaxableValue) <> 0 Or Val(IGSTAmt) <> 0 Or Val(CGSTAmt) <> 0 Or Val(SGSTAmt) <> 0 Or Val(CessAmt) <> 0 Then
+                        Using Cmd As New OleDbCommand("Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,C5,C6,C7,D1) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", conSoftReports)
+                            For Each Value As Object In New Object() {Bill.Item(0).ToString, Bill.Item(1).ToString, Bill.Item(2).ToString, "Regular", Dated, Bill.Item(4).ToString & "-" & Bill.Item(5).ToString, "N", InvValue, GST, TaxableValue, IGSTAmt, CGSTAmt, SGSTAmt, CessAmt, CDate(Dated)}
+                                Cmd.Parameters.AddWithValue("?", Value)
+                            Next
+                            Cmd.ExecuteNonQuery()
+                        End Using
+                    End If
+                Next
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Function TableWithValues(ByVal Connection As OleDbConnection, ByVal Sql As String, ByVal ParamArray Values() As Object) As DataTable
+        Dim Table As New DataTable
+        Using Adapter As New OleDbDataAdapter(Sql, Connection)
+            For Each Value As Object In Values
+                Adapter.SelectCommand.Parameters.AddWithValue("?", Value)
+            Next
+            Adapter.Fill(Table)
+        End Using
+        Return Table
+    End Function
 
     Private Sub FillPurchase_b2bRiceMeal()
         Using Form As frmGSTReconciliation = Reconciliation()

@@ -1,0 +1,348 @@
+' GST and VAT: each return and summary through its screen's own code as the main menu joins it,
+' the workbooks read back through the Excel stand-in, the summaries read back from the report
+' window; and the rules they rest on (B2B or B2C, intra- or inter-state, notes against sales).
+Imports System.IO
+Imports System.Reflection
+Imports CrystalDecisions.Windows.Forms
+Imports Microsoft.Office.Interop
+Imports VeldeTra
+
+Public Class GSTTests
+    Private Shared ReadOnly Day As String = Format(Today, "dd-MMM-yy")
+
+    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(f As Control, name As String)
+        Find(Of Button)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Sub Tick(f As Control, name As String, Optional value As Boolean = True)
+        Find(Of CheckBox)(f, name).Checked = value
+    End Sub
+
+    Private Shared Sub SetDate(f As Control, name As String, d As Date)
+        Dim picker As Object = f.Controls.Find(name, True)(0)
+        picker.Value = d
+    End Sub
+
+    Private Shared Sub CloseAll()
+        For Each w In Application.OpenForms.OfType(Of Form)().ToList() : w.Close() : Next
+    End Sub
+
+    Private Shared Function DefaultInstance(Of T As Form)() As T
+        Dim forms = GetType(frmGSTReports).Assembly.GetType("VeldeTra.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    Private Shared Function Open(Of T As Form)() As T
+        Dim f = DefaultInstance(Of T)()
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>The rows a screen's print handed to the newest report window.</summary>
+    Private Shared Function ReportRows() As DataRowCollection
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Return CType(CType(Find(Of TabPage)(viewer, "QryReports").Controls(0), DataGridView).DataSource, DataTable).Rows
+    End Function
+
+    ''' <summary>A company of Bihar (state code 10), its main menu dated this year, with the state and HSN masters and three parties.</summary>
+    Private Shared Sub Company()
+        CloseAll()
+        FreshCompany()
+        Dim m = DefaultInstance(Of MDIForm2)()
+        SetDate(m, "dtpFYear1", Today.AddMonths(-6))
+        SetDate(m, "dtpFYear2", Today.AddMonths(6))
+        SetDate(m, "dtpToday", Today)
+        Dim h = m.Controls.Find("dtpToday", True)(0).Handle
+        DisplayLastEntry = "False" : DeleteAlert = "False" : ExitAlert = "False" : SecurityAlert = "No" : GSTReverseCharge = "False"
+        FirmName = "RAVI TRADERS" : FirmCity = "PATNA" : RNo = "7" : FStateCode = "10" : FGSTIN = "10AAAAA0000A1Z5" : CompanyNature = ""
+        getSQLResult("Update tblCompany set FirmName='RAVI TRADERS',FCity='PATNA',FGSTIN='10AAAAA0000A1Z5',CAEmail='ca@example.test',FEmailId='firm@example.test'", False)
+        getSQLResult("Insert into tblGeneralMaster(Id,Name,C1,Groupp) values(1,'BIHAR','10','State Code')", False)
+        getSQLResult("Insert into tblGeneralMaster(Id,Name,C1,Groupp) values(2,'UTTAR PRADESH','09','State Code')", False)
+        getSQLResult("Insert into tblGeneralMaster(Id,Name,C1,C2,Groupp) values(3,'8471','COMPUTERS','NOS','HSN Code')", False)
+        Account("P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10")
+        Account("P002", "MOHAN LAL", "", "UTTAR PRADESH", "09")
+        Account("P003", "KANPUR TRADING", "09PQRST5678K1Z2", "UTTAR PRADESH", "09")
+    End Sub
+
+    Private Shared Sub Account(no As String, name As String, gstin As String, state As String, code As String)
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,GSTIN,State,StateCode,DeleteMode,TinNo,Address1) values('" & no & "','" & name & "','Sundry Debtors','" & gstin & "','" & state & "','" & code & "','N','" & gstin & "','Main Road')", False)
+    End Sub
+
+    ''' <summary>
+    ''' An invoice at 18% as the sales screen saves it: Tin and ReturnType on the bill ('' for a party
+    ''' with a GSTIN, b2cs/b2cl without), IGST across states, CGST + SGST within Bihar.
+    ''' </summary>
+    Private Shared Sub Sale(invNo As String, acNo As String, name As String, gstin As String, state As String, code As String, taxable As Double, Optional returnType As String = "", Optional table As String = "")
+        Dim tax = taxable * 0.18
+        Dim igst = If(code = "10", 0, tax), half = If(code = "10", tax / 2, 0)
+        getSQLResult("Insert into tblSalesMaster" & table & "(InvNo,Dated,DetailsFrom,AccountNo,AccountName,TIN,State,StateCode,Total,VatOnAmt,VatAmt,CstOnAmt,CstAmt,ExiceAmt,SurchargeAmt,CessAmt,Cess2Amt,SplDiscAmt,PayableAmount,ReturnType) values('" & invNo & "','" & Day & "','Invoice','" & acNo & "','" & name & "','" & gstin & "','" & state & "','" & code & "'," & taxable & "," & taxable & "," & tax & "," & If(igst = 0, 0, taxable) & "," & igst & "," & half & "," & half & ",0,0,0," & (taxable + tax) & ",'" & returnType & "')", False)
+        getSQLResult("Insert into tblSalesDetails" & table & "(InvNo,Dated,DetailsFrom,AccountNo,AccountName,GSTIN,StateCode,ReturnType,HSNCode,ProductName,Qty,Unit,VAT,VATOn,Amount,NetAmount,VatValue,CstOn,CSTValue,ExiceOn,ExiceValue,SurchargeOn,SurchargeValue,SplDiscValue,CessOnValue,Cess2Value) values('" & invNo & "','" & Day & "','Invoice','" & acNo & "','" & name & "','" & gstin & "','" & code & "','" & returnType & "','8471','LAPTOP',1,'','18.00'," & taxable & "," & taxable & "," & (taxable + tax) & "," & tax & "," & If(igst = 0, 0, taxable) & "," & igst & "," & If(half = 0, 0, taxable) & "," & half & "," & If(half = 0, 0, taxable) & "," & half & ",0,0,0)", False)
+    End Sub
+
+    ''' <summary>A purchase at 18% from a Bihar supplier (CGST + SGST), as the purchase screen saves it.</summary>
+    Private Shared Sub Purchase(purNo As String, invNo As String, taxable As Double)
+        Dim half = taxable * 0.09
+        getSQLResult("Insert into tblPurchaseMaster(PurNo,InvNo,Dated,DF,AccountNo,AccountName,TIN,State,StateCode,VatOnAmt,VatAmt,CstAmt,ExiceAmt,SurchargeAmt,CessAmt,Cess2Amt) values('" & purNo & "','" & invNo & "','" & Day & "','Invoice','P001','ASHA ENTERPRISES','10ABCDE1234F1Z5','BIHAR','10'," & taxable & "," & (2 * half) & ",0," & half & "," & half & ",0,0)", False)
+        getSQLResult("Insert into tblPurchaseDetails(PurNo,InvNo,Dated,DF,AccountNo,HSNCode,Category,ProductName,Qty,VAT,VATOn,CstOn,CSTValue,ExiceOn,ExiceValue,SurchargeOn,SurchargeValue,CessValue,Cess2Value) values('" & purNo & "','" & invNo & "','" & Day & "','Invoice','P001','8471','GENERAL','LAPTOP',2,'18.00'," & taxable & ",0,0," & taxable & "," & half & "," & taxable & "," & half & ",0,0)", False)
+    End Sub
+
+    ''' <summary>A sales return (credit note) at 18% from an unregistered buyer of another state.</summary>
+    Private Shared Sub CreditNote(invNo As String, taxable As Double)
+        getSQLResult("Insert into tblCreditNoteMaster(InvNo,Dated,DetailsFrom,AccountNo,AccountName,TIN,State,StateCode,Total,VatOnAmt,VatAmt,SplDiscAmt) values('" & invNo & "','" & Day & "','Invoice','P002','MOHAN LAL','','UTTAR PRADESH','09'," & taxable & "," & taxable & "," & (taxable * 0.18) & ",0)", False)
+        getSQLResult("Insert into tblCreditNoteDetails(InvNo,Dated,DetailsFrom,AccountNo,HSNCode,Qty,VAT,VATOn,Amount,CstOn,CSTValue,SplDiscValue,CessValue,Cess2Value) values('" & invNo & "','" & Day & "','Invoice','P002','8471',1,'18.00'," & taxable & "," & taxable & "," & taxable & "," & (taxable * 0.18) & ",0,0,0)", False)
+    End Sub
+
+    ''' <summary>frmGSTReports as the main menu's GST Reports item shows it, for this period, the workbooks queued for e-mail.</summary>
+    Private Shared Function Reports() As frmGSTReports
+        Dim f = Open(Of frmGSTReports)()
+        SetDate(f, "dtpDate1", Today.AddDays(-1))
+        SetDate(f, "dtpDate2", Today)
+        Tick(f, "chkSendToCompany")
+        Return f
+    End Function
+
+    Private Shared Function Queued() As String
+        Return Find(Of ListBox)(DefaultInstance(Of frmEmailSend)(), "ListBox1").Items.Cast(Of String)().Last()
+    End Function
+
+    ''' <summary>Cell text of a sheet of a workbook, through the Excel stand-in.</summary>
+    Private Shared Function Cells(file As String, sheet As String) As Func(Of Integer, Integer, String)
+        Dim xl As New Excel.Application
+        Dim wb = xl.Workbooks.Open(file)
+        Dim ws As Excel.Worksheet = wb.Worksheets(sheet)
+        Dim values As New Dictionary(Of String, String)
+        For r = 1 To 25
+            For c = 1 To 14
+                values(r & "," & c) = CStr(If(ws.Cells(r, c).Value, ""))
+            Next
+        Next
+        wb.Close()
+        xl.Quit()
+        Return Function(r, c) values(r & "," & c)
+    End Function
+
+    <Fact>
+    Public Sub GSTFillingFillsTheGSTR1TemplateOfThePeriod()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        Dim f = Reports()
+        Tick(f, "chkSendToCompany", False)
+        Click(f, "cmdDownloadGSTR1_2022")
+
+        Dim file = GSTR1GovtExcelName
+        Assert.StartsWith(Path.Combine(AppPath, "GST Reports", "7-RAVI TRADERS - PATNA - GSTR-1 - "), file.Replace("\", "/"))
+        Dim b2b = Cells(file, "b2b")
+        Assert.Equal("GSTIN/UIN of Recipient", b2b(4, 1))
+        Assert.Equal("10ABCDE1234F1Z5", b2b(5, 1))
+        Assert.Equal("S001", b2b(5, 3))
+        Assert.Equal(1000D, CDec(b2b(5, 12)))
+        Assert.Equal("", b2b(6, 1))
+        Dim b2cs = Cells(file, "b2cs")
+        Assert.Equal("09-UTTAR PRADESH", b2cs(5, 2))
+        Assert.Equal(500D, CDec(b2cs(5, 5)))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub GSTR1Of2025SplitsHSNIntoB2BAndB2CAndQueuesTheWorkbookForEmail()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        Dim f = Reports()
+        Tick(f, "chkGSTR1")
+        Click(f, "cmdGo")
+
+        Dim mail = DefaultInstance(Of frmEmailSend)()
+        Assert.True(mail.Visible)
+        Assert.Equal("firm@example.test", Find(Of TextBox)(mail, "txtTo").Text)
+        Dim hsnB2B = Cells(Queued(), "hsn(b2b)")
+        Assert.Equal("8471", hsnB2B(5, 1))
+        Assert.Equal(1000D, CDec(hsnB2B(5, 7)))
+        Dim hsnB2C = Cells(Queued(), "hsn(b2c)")
+        Assert.Equal(500D, CDec(hsnB2C(5, 7)))
+        Assert.Equal(90D, CDec(hsnB2C(5, 8)))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub GSTR2WorkbookHoldsThePurchasesOfThePeriod()
+        Company()
+        Purchase("1", "B-77", 2000)
+        Dim f = Reports()
+        Tick(f, "chkGSTR2")
+        Click(f, "cmdGo")
+
+        Dim b2b = Cells(Queued(), "b2b")
+        Assert.Equal("GSTIN", b2b(1, 1))
+        Assert.Equal("10ABCDE1234F1Z5", b2b(2, 1))
+        Assert.Equal("B-77", b2b(2, 3))
+        Assert.Equal(2000D, CDec(b2b(2, 10)))
+        Assert.Equal(180D, CDec(b2b(2, 12)))
+        Assert.Equal(180D, CDec(b2b(2, 13)))
+        Assert.Equal("RAVI TRADERS", Cells(Queued(), "FirmDetails")(2, 1))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub GSTR3BWorkbookSetsOutwardTaxAgainstInputCredit()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Purchase("1", "B-77", 400)
+        Dim f = Reports()
+        Tick(f, "chkGSTR3B")
+        Click(f, "cmdGo")
+
+        Dim s31 = Cells(Queued(), "3-1")
+        Assert.StartsWith("  (a) Outward taxable supplies", s31(8, 1))
+        Assert.Equal(1000D, CDec(s31(8, 2)))
+        Assert.Equal(90D, CDec(s31(8, 4)))
+        Assert.Equal("  (5) All other ITC", s31(22, 1))
+        Assert.Equal(36D, CDec(s31(22, 4)))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub RateWiseSummaryShowsTheRatesAndPrintsThem()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        Dim f = Open(Of frmGSTSummaryRateWise)()
+        SetDate(f, "DtpDate1", Today.AddDays(-1))
+        SetDate(f, "dtpDate2", Today)
+        Click(f, "cmdGo")
+        Click(f, "cmdPrint")
+
+        Dim rows = ReportRows()
+        Dim rate18 = rows.Cast(Of DataRow)().Single(Function(r) CDec(r("C1")) = 1500D)
+        Assert.Equal(90D, CDec(rate18("C2")))
+        Assert.Equal(90D, CDec(rate18("C3")))
+        Assert.Equal(90D, CDec(rate18("C4")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub DayWiseSummaryTotalsEachDayIntoTheReport()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs", "3")
+        Dim f = Open(Of frmGSTSummaryDayWise)()
+        SetDate(f, "DtpDate1", Today)
+        SetDate(f, "dtpDate2", Today)
+        Find(Of ComboBox)(f, "cboDetailsFrom").Text = "All"
+        Click(f, "cmdGo")
+
+        Dim row = ReportRows().Cast(Of DataRow)().Single()
+        Assert.Equal(1500D, CDec(row("C5")))
+        Assert.Equal(270D, CDec(row("C7")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub HSNReconciliationSetsSalesAgainstPurchasesOfEachCode()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Purchase("1", "B-77", 400)
+        Dim f = Open(Of frmGSTReconciliation)()
+        SetDate(f, "DtpDate1", Today.AddDays(-1))
+        SetDate(f, "dtpDate2", Today)
+        Find(Of ComboBox)(f, "cboType").Text = "HSN Code"
+        Click(f, "cmdGo")
+
+        Dim row = CType(Find(Of DataGrid)(f, "gridLedger").DataSource, DataTable).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal("8471", row("HSN Code"))
+        Assert.Equal(2D, CDec(row("Purchase Qty")))
+        Assert.Equal(72D, CDec(row("Purchase Tax")))
+        Assert.Equal(180D, CDec(row("Sales Tax")))
+        Assert.Equal(108D, CDec(row("Tax Payable")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub UpdateGSTINTellsB2BFromSmallAndLargeB2C()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "", "BIHAR", "10", 1000, "b2cs")
+        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500)
+        Sale("S003", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 300000)
+        Dim f = Reports()
+        Click(f, "cmdUpdate")
+
+        Assert.Equal("10ABCDE1234F1Z5", Scalar("select TIN from tblSalesMaster where InvNo='S001'"))
+        Assert.Equal("b2b", Scalar("select ReturnType from tblSalesMaster where InvNo='S001'"))
+        Assert.Equal("b2b", Scalar("select ReturnType from tblSalesDetails where InvNo='S001'"))
+        Assert.Equal("b2cs", Scalar("select ReturnType from tblSalesMaster where InvNo='S002'"))
+        Assert.Equal("b2cl", Scalar("select ReturnType from tblSalesDetails where InvNo='S003'"))
+        Assert.Contains("Success", Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub TypeTwoReturnMarksInvoicesLocalOrOtherState()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S002", "P003", "KANPUR TRADING", "09PQRST5678K1Z2", "UTTAR PRADESH", "09", 500)
+        Dim f = Reports()
+        Find(Of ComboBox)(f, "cboType").Text = "Type - 2"
+        Tick(f, "chkGSTR1")
+        Click(f, "cmdGo")
+
+        Dim rows = ReportRows().Cast(Of DataRow)().ToList()
+        Assert.Equal("Local", rows.Single(Function(r) r("T4").ToString = "S001")("T5"))
+        Assert.Equal("Other State", rows.Single(Function(r) r("T4").ToString = "S002")("T5"))
+        Assert.Equal("GSTR - 1", rows(0)("FH3"))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub InterStateSummaryOfGSTR3BLeavesTheFirmsOwnStateOut()
+        Company()
+        Sale("S001", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        Sale("S002", "P003", "KANPUR TRADING", "09PQRST5678K1Z2", "UTTAR PRADESH", "09", 800)
+        Sale("S003", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Dim f = Reports()
+        Tick(f, "chkUpdateGSTIN", False)
+        Tick(f, "chkGSTR3B")
+        Click(f, "cmdGo")
+
+        Dim s32 = Cells(Queued(), "3-2")
+        Assert.Equal("09 - UTTAR PRADESH", s32(4, 1))
+        Assert.Equal(500D, CDec(s32(4, 2)))
+        Assert.Equal(800D, CDec(s32(4, 6)))
+        Assert.Equal("", s32(5, 1))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CreditNotesGoToTheReturnAsNotesThatReduceSales()
+        Company()
+        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        CreditNote("CN1", 200)
+        Dim f = Reports()
+        Tick(f, "chkSendToCompany", False)
+        Click(f, "cmdDownloadGSTR1_2022")
+
+        Dim cdnur = Cells(GSTR1GovtExcelName, "cdnur")
+        Assert.Equal("B2CS", cdnur(5, 1))
+        Assert.Equal("CN1", cdnur(5, 2))
+        Assert.Equal("C", cdnur(5, 4))
+        Assert.Equal(236D, CDec(cdnur(5, 9)))
+        Assert.Equal(500D, CDec(Cells(GSTR1GovtExcelName, "b2cs")(5, 5)))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub HSNValidateNamesCodesTheMasterLacks()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        getSQLResult("Update tblSalesDetails set HSNCode='9999' where InvNo='S001'", False)
+        Dim f = Reports()
+        Click(f, "cmdHSNValidate")
+
+        Assert.Contains(Seen, Function(s) s.Contains("LAPTOP : 9999"))
+        CloseAll()
+    End Sub
+End Class
