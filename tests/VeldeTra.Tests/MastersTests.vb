@@ -687,4 +687,27 @@ Public Class MastersTests
         Assert.Equal(700D, CDec(rows(0)("Debit")))
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub CompanyWiseReportGivesSalesPurchaseAndStockOfEachProduct()
+        Company()
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,Company,DeleteMode) values('P0000001','SOAP','ACME','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,OpeningDate,PurchaseRate,DeleteMode) values('B0000001','P0000001','1','10','" & Day & "','5','N')", False)
+        getSQLResult("Insert into tblPurchaseDetails(PurNo,ProductId,BatchId,Qty,Free,Amount,Transfer,DeleteMode,Dated) values('1','P0000001','B0000001','5','0','25','N','N','" & Day & "')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,ProductId,BatchId,Qty,Free,Amount,Transfer,DeleteMode,Dated) values('1','P0000001','B0000001','3','0','45','N','N','" & Day & "')", False)
+        Dim f As New frmCompanyWiseReports
+        f.Show()
+        SetText(f, "cboType", "Type-1")
+        SetText(f, "cboCompany", "ACME")
+        SetDate(f, "dtpDate1", Today.AddDays(-1))
+        SetDate(f, "dtpDate2", Today)
+        Click(f, "cmdGo")
+        Dim r = CType(Find(Of DataGrid)(f, "gridDetails").DataSource, DataTable).Rows(0)
+        Assert.Equal("SOAP", r("Product Name").ToString)
+        Assert.Equal(3D, CDec(r("Sales Qty")))
+        Assert.Equal(5D, CDec(r("Purchase Qty")))
+        Assert.Equal(12D, CDec(r("Current Qty")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
