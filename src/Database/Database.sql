@@ -3146,6 +3146,6 @@ CREATE TABLE [tblVatMaster] (
   [VATOn] TEXT COLLATE NOCASE,
   [VatPlan] TEXT COLLATE NOCASE
 );
-INSERT INTO [tblCompany] ([FirmId]) VALUES ('1');
+INSERT INTO [tblCompany] ([FirmId],[CloseYearAttempt]) VALUES ('F00001','3');
 INSERT INTO [tblControl] ([Id],[BackupMinute]) VALUES (1,'60');
 COMMIT;

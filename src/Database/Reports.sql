@@ -108,5 +108,5 @@ CREATE TABLE [tblReports] (
   [T8] TEXT COLLATE NOCASE,
   [T9] TEXT COLLATE NOCASE
 );
-INSERT INTO [tblCompany] ([FirmId]) VALUES ('1');
+INSERT INTO [tblCompany] ([FirmId]) VALUES ('F00001');
 COMMIT;
