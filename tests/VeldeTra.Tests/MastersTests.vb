@@ -710,4 +710,24 @@ Public Class MastersTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub CashInHandSummaryGivesTheClosingCashOfEachDay()
+        Company()
+        AccountGroups()
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        FirmName = "TEST FIRM" : FAddress1 = "MAIN ROAD"
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,PayableAmount,InvMode) values('1','" & Format(Today.AddDays(-1), "dd-MMM-yy") & "','500','CASH')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,Dated,Debit,Credit,Mode) values('1','" & Day & "','120','0','Cash')", False)
+        Dim f As New frmCashInHandSummary
+        f.Show()
+        SetDate(f, "dtpFrom", Today.AddDays(-2))
+        SetDate(f, "dtpTo", Today)
+        Click(f, "cmdGo")
+        Dim rows = CType(Find(Of DataGrid)(f, "GridLegder").DataSource, DataTable).Rows
+        Assert.Equal(2, rows.Count)
+        Assert.Equal(500D, CDec(rows(0)("Closing Cash In Hand")))
+        Assert.Equal(380D, CDec(rows(1)("Closing Cash In Hand")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
