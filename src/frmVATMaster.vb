@@ -103,7 +103,7 @@ Public Class frmVATMaster
                 strQuery = "insert into tblVatMaster(Id,For1,VATPlan,FreeQty,VATOn,Per,PrintMark,Description,Col,Show) values( " & txtId.Text & ",'" & cboFor.Text & "','" & SqlText(txtPlanName.Text) & "'," & chkFreeQty.Checked & ",'" & cboVATOn.Text & "','" & txtPer.Text & "','" & SqlText(txtPrintMark.Text) & "','" & SqlText(txtDescription.Text) & "','" & cboCol.Text & "','" & Var1 & "')"
             ElseIf flagUpdate = True Then
                 strQuery = "update tblVatMaster set For1='" & cboFor.Text & "',VATPlan='" & SqlText(txtPlanName.Text) & "',FreeQty=" & chkFreeQty.Checked & ",VATOn='" & cboVATOn.Text & "',Per='" & txtPer.Text & "',PrintMark='" & SqlText(txtPrintMark.Text) & "',Description='" & SqlText(txtDescription.Text) & "',Col='" & cboCol.Text & "',Show='" & Var1 & "' where Id=" & txtId.Text & "  "
-                ' PlanName holds the name as last loaded by loadindividual, not as typed, so these
+                ' PlanName holds the name as last loaded or saved, not as typed, so these
                 ' statements find rows by the old name and rewrite them to the new one. When the
                 ' name is unchanged they write the same value back.
                 tempString = "Update tblSalesDetails set VAT='" & SqlText(txtPlanName.Text) & "' where VAT='" & SqlText(PlanName) & "'"
@@ -125,6 +125,7 @@ Public Class frmVATMaster
             ' product columns are renamed. If any of those calls throws, the master row keeps its
             ' old name.
             getSQLResult(strQuery, False)
+            PlanName = txtPlanName.Text
             fillgrid()
             cmdNew.Enabled = True
             cmdUpdate.Enabled = True
@@ -426,12 +427,12 @@ Public Class frmVATMaster
         ' Focusing the search box first leaves edit mode, so a record loaded from the search is
         ' not edited by accident.
         cmdOut_Click(Me, e)
-        FillCombo(cboSearch, conSoft, "select Name from tblVatMaster  where DeleteMode='N' order by Name ", "Name", "")
+        FillCombo(cboSearch, conSoft, "select VATPlan from tblVatMaster  where DeleteMode='N' order by VATPlan ", "VATPlan", "")
         cboSearch.DroppedDown = True
     End Sub
 
     Private Sub cboSearch_SelectedIndexChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSearch.SelectedIndexChanged
-        loadindividual("Select * from tblVatMaster where Name='" & SqlText(cboSearch.Text) & "' ")
+        loadindividual("Select * from tblVatMaster where VATPlan='" & SqlText(cboSearch.Text) & "' ")
     End Sub
     Private Sub txtName_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPlanName.LostFocus
     End Sub

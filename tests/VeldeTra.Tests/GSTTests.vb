@@ -345,4 +345,55 @@ Public Class GSTTests
         Assert.Contains(Seen, Function(s) s.Contains("LAPTOP : 9999"))
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub VATMasterNewUpdateWithItsCascadeAndDelete()
+        Company()
+        getSQLResult("Insert into tblVatMaster(Id,For1,VatPlan,FreeQty,VATOn,Per,Col,Show) values(1,'Sales','VAT 5','False','Rate','5.00','1','True')", False)
+        Dim f = Open(Of frmVATMaster)()
+        Click(f, "cmdNew")
+        Find(Of ComboBox)(f, "cboFor").Text = "Sales"
+        Find(Of TextBox)(f, "txtPlanName").Text = "gst 18"
+        Find(Of ComboBox)(f, "cboVATOn").Text = "Rate"
+        Find(Of TextBox)(f, "txtPer").Text = "18"
+        Find(Of ComboBox)(f, "cboCol").Text = "2"
+        Click(f, "cmdSave")
+        Assert.Equal("18.00", Scalar("select Per from tblVatMaster where VatPlan='GST 18' and Id=2"))
+
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        getSQLResult("Update tblSalesDetails set VAT='GST 18'", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,SalesVAT,PurchaseVAT) values('P0000001','LAPTOP','GST 18','GST 18')", False)
+        Click(f, "cmdUpdate")
+        Find(Of TextBox)(f, "txtPlanName").Text = "GST 18 GOODS"
+        Click(f, "cmdSave")
+        Assert.Equal("GST 18 GOODS", Scalar("select VatPlan from tblVatMaster where Id=2"))
+        Assert.Equal("GST 18 GOODS", Scalar("select VAT from tblSalesDetails where InvNo='S001'"))
+        Assert.Equal("GST 18 GOODS", Scalar("select SalesVAT from tblProductMaster"))
+        Assert.Equal("GST 18 GOODS", Scalar("select PurchaseVAT from tblProductMaster"))
+
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblVatMaster where Id=2")))
+        Assert.Equal("VAT 5", Find(Of TextBox)(f, "txtPlanName").Text)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub VATReportPartyWiseShowsEachPartysBillsAndPrintsThem()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S002", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 500)
+        Sale("S003", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 100, "b2cs")
+        Dim f = Open(Of frmVatReports)()
+        Find(Of ComboBox)(f, "cboDetailsFrom").Text = "All"
+        Find(Of ComboBox)(f, "cboCategory").Text = "Party Wise"
+        Click(f, "cmdGo")
+        Click(f, "cmdPrint")
+
+        Dim rows = ReportRows().Cast(Of DataRow)().ToList()
+        Assert.Equal(2, rows.Count)
+        Assert.Equal(1770D, CDec(rows.Single(Function(r) r("T1").ToString = "ASHA ENTERPRISES")("C3")))
+        Assert.Equal(118D, CDec(rows.Single(Function(r) r("T1").ToString = "MOHAN LAL")("C3")))
+        CloseAll()
+    End Sub
 End Class
