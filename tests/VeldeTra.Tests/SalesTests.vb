@@ -315,4 +315,58 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    ''' <summary>One settings value from the settings database (conSoft1).</summary>
+    Private Shared Function Setting(table As String, row As String, column As String) As String
+        Return getSQLResult1("Select [" & column & "] from " & table & " where Desc='" & row & "'", False).Rows(0)(0).ToString
+    End Function
+
+    <Fact>
+    Public Sub SalesSettingsShowTheStoredOnesAndTheSavedOnesReachTheSalesScreen()
+        Company()
+        SalesControlRoom = "True"
+        Dim f = DefaultInstance(Of frmSales1)()
+        f.Show()
+        Raise(f, "PicControlRoom_Click")
+        Assert.Same(DefaultInstance(Of MDIForm2)(), DefaultInstance(Of frmSales1Control)().MdiParent)
+        DefaultInstance(Of frmSales1Control)().Dispose()
+        Dim c As New frmSales1Control
+        c.Show()
+        Assert.True(Find(Of CheckBox)(c, "chkMRP").Checked)
+        Assert.True(Find(Of CheckBox)(c, "chkStopVAT").Checked)
+        Assert.Equal("Rate", GetText(c, "txtRate"))
+        Find(Of CheckBox)(c, "chkMRP").Checked = False
+        SetText(c, "txtRate", "Price")
+        Click(c, "cmdSave")
+        Assert.Equal("False", Setting("tblSalesControl", "Show", "MRP"))
+        Assert.Equal("True", Setting("tblSalesControl", "Stop", "VAT"))
+        Assert.Equal("Price", Setting("tblSalesControl", "Text", "Rate"))
+        CloseAll()
+        f = DefaultInstance(Of frmSales1)()
+        f.Show()
+        Assert.False(Find(Of TextBox)(f, "txtMrp").Visible)
+        Assert.Equal("Price", GetText(f, "lblRate"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub Sales2SettingsShowTheStoredOnesAndSaveTheChangedOnes()
+        Company()
+        SalesControlRoom = "True"
+        Dim f = DefaultInstance(Of frmSales2)()
+        f.Show()
+        Raise(f, "PicControlRoom_Click")
+        Assert.Same(DefaultInstance(Of MDIForm2)(), DefaultInstance(Of frmSales2Control)().MdiParent)
+        DefaultInstance(Of frmSales2Control)().Dispose()
+        Dim c As New frmSales2Control
+        c.Show()
+        Assert.True(Find(Of CheckBox)(c, "chkRate").Checked)
+        Assert.Equal("MRP", GetText(c, "txtMRP"))
+        Find(Of CheckBox)(c, "chkStopRate").Checked = False
+        Click(c, "cmdSave")
+        Assert.Equal("False", Setting("tblSales2Control", "Stop", "Rate"))
+        Assert.Equal("True", Setting("tblSales2Control", "Show", "Rate"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
