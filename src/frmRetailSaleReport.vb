@@ -8,7 +8,7 @@ Public Class frmRetailSaleReport
 
     Private Sub frmRetailSaleReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCombo(cboAccountName, conSoft, "Select AccountName from tblAccountMaster where Groupp='Sundry Debtors' and  DeleteMode='N' and Status<>'Close' order by AccountName", "AccountName", "")
-        cboAccountName.Text = ""
+        cboAccountName.SelectedIndex = -1
         lblTotal.Text = ""
     End Sub
 

@@ -9,7 +9,7 @@ Public Class frmRetailSaleTransfer
 
     Private Sub frmRetailSaleTransfer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCombo(cboAccountName, conSoft, "Select distinct AccountName from tblRetailSale where Transfer='N' order by AccountName", "AccountName", "")
-        cboAccountName.Text = ""
+        cboAccountName.SelectedIndex = -1
         lblTotal.Text = ""
         lblMsg.Text = ""
     End Sub

@@ -369,4 +369,80 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    ''' <summary>A retail-sale entry of 10 jars out and 4 back, paid 200, saved on the Retail Sale screen.</summary>
+    Private Shared Function RetailEntry() As frmRetailSale
+        Dim f = DefaultInstance(Of frmRetailSale)()
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "cboAccountName", "SHYAM STORES")
+        Raise(f, "cboAccountName_LostFocus")
+        SetText(f, "cboProduct1", "COUGH SYRUP")
+        Raise(f, "cboProduct1_SelectedIndexChanged")
+        SetText(f, "cboBatch1", "B1")
+        SetText(f, "txtQty1", "10")
+        SetText(f, "txtReturnQty1", "4")
+        SetText(f, "txtPayment", "200")
+        Click(f, "cmdSave")
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub RetailSaleEntryIsSavedShownAsPendingAndDeleted()
+        Company()
+        Dim f = RetailEntry()
+        Assert.Equal("R0000001", GetText(f, "txtEntryNo"))
+        Assert.Equal("Save Successfully.", GetText(f, "lblMsg"))
+        Assert.Equal("N", CStr(Scalar("Select Transfer from tblRetailSale where EntryNo='R0000001'")))
+        Assert.Equal(10D, CDec(Scalar("Select Qty1 from tblRetailSale where EntryNo='R0000001'")))
+        Assert.Equal("P0000002", CStr(Scalar("Select ProductId1 from tblRetailSale where EntryNo='R0000001'")))
+        Raise(f, "cboAccountName_LostFocus")
+        Assert.Equal("Balance : 300.00", GetText(f, "lblBalance"))
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblRetailSale")))
+        Assert.Equal("Delete successfully.", GetText(f, "lblMsg"))
+        Assert.Equal({"Do you want to delete the record ?"}, Seen.ToArray())
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub RetailSaleTransferClosesAnAccountsPendingEntries()
+        Company()
+        Dim f = RetailEntry()
+        Click(f, "cboTransfer")
+        Assert.Same(DefaultInstance(Of MDIForm2)(), DefaultInstance(Of frmRetailSaleTransfer)().MdiParent)
+        DefaultInstance(Of frmRetailSaleTransfer)().Dispose()
+        Dim t As New frmRetailSaleTransfer
+        t.Show()
+        Dim account = Find(Of ComboBox)(t, "cboAccountName")
+        account.SelectedIndex = 0
+        Assert.Equal("SHYAM STORES", account.Text)
+        Assert.Equal(1, CType(Find(Of DataGrid)(t, "gridView").DataSource, DataTable).Rows.Count)
+        Click(t, "cmdTransfer")
+        Assert.Equal("Y", CStr(Scalar("Select Transfer from tblRetailSale where EntryNo='R0000001'")))
+        Assert.Equal(0, CType(Find(Of DataGrid)(t, "gridView").DataSource, DataTable).Rows.Count)
+        Assert.Equal("Transfer Successfully.", GetText(t, "lblMsg"))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub RetailSaleReportListsThePeriodsEntriesWithTheirTotals()
+        Company()
+        Dim f = RetailEntry()
+        Click(f, "cmdReports")
+        Assert.Same(DefaultInstance(Of MDIForm2)(), DefaultInstance(Of frmRetailSaleReport)().MdiParent)
+        DefaultInstance(Of frmRetailSaleReport)().Dispose()
+        Dim r As New frmRetailSaleReport
+        r.Show()
+        Picker(r, "dtpFrom").Value = Today.AddDays(-1)
+        Picker(r, "dtpTo").Value = Today
+        Click(r, "cmdGo")
+        Assert.Equal(1, CType(Find(Of DataGrid)(r, "gridView").DataSource, DataTable).Rows.Count)
+        Assert.Equal("Total Sold : 10   Received : 4   Payment : 200.00", GetText(r, "lblTotal"))
+        Picker(r, "dtpFrom").Value = Today.AddDays(1)
+        Picker(r, "dtpTo").Value = Today.AddDays(2)
+        Click(r, "cmdGo")
+        Assert.Equal(0, CType(Find(Of DataGrid)(r, "gridView").DataSource, DataTable).Rows.Count)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
