@@ -445,4 +445,93 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub OrderOfTwoItemsIsSavedPrintedAndDeleted()
+        Company()
+        OrderBookNew = "True" : OrderBookUpdate = "True" : OrderBookDelete = "True" : OrderBookPrint = "True" : OrderBookSearch = "True"
+        Dim f = DefaultInstance(Of frmOrderBook)()
+        f.Show()
+        Click(f, "cmdNew")
+        Raise(f, "cboAccountName_GotFocus")
+        SetText(f, "cboAccountName", "SHYAM STORES")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        For Each l In {({"PARACETAMOL", "15", "10"}), ({"COUGH SYRUP", "50", "4"})}
+            If l(0) = "COUGH SYRUP" Then Click(f, "cmdAdd")
+            Raise(f, "cboProductName_GotFocus")
+            SetText(f, "cboProductName", l(0))
+            Raise(f, "cboProductName_SelectedIndexChanged")
+            SetText(f, "txtRate", l(1))
+            SetText(f, "txtQty", l(2))
+            Click(f, "cmdOk")
+        Next
+        Dim inv = GetText(f, "txtInvNo")
+        Assert.Equal("O-00001", inv)
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblOrderDetails where InvNo='O-00001'")))
+        Assert.Equal("SHYAM STORES", CStr(Scalar("Select AccountName from tblOrderMaster where InvNo='O-00001'")))
+        Assert.Equal(350D, CDec(Scalar("Select Sum(Amount) from tblOrderDetails where InvNo='O-00001'")))
+
+        Click(f, "CmdPrint")
+        Assert.Equal(2, ReportRows("QryOrderDetails").Count)
+
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblOrderDetails")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblOrderMaster")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub BiltyIsSavedPrintedAndDeleted()
+        Company()
+        CashBookNew = "True" : CashBookUpdate = "True" : CashBookGrid = "True"
+        Dim f = DefaultInstance(Of frmBilty)()
+        f.Show()
+        Click(f, "CmdNew")
+        SetText(f, "txtFrom", "Patna")
+        SetText(f, "txtTo", "Gaya")
+        SetText(f, "txtConsignor", "RAM SUPPLIERS")
+        SetText(f, "txtConsignee", "SHYAM STORES")
+        SetText(f, "txtDescriptionOfGoods", "Medicines")
+        SetText(f, "txtFreight", "1200")
+        SetText(f, "txtAdvance", "200")
+        Click(f, "cmdSave")
+        Assert.Equal("Save Successfully.", GetText(f, "txtMsg"))
+        Dim entry = GetText(f, "txtEntryNo")
+        Assert.Equal("B0000001", entry)
+        Assert.Equal("Gaya", CStr(Scalar("Select To1 from tblBilty where EntryNo='B0000001'")))
+        Assert.Equal(1200D, CDec(Scalar("Select Freight from tblBilty where EntryNo='B0000001'")))
+
+        Click(f, "cmdPrint")
+        Assert.Equal("Gaya", CStr(ReportRows("QryBilty")(0)("To1")))
+
+        Click(f, "CmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblBilty")))
+        Assert.Empty(Seen.Where(Function(m) Not m.StartsWith("Do you want")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub LaborEntryIsSavedAtTheBagSizesRateAndDeleted()
+        Company()
+        AdjustmentNew = "True" : AdjustmentUpdate = "True" : AdjustmentDelete = "True"
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status) values('A0000003','MOHAN CONTRACTOR','Sundry Creditors','N','Show')", False)
+        getSQLResult("Insert into tblGeneralMaster(Name,Groupp,C1,C2) values('Loading','Labor Category','6','10')", False)
+        Dim f = DefaultInstance(Of frmLaborEntry)()
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "cboCategory", "Loading")
+        SetText(f, "cboContractor", "MOHAN CONTRACTOR")
+        Dim bag = Find(Of ComboBox)(f, "cboBagSize")
+        bag.Text = "25 Kg"
+        Raise(f, "cboBagSize_SelectedIndexChanged")
+        Assert.Equal("6.00", GetText(f, "txtRate"))
+        SetText(f, "txtNoofBag", "40")
+        Click(f, "cmdSave")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblLabor")))
+        Assert.Equal(240D, CDec(Scalar("Select Amount from tblLabor")))
+        Assert.Equal("A0000003", CStr(Scalar("Select AccountNo from tblLabor")))
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblLabor")))
+        Assert.Empty(Seen.Where(Function(m) Not m.StartsWith("Do you want")))
+        CloseAll()
+    End Sub
 End Class
