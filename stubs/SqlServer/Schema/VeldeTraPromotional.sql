@@ -3,7 +3,7 @@
 -- when that file is missing.
 CREATE TABLE [tblPromotional01] (
   SL INTEGER PRIMARY KEY AUTOINCREMENT,
-  [Id] INTEGER,
+  [Id] nvarchar(255) COLLATE NOCASE,
   [Category] nvarchar(255) COLLATE NOCASE,
   [SubCategory] nvarchar(255) COLLATE NOCASE,
   [Name] nvarchar(255) COLLATE NOCASE,
