@@ -255,7 +255,7 @@ Public Class frmReward
         Dim cmd As New SqlCommand()
         cmd.CommandText = strQuery
         cmd.Connection = conSoftSQL
-        cmd.Parameters.Add(New OleDbParameter("@Logo", OleDbType.VarBinary, Integer.MaxValue, "Logo"))
+        cmd.Parameters.Add(New SqlParameter("@Logo", SqlDbType.VarBinary, Integer.MaxValue, "Logo"))
 
         Dim fInfo As New FileInfo("E:\one.jpg")
         Dim numBytes As Long = fInfo.Length
