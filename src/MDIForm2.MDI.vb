@@ -87,9 +87,9 @@ Partial Public Class MDIForm2
                     Dim File As Object
                     Dim File2 As Object
                     Dim File3 As Object
-                    Dim Drive1 As String = DBLocation & "\Backup\" & LstBackup & ".Accdb"
-                    Dim Drive2 As String = Backup1 & ":\MyDbFolder\Backup\" & LstBackup & ".Accdb"
-                    Dim Drive3 As String = Backup2 & ":\MyDbFolder\Backup\" & LstBackup & ".Accdb"
+                    Dim Drive1 As String = DBLocation & "\BackUp\" & LstBackup & ".Accdb"
+                    Dim Drive2 As String = Backup1 & ":\MyDBFolder\BackUp\" & LstBackup & ".Accdb"
+                    Dim Drive3 As String = Backup2 & ":\MyDBFolder\BackUp\" & LstBackup & ".Accdb"
                     FileSystemObject1 = CreateObject("Scripting.FileSystemObject")
                     FileSystemObject2 = CreateObject("Scripting.FileSystemObject")
                     FileSystemObject3 = CreateObject("Scripting.FileSystemObject")
@@ -200,9 +200,9 @@ Partial Public Class MDIForm2
             ' A blank backup drive setting falls back to C for primary and D for secondary.
             If Backup1 = "" Then Backup1 = "C"
             If Backup2 = "" Then Backup2 = "D"
-            Dim DbFolder As String = Backup1 + ":\MyDBFolder\Backup"
-            Dim Dbfolder1 As String = Backup2 + ":\MyDBFolder\Backup"
-            Dim DbFolder2 As String = DBLocation & "\Backup"
+            Dim DbFolder As String = Backup1 + ":\MyDBFolder\BackUp"
+            Dim Dbfolder1 As String = Backup2 + ":\MyDBFolder\BackUp"
+            Dim DbFolder2 As String = DBLocation & "\BackUp"
             If IO.Directory.Exists(DbFolder2) Then
             Else
                 MkDir(DbFolder2)
@@ -213,7 +213,7 @@ Partial Public Class MDIForm2
                 If IO.Directory.Exists(DbFolder) Then
                 Else
                     MkDir(Backup1 + ":\MyDBFolder") 'Main folder
-                    MkDir(Backup1 + ":\MyDBFolder\Backup") 'sub folder
+                    MkDir(Backup1 + ":\MyDBFolder\BackUp") 'sub folder
                 End If
             Catch
                 MsgBox("Plese set the Primary backup drive from Control Room.")
@@ -222,7 +222,7 @@ Partial Public Class MDIForm2
                 If IO.Directory.Exists(Dbfolder1) Then
                 Else
                     MkDir(Backup2 + ":\MyDBFolder")
-                    MkDir(Backup2 + ":\MyDBFolder\Backup") 'sub folder
+                    MkDir(Backup2 + ":\MyDBFolder\BackUp") 'sub folder
                 End If
             Catch
                 MsgBox("Plese set the Secondary backup drive from Control Room.")

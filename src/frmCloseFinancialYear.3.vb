@@ -45,10 +45,10 @@ Partial Public Class frmCloseFinancialYear
             dbname = SoftCode & " " & YearCode
             StartingConnection1()
 
-            If chkUpdateAccount.Checked = True Then
-                UpdateStock()
-                Call CloseStockAccount()
-            End If
+            ' The closing stock and balances are worked out afresh before they become the openings.
+            If chkUpdateStock.Checked = True Then UpdateStock()
+            If chkUpdateAccount.Checked = True Then UpdateAccount()
+            Call CloseStockAccount()
             getSQLResult("Delete from tblDues", False)
             If chkSalesTransfer.Checked = True Then Call FillSalesOut()
             If chkPurchaseTransfer.Checked = True Then Call FillPurOut()
@@ -66,15 +66,15 @@ Partial Public Class frmCloseFinancialYear
                          "Select FYear,AccountNo,AccountName,DF,DuesId,InvNo,Dated,DueDate,Credit,Debit,OpDate,DrDays,DrProduct,CrDays,CrProduct,A1,A2,A3,Company,'Close Year' from tblDues", False)
 
             Dim cmd As New OleDb.OleDbCommand("Update tblCompany set FYear1=?,FYear2=?", conSoft)
-            cmd.Parameters.AddWithValue("FYear1", dtpFYear1.Text)
-            cmd.Parameters.AddWithValue("FYear2", dtpFYear2.Text)
+            cmd.Parameters.AddWithValue("FYear1", dtpFYear1.Value.Date)
+            cmd.Parameters.AddWithValue("FYear2", dtpFYear2.Value.Date)
             cmd.ExecuteNonQuery()
 
             cmd = New OleDb.OleDbCommand("Insert into tblFinancialYear (DBName,FirmName,FYear1,FYear2) Values(?,?,?,?)", conSoftStart)
             cmd.Parameters.AddWithValue("DBName", dbname)
             cmd.Parameters.AddWithValue("FirmName", FirmName)
-            cmd.Parameters.AddWithValue("FYear1", dtpFYear1.Text)
-            cmd.Parameters.AddWithValue("FYear2", dtpFYear2.Text)
+            cmd.Parameters.AddWithValue("FYear1", dtpFYear1.Value.Date)
+            cmd.Parameters.AddWithValue("FYear2", dtpFYear2.Value.Date)
             cmd.ExecuteNonQuery()
             cmd = New OleDb.OleDbCommand("Update tblUser set YearCode=?", conSoftStart)
             cmd.Parameters.AddWithValue("YearCode", YearCode)

@@ -105,7 +105,10 @@ Public Class frmUser
             cmdNew.Enabled = (UserNew <> "False")
             cmdUpdate.Enabled = (UserUpdate <> "False")
             cmdDelete.Enabled = (UserDelete <> "False")
+            ' Refilling the search list shows its first user, so the saved one is shown again.
+            Var1 = txtUserId.Text
             FillComboStart(cboSearch, conSoftStart, "select UserName from tblUserMaster order by UserName", "UserName", "")
+            loadindividual("select * from tblUserMaster where UserId='" & Replace(Var1, "'", "''") & "'")
             If UserGrid <> "False" Then fillgrid()
         Catch ex As Exception
             MsgBox(ex.Message)
