@@ -534,4 +534,87 @@ Public Class SalesTests
         Assert.Empty(Seen.Where(Function(m) Not m.StartsWith("Do you want")))
         CloseAll()
     End Sub
+    ''' <summary>Picks an item of a list as the user does (the list starts on its first item once filled).</summary>
+    Private Shared Sub Pick(c As ComboBox, i As Integer)
+        c.SelectedIndex = -1
+        c.SelectedIndex = i
+    End Sub
+
+    ''' <summary>Runs an action on a form once it is open, from the message loop (so a modal dialog can be driven).</summary>
+    Private Shared Sub WhenOpen(Of T As Form)(act As Action(Of T))
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                If d IsNot Nothing Then
+                                    tm.Stop()
+                                    act(d)
+                                End If
+                            End Sub
+        tm.Start()
+    End Sub
+
+    <Fact>
+    Public Sub StoneChipsTruckAndDestinationAreFilledIntoTheInvoice()
+        Company()
+        CompanyNature = "Stone Chips"
+        getSQLResult("Insert into tblGeneralMaster(Name,Groupp,C1,C2) values('BR01 GA 1234','Truck No','BR01','RAMESH')", False)
+        getSQLResult("Insert into tblGeneralMaster(Name,Groupp,C1,C2) values('GAYA','Destination','120','')", False)
+        Dim f = NewInvoice()
+        SetText(f, "txtA1", "BR01")
+        WhenOpen(Of frmStoneChips)(Sub(d)
+                                       Raise(d, "cboTruckNo_GotFocus")
+                                       Pick(Find(Of ComboBox)(d, "cboTruckNo"), 0)
+                                       Raise(d, "cboDestination_GotFocus")
+                                       Pick(Find(Of ComboBox)(d, "cboDestination"), 0)
+                                       Press(d, "cboDestination_KeyDown", Keys.Enter)
+                                   End Sub)
+        Press(f, "txtA1_KeyDown", Keys.Enter)
+        Assert.Equal("BR01 GA 1234", GetText(f, "txtA1"))
+        Assert.Equal("RAMESH", GetText(f, "txtA2"))
+        Assert.Equal("GAYA", GetText(f, "txtA4"))
+        Assert.Equal("120", GetText(f, "txtA5"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub StoneChipsRegisterListsThePeriodsInvoicesAndOpensTheChosenOne()
+        Company()
+        Dim inv = Invoice()
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
+        CloseAll()
+        Dim r = DefaultInstance(Of frmRegisterNewStoneChips)()
+        r.Show()
+        Picker(r, "DtpDate1").Value = Today.AddDays(-1)
+        Picker(r, "dtpDate2").Value = Today
+        Click(r, "cmdGo")
+        Dim grid = Find(Of DataGrid)(r, "gridSales")
+        Assert.Equal(1, CType(grid.DataSource, DataTable).Rows.Count)
+        Assert.Equal(payable, CDec(GetText(r, "lblPayable")))
+        Raise(r, "gridSales_Click")
+        Click(r, "cmdSearch")
+        Dim f = DefaultInstance(Of frmSales1)()
+        Assert.True(f.Visible)
+        Assert.Equal("T00001", GetText(f, "txtInvNo"))
+        Assert.Equal("SHYAM STORES", GetText(f, "cboAccountName"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub RiceMealRegisterListsThePeriodsSalesWithTheirTotal()
+        Company()
+        Invoice()
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
+        CloseAll()
+        Dim r = DefaultInstance(Of frmRegisterRiceMeal)()
+        r.Show()
+        Picker(r, "DtpDate1").Value = Today.AddDays(-1)
+        Picker(r, "dtpDate2").Value = Today
+        Click(r, "cmdGo")
+        Assert.Equal(1, CType(Find(Of DataGrid)(r, "gridSales").DataSource, DataTable).Rows.Count)
+        Assert.Equal(payable, CDec(GetText(r, "lblPayable")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
