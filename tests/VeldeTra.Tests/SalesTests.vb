@@ -617,4 +617,43 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub BarCodeLabelsAreQueuedPerUnitAndPrinted()
+        Company()
+        Dim dir = IO.Path.Combine(BinDir, "Files", "BarCode")
+        IO.Directory.CreateDirectory(dir)
+        IO.File.WriteAllBytes(IO.Path.Combine(dir, "00001.png"), New Byte() {137, 80, 78, 71})
+        Dim f = DefaultInstance(Of frmPrintBarCode)()
+        f.Show()
+        SetText(f, "cboProductName", "PARACETAMOL")
+        SetText(f, "cboBatchNo1", "A1")
+        Raise(f, "cboBatchNo1_SelectedIndexChanged")
+        Assert.Equal("15.00", GetText(f, "txtRate"))
+        SetText(f, "txtQty", "3")
+        Click(f, "cmdAdd")
+        Assert.Equal(3, CInt(getSQLResultReports("Select count(*) from tblReports where T4='B0000001'", False).Rows(0)(0)))
+        Click(f, "cmdPrint")
+        Assert.Equal(3, ReportRows("QryReports").Count)
+        Assert.Equal("PARACETAMOL", CStr(ReportRows("QryReports")(0)("T3")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub OrderReportComparesAnAccountsOrderedAndSoldQuantities()
+        Company()
+        getSQLResult("Insert into tblOrderDetails(InvNo,AccountName,ProductId,ProductName,Qty) values('O-00001','SHYAM STORES','P0000001','PARACETAMOL','25')", False)
+        Invoice()
+        CloseAll()
+        Dim r As New frmOrderReports
+        r.Show()
+        SetText(r, "cboCategory", "Account and Product Wise")
+        SetText(r, "cboAccountName", "SHYAM STORES")
+        Click(r, "cmdPrint")
+        Dim rows = ReportRows("QryReports")
+        Dim para = rows.Cast(Of DataRow)().Single(Function(x) CStr(x("T2")) = "PARACETAMOL")
+        Assert.Equal({25D, 10D, 15D}, {CDec(para("C1")), CDec(para("C2")), CDec(para("C3"))})
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
