@@ -656,4 +656,31 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub PriceHistoryKeysShowEarlierSalesAndPurchasesOfTheProduct()
+        Company()
+        Invoice()
+        getSQLResult("Insert into tblPurchaseDetails(Prefix,PurNo,Dated,ProductId,ProductName,BatchNo1,Mrp,Rate,Qty) values('P','P00001','" & Format(Today, "dd-MMM-yy") & "','P0000001','PARACETAMOL','A1','20','10','100')", False)
+        CloseAll()
+        Dim f = NewInvoice()
+        Raise(f, "cboProductName_GotFocus")
+        SetText(f, "cboProductName", "PARACETAMOL")
+        Raise(f, "cboProductName_SelectedIndexChanged")
+        Press(f, "txtMrp_KeyDown", Keys.F2)
+        Dim sales = Find(Of DataGrid)(f, "gridLastSaleDetails")
+        Assert.True(sales.Visible)
+        Dim rows = CType(sales.DataSource, DataTable).Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal("T00001", CStr(rows(0)("InvNo")))
+        Assert.Equal(10D, CDec(rows(0)("Qty")))
+        Press(f, "txtMrp_KeyDown", Keys.F7)
+        Dim purchases = Find(Of DataGrid)(f, "gridLastPurDetails")
+        Assert.True(purchases.Visible)
+        Assert.False(sales.Visible)
+        Assert.Equal("P00001", CStr(CType(purchases.DataSource, DataTable).Rows(0)("PurNo")))
+        Click(f, "cmdExitPrint")
+        Assert.False(purchases.Visible)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
