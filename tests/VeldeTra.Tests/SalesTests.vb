@@ -683,4 +683,25 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub JewelleryInvoiceIsSavedWithItsProductGroupAndDeleted()
+        Company()
+        CompanyNature = "Jewelry Wholesale / Distributor"
+        getSQLResult("Insert into tblGeneralMaster(Name,Groupp) values('Medicine','Group')", False)
+        Dim f = DefaultInstance(Of frmSales2Jewelry)()
+        NewInvoiceOn(f)
+        SetText(f, "cboGroupp", "Medicine")
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Click(f, "cmdAdd")
+        Line(f, "COUGH SYRUP", "B1", "50", "4")
+        Dim inv = GetText(f, "txtInvNo")
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails2 where InvNo='" & inv & "'")))
+        Assert.Equal("Medicine", CStr(Scalar("Select A5 from tblSalesMaster2 where InvNo='" & inv & "'")))
+        Assert.Equal(CDec(Scalar("Select PayableAmount from tblSalesMaster2 where InvNo='" & inv & "'")), CDec(Scalar("Select Debit from tblDuesMaster where InvNo='" & inv & "'")))
+        Click(f, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster2")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
