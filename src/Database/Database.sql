@@ -210,6 +210,7 @@ CREATE TABLE [tblBookCirculation] (
 );
 CREATE TABLE [tblBookMaster] (
   [AccessionNo] TEXT COLLATE NOCASE,
+  [AlmirahNo] TEXT COLLATE NOCASE,
   [Author1] TEXT COLLATE NOCASE,
   [Author2] TEXT COLLATE NOCASE,
   [Author3] TEXT COLLATE NOCASE,
@@ -1092,6 +1093,10 @@ CREATE TABLE [tblEmailMaster] (
   [EmailId] TEXT COLLATE NOCASE,
   [Host] TEXT COLLATE NOCASE,
   [Pass] TEXT COLLATE NOCASE
+);
+CREATE TABLE [tblEmployee] (
+  [Id] TEXT COLLATE NOCASE,
+  [Name] TEXT COLLATE NOCASE
 );
 CREATE TABLE [tblEmployeeAttendance] (
   [Dated] DATETIME,
