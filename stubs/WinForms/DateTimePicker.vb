@@ -9,7 +9,16 @@ Namespace Global.System.Windows.Forms
 
         Public Overrides Property Text As String
             Get
-                Return MyBase.Text
+                ' Mono's picker gives "" until its window exists; .NET's formats the value either
+                ' way, and the program reads pickers of forms not shown (MDIForm2.dtpToday from
+                ' frmAttendance opened by the school menu).
+                If IsHandleCreated Then Return MyBase.Text
+                Select Case Format
+                    Case DateTimePickerFormat.Custom : Return Value.ToString(CustomFormat)
+                    Case DateTimePickerFormat.Short : Return Value.ToShortDateString()
+                    Case DateTimePickerFormat.Time : Return Value.ToLongTimeString()
+                    Case Else : Return Value.ToLongDateString()
+                End Select
             End Get
             Set(ByVal value As String)
                 If value Is Nothing OrElse value.Length = 0 Then
