@@ -9,6 +9,8 @@
 -- The build makes the .Accdb from this file with sqlite3 when the file is missing.
 -- DeleteMode, Transfer, FullSale and FullSale2 start as 'N': rows are inserted without them and read
 -- back with ...='N' (a live line, an untransferred line, a batch not yet sold out).
+-- tblFeeStatus.PaidApr..PaidMar start as 'Dues': admission adds the row without them, the fee counter
+-- takes the first 'Dues' month as the one to collect and a deleted receipt puts 'Dues' back.
 
 BEGIN;
 CREATE TABLE [tblAccountMaster] (
@@ -1284,18 +1286,18 @@ CREATE TABLE [tblFeeStatus] (
   [AdmNo] TEXT COLLATE NOCASE,
   [Class] TEXT COLLATE NOCASE,
   [Name] TEXT COLLATE NOCASE,
-  [PaidApr] TEXT COLLATE NOCASE,
-  [PaidAug] TEXT COLLATE NOCASE,
-  [PaidDec] TEXT COLLATE NOCASE,
-  [PaidFeb] TEXT COLLATE NOCASE,
-  [PaidJan] TEXT COLLATE NOCASE,
-  [PaidJul] TEXT COLLATE NOCASE,
-  [PaidJun] TEXT COLLATE NOCASE,
-  [PaidMar] TEXT COLLATE NOCASE,
-  [PaidMay] TEXT COLLATE NOCASE,
-  [PaidNov] TEXT COLLATE NOCASE,
-  [PaidOct] TEXT COLLATE NOCASE,
-  [PaidSep] TEXT COLLATE NOCASE,
+  [PaidApr] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidAug] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidDec] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidFeb] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidJan] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidJul] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidJun] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidMar] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidMay] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidNov] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidOct] TEXT COLLATE NOCASE DEFAULT 'Dues',
+  [PaidSep] TEXT COLLATE NOCASE DEFAULT 'Dues',
   [Previous] DOUBLE DEFAULT 0,
   [RollNo] TEXT COLLATE NOCASE,
   [Section1] TEXT COLLATE NOCASE,

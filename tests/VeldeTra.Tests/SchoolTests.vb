@@ -212,7 +212,7 @@ Public Class SchoolTests
         Find(Of TextBox)(f, "txtAdmNo").Text = adm
         Enter(f, "txtAdmNo_KeyDown", "txtAdmNo")
         Assert.Equal("ASHA KUMARI", Find(Of ComboBox)(f, "cboName").Text)
-        Find(Of ComboBox)(f, "cboM1").Text = "Apr"
+        Assert.Equal("Apr", Find(Of ComboBox)(f, "cboM1").Text)
         Find(Of ComboBox)(f, "cboM2").SelectedItem = "Jun"
         Find(Of ComboBox)(f, "cboPrev").Text = "No"
         Assert.Equal(1500, Val(Find(Of TextBox)(f, "txtHead01").Text))
@@ -252,7 +252,7 @@ Public Class SchoolTests
         Next
         Assert.Contains("Invalid Password", Seen)
         Assert.Equal(0, CInt(Scalar("Select count(*) from tblFeeCollection")))
-        Assert.NotEqual("Paid", Scalar("Select PaidJun from tblFeeStatus where AdmNo='" & adm & "'"))
+        Assert.Equal("Dues", Scalar("Select PaidJun from tblFeeStatus where AdmNo='" & adm & "'"))
         m.Close()
     End Sub
 
