@@ -20,6 +20,7 @@ Partial Class frmFeeNotice
         Me.cboMonth = New System.Windows.Forms.ComboBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.dtpDated = New System.Windows.Forms.DateTimePicker
+        Me.cmdPrint = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'Label1
@@ -55,15 +56,24 @@ Partial Class frmFeeNotice
         Me.dtpDated.Size = New System.Drawing.Size(110, 20)
         Me.dtpDated.TabIndex = 3
         '
+        'cmdPrint
+        '
+        Me.cmdPrint.Location = New System.Drawing.Point(80, 75)
+        Me.cmdPrint.Name = "cmdPrint"
+        Me.cmdPrint.Size = New System.Drawing.Size(110, 28)
+        Me.cmdPrint.TabIndex = 4
+        Me.cmdPrint.Text = "&Print"
+        '
         'frmFeeNotice
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(300, 90)
+        Me.ClientSize = New System.Drawing.Size(300, 115)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cboMonth)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.dtpDated)
+        Me.Controls.Add(Me.cmdPrint)
         Me.Name = "frmFeeNotice"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Fee Notice"
@@ -75,4 +85,5 @@ Partial Class frmFeeNotice
     Friend WithEvents cboMonth As System.Windows.Forms.ComboBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents dtpDated As System.Windows.Forms.DateTimePicker
+    Friend WithEvents cmdPrint As System.Windows.Forms.Button
 End Class

@@ -435,4 +435,23 @@ Public Class SchoolTests
         Assert.Equal("26", Scalar("Select Days from tblEmployeeAttendance where EmployeeName='SUNITA DEVI'"))
         m.Close()
     End Sub
+
+    <Fact>
+    Public Sub FeeNoticeListsWhatEachStudentOwesUpToTheMonth()
+        Dim m = OpenSchoolMenu()
+        FeeSetUp(m)
+        Menu(m, "mnuAdmission")
+        Dim adm = Admit(Child(Of frmAdmissionMaster)(m), "ASHA KUMARI", "RAM PRASAD", "1")
+        Menu(m, "mnuFeeNotice")
+        Dim n = Child(Of frmFeeNotice)(m)
+        Find(Of ComboBox)(n, "cboMonth").Text = "Jun"
+        Press(n, "cmdPrint")
+        Dim row = getSQLResultReports("Select T6,C1,T8,T9 from tblReports where T1='" & adm & "'", False).Rows(0)
+        Assert.Equal("Apr - Jun", row(0).ToString)
+        Assert.Equal(1500, CDbl(row(1)))
+        Assert.Equal("1500.00", row(2).ToString)
+        Assert.Equal("0.00", row(3).ToString)
+        Assert.IsType(Of CryFeeNotice001)(m.MdiChildren.OfType(Of frmReport)().Concat(Application.OpenForms.OfType(Of frmReport)()).Last().CRV1.ReportSource)
+        m.Close()
+    End Sub
 End Class
