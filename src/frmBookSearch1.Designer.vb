@@ -193,7 +193,7 @@ Partial Class frmBookSearch1
         '
         Me.cboCategory.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboCategory.FormattingEnabled = True
-        Me.cboCategory.Items.AddRange(New Object() {"General", "Money Receipt", "Voucher"})
+        Me.cboCategory.Items.AddRange(New Object() {"Tittle", "Accession No", "Author", "Publisher"})
         Me.cboCategory.Location = New System.Drawing.Point(332, 48)
         Me.cboCategory.Name = "cboCategory"
         Me.cboCategory.Size = New System.Drawing.Size(387, 24)
