@@ -108,9 +108,24 @@ Public Class SchoolTests
         Assert.Equal("A0000002", second)
         Assert.Equal("Continue", Scalar("Select Status from tblFeeStatus where AdmNo='A0000002'"))
 
+        ' The first one's photo, put in by Photo Insert from the Student Photo folder (1.jpg for A0000001).
+        Directory.CreateDirectory(Path.Combine(AppPath, "Student Photo"))
+        Using bmp As New Drawing.Bitmap(20, 20)
+            bmp.Save(Path.Combine(AppPath, "Student Photo", "1.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Menu(m, "mnuPhotoInsert")
+        Dim p = Child(Of frmBulkPhoto)(m)
+        Find(Of ComboBox)(p, "cboClass").Text = "I"
+        Find(Of ComboBox)(p, "cboFileType").Text = "JPG"
+        Press(p, "cmdGo")
+        p.Close()
+
         Find(Of TextBox)(a, "txtSearch").Text = first
         Press(a, "cmdSearch")
         Assert.Equal("ASHA KUMARI", Find(Of TextBox)(a, "txtName").Text)
+        Press(a, "cmdPhoto")
+        Assert.True(Find(Of PictureBox)(a, "PictureBox11").Visible)
+        Assert.NotNull(Find(Of PictureBox)(a, "PictureBox11").Image)
 
         Press(a, "cmdUpdate")
         Find(Of TextBox)(a, "txtMobileNo").Text = "9876500001"
