@@ -115,7 +115,7 @@ Public Class DatabaseTests
         Dim upd As Object = conSoft.CreateCommand()
         upd.CommandText = "Update tblCompany set Logo1= @Logo where FirmId=@FirmId"
         upd.Parameters.AddWithValue("@Logo", New Byte() {1, 2, 3})
-        upd.Parameters.AddWithValue("@FirmId", "1")
+        upd.Parameters.AddWithValue("@FirmId", Scalar("select FirmId from tblCompany"))
         Assert.Equal(1, upd.ExecuteNonQuery())
         Assert.Equal(New Date(2026, 12, 15, 10, 30, 0), Scalar("select BackupDateTime from tblBackup where Sl=1"))
         Assert.Equal(New Byte() {1, 2, 3}, CType(Scalar("select Logo1 from tblCompany"), Byte()))
