@@ -3154,5 +3154,5 @@ CREATE TABLE [tblVatMaster] (
   [VatPlan] TEXT COLLATE NOCASE
 );
 INSERT INTO [tblCompany] ([FirmId],[CloseYearAttempt]) VALUES ('F00001','3');
-INSERT INTO [tblControl] ([Id],[BackupMinute]) VALUES (1,'60');
+INSERT INTO [tblControl] ([Id],[BackupMinute],[NearExpiryAlert],[GSTInclusive],[TouchPad],[AutoDuesInvNo],[CompositionScheme],[SalesChallanGSTZero],[PurchaseChallanGSTZero],[GSTAuto125],[SalesGridBatch],[PurchaseRateDisplay],[AutoUpdate],[GSTReverseCharge],[FillHSNCode]) VALUES (1,'60','False','False','False','False','False','False','False','False','False','False','False','False','False');
 COMMIT;
