@@ -71,11 +71,12 @@ Public Module Harness
                 Dim b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = want)
                 If b Is Nothing Then b = buttons.First()
                 b.PerformClick()
-            ElseIf f.GetType().Assembly Is GetType(Microsoft.VisualBasic.Interaction).Assembly Then
+            ElseIf f.GetType() Is GetType(Form) AndAlso f.Modal Then
+                ' Visual Basic's InputBox under Mono: a plain form with a text box, OK and Cancel.
                 Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
                 If box IsNot Nothing AndAlso Inputs.Count > 0 Then box.Text = Inputs.Dequeue()
-                Seen.Add("InputBox: " & f.Text)
-                f.DialogResult = DialogResult.OK
+                Seen.Add("InputBox: " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
             End If
         Next
     End Sub
