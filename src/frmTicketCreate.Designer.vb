@@ -27,7 +27,6 @@ Partial Class frmTicketCreate
         Me.cmdSubmit = New System.Windows.Forms.Button
         Me.lblMsg = New System.Windows.Forms.Label
         Me.gridView = New System.Windows.Forms.DataGrid
-        Me.cmdClose = New System.Windows.Forms.Button
         Me.cmdExit = New System.Windows.Forms.Button
         CType(Me.gridView, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -130,15 +129,7 @@ Partial Class frmTicketCreate
         Me.gridView.Name = "gridView"
         Me.gridView.TabIndex = 9
         '
-        'cmdClose
         '
-        Me.cmdClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdClose.UseVisualStyleBackColor = True
-        Me.cmdClose.Location = New System.Drawing.Point(20, 510)
-        Me.cmdClose.Size = New System.Drawing.Size(130, 35)
-        Me.cmdClose.Text = "C&lose Ticket"
-        Me.cmdClose.Name = "cmdClose"
-        Me.cmdClose.TabIndex = 10
         '
         'cmdExit
         '
@@ -158,7 +149,6 @@ Partial Class frmTicketCreate
         Me.CancelButton = Me.cmdExit
         Me.ClientSize = New System.Drawing.Size(640, 560)
         Me.Controls.Add(Me.cmdExit)
-        Me.Controls.Add(Me.cmdClose)
         Me.Controls.Add(Me.gridView)
         Me.Controls.Add(Me.lblMsg)
         Me.Controls.Add(Me.cmdSubmit)
@@ -189,6 +179,5 @@ Partial Class frmTicketCreate
     Friend WithEvents cmdSubmit As System.Windows.Forms.Button
     Friend WithEvents lblMsg As System.Windows.Forms.Label
     Friend WithEvents gridView As System.Windows.Forms.DataGrid
-    Friend WithEvents cmdClose As System.Windows.Forms.Button
     Friend WithEvents cmdExit As System.Windows.Forms.Button
 End Class

@@ -68,24 +68,6 @@ Public Class frmTicketCreate
         End Try
     End Sub
 
-    ''' <summary>The firm closes a ticket the support staff has solved (frmReward's Closed list).</summary>
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        If gridView.VisibleRowCount = 0 Then Exit Sub
-        i = gridView.CurrentRowIndex
-        TicketNo = gridView(i, 0).ToString()
-        If gridView(i, 2).ToString() <> "Solved" Then
-            lblMsg.Text = "Only a solved ticket can be closed."
-            Exit Sub
-        End If
-        Dim cmd As New SqlCommand("Update tblTicketCreate set Status='Closed' where TicketNo=@TicketNo", conSoftSQL)
-        cmd.Parameters.AddWithValue("@TicketNo", TicketNo)
-        If conSoftSQL.State = ConnectionState.Closed Then conSoftSQL.Open()
-        cmd.ExecuteNonQuery()
-        conSoftSQL.Close()
-        lblMsg.Text = "Ticket No. " & TicketNo & " closed."
-        fillgrid()
-    End Sub
-
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         Me.Close()
         Me.Dispose()
