@@ -53,6 +53,13 @@ Partial Public Class frmAdmissionMaster
                 cboAdmissionStatus.Text = dr("AdmissionStatus").ToString
                 txtSession.Text = dr("Session1").ToString
                 cboActive.Text = dr("Active").ToString
+                txtWhatsAppNo.Text = dr("WhatsAppNo").ToString
+                txtEmailId.Text = dr("EmailId").ToString
+                txtBusNo.Text = dr("BusNo").ToString
+                cboResultPublish.Text = dr("ResultPublish").ToString
+                cboDOBCertificate.Text = dr("DOBCertificate").ToString
+                txtValradorId.Text = dr("ValradorId").ToString
+                txtPin.Text = dr("Pin").ToString
             Else
                 ClearText()
             End If
@@ -97,6 +104,13 @@ Partial Public Class frmAdmissionMaster
         cboAdmissionStatus.Text = ""
         txtSession.Text = ""
         cboActive.Text = ""
+        txtWhatsAppNo.Text = ""
+        txtEmailId.Text = ""
+        txtBusNo.Text = ""
+        cboResultPublish.Text = ""
+        cboDOBCertificate.Text = ""
+        txtValradorId.Text = ""
+        txtPin.Text = ""
         PictureBox11.Visible = False
     End Sub
 
@@ -121,12 +135,12 @@ Partial Public Class frmAdmissionMaster
             Dim cmd As OleDbCommand
             If flagInsert = True Then
                 AutoCode()
-                cmd = New OleDbCommand("insert into tblAdmission(UIdNew,UNameNew,AdmNo,AdmNo2,Dated,Name,Father,Mother,DOB,Age,Sex,Class,Section1,RollNo,Address1,Address2,MobileNo,Category,Religion,FOccupation,MOccupation,Caste,AadhaarNo,BPLNo,BSAdmissionNo,SecurityMoney,PreviousSchool,Area,TransportFacility,HostelFacility,Status,Rebate,RebateHostel,RebateTransport,AdmissionStatus,Session1,Active) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", conSoft)
+                cmd = New OleDbCommand("insert into tblAdmission(UIdNew,UNameNew,AdmNo,AdmNo2,Dated,Name,Father,Mother,DOB,Age,Sex,Class,Section1,RollNo,Address1,Address2,MobileNo,Category,Religion,FOccupation,MOccupation,Caste,AadhaarNo,BPLNo,BSAdmissionNo,SecurityMoney,PreviousSchool,Area,TransportFacility,HostelFacility,Status,Rebate,RebateHostel,RebateTransport,AdmissionStatus,Session1,Active,WhatsAppNo,EmailId,BusNo,ResultPublish,DOBCertificate,ValradorId,Pin) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", conSoft)
                 cmd.Parameters.AddWithValue("UIdNew", UserId)
                 cmd.Parameters.AddWithValue("UNameNew", UserName)
                 cmd.Parameters.AddWithValue("AdmNo", txtAdmNo.Text)
             Else
-                cmd = New OleDbCommand("update tblAdmission set AdmNo2=?,Dated=?,Name=?,Father=?,Mother=?,DOB=?,Age=?,Sex=?,Class=?,Section1=?,RollNo=?,Address1=?,Address2=?,MobileNo=?,Category=?,Religion=?,FOccupation=?,MOccupation=?,Caste=?,AadhaarNo=?,BPLNo=?,BSAdmissionNo=?,SecurityMoney=?,PreviousSchool=?,Area=?,TransportFacility=?,HostelFacility=?,Status=?,Rebate=?,RebateHostel=?,RebateTransport=?,AdmissionStatus=?,Session1=?,Active=? where AdmNo=?", conSoft)
+                cmd = New OleDbCommand("update tblAdmission set AdmNo2=?,Dated=?,Name=?,Father=?,Mother=?,DOB=?,Age=?,Sex=?,Class=?,Section1=?,RollNo=?,Address1=?,Address2=?,MobileNo=?,Category=?,Religion=?,FOccupation=?,MOccupation=?,Caste=?,AadhaarNo=?,BPLNo=?,BSAdmissionNo=?,SecurityMoney=?,PreviousSchool=?,Area=?,TransportFacility=?,HostelFacility=?,Status=?,Rebate=?,RebateHostel=?,RebateTransport=?,AdmissionStatus=?,Session1=?,Active=?,WhatsAppNo=?,EmailId=?,BusNo=?,ResultPublish=?,DOBCertificate=?,ValradorId=?,Pin=? where AdmNo=?", conSoft)
             End If
             cmd.Parameters.AddWithValue("AdmNo2", txtAdmNo2.Text)
             cmd.Parameters.AddWithValue("Dated", dtpDated.Text)
@@ -162,6 +176,13 @@ Partial Public Class frmAdmissionMaster
             cmd.Parameters.AddWithValue("AdmissionStatus", cboAdmissionStatus.Text)
             cmd.Parameters.AddWithValue("Session1", txtSession.Text)
             cmd.Parameters.AddWithValue("Active", cboActive.Text)
+            cmd.Parameters.AddWithValue("WhatsAppNo", txtWhatsAppNo.Text)
+            cmd.Parameters.AddWithValue("EmailId", txtEmailId.Text)
+            cmd.Parameters.AddWithValue("BusNo", txtBusNo.Text)
+            cmd.Parameters.AddWithValue("ResultPublish", cboResultPublish.Text)
+            cmd.Parameters.AddWithValue("DOBCertificate", cboDOBCertificate.Text)
+            cmd.Parameters.AddWithValue("ValradorId", txtValradorId.Text)
+            cmd.Parameters.AddWithValue("Pin", txtPin.Text)
             If flagInsert = False Then cmd.Parameters.AddWithValue("AdmNo", txtAdmNo.Text)
             If conSoft.State = ConnectionState.Closed Then conSoft.Open()
             cmd.ExecuteNonQuery()

@@ -29,19 +29,6 @@ Public Class SchoolTests
         f.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).SetValue(f, v)
     End Sub
 
-    ''' <summary>Types text into the next input box (under Mono a plain Form with a TextBox) and presses OK.</summary>
-    Private Shared Sub AnswerInputBox(text As String)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType() Is GetType(Form) AndAlso x.Visible AndAlso x.Controls.OfType(Of TextBox)().Any())
-                               If box Is Nothing Then Return
-                               t.Stop()
-                               box.Controls.OfType(Of TextBox)().First().Text = text
-                               box.DialogResult = DialogResult.OK
-                           End Sub
-        t.Start()
-    End Sub
-
     Private Shared Sub Press(f As Control, button As String)
         Find(Of Button)(f, button).PerformClick()
     End Sub
@@ -129,8 +116,10 @@ Public Class SchoolTests
 
         Press(a, "cmdUpdate")
         Find(Of TextBox)(a, "txtMobileNo").Text = "9876500001"
+        Find(Of TextBox)(a, "txtWhatsAppNo").Text = "9876500002"
         Press(a, "cmdSave")
         Assert.Equal("9876500001", Scalar("Select MobileNo from tblAdmission where AdmNo='A0000001'"))
+        Assert.Equal("9876500002", Scalar("Select WhatsAppNo from tblAdmission where AdmNo='A0000001'"))
 
         Find(Of TextBox)(a, "txtSearch").Text = second
         Press(a, "cmdSearch")
@@ -208,6 +197,7 @@ Public Class SchoolTests
         Find(Of DateTimePicker)(n, "dtpDated").Value = New Date(2026, 6, 5)
         Run(n, "FeeCalculation")
         Assert.Equal(100, Val(Value(Of String)(n, "FHead05")))
+        LateFineRs = Nothing : LateFineDays = Nothing : LateFineHead = Nothing
         n.Dispose()
     End Sub
 
@@ -373,9 +363,9 @@ Public Class SchoolTests
         Dim m = OpenSchoolMenu()
         Menu(m, "mnuAdmission")
         Dim adm = Admit(Child(Of frmAdmissionMaster)(m), "ASHA KUMARI", "RAM PRASAD", "1")
-        AnswerInputBox("I")
+        Inputs.Enqueue("I")
         Menu(m, "mnuAdmitCard")
-        AnswerInputBox(adm)
+        Inputs.Enqueue(adm)
         Menu(m, "mnuCharacterCertificate")
         Dim reports = m.MdiChildren.OfType(Of frmReport)().ToList()
         Assert.Equal(2, reports.Count)
