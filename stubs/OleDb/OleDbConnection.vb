@@ -20,6 +20,10 @@ Namespace Global.System.Data.OleDb
         Friend Db As SqliteConnection
         Private ReadOnly Tables As New Dictionary(Of String, JetTable)(StringComparer.OrdinalIgnoreCase)
 
+        Shared Sub New()
+            SqliteFunction.RegisterFunction(GetType(JetTextCollation))
+        End Sub
+
         Public Sub New()
         End Sub
 
@@ -228,6 +232,19 @@ Namespace Global.System.Data.OleDb
             Return 130
         End Function
 
+    End Class
+
+    ''' <summary>
+    ''' Jet compares text without regard to case or to trailing spaces ('T00001 ' finds 'T00001'); the
+    ''' text columns collate NOCASE, and this takes the place of SQLite's own NOCASE on each connection.
+    ''' </summary>
+    <SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
+    Friend NotInheritable Class JetTextCollation
+        Inherits SqliteFunction
+
+        Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
+            Return String.Compare(param1.TrimEnd(" "c), param2.TrimEnd(" "c), StringComparison.OrdinalIgnoreCase)
+        End Function
     End Class
 
 End Namespace

@@ -34,7 +34,7 @@ Public Class DatabaseTests
         getSQLResult("insert into tblCashBook (AcNo,Dated,Credit,Debit) values('A1','" & New Date(2026, 12, 20).ToString() & "','5','0')", False)
         getSQLResult("insert into tblCashBook (AcNo,Dated,Credit,Debit) values('A1','01-Apr-2027','7','0')", False)
 
-        Dim t = getSQLResult("select Sum(Credit),Max(Dated),Min(Dated) from tblCashBook where AcNo='a1' and Dated>=#01-Dec-26# and Dated<=#31-Jan-27#", False)
+        Dim t = getSQLResult("select Sum(Credit),Max(Dated),Min(Dated) from tblCashBook where AcNo='a1 ' and Dated>=#01-Dec-26# and Dated<=#31-Jan-27#", False)
         Assert.Equal(145.0, t.Rows(0)(0))
         Assert.Equal(New Date(2027, 1, 2), t.Rows(0)(1))
         Assert.Equal(New Date(2026, 12, 15), t.Rows(0)(2))
