@@ -66,10 +66,9 @@ Partial Public Class frmCashBook
         End If
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicControlRoom.Click
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If CashBookControlRoom = "True" Then
-            frmControlRoom.MdiParent = MDIForm2
-            frmControlRoom.Show()
+
         Else
             MsgPermision()
         End If
