@@ -467,8 +467,7 @@ Public Class FrmStock
     End Sub
 
     ''' <summary>
-    ''' This path builds a " where" filter, so it suits fillGrid and Total. The same Where is also
-    ''' in effect during UpdateStock.
+    ''' This path builds a " where" filter, so it suits fillGrid and Total.
     ''' </summary>
     Private Sub cmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
         UpdateStock()
@@ -477,8 +476,8 @@ Public Class FrmStock
         ElseIf cboCompany.Text <> "" Then
             Where = " where Company='" & Replace(cboCompany.Text, "'", "''") & "' "
         End If
-        ' The stock is recalculated (above, since UpdateStock clears Where) before the grid and
-        ' totals are read, so both show the updated CQty and CValue.
+        ' The stock is recalculated before the grid and totals are read, so both show the updated
+        ' CQty and CValue.
         fillGrid()
         Total()
     End Sub
