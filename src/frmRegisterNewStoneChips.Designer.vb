@@ -207,7 +207,7 @@ Partial Class frmRegisterNewStoneChips
         Me.cmdGo.TabIndex = 1053
         Me.cmdGo.Text = "&Go"
         Me.cmdGo.UseVisualStyleBackColor = True
-        Me.cmdGo.Visible = True
+        Me.cmdGo.Visible = False
         '
         'cmdExcel
         '
@@ -228,7 +228,7 @@ Partial Class frmRegisterNewStoneChips
         Me.cmdSearch.TabIndex = 1071
         Me.cmdSearch.Text = "Search"
         Me.cmdSearch.UseVisualStyleBackColor = True
-        Me.cmdSearch.Visible = True
+        Me.cmdSearch.Visible = False
         '
         'Label4
         '
