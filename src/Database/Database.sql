@@ -1602,14 +1602,104 @@ CREATE TABLE [tblMarks1] (
   [TotalGT] TEXT COLLATE NOCASE,
   [TotalT1] TEXT COLLATE NOCASE,
   [TotalT2] TEXT COLLATE NOCASE,
-  [TSignature] LONGBINARY
+  [TSignature] LONGBINARY,
+  [1T1] TEXT COLLATE NOCASE,
+  [1T2] TEXT COLLATE NOCASE,
+  [1T3] TEXT COLLATE NOCASE,
+  [1T4] TEXT COLLATE NOCASE,
+  [1T5] TEXT COLLATE NOCASE,
+  [1T6] TEXT COLLATE NOCASE,
+  [1T7] TEXT COLLATE NOCASE,
+  [1T8] TEXT COLLATE NOCASE,
+  [1T9] TEXT COLLATE NOCASE,
+  [1T10] TEXT COLLATE NOCASE,
+  [1T11] TEXT COLLATE NOCASE,
+  [1T12] TEXT COLLATE NOCASE,
+  [1T13] TEXT COLLATE NOCASE,
+  [1T14] TEXT COLLATE NOCASE,
+  [1T15] TEXT COLLATE NOCASE,
+  [2T1] TEXT COLLATE NOCASE,
+  [2T2] TEXT COLLATE NOCASE,
+  [2T3] TEXT COLLATE NOCASE,
+  [2T4] TEXT COLLATE NOCASE,
+  [2T5] TEXT COLLATE NOCASE,
+  [2T6] TEXT COLLATE NOCASE,
+  [2T7] TEXT COLLATE NOCASE,
+  [2T8] TEXT COLLATE NOCASE,
+  [2T9] TEXT COLLATE NOCASE,
+  [2T10] TEXT COLLATE NOCASE,
+  [2T11] TEXT COLLATE NOCASE,
+  [2T12] TEXT COLLATE NOCASE,
+  [2T13] TEXT COLLATE NOCASE,
+  [2T14] TEXT COLLATE NOCASE,
+  [2T15] TEXT COLLATE NOCASE,
+  [GT1] TEXT COLLATE NOCASE,
+  [GT2] TEXT COLLATE NOCASE,
+  [GT3] TEXT COLLATE NOCASE,
+  [GT4] TEXT COLLATE NOCASE,
+  [GT5] TEXT COLLATE NOCASE,
+  [GT6] TEXT COLLATE NOCASE,
+  [GT7] TEXT COLLATE NOCASE,
+  [GT8] TEXT COLLATE NOCASE,
+  [GT9] TEXT COLLATE NOCASE,
+  [GT10] TEXT COLLATE NOCASE,
+  [GT11] TEXT COLLATE NOCASE,
+  [GT12] TEXT COLLATE NOCASE,
+  [GT13] TEXT COLLATE NOCASE,
+  [GT14] TEXT COLLATE NOCASE,
+  [GT15] TEXT COLLATE NOCASE
 );
 CREATE TABLE [tblMarks2] (
   [AdmNo] TEXT COLLATE NOCASE,
   [Class2] TEXT COLLATE NOCASE,
   [Name2] TEXT COLLATE NOCASE,
   [Roll2] LONG DEFAULT 0,
-  [Sec2] TEXT COLLATE NOCASE
+  [Sec2] TEXT COLLATE NOCASE,
+  [1G1] TEXT COLLATE NOCASE,
+  [1G2] TEXT COLLATE NOCASE,
+  [1G3] TEXT COLLATE NOCASE,
+  [1G4] TEXT COLLATE NOCASE,
+  [1G5] TEXT COLLATE NOCASE,
+  [1G6] TEXT COLLATE NOCASE,
+  [1G7] TEXT COLLATE NOCASE,
+  [1G8] TEXT COLLATE NOCASE,
+  [1G9] TEXT COLLATE NOCASE,
+  [1G10] TEXT COLLATE NOCASE,
+  [1G11] TEXT COLLATE NOCASE,
+  [1G12] TEXT COLLATE NOCASE,
+  [1G13] TEXT COLLATE NOCASE,
+  [1G14] TEXT COLLATE NOCASE,
+  [1G15] TEXT COLLATE NOCASE,
+  [2G1] TEXT COLLATE NOCASE,
+  [2G2] TEXT COLLATE NOCASE,
+  [2G3] TEXT COLLATE NOCASE,
+  [2G4] TEXT COLLATE NOCASE,
+  [2G5] TEXT COLLATE NOCASE,
+  [2G6] TEXT COLLATE NOCASE,
+  [2G7] TEXT COLLATE NOCASE,
+  [2G8] TEXT COLLATE NOCASE,
+  [2G9] TEXT COLLATE NOCASE,
+  [2G10] TEXT COLLATE NOCASE,
+  [2G11] TEXT COLLATE NOCASE,
+  [2G12] TEXT COLLATE NOCASE,
+  [2G13] TEXT COLLATE NOCASE,
+  [2G14] TEXT COLLATE NOCASE,
+  [2G15] TEXT COLLATE NOCASE,
+  [G1] TEXT COLLATE NOCASE,
+  [G2] TEXT COLLATE NOCASE,
+  [G3] TEXT COLLATE NOCASE,
+  [G4] TEXT COLLATE NOCASE,
+  [G5] TEXT COLLATE NOCASE,
+  [G6] TEXT COLLATE NOCASE,
+  [G7] TEXT COLLATE NOCASE,
+  [G8] TEXT COLLATE NOCASE,
+  [G9] TEXT COLLATE NOCASE,
+  [G10] TEXT COLLATE NOCASE,
+  [G11] TEXT COLLATE NOCASE,
+  [G12] TEXT COLLATE NOCASE,
+  [G13] TEXT COLLATE NOCASE,
+  [G14] TEXT COLLATE NOCASE,
+  [G15] TEXT COLLATE NOCASE
 );
 CREATE TABLE [tblMarks3] (
   [Clsss] TEXT COLLATE NOCASE,
@@ -3162,4 +3252,22 @@ CREATE TABLE [tblVatMaster] (
 );
 INSERT INTO [tblCompany] ([FirmId],[CloseYearAttempt]) VALUES ('F00001','3');
 INSERT INTO [tblControl] ([Id],[BackupMinute],[NearExpiryAlert],[GSTInclusive],[TouchPad],[AutoDuesInvNo],[CompositionScheme],[SalesChallanGSTZero],[PurchaseChallanGSTZero],[GSTAuto125],[SalesGridBatch],[PurchaseRateDisplay],[AutoUpdate],[GSTReverseCharge],[FillHSNCode]) VALUES (1,'60','False','False','False','False','False','False','False','False','False','False','False','False','False');
+-- The account groups and the Billing On rates that the code names (trial balance, balance sheet, parties).
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (1,'Bank A/c','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (2,'Capital A/c','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (3,'Cash In Hand','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (4,'Closing Stock','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (5,'Contractor','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (6,'Duties and Taxes','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (7,'Employee','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (8,'Indirect Expenses','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (9,'Indirect Income','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (10,'Opening Stock','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (11,'Purchase Accounts','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (12,'Sales Accounts','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (13,'Sundry Creditors','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (14,'Sundry Debtors','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (15,'Sales Rate A','Billing On','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (16,'Sales Rate B','Billing On','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (17,'Sales Rate C','Billing On','Show');
 COMMIT;

@@ -206,7 +206,9 @@ Namespace Global.System.Data.OleDb
                         Select Case t.Upper
                             Case "TRUE" : sb.Append("-1")
                             Case "FALSE" : sb.Append("0")
-                            Case Else : sb.Append(t.Text)
+                            Case Else
+                                ' Jet takes a name that starts with digits (1T1) bare; SQLite needs it bracketed.
+                                sb.Append(If(Char.IsDigit(t.Text(0)), "[" & t.Text & "]", t.Text))
                         End Select
                     Case Else
                         sb.Append(t.Text)

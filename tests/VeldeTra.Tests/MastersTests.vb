@@ -654,11 +654,9 @@ Public Class MastersTests
     <Fact>
     Public Sub GeneralControlHidesAGroup()
         Company()
-        getSQLResult("Insert into tblGroupMaster(SL,Name,Groupp,Status) values(1,'Sales Rate A','Billing On','Show')", False)
-        getSQLResult("Insert into tblGroupMaster(SL,Name,Groupp,Status) values(2,'Sales Rate B','Billing On','Show')", False)
         Dim f As New frmGeneralControl
         f.Show()
-        Assert.Equal("Sales Rate A", TextOf(f, "txtName"))
+        Assert.Equal("Bank A/c", TextOf(f, "txtName"))
         SetText(f, "cboStatus", "Hide")
         Click(f, "cmdUpdate")
         Assert.Equal("Hide", Scalar("Select Status from tblGroupMaster where SL=1"))
