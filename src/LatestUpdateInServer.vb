@@ -25,12 +25,11 @@ Public Class LatestUpdateInServer
     End Sub
 
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
-        If txtProduct.Text = "" Or txtVersion.Text = "" Then
-            lblMsg.Text = "Please enter Product and Version."
-            Exit Sub
-        End If
         Try
-            If isidexistSQL("select count(Product) from tblVersion where Product='" & Replace(txtProduct.Text, "'", "''") & "'") Then
+            If conSoftSQL.State = ConnectionState.Closed Then conSoftSQL.Open()
+            Dim find As New SqlCommand("select count(Product) from tblVersion where Product=@Product", conSoftSQL)
+            find.Parameters.AddWithValue("@Product", txtProduct.Text)
+            If CInt(find.ExecuteScalar()) > 0 Then
                 strQuery = "Update tblVersion set Version=@Version where Product=@Product"
             Else
                 strQuery = "Insert into tblVersion (Version,Product) values(@Version,@Product)"
@@ -38,7 +37,6 @@ Public Class LatestUpdateInServer
             Dim cmd As New SqlCommand(strQuery, conSoftSQL)
             cmd.Parameters.AddWithValue("@Version", txtVersion.Text)
             cmd.Parameters.AddWithValue("@Product", txtProduct.Text)
-            If conSoftSQL.State = ConnectionState.Closed Then conSoftSQL.Open()
             cmd.ExecuteNonQuery()
             conSoftSQL.Close()
             lblMsg.Text = "Update Successfully."
