@@ -35,16 +35,6 @@ Public Class frmTicketCreate
     End Sub
 
     Private Sub cmdSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSubmit.Click
-        If txtMobileNo.TextLength <> 10 Then
-            lblMsg.Text = "Invalid Mobile No."
-            txtMobileNo.Focus()
-            Exit Sub
-        End If
-        If txtMessage.Text = "" Then
-            lblMsg.Text = "Please write your problem."
-            txtMessage.Focus()
-            Exit Sub
-        End If
         Try
             mytable = getSQLResultWithSQL("Select Max(SL) from tblTicketCreate", False)
             kount = Val(mytable.Rows(0)(0).ToString()) + 1
