@@ -207,7 +207,7 @@ Partial Class frmRegisterNewStoneChips
         Me.cmdGo.TabIndex = 1053
         Me.cmdGo.Text = "&Go"
         Me.cmdGo.UseVisualStyleBackColor = True
-        Me.cmdGo.Visible = False
+        Me.cmdGo.Visible = True
         '
         'cmdExcel
         '
@@ -228,7 +228,7 @@ Partial Class frmRegisterNewStoneChips
         Me.cmdSearch.TabIndex = 1071
         Me.cmdSearch.Text = "Search"
         Me.cmdSearch.UseVisualStyleBackColor = True
-        Me.cmdSearch.Visible = False
+        Me.cmdSearch.Visible = True
         '
         'Label4
         '

@@ -23,6 +23,28 @@ Public Class frmRegisterNewStoneChips
     End Sub
 
     Private Sub cmdClick_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
+        ' The grids take the filter that cmdPrint_Click builds for the printed register.
+        Where = ""
+        If Not cboName.Text = "" Then
+            If cboCategory.Text = "Account Name Wise" Then
+                Where = " and AccountName='" & SqlText(cboName.Text) & "' "
+            ElseIf cboCategory.Text = "Truck No Wise" Then
+                If rdoSales.Checked = True Then
+                    Where = " and A1='" & SqlText(cboName.Text) & "' "
+                Else
+                    Where = " and Transport='" & SqlText(cboName.Text) & "' "
+                End If
+            ElseIf cboCategory.Text = "Broker Wise" Then
+                Where = " and SalesMan='" & SqlText(cboName.Text) & "' "
+            End If
+        End If
+        If rdoSales.Checked = True Then
+            gridPurchase.Visible = False
+            FillgridSales()
+        Else
+            gridSales.Visible = False
+            FillgridPurchase()
+        End If
     End Sub
 
     ''' <summary>

@@ -575,17 +575,25 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Public Sub StoneChipsRegisterPrintsThePeriodsSales()
+    Public Sub StoneChipsRegisterListsThePeriodsInvoicesAndOpensTheChosenOne()
         Company()
-        Invoice()
+        Dim inv = Invoice()
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
         CloseAll()
         Dim r = DefaultInstance(Of frmRegisterNewStoneChips)()
         r.Show()
         Picker(r, "DtpDate1").Value = Today.AddDays(-1)
         Picker(r, "dtpDate2").Value = Today
-        Where = ""
-        Click(r, "cmdPrint")
-        Assert.Equal(1, ReportRows("QryReports").Count)
+        Click(r, "cmdGo")
+        Dim grid = Find(Of DataGrid)(r, "gridSales")
+        Assert.Equal(1, CType(grid.DataSource, DataTable).Rows.Count)
+        Assert.Equal(payable, CDec(GetText(r, "lblPayable")))
+        Raise(r, "gridSales_Click")
+        Click(r, "cmdSearch")
+        Dim f = DefaultInstance(Of frmSales1)()
+        Assert.True(f.Visible)
+        Assert.Equal("T00001", GetText(f, "txtInvNo"))
+        Assert.Equal("SHYAM STORES", GetText(f, "cboAccountName"))
         Assert.Empty(Seen)
         CloseAll()
     End Sub
