@@ -7,6 +7,13 @@ Imports System.Reflection
 Imports VeldeTra
 
 Public Class AdminTests
+    Implements IDisposable
+
+    ''' <summary>Each test leaves no screen open, the main menu included.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+
     Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
@@ -295,5 +302,378 @@ Public Class AdminTests
     Private Shared Sub FreshYear(name As String)
         dbname = name
         StartingConnection1()
+    End Sub
+
+    ' ---------------------------------------------------------------- company, number resets, Control Room, import
+
+    <Fact>
+    Public Sub CompanyDetailsAndImagesAreUpdated()
+        Dim m = Menu()
+        m.mnuCompanyInformation.PerformClick()
+        Dim c = Open(Of frmCompany)()
+        Click(c, "cmdUpdate")
+        SetText(c, "txtProprietor", "Ravi Kumar")
+        Click(c, "cmdSave")
+        Assert.Equal("Ravi Kumar", Scalar("Select FProprietor from tblCompany").ToString)
+        Assert.Equal("Ravi Kumar", getSQLResultReports("Select FProprietor from tblCompany", False).Rows(0)(0).ToString)
+
+        ' A signature chosen before is written again by Image Update; Image Clear puts the blank image in place of the logo.
+        Dim sign = Path.Combine(BinDir, "sign.png")
+        File.WriteAllBytes(sign, New Byte() {137, 80, 78, 71, 1, 2, 3})
+        Find(Of ComboBox)(c, "cboType").Text = "Signature1"
+        SetText(c, "lblPhoto", sign)
+        Run(c, "cmdPhotoUpdate_Click", c, EventArgs.Empty)
+        Assert.Equal(File.ReadAllBytes(sign), CType(Scalar("Select Signature1 from tblCompany"), Byte()))
+        Assert.Equal(File.ReadAllBytes(sign), CType(getSQLResultReports("Select Signature1 from tblCompany", False).Rows(0)(0), Byte()))
+        Find(Of ComboBox)(c, "cboType").Text = "Logo"
+        Click(c, "cmdImageClear")
+        Assert.Equal(File.ReadAllBytes(Path.Combine(BinDir, "Files", "Logo", "Blank.png")), CType(Scalar("Select Logo1 from tblCompany"), Byte()))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceAndCashBookNumbersAreReset()
+        Dim m = Menu()
+        SalesPrefix = ""
+        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Tax Invoice','Sales','Show')", False)
+        For Each x In {New With {.No = "T00005", .Day = "01-May-2026"}, New With {.No = "T00009", .Day = "02-May-2026"}}
+            getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,DetailsFrom,DeleteMode) values('" & x.No & "',#" & x.Day & "#,'SHYAM','Tax Invoice','N')", False)
+            getSQLResult("Insert into tblSalesDetails(InvNo,Dated,AccountName,DeleteMode) values('" & x.No & "',#" & x.Day & "#,'SHYAM','N')", False)
+            getSQLResult("Insert into tblDuesMaster(InvNo,Dated,AccountName,DF,FYear,Debit) values('" & x.No & "',#" & x.Day & "#,'SHYAM','Sales','2627',100)", False)
+        Next
+        getSQLResult("Insert into tblCashBook(EntryNo,Dated,AcName) values('M0000007',#05-May-2026#,'SHYAM')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,Dated,AcName) values('M0000003',#06-May-2026#,'MOHAN')", False)
+        m.mnuResetInvNoCashBookNo.PerformClick()
+        Open(Of frmResetInvNoCashBookNo)()
+        ' Its password is asked in an input box, which the test answers with the main menu closed.
+        m.Close()
+        Dim r = DefaultInstance(Of frmResetInvNoCashBookNo)()
+        r.Show()
+        Find(Of ComboBox)(r, "cboDetailsFrom").Text = "Tax Invoice"
+        SetText(r, "txtInvNoStart", "T00005")
+        SetText(r, "txtInvNoEnd", "T00009")
+        Inputs.Enqueue("admin")
+        Click(r, "cmdGo")
+        Assert.Equal("Update successfully.", TextOf(r, "lblMsg"))
+        Assert.Equal("T00006", Scalar("Select InvNo from tblSalesMaster where Dated=#02-May-2026#").ToString)
+        Assert.Equal("T00006", Scalar("Select InvNo from tblSalesDetails where Dated=#02-May-2026#").ToString)
+        Assert.Equal("T00006", Scalar("Select InvNo from tblDuesMaster where Dated=#02-May-2026#").ToString)
+
+        Inputs.Enqueue("admin")
+        Click(r, "cmdCashBookReconciliation")
+        Assert.Equal("M0000001", Scalar("Select EntryNo from tblCashBook where AcName='SHYAM'").ToString)
+        Assert.Equal("M0000002", Scalar("Select EntryNo from tblCashBook where AcName='MOHAN'").ToString)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub ControlRoomSettingShowsWhatTheScreensShow()
+        Dim m = Menu()
+        CompanyNature = "FMCG Retail"
+        ControlRoomUpdate()
+        m.mnuControlRoom.PerformClick()
+        Dim c = Open(Of frmControlRoom)()
+        Assert.False(Find(Of CheckBox)(c, "chkBarCodeFacility").Checked)
+        Find(Of CheckBox)(c, "chkBarCodeFacility").Checked = True
+        SetText(c, "txtSalesPrefix", "s/")
+        Find(Of ComboBox)(c, "cboBackup1").Text = "D"
+        Find(Of ComboBox)(c, "cboBackup2").Text = "E"
+        ' The other choices the screen asks for, as a user makes them the first time.
+        For Each name In {"cboTextCase", "cboSInvMode", "cboPInvMode", "cboSDF", "cboPDF", "cboCDF", "cboSchemeDisc", "cboScreenResolution", "cboScrolling"}
+            Dim box = Find(Of ComboBox)(c, name)
+            If box.Text = "" Then
+                If box.Items.Count > 0 Then box.SelectedIndex = 0 Else box.Text = "Tax Invoice"
+            End If
+        Next
+        Click(c, "CmdSave")
+        Assert.Equal("True", BarCodeFacility)
+        Assert.Equal("S/", SalesPrefix)
+        Assert.True(m.mnuPrintBarCode.Available)
+        Assert.Equal("S/", Scalar("Select SalesPrefix from tblControl").ToString)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub AnOldYearsFileIsImported()
+        Dim m = Menu()
+        ' The old year: a file of the older version, with an account of its own (numbered A + five digits).
+        Dim old = Path.Combine(BinDir, "Database", "Old 2526.Accdb")
+        File.Copy(Path.Combine(BinDir, "Database", "Database.Accdb"), old, True)
+        Datasource = old
+        StartingConnectionImport()
+        getSQLResultImport("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode) values('A00009','OLD PARTY','Sundry Debtor','N')", False)
+        getSQLResult("Insert into tblLetter(RefNo,To1) values('L1','Gone')", False)
+        m.mnuImportData.PerformClick()
+        Dim f = Open(Of frmImportData)()
+        Run(f, "ImportData")
+        Assert.Contains("Data Import successfully.", Seen)
+        Assert.Equal("OLD PARTY", Scalar("Select AccountName from tblAccountMaster where AccountNo='A0000009'").ToString)
+        Assert.Equal("Sundry Debtors", Scalar("Select Groupp from tblAccountMaster where AccountNo='A0000009'").ToString)
+        Assert.Equal(0, getSQLResult("Select * from tblLetter", False).Rows.Count)
+        CloseAll()
+    End Sub
+
+    ' ---------------------------------------------------------------- calls, CRM
+
+    <Fact>
+    Public Sub CallsAndTheirFollowUpsAreRecorded()
+        ' Help > Admin opens it after the admin password (an input box the test answers only with the main menu closed).
+        Dim m = Menu()
+        m.Close()
+        ValradorId = "" : ValradorUserName = ""
+        Inputs.Enqueue("VR0001")
+        Inputs.Enqueue("sales desk")
+        Dim c = DefaultInstance(Of frmCall)()
+        c.Show()
+        Assert.Equal("VR0001", Scalar("Select ValradorId from tblControl").ToString)
+        Click(c, "cmdNew")
+        Find(Of ComboBox)(c, "cboCategory").Text = "B2B"
+        SetText(c, "txtName", "Mohan Lal")
+        SetText(c, "txtMobileNo1", "9876543210")
+        SetText(c, "txtCity", "Patna")
+        Find(Of ComboBox)(c, "cboProduct").Text = "GST Filling"
+        SetText(c, "txtConversation", "Wants a demo")
+        SetText(c, "txtOrganization", "Lal Stores")
+        Find(Of ComboBox)(c, "cboState").Text = "Bihar"
+        Find(Of ComboBox)(c, "cboSoftwareUsing").Text = "No"
+        Find(Of ComboBox)(c, "cboDemo").Text = "Yes"
+        Find(Of ComboBox)(c, "cboProspect").Text = "Hot"
+        Find(Of ComboBox)(c, "cboReVisit").Text = "Yes"
+        SetText(c, "txtRemarks", "Shop of two counters")
+        SetText(c, "txtSource", "Walk in")
+        Click(c, "cmdSubmit")
+        Dim id = Scalar("Select Id from tblCall").ToString
+        Assert.StartsWith("VR0001", id)
+        Assert.Equal("Mohan Lal", Scalar("Select Name from tblCall").ToString)
+        Assert.Equal("Wants a demo", Scalar("Select Conversation from tblCallFollowUp where RefId='" & id & "'").ToString)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CrmSavesALeadWithItsFollowUpAndFindsIt()
+        Dim m = Menu()
+        ValradorId = "VR0001" : ValradorUserName = "Sales Desk"
+        Dim c = DefaultInstance(Of frmCRM)()
+        c.Show()
+        Click(c, "cmdNew")
+        SetText(c, "txtName", "Mohan Lal")
+        SetText(c, "txtPhone1", "9876543210")
+        SetText(c, "txtOrganization", "Lal Stores")
+        SetText(c, "txtConversation", "Call after Diwali")
+        Find(Of ComboBox)(c, "cboStageFollowUp").Text = "Demo"
+        Click(c, "cmdSubmit")
+        Assert.Equal("Save Successfully.", TextOf(c, "lblMsg"))
+        Assert.Equal("", TextOf(c, "txtName"))
+        Dim lead = getSQLResult("Select Id,Stage,Total,Conversation from tblCall", False).Rows(0)
+        Assert.Equal("Demo", lead(1).ToString)
+        Assert.Equal("1", lead(2).ToString)
+        Assert.Equal("Call after Diwali", Scalar("Select Conversation from tblCallFollowUp where RefId='" & lead(0).ToString & "'").ToString)
+
+        SetText(c, "txtSearch", "98765")
+        Click(c, "cmdSearch")
+        Assert.Equal("Mohan Lal", TextOf(c, "txtName"))
+        Assert.Equal("Call after Diwali", TextOf(c, "txtLastConversation"))
+        Assert.Equal(1, CType(Find(Of DataGrid)(c, "GridView1").DataSource, DataTable).Rows.Count)
+        CloseAll()
+    End Sub
+
+    ' ---------------------------------------------------------------- masters and screens the menus open
+
+    <Fact>
+    Public Sub PrintingMasterSetsTheFormatsThePrintsRead()
+        Dim m = Menu()
+        m.mnuPrintingMaster.PerformClick()
+        Dim p = Open(Of frmPrintingMaster)()
+        Find(Of ComboBox)(p, "cboPages").Text = "Sales"
+        Find(Of ComboBox)(p, "cboSections").Text = "Tax Invoice"
+        SetText(p, "txtFormatNo", "003")
+        SetText(p, "txtFormatNo2", "005")
+        Find(Of CheckBox)(p, "chkDuplicateCopies").Checked = True
+        Click(p, "cmdSave")
+        Pages = "Sales" : DF = "Tax Invoice"
+        LoadPrintingSetting()
+        Assert.Equal("003", PrintNo1)
+        Assert.Equal("005", PrintNo2)
+        Assert.Equal("True", DuplicateCopies)
+        Assert.Equal("False", DosBasedPrinting)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub SmsMasterSetsTheGatewayAccountOfAPage()
+        Dim m = Menu()
+        m.mnuSMSMaster.PerformClick()
+        Dim s = Open(Of frmSMSMaster)()
+        Find(Of ComboBox)(s, "cboPages").Text = "Sales"
+        SetText(s, "txtUName", "star")
+        SetText(s, "txtPass", "pw")
+        SetText(s, "txtSenderId", "STARTR")
+        SetText(s, "txtTempId", "1007")
+        Click(s, "cmdSave")
+        SMSPages = "Sales"
+        SMSAuthetication()
+        Assert.Equal("star", SMSUserName)
+        Assert.Equal("STARTR", SMSHeader)
+        Assert.Equal("1007", SMSTempId)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub EmailMasterSetsTheAccountMailIsSentWith()
+        Dim m = Menu()
+        m.mnuEmailMaster.PerformClick()
+        Dim e = Open(Of frmEmailMaster)()
+        SetText(e, "txtHost", "webmail.mailhost.example")
+        SetText(e, "txtEmailId", "accounts@star.example")
+        SetText(e, "txtPass", "pw")
+        Click(e, "cmdSave")
+        Dim send As New frmEmailSend
+        send.Show()
+        Assert.Equal("webmail.mailhost.example", TextOf(send, "txtHost"))
+        Assert.Equal("accounts@star.example", TextOf(send, "txtURL"))
+        send.Close()
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub SmsPanelSendsOneMessageToTheAccountsOfAGroup()
+        Dim m = Menu()
+        getSQLResult("Insert into tblSMSMaster(Pages,UName,Pass,SenderId) values('SMS Panel','star','pw','STARTR')", False)
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,ContactNo1) values('A0000002','SHYAM STORES','Sundry Debtors','9000000001')", False)
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,ContactNo1) values('A0000003','RAM AGENCY','Sundry Creditors','9000000002')", False)
+        Dim sent As New List(Of String)
+        Dim gateway As New Net.HttpListener
+        gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
+        gateway.Start()
+        Dim serve = Threading.Tasks.Task.Run(
+            Sub()
+                Try
+                    While True
+                        Dim c = gateway.GetContext()
+                        SyncLock sent : sent.Add(Uri.UnescapeDataString(c.Request.Url.Query)) : End SyncLock
+                        c.Response.Close()
+                    End While
+                Catch ex As Exception
+                End Try
+            End Sub)
+        m.mnuSMSPanel.PerformClick()
+        Dim p = Open(Of frmSMSPanel)()
+        Find(Of ComboBox)(p, "cboGroup").Text = "Sundry Debtors"
+        Click(p, "cmdGo")
+        Dim list = Find(Of CheckedListBox)(p, "lstAccount")
+        Assert.Equal(1, list.Items.Count)
+        list.SetItemChecked(0, True)
+        SetText(p, "txtMessage", "Diwali offer")
+        Click(p, "cmdSend")
+        gateway.Close()
+        Assert.Equal("SMS sent : 1", TextOf(p, "lblMsg"))
+        Assert.Single(sent)
+        Assert.Contains("dest_mobileno=9000000001", sent(0))
+        Assert.Contains("message=Diwali offer", sent(0))
+        Assert.Contains("username=star", sent(0))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub SalaryIsPreparedFromTheDaysOfAttendance()
+        Dim m = Menu()
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode) values('A0000005','RAJU','Employee','N')", False)
+        getSQLResult("Insert into tblEmployeeAttendance(Id,Groupp,Dated,EmployeeId,EmployeeName,Days) values('1','Attendance',#05-Dec-2026#,'A0000005','RAJU','20')", False)
+        getSQLResult("Insert into tblEmployeeAttendance(Id,Groupp,Dated,EmployeeId,EmployeeName,Days) values('2','Attendance',#05-Nov-2026#,'A0000005','RAJU','25')", False)
+        m.mnuEmployeeSalary.PerformClick()
+        Dim s = Open(Of frmEmployeeSalaryPreparation)()
+        Find(Of ComboBox)(s, "cboEmployeeName").Text = "RAJU"
+        Picker(s, "dtpFrom").Value = New Date(2026, 12, 1)
+        Picker(s, "dtpTo").Value = New Date(2026, 12, 31)
+        SetText(s, "txtRate", "300")
+        SetText(s, "txtIncentive", "500")
+        Assert.Equal("20", TextOf(s, "txtDays"))
+        Assert.Equal("6500.00", TextOf(s, "txtTotal"))
+        Click(s, "cmdSave")
+        Assert.Equal(6500.0, CDbl(Scalar("Select Total from tblEmployeeSalary where EmployeeId='A0000005'")))
+        ' The salary is credited to the employee's account.
+        AccountNo = "A0000005"
+        CurrentBalance()
+        Assert.Equal(6500.0, CDbl(Cr))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAllDataEmptiesTheChosenGroupsAfterThePassword()
+        Dim m = Menu()
+        getSQLResult("Insert into tblLetter(RefNo,To1) values('L1','Kept')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcName) values('M0000001','SHYAM')", False)
+        m.mnuDeleteAllData.PerformClick()
+        Open(Of frmDeleteAllData)()
+        Assert.NotEmpty(Directory.GetFiles(BackupFolder(), "*.Accdb"))
+        ' Its password is asked in an input box, which the test answers with the main menu closed.
+        m.Close()
+        Dim d = DefaultInstance(Of frmDeleteAllData)()
+        d.Show()
+        Find(Of CheckBox)(d, "ChkLetter").Checked = False
+        Inputs.Enqueue("wrong")
+        Click(d, "cmdDelete")
+        Assert.Contains("Invalid Password", Seen)
+        Assert.Equal(1, getSQLResult("Select * from tblCashBook", False).Rows.Count)
+        Inputs.Enqueue("admin")
+        Click(d, "cmdDelete")
+        Assert.Equal(0, getSQLResult("Select * from tblCashBook", False).Rows.Count)
+        Assert.Equal(1, getSQLResult("Select * from tblLetter", False).Rows.Count)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub UpdationRecalculatesTheAccountBalances()
+        Dim m = Menu()
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,ODr,OCr,CDr,CCr) values('A0000003','STATE BANK','Bank Accounts',500,0,0,0)", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,Dated,AcNo,AcName,Debit,Credit) values('M0000001',#05-May-2026#,'A0000003','STATE BANK',0,200)", False)
+        m.mnuUpdation.PerformClick()
+        Dim u = Open(Of frmUpdation)()
+        Click(u, "cmdUpdate")
+        Assert.Equal("Updation successfully.", TextOf(u, "lblMsg"))
+        Assert.Equal(300.0, CDbl(Scalar("Select CDr from tblAccountMaster where AccountNo='A0000003'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub ViewersListTheLogins()
+        Dim m = Menu()
+        getSQLResultStart("Insert into tblUserLog(UserId,UserName,LogDateTime) values('U0000001','Admin','15-Dec-26 10:00:00 AM')", False)
+        m.mnuViewers.PerformClick()
+        Dim v = Open(Of frmViewers)()
+        Assert.Equal(1, CType(Find(Of DataGrid)(v, "gridView").DataSource, DataTable).Rows.Count)
+        Assert.Equal("Total : 1", TextOf(v, "lblTotal"))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub GstHelpShowsTheStatesWithTheirCodes()
+        Dim m = Menu()
+        getSQLResult("Insert into tblGeneralMaster(Id,Name,Groupp) values('1','Bihar','State Code')", False)
+        m.mnuHelpGST.PerformClick()
+        Dim g = Open(Of frmGSTHelp)()
+        Find(Of ComboBox)(g, "cboCategory").Text = "State Codes"
+        Dim rows = CType(Find(Of DataGrid)(g, "gridView").DataSource, DataTable).Rows
+        Assert.Equal("Bihar", rows(0)(0).ToString)
+        Assert.Equal("10", rows(0)(1).ToString)
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub TimeOverGoesOnOnlyWithThePassword()
+        Dim m = Menu()
+        Dim t As New frmTimeOver
+        t.Show()
+        SetText(t, "txtPassword", "wrong")
+        Click(t, "cmdLogin")
+        Assert.Contains("Invalid Password", Seen)
+        Assert.True(t.Visible)
+        Kount1 = 5 : Minute = 11
+        SetText(t, "txtPassword", "admin")
+        Click(t, "cmdLogin")
+        Assert.True(t.IsDisposed)
+        Assert.Equal(0, Kount1)
+        Assert.True(m.TimerTimeOver.Enabled)
+        CloseAll()
     End Sub
 End Class
