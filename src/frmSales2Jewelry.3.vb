@@ -68,8 +68,6 @@ Partial Public Class frmSales2Jewelry
             txtDiscPercent.ReadOnly = False
 
 
-            ' MinDate is set before MaxDate; DateTimePicker rejects a MinDate later than the
-            ' current MaxDate, and the exception would end loading here.
             DtpDate.MinDate = MDIForm2.dtpFYear1.Value
             DtpDate.MaxDate = MDIForm2.dtpFYear2.Value
 
