@@ -435,7 +435,7 @@ Partial Public Class MDIForm2
 
             Dim LastBackupname As String, RecoveryDir As String, MainfileName As String
             Dim filename() As String
-            RecoveryDir = PenDriveBackup & ":\Backup"
+            RecoveryDir = PenDriveBackup & ":\BackUp"
 
             If (System.IO.Directory.Exists(RecoveryDir)) Then
 
@@ -448,8 +448,7 @@ Partial Public Class MDIForm2
             MainfileName = DBLocation & dbname & ".Accdb"
 
             ' The time part uses dashes, not colons, because Windows does not allow colons in file
-            ' names. The check above uses "Backup" and this path uses "BackUp"; Windows paths
-            ' ignore case, so both name the same folder.
+            ' names. The folder is the one made above.
             LastBackupname = PenDriveBackup & ":\BackUp\" & dbname & " " & Format(Now, "dd-MMM-yy hh-mm-ss") & ".Accdb"
             FileCopy(MainfileName, LastBackupname)
 

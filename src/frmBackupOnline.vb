@@ -22,7 +22,7 @@ Public Class frmBackupOnline
             mytable = getSQLResult("Select BackupName,BackupDateTime,SL from tblBackup order by SL desc", False)
             BackupName = mytable.Rows(0)(0).ToString()
 
-            Dim FirstBackupLocation As String = DBLocation + "Backup\" & BackupName & ".Accdb"
+            Dim FirstBackupLocation As String = DBLocation + "BackUp\" & BackupName & ".Accdb"
 
             BackupName = RNo + "-" + Var1 + "-" + BackupName
 
