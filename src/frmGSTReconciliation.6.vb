@@ -68,7 +68,7 @@ Partial Public Class frmGSTReconciliation
             MsgBox(ex.Message)
         End Try
     End Sub
-    Friend Sub FillPurchase_b2b()
+    Private Sub FillPurchase_b2b()
         Try
             getSQLResultReports("Delete from tblReports", False)
             If cboDetailsFrom.Text = "All" Then
