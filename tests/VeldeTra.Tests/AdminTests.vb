@@ -237,6 +237,41 @@ Public Class AdminTests
         CloseAll()
     End Sub
 
+    <Fact>
+    Public Sub PenDriveBackupCopiesTheYearToTheDriveSet()
+        Dim m = Menu()
+        PenDriveBackup = Path.Combine(BinDir, "PenDrive")
+        If Directory.Exists(PenDriveBackup & ":") Then Directory.Delete(PenDriveBackup & ":", True)
+        m.mnuBackupPenDrive.PerformClick()
+        Assert.Contains("Success", Seen)
+        Assert.Single(Directory.GetFiles(Path.Combine(PenDriveBackup & ":", "BackUp"), "Soft1 2627 *.Accdb"))
+    End Sub
+
+    <Fact>
+    Public Sub DataTransferMovesTheSalesIntoSales3AfterABackup()
+        Dim m = Menu()
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,DetailsFrom,SLNO,DeleteMode) values('T00001',#05-May-2026#,'SHYAM','Tax Invoice',1,'N')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,Dated,AccountName,DetailsFrom,ProductName,Qty,Rate,Amount,DeleteMode) values('T00001',#05-May-2026#,'SHYAM','Tax Invoice','PARACETAMOL','10','15','150','N')", False)
+        m.mnuDataTransfer.PerformClick()
+        Assert.Contains("Transfer Sales data ?", Seen)
+        Assert.Single(Directory.GetFiles(BackupFolder(), "Soft1 2627 *.Accdb"))
+        Assert.Equal(0, getSQLResult("Select * from tblSalesMaster", False).Rows.Count)
+        Assert.Equal(0, getSQLResult("Select * from tblSalesDetails", False).Rows.Count)
+        Assert.Equal("SHYAM", Scalar("Select AccountName from tblSalesMaster3 where InvNo='T00001'").ToString)
+        Assert.Equal("PARACETAMOL", Scalar("Select ProductName from tblSalesDetails3 where InvNo='T00001'").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub StockUpdateRecalculatesTheCurrentStock()
+        Dim m = Menu()
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,DeleteMode) values('P0000001','PARACETAMOL','12','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,OpeningQty,CQty,FullSale,DeleteMode) values('B0000001','P0000001','PARACETAMOL','A1','100','0','Y','N')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,BatchId,ProductId,Qty,Free,DeleteMode) values('T00001','B0000001','P0000001','30','0','N')", False)
+        m.mnuStockUpdate.PerformClick()
+        Assert.Contains("Stock Update successfully.", Seen)
+        Assert.Equal(70.0, Val(Scalar("Select CQty from tblStockMaster where BatchId='B0000001'").ToString))
+    End Sub
+
     ' ---------------------------------------------------------------- year close
 
     ''' <summary>The closing code of the year: RNo2 and FYear, each digit as the close form reads it (0=E 1=Z 2=P 3=N 4=Q 5=T 6=Y 7=F 8=S 9=K).</summary>
