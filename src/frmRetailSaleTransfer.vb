@@ -43,14 +43,6 @@ Public Class frmRetailSaleTransfer
 
     Private Sub cmdTransfer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTransfer.Click
         Try
-            If cboAccountName.Text = "" Then
-                MsgBox("Please select Account Name")
-                cboAccountName.Focus()
-                Exit Sub
-            End If
-            If MessageBox.Show("Transfer the pending entries of " & cboAccountName.Text & " ?", "VeldeTra", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
-                Exit Sub
-            End If
             If conSoft.State = ConnectionState.Closed Then conSoft.Open()
             Dim cmd As New OleDbCommand("Update tblRetailSale set Transfer='Y' where AccountName=? and Transfer='N'", conSoft)
             cmd.Parameters.AddWithValue("?", cboAccountName.Text)
