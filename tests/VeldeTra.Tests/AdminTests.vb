@@ -367,6 +367,45 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub CompanyFieldSettingsAreSaved()
+        Dim m = Menu()
+        m.mnuCompanyInformation.PerformClick()
+        Dim c = Open(Of frmCompany)()
+        Run(c, "PictureBox1_Click", c, EventArgs.Empty)
+        Dim s = Open(Of frmCompanyControl)()
+        Find(Of CheckBox)(s, "chkWebsite").Checked = False
+        SetText(s, "txtWebsite", "Web Site")
+        Click(s, "cmdSave")
+        Assert.Equal("False", getSQLResult1("Select Website from tblCompanyControl where Desc='Show'", False).Rows(0)(0).ToString)
+        Assert.Equal("Web Site", getSQLResult1("Select Website from tblCompanyControl where Desc='Text'", False).Rows(0)(0).ToString)
+    End Sub
+
+    <Fact>
+    Public Sub ControlRoomRatesOfPaddyAreSet()
+        Dim m = Menu()
+        m.mnuControlRoomRateSetting.PerformClick()
+        Dim r = Open(Of frmControlRoomRate)()
+        SetText(r, "txtMoisture1", "17")
+        SetText(r, "txtDust1", "2")
+        Click(r, "CmdSave")
+        Assert.Equal("Update successfully.", TextOf(r, "lblMsg"))
+        Assert.Equal("17", Scalar("Select Moisture from tblControl").ToString)
+    End Sub
+
+    <Fact>
+    Public Sub HelpQuestionsOpenTheirAnswers()
+        Dim m = Menu()
+        FAQPage = "General Master"
+        Dim f = DefaultInstance(Of frmFAQ)()
+        f.MdiParent = m
+        f.Show()
+        Assert.Equal("GM01", TextOf(f, "CodeLabel1"))
+        Run(f, "FAQLabel1_Click", f, EventArgs.Empty)
+        Dim a = Open(Of frmFAQDescription)()
+        Assert.Equal(TextOf(f, "FAQLabel1"), TextOf(a, "FAQLabel1"))
+    End Sub
+
+    <Fact>
     Public Sub InvoiceAndCashBookNumbersAreReset()
         Dim m = Menu()
         SalesPrefix = ""
