@@ -119,6 +119,10 @@ Partial Public Class frmGSTReconciliation
         End Try
     End Sub
 
+    Private Sub cboType_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboType.GotFocus
+        cboType.DroppedDown = True
+    End Sub
+
     Private Function TableWithValues(ByVal Sql As String, ByVal ParamArray Values() As Object) As DataTable
         Dim Table As New DataTable
         Using Adapter As New OleDbDataAdapter(Sql, conSoft)

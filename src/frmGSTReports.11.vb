@@ -271,4 +271,12 @@ Partial Public Class frmGSTReports
             Me.Dispose()
         End If
     End Sub
+
+    Private Sub cboDetailsFrom_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboDetailsFrom.GotFocus
+        cboDetailsFrom.DroppedDown = True
+    End Sub
+
+    Private Sub cboType_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboType.GotFocus
+        cboType.DroppedDown = True
+    End Sub
 End Class

@@ -573,6 +573,9 @@ Partial Public Class frmSales1
         End Try
     End Sub
 
+    Private Sub cboBranch_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboBranch.GotFocus
+        cboBranch.DroppedDown = True
+    End Sub
     Private Sub cboBranch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboBranch.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtRegistration.Focus()
