@@ -606,4 +606,25 @@ Partial Public Class frmSales1
             MsgPermision()
         End If
     End Sub
+    ''' <summary>
+    ''' Shows the invoice's Status (saved as Pending) and stores the one typed in its place.
+    ''' </summary>
+    Private Sub cmdStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStatus.Click
+        If SalesUpdate = "True" Then
+            Dim inv As DataTable = GetTableWithValues("select Status from tblSalesMaster where InvNo=?", txtInvNo.Text)
+            If inv.Rows.Count > 0 Then
+                Var1 = InputBox("Status of Invoice No. " & txtInvNo.Text, "Status", inv.Rows(0).Item(0).ToString)
+                If Var1 <> "" Then
+                    ExecuteWithValues("Update tblSalesMaster set Status=? where InvNo=?", Var1, txtInvNo.Text)
+                End If
+            End If
+        Else
+            MsgPermision()
+        End If
+    End Sub
+    Private Sub txtRemarks_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRemarks.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            ExecuteWithValues("Update tblSalesMaster set Remarks=? where InvNo=?", txtRemarks.Text, txtInvNo.Text)
+        End If
+    End Sub
 End Class

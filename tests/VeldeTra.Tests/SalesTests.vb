@@ -147,7 +147,10 @@ Public Class SalesTests
         Assert.Equal(payable, CDec(GetText(f, "txtPayableAmount")))
         Assert.Equal(2, CType(Find(Of DataGrid)(f, "gridDetails").DataSource, DataTable).Rows.Count)
 
-        ' Updated: a third line is added, and stock and dues follow.
+        ' Updated: the remark is edited in place, a third line is added, and stock and dues follow.
+        SetText(f, "txtRemarks", "Delivered")
+        Press(f, "txtRemarks_KeyDown", Keys.Enter)
+        Assert.Equal("Delivered", CStr(Scalar("Select Remarks from tblSalesMaster where InvNo='T00001'")))
         Click(f, "cmdUpdate")
         Click(f, "cmdAdd")
         Line(f, "COUGH SYRUP", "B1", "50", "2")
