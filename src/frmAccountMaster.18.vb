@@ -31,4 +31,20 @@ Partial Public Class frmAccountMaster
         End If
     End Sub
 
+    ''' <summary>
+    ''' Puts the opening bill shown in the dues panel on hold (tblDuesMaster.Holds 'Y'), or releases
+    ''' a held one.
+    ''' </summary>
+    Private Sub cmdHolds_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHolds.Click
+        lblMsg.Text = ""
+        If DuesId = "" Or txtInvNo.Text = "" Then
+            MsgBox("Please select Bill")
+            Exit Sub
+        End If
+        Dim Holds As String = "Y"
+        If RecordExists("select count(DuesId) from tblDuesMaster where DuesId = ? and Holds = 'Y'", DuesId) Then Holds = "N"
+        ExecuteWithParameters("Update tblDuesMaster set Holds = ? where DuesId = ? and AccountNo = ?", Holds, DuesId, txtAcNo.Text)
+        If Holds = "Y" Then lblMsg.Text = "Bill on hold." Else lblMsg.Text = "Bill released."
+    End Sub
+
 End Class
