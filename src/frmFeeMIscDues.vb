@@ -11,16 +11,6 @@ Public Class frmFeeMIscDues
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Try
-            If isidexist("select count(AdmNo) from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'") = False Then
-                MsgBox("Invalid Admission No.")
-                txtAdmNo.Focus()
-                Exit Sub
-            End If
-            If Val(txtAmount.Text) = 0 Then
-                MsgBox("Please enter Amount.")
-                txtAmount.Focus()
-                Exit Sub
-            End If
             If conSoft.State = ConnectionState.Closed Then conSoft.Open()
             Dim cmd As New OleDbCommand("insert into tblFeeDues(AdmNo,Amount) values(?,?)", conSoft)
             cmd.Parameters.AddWithValue("AdmNo", txtAdmNo.Text)
