@@ -9,11 +9,14 @@ Partial Public Class frmAdmissionMaster
         InitializeComponent()
     End Sub
 
-    ''' <summary>Shows the first student strsql returns; none clears the form.</summary>
-    Private Sub loadindividual(ByVal strsql As String)
+    ''' <summary>Shows the first student strsql returns (values fill its ? marks); none clears the form.</summary>
+    Private Sub loadindividual(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim dsAdmission As New DataSet
             Dim daAdmission As New OleDbDataAdapter(strsql, conSoft)
+            For Each value As Object In values
+                daAdmission.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
             daAdmission.Fill(dsAdmission, "tblAdmission")
             PictureBox11.Visible = False
             If dsAdmission.Tables("tblAdmission").Rows.Count > 0 Then
@@ -210,10 +213,15 @@ Partial Public Class frmAdmissionMaster
                     Exit Sub
                 End If
             End If
-            getSQLResult("Delete * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
-            getSQLResult("Delete * from tblFeeStatus where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
+            If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+            For Each Table As String In New String() {"tblAdmission", "tblFeeStatus"}
+                Dim cmd As New OleDbCommand("Delete * from " & Table & " where AdmNo=?", conSoft)
+                cmd.Parameters.AddWithValue("AdmNo", txtAdmNo.Text)
+                cmd.ExecuteNonQuery()
+                cmd.Dispose()
+            Next
             MaxCode()
-            loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+            loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
             lblMsg.Text = "Delete successfully."
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -238,7 +246,7 @@ Partial Public Class frmAdmissionMaster
     Private Sub GridClick()
         If gridView.VisibleRowCount > 0 Then
             i = gridView.CurrentRowIndex
-            loadindividual("select * from tblAdmission where AdmNo ='" & Replace(gridView.Item(i, 0).ToString, "'", "''") & "'")
+            loadindividual("select * from tblAdmission where AdmNo=?", gridView.Item(i, 0).ToString)
             flagInsert = False
         End If
     End Sub
@@ -300,7 +308,7 @@ Partial Public Class frmAdmissionMaster
             OnlyRead(True)
             EnabledTruePanel1(False)
             MaxCode()
-            loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+            loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
         End If
     End Sub
 
@@ -334,27 +342,27 @@ Partial Public Class frmAdmissionMaster
 
     Private Sub cmdFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFirst.Click
         MinCode()
-        loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+        loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
     End Sub
 
     Private Sub cmdPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrev.Click
         PrevCode()
-        loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+        loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
     End Sub
 
     Private Sub cmdNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNext.Click
         NextCode()
-        loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+        loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
     End Sub
 
     Private Sub cmdLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLast.Click
         MaxCode()
-        loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+        loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
     End Sub
 
     ''' <summary>Finds a student by admission number (AdmNo, or the school's own AdmNo2).</summary>
     Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
-        loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtSearch.Text, "'", "''") & "' or AdmNo2='" & Replace(txtSearch.Text, "'", "''") & "'")
+        loadindividual("select * from tblAdmission where AdmNo=? or AdmNo2=?", txtSearch.Text, txtSearch.Text)
         If txtAdmNo.Text = "" Then lblMsg.Text = "Not found." Else lblMsg.Text = ""
     End Sub
 
@@ -364,7 +372,11 @@ Partial Public Class frmAdmissionMaster
 
     Private Sub cmdPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPhoto.Click
         Try
-            mytable = getSQLResult("SELECT Photo1 FROM tblAdmission WHERE AdmNo = '" & Replace(txtAdmNo.Text, "'", "''") & "'", False)
+            mytable = New DataTable
+            Dim da As New OleDbDataAdapter("SELECT Photo1 FROM tblAdmission WHERE AdmNo=?", conSoft)
+            da.SelectCommand.Parameters.AddWithValue("AdmNo", txtAdmNo.Text)
+            da.Fill(mytable)
+            da.Dispose()
             If mytable.Rows.Count = 0 OrElse IsDBNull(mytable.Rows(0).Item(0)) Then
                 lblMsg.Text = "Photo not available."
                 Exit Sub
@@ -418,7 +430,7 @@ Partial Public Class frmAdmissionMaster
             cmd.ExecuteNonQuery()
             cmd.Dispose()
         Next
-        loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+        loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
         lblMsg.Text = "Update successfully."
     End Sub
 
@@ -435,21 +447,32 @@ Partial Public Class frmAdmissionMaster
     End Sub
 
     Private Sub cboFather_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboFather.GotFocus
-        FillCombo(cboFather, conSoft, "select Father from tblAdmission where Name='" & Replace(cboName.Text, "'", "''") & "' order by Father", "Father", "")
+        FillComboBy(cboFather, "select Father from tblAdmission where Name=? order by Father", "Father", cboName.Text)
         cboFather.DroppedDown = True
     End Sub
 
     Private Sub cboName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboName.SelectedIndexChanged
-        If cboName.Focused Then loadindividual("Select * from tblAdmission  where Name='" & Replace(cboName.Text, "'", "''") & "'")
+        If cboName.Focused Then loadindividual("Select * from tblAdmission where Name=?", cboName.Text)
     End Sub
 
     Private Sub cboFather_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboFather.SelectedIndexChanged
-        If cboFather.Focused Then loadindividual("Select * from tblAdmission  where Name='" & Replace(cboName.Text, "'", "''") & "' and Father='" & Replace(cboFather.Text, "'", "''") & "'")
+        If cboFather.Focused Then loadindividual("Select * from tblAdmission where Name=? and Father=?", cboName.Text, cboFather.Text)
     End Sub
 
     Private Sub cboSection_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSection.GotFocus
-        FillCombo(cboSection, conSoft, "select Section1 from tblSection where Class='" & Replace(cboClass.Text, "'", "''") & "'  order by Section1", "Section1", "")
+        FillComboBy(cboSection, "select Section1 from tblSection where Class=? order by Section1", "Section1", cboClass.Text)
         cboSection.DroppedDown = True
+    End Sub
+
+    ''' <summary>FillCombo with the value the list depends on given as a parameter.</summary>
+    Private Sub FillComboBy(ByVal Combo As ComboBox, ByVal SQL As String, ByVal DisplayMember As String, ByVal Value As String)
+        Dim da As New OleDbDataAdapter(SQL, conSoft)
+        da.SelectCommand.Parameters.AddWithValue("?", Value)
+        Dim dt As New DataTable
+        da.Fill(dt)
+        da.Dispose()
+        Combo.DataSource = dt
+        Combo.DisplayMember = DisplayMember
     End Sub
 
     Private Sub cbo_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboActive.GotFocus, cboAdmissionStatus.GotFocus, cboArea.GotFocus, cboCategory.GotFocus, cboClass.GotFocus, cboDOBCertificate.GotFocus, cboFOccupation.GotFocus, cboHostel.GotFocus, cboMOccupation.GotFocus, cboReligion.GotFocus, cboResultPublish.GotFocus, cboSex.GotFocus, cboStatus.GotFocus, cboTransport.GotFocus
@@ -485,7 +508,7 @@ Partial Public Class frmAdmissionMaster
     End Sub
 
     Private Sub txtAdmNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAdmNo.LostFocus
-        If flagInsert = False And txtAdmNo.ReadOnly = False Then loadindividual("select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
+        If flagInsert = False And txtAdmNo.ReadOnly = False Then loadindividual("select * from tblAdmission where AdmNo=?", txtAdmNo.Text)
     End Sub
 
     ''' <summary>The age in whole years on the admission date.</summary>

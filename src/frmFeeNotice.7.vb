@@ -8,9 +8,20 @@ Partial Public Class frmFeeNotice
         cboMonth.Text = Format(Today, "MMM")
     End Sub
 
+    Private Function GetTable(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim table As New DataTable
+        Using da As New OleDbDataAdapter(sql, conSoft)
+            For Each value As Object In values
+                da.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
+            da.Fill(table)
+        End Using
+        Return table
+    End Function
+
     ''' <summary>The first month of the session still 'Dues' for the student (as the fee counter's MonthStatus finds it); "" when all are paid.</summary>
     Private Function FirstDuesMonth() As String
-        mytable = getSQLResult("Select PaidApr,PaidMay,PaidJun,PaidJul,PaidAug,PaidSep,PaidOct,PaidNov,PaidDec,PaidJan,PaidFeb,PaidMar from tblFeeStatus where AdmNo='" & Replace(AdmNo, "'", "''") & "'", False)
+        mytable = GetTable("Select PaidApr,PaidMay,PaidJun,PaidJul,PaidAug,PaidSep,PaidOct,PaidNov,PaidDec,PaidJan,PaidFeb,PaidMar from tblFeeStatus where AdmNo=?", AdmNo)
         If mytable.Rows.Count = 0 Then Return ""
         For Each c As DataColumn In mytable.Columns
             If mytable.Rows(0).Item(c).ToString = "Dues" Then Return Mid(c.ColumnName, 5, 3)
@@ -71,7 +82,7 @@ Partial Public Class frmFeeNotice
             For Each Student As DataRow In Students.Rows
                 AdmNo = Student("AdmNo").ToString
                 If Student("AdmissionStatus").ToString = "Old Admission" Then Var4 = "Current Session" Else Var4 = "New Session"
-                mytable = getSQLResult("select * from tblFeeStructure where Class='" & Replace(Student("Class").ToString, "'", "''") & "' and Session1='" & Var4 & "'", False)
+                mytable = GetTable("select * from tblFeeStructure where Class=? and Session1=?", Student("Class").ToString, Var4)
                 If mytable.Rows.Count = 0 Then Continue For
                 Head01 = mytable.Rows(0).Item("Head01").ToString
                 Head02 = mytable.Rows(0).Item("Head02").ToString

@@ -17,7 +17,7 @@ Partial Public Class frmFeeStructure
         Visible()
         mytable = getSQLResult("Select max(EntryNo) from tblFeeStructure ", False)
         txtEntryNo.Text = mytable.Rows(0).Item(0).ToString
-        loadindividual("select * from tblFeeStructure where EntryNo='" & Replace(txtEntryNo.Text, "'", "''") & "'")
+        loadindividual("select * from tblFeeStructure where EntryNo=?", txtEntryNo.Text)
         cmdSave.Enabled = False
         flagInsert = False
         gridView.Visible = False
@@ -55,7 +55,11 @@ Partial Public Class frmFeeStructure
             NotNull()
             Dim cmd As OleDbCommand
             If flagInsert = True Then
-                If isidexist("select count(EntryNo) from tblFeeStructure where Class='" & Replace(cboClass.Text, "'", "''") & "' and Session1='" & Replace(cboSession1.Text, "'", "''") & "' ") = True Then
+                If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+                cmd = New OleDbCommand("select count(EntryNo) from tblFeeStructure where Class=? and Session1=?", conSoft)
+                cmd.Parameters.AddWithValue("Class", cboClass.Text)
+                cmd.Parameters.AddWithValue("Session1", cboSession1.Text)
+                If Val(cmd.ExecuteScalar().ToString) > 0 Then
                     MsgBox("Fee Structure of this class is already available.")
                     Exit Sub
                 End If
@@ -153,10 +157,14 @@ Partial Public Class frmFeeStructure
                     Exit Sub
                 End If
             End If
-            getSQLResult("Delete * from tblFeeStructure where EntryNo='" & Replace(txtEntryNo.Text, "'", "''") & "'", False)
+            If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+            Dim cmd As New OleDbCommand("Delete * from tblFeeStructure where EntryNo=?", conSoft)
+            cmd.Parameters.AddWithValue("EntryNo", txtEntryNo.Text)
+            cmd.ExecuteNonQuery()
+            cmd.Dispose()
             mytable = getSQLResult("Select max(EntryNo) from tblFeeStructure ", False)
             txtEntryNo.Text = mytable.Rows(0).Item(0).ToString
-            loadindividual("select * from tblFeeStructure where EntryNo='" & Replace(txtEntryNo.Text, "'", "''") & "'")
+            loadindividual("select * from tblFeeStructure where EntryNo=?", txtEntryNo.Text)
             lblMsg.Text = "Delete successfully."
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -181,14 +189,13 @@ Partial Public Class frmFeeStructure
     Private Sub GridClick()
         If gridView.VisibleRowCount > 0 Then
             i = gridView.CurrentRowIndex
-            strQuery = "select * from tblFeeStructure where EntryNo ='" & gridView.Item(i, 0) & "'"
-            loadindividual(strQuery)
+            loadindividual("select * from tblFeeStructure where EntryNo=?", gridView.Item(i, 0).ToString)
             flagInsert = False
         End If
     End Sub
 
     Private Sub cboUpdate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboUpdate.SelectedIndexChanged
-        loadindividual("Select * from tblFeeStructure where EntryNo='" & Replace(cboUpdate.Text, "'", "''") & "' ")
+        loadindividual("Select * from tblFeeStructure where EntryNo=?", cboUpdate.Text)
     End Sub
 
     Private Sub cboClass_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboClass.GotFocus

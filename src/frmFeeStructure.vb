@@ -165,12 +165,15 @@ Partial Public Class frmFeeStructure
     ''' Loads one fee record into the form. The query passed in must return the EntryNo, Class,
     ''' Session1 and Head01..Head30 columns, since each is read by name.
     ''' </summary>
-    Private Sub loadindividual(ByVal strsql As String)
+    Private Sub loadindividual(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
             Dim tblfeestructure As DataSet
             tblfeestructure = New DataSet()
             tblfeestructure.Clear()
             Dim feestructureadapter As New OleDbDataAdapter(strsql, conSoft)
+            For Each value As Object In values
+                feestructureadapter.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
             feestructureadapter.Fill(tblfeestructure, "tblFeeStructure")
             If tblfeestructure.Tables("tblFeeStructure").Rows.Count > 0 Then
                 Dim rsfeestructure As DataRow
