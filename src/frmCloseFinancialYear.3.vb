@@ -110,30 +110,30 @@ Partial Public Class frmCloseFinancialYear
         Dim A2 As String
         Dim A3 As String
         Try
-            mytable = getSQLResult("select Sum(ODr),Sum(OCr) from tblAccountMaster  where AccountNo='" & Replace(AccountNo, "'", "''") & "' ", False)
+            mytable = GetTable("select Sum(ODr),Sum(OCr) from tblAccountMaster where AccountNo=?", AccountNo)
             DrAmount = mytable.Rows(0).Item(0).ToString
             CrAmount = mytable.Rows(0).Item(1).ToString
 
-            mytable = getSQLResult("select Sum(Debit) from tblDuesMaster where AccountNo ='" & Replace(AccountNo, "'", "''") & "' ", False)
+            mytable = GetTable("select Sum(Debit) from tblDuesMaster where AccountNo=?", AccountNo)
             DrAmount = Val(DrAmount) + Val(mytable.Rows(0).Item(0).ToString)
 
-            mytable = getSQLResult("select Sum(Credit),Sum(Debit),Sum(Disc) from tblCashBook where AcNo ='" & Replace(AccountNo, "'", "''") & "' ", False)
+            mytable = GetTable("select Sum(Credit),Sum(Debit),Sum(Disc) from tblCashBook where AcNo=?", AccountNo)
             CrAmount = Val(CrAmount) + Val(mytable.Rows(0).Item(0).ToString)
             DrAmount = Val(DrAmount) + Val(mytable.Rows(0).Item(1).ToString)
             CrAmount = Val(CrAmount) + Val(mytable.Rows(0).Item(2).ToString)
 
-            mytable = getSQLResult("select Sum(Credit),Sum(Debit) from tblCashBook where AcNo ='" & Replace(AccountNo, "'", "''") & "' and ChequeReturn=True ", False)
+            mytable = GetTable("select Sum(Credit),Sum(Debit) from tblCashBook where AcNo=? and ChequeReturn=True", AccountNo)
             CrAmount = Val(CrAmount) - Val(mytable.Rows(0).Item(0).ToString)
             DrAmount = Val(DrAmount) - Val(mytable.Rows(0).Item(1).ToString)
 
-            mytable = getSQLResult("select Sum(Debit),Sum(Credit) from tblCashBook where AdjustBankNo ='" & Replace(AccountNo, "'", "''") & "' ", False)
+            mytable = GetTable("select Sum(Debit),Sum(Credit) from tblCashBook where AdjustBankNo=?", AccountNo)
             CrAmount = Val(CrAmount) + Val(mytable.Rows(0).Item(0).ToString)
             DrAmount = Val(DrAmount) + Val(mytable.Rows(0).Item(1).ToString)
 
-            mytable = getSQLResult("select Sum(PayableAmount) from tblCreditNoteMaster where AccountNo ='" & Replace(AccountNo, "'", "''") & "' and Adjust='Y' and AdjustType='Adjust in A/c' ", False)
+            mytable = GetTable("select Sum(PayableAmount) from tblCreditNoteMaster where AccountNo=? and Adjust='Y' and AdjustType='Adjust in A/c'", AccountNo)
             CrAmount = Val(CrAmount) + Val(mytable.Rows(0).Item(0).ToString)
 
-            getSQLResult("Update tblAccountMaster set ODr='0',OCr='0' where AccountNo='" & Replace(AccountNo, "'", "''") & "'", False)
+            Execute("Update tblAccountMaster set ODr='0',OCr='0' where AccountNo=?", AccountNo)
 
             If Val(DrAmount) = Val(CrAmount) Then
                 Exit Sub
@@ -142,8 +142,7 @@ Partial Public Class frmCloseFinancialYear
                 x = Val(CrAmount)
                 InvAmount = Val(CrAmount)
 
-                strQuery = "Select InvNo,Dated,DueDate,Debit,Company,A1,A2,A3 from tblDuesMaster where AccountNo='" & Replace(AccountNo, "'", "''") & "' order by Holds,Dated ,InvNo "
-                mytable4 = getSQLResult(strQuery, False)
+                mytable4 = GetTable("Select InvNo,Dated,DueDate,Debit,Company,A1,A2,A3 from tblDuesMaster where AccountNo=? order by Holds,Dated ,InvNo", AccountNo)
 
                 For i = 0 To mytable4.Rows.Count - 1
 
@@ -174,8 +173,8 @@ Partial Public Class frmCloseFinancialYear
 
                         DrProduct = Val(CurrBalance) * 365
                         Call AutoCodeDues()
-                        strQuery = "Insert into tblDues(FYear,AccountNo,AccountName, DF,DuesId,InvNo, Dated, DueDate,Credit, Debit,OpDate,DrDays,DrProduct,CrDays,CrProduct,Company,A1,A2,A3) values('" & FYear2 & "','" & Replace(AccountNo, "'", "''") & "','" & Replace(AccountName, "'", "''") & "','Sales','" & DuesId & "','" & Replace(InvNo, "'", "''") & "','" & Dated & "','" & DueDate & "','0.00','" & CurrBalance & "','" & Dated & "','365','" & DrProduct & "','0','0.00','" & Replace(Company, "'", "''") & "','" & Replace(A1, "'", "''") & "','" & Replace(A2, "'", "''") & "','" & Replace(A3, "'", "''") & "')"
-                        getSQLResult(strQuery, False)
+                        Execute("Insert into tblDues(FYear,AccountNo,AccountName, DF,DuesId,InvNo, Dated, DueDate,Credit, Debit,OpDate,DrDays,DrProduct,CrDays,CrProduct,Company,A1,A2,A3) values(?,?,?,'Sales',?,?,?,?,'0.00',?,?,'365',?,'0','0.00',?,?,?,?)", _
+                                FYear2, AccountNo, AccountName, DuesId, InvNo, Dated, DueDate, CurrBalance, Dated, DrProduct, Company, A1, A2, A3)
 
                         InvAmount = "0"
                     Else
@@ -188,13 +187,34 @@ Partial Public Class frmCloseFinancialYear
 
                 ' An excess of credits (an advance) becomes the opening credit balance.
                 CrAmount = Val(CrAmount) - Val(DrAmount)
-                getSQLResult("Update tblAccountMaster set ODr='0',OCr='" & Val(CrAmount) & "' where AccountNo='" & Replace(AccountNo, "'", "''") & "'", False)
+                Execute("Update tblAccountMaster set ODr='0',OCr=? where AccountNo=?", Val(CrAmount).ToString, AccountNo)
 
             End If
 
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    Private Function GetTable(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim table As New DataTable
+        Using da As New OleDb.OleDbDataAdapter(sql, conSoft)
+            For Each value As Object In values
+                da.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
+            da.Fill(table)
+        End Using
+        Return table
+    End Function
+
+    Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+        Dim cmd As New OleDb.OleDbCommand(sql, conSoft)
+        For Each value As Object In values
+            cmd.Parameters.AddWithValue("?", value)
+        Next
+        cmd.ExecuteNonQuery()
+        cmd.Dispose()
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click

@@ -34,7 +34,12 @@ Public Class frmPrintingMaster
     End Sub
 
     Private Sub loadindividual()
-        mytable = getSQLResult("Select FormatNo,FormatNo2,FormatNo3,DuplicateCopies,DosBasedPrinting from tblPrintingMaster where Pages= '" & Replace(cboPages.Text, "'", "''") & "' and Sections='" & Replace(cboSections.Text, "'", "''") & "'", False)
+        mytable = New DataTable
+        Dim da As New OleDbDataAdapter("Select FormatNo,FormatNo2,FormatNo3,DuplicateCopies,DosBasedPrinting from tblPrintingMaster where Pages=? and Sections=?", conSoft)
+        da.SelectCommand.Parameters.AddWithValue("Pages", cboPages.Text)
+        da.SelectCommand.Parameters.AddWithValue("Sections", cboSections.Text)
+        da.Fill(mytable)
+        da.Dispose()
         If mytable.Rows.Count > 0 Then
             txtFormatNo.Text = mytable.Rows(0).Item(0).ToString
             txtFormatNo2.Text = mytable.Rows(0).Item(1).ToString

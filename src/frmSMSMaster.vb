@@ -33,7 +33,11 @@ Public Class frmSMSMaster
     End Sub
 
     Private Sub loadindividual()
-        mytable = getSQLResult("Select * from tblSMSMaster where Pages='" & Replace(cboPages.Text, "'", "''") & "' ", False)
+        mytable = New DataTable
+        Dim da As New OleDbDataAdapter("Select * from tblSMSMaster where Pages=?", conSoft)
+        da.SelectCommand.Parameters.AddWithValue("Pages", cboPages.Text)
+        da.Fill(mytable)
+        da.Dispose()
         If mytable.Rows.Count > 0 Then
             txtURL.Text = mytable.Rows(0).Item("URL").ToString
             txtUName.Text = mytable.Rows(0).Item("UName").ToString

@@ -18,7 +18,11 @@ Public Class frmSMSPanel
             If cboGroup.Text = "" Then
                 Accounts = getSQLResult("Select AccountName,ContactNo1 from tblAccountMaster where ContactNo1<>'' order by AccountName", False)
             Else
-                Accounts = getSQLResult("Select AccountName,ContactNo1 from tblAccountMaster where ContactNo1<>'' and Groupp='" & Replace(cboGroup.Text, "'", "''") & "' order by AccountName", False)
+                Accounts = New DataTable
+                Dim da As New OleDb.OleDbDataAdapter("Select AccountName,ContactNo1 from tblAccountMaster where ContactNo1<>'' and Groupp=? order by AccountName", conSoft)
+                da.SelectCommand.Parameters.AddWithValue("Groupp", cboGroup.Text)
+                da.Fill(Accounts)
+                da.Dispose()
             End If
             lstAccount.Items.Clear()
             For Each row As DataRow In Accounts.Rows

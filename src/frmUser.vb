@@ -19,7 +19,7 @@ Public Class frmUser
         If UserSearch = "False" Then cboSearch.Enabled = False
         If UserRights = "False" Then cmdRights.Enabled = False
         FillComboStart(cboSearch, conSoftStart, "select UserName from tblUserMaster order by UserName", "UserName", "")
-        loadindividual("select * from tblUserMaster where UserId='" & Replace(UserId, "'", "''") & "'")
+        loadindividual("select * from tblUserMaster where UserId=?", UserId)
         If UserGrid <> "False" Then fillgrid()
     End Sub
 
@@ -54,9 +54,20 @@ Public Class frmUser
         Return Var1
     End Function
 
-    Private Sub loadindividual(ByVal strsql As String)
+    Private Function GetTableStart(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
+        Dim table As New DataTable
+        Using da As New OleDbDataAdapter(sql, conSoftStart)
+            For Each value As Object In values
+                da.SelectCommand.Parameters.AddWithValue("?", value)
+            Next
+            da.Fill(table)
+        End Using
+        Return table
+    End Function
+
+    Private Sub loadindividual(ByVal strsql As String, ByVal ParamArray values() As Object)
         Try
-            mytable = getSQLResultStart(strsql, False)
+            mytable = GetTableStart(strsql, values)
             If mytable.Rows.Count > 0 Then
                 txtUserId.Text = mytable.Rows(0).Item("UserId").ToString
                 txtUserName.Text = mytable.Rows(0).Item("UserName").ToString
@@ -91,7 +102,7 @@ Public Class frmUser
                 ExecuteStart("Insert into tblUserMaster(UserId,UserName,MobileNo,Category,Password1,Password2,LockingDate,DeleteMode,dateTime1) values(?,?,?,?,?,?,?,'N',?)", _
                              txtUserId.Text, txtUserName.Text, txtMobileNo.Text, cboCategory.Text, txtPassword1.Text, txtPassword2.Text, dtpLockingDate.Value.Date, Now)
                 ' A new user starts with no rights; they are given in frmUserRights.
-                If isidexistStart("Select Count(UserId) from tblUserRights where UserId='" & Replace(txtUserId.Text, "'", "''") & "' ") = False Then ExecuteStart("Insert into tblUserRights (UserId) values(?)", txtUserId.Text)
+                If Val(GetTableStart("Select Count(UserId) from tblUserRights where UserId=?", txtUserId.Text).Rows(0).Item(0).ToString) = 0 Then ExecuteStart("Insert into tblUserRights (UserId) values(?)", txtUserId.Text)
                 lblMsg.Text = "Save Successfully."
             ElseIf flagUpdate = True Then
                 ExecuteStart("Update tblUserMaster set UserName=?,MobileNo=?,Category=?,Password1=?,Password2=?,LockingDate=?,dateTime1=? where UserId=?", _
@@ -108,7 +119,7 @@ Public Class frmUser
             ' Refilling the search list shows its first user, so the saved one is shown again.
             Var1 = txtUserId.Text
             FillComboStart(cboSearch, conSoftStart, "select UserName from tblUserMaster order by UserName", "UserName", "")
-            loadindividual("select * from tblUserMaster where UserId='" & Replace(Var1, "'", "''") & "'")
+            loadindividual("select * from tblUserMaster where UserId=?", Var1)
             If UserGrid <> "False" Then fillgrid()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -164,7 +175,7 @@ Public Class frmUser
             Exit Sub
         End If
         ' frmLogin2 finds the user by name, so a name is kept once.
-        If isidexistStart("select count(UserId) from tblUserMaster where UserName='" & Replace(txtUserName.Text, "'", "''") & "' and UserId<>'" & Replace(txtUserId.Text, "'", "''") & "'") = True Then
+        If Val(GetTableStart("select count(UserId) from tblUserMaster where UserName=? and UserId<>?", txtUserName.Text, txtUserId.Text).Rows(0).Item(0).ToString) > 0 Then
             MsgBox("User Name already exists.")
             txtUserName.Focus()
             Exit Sub
@@ -209,12 +220,12 @@ Public Class frmUser
 
     Private Sub gridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridView.Click
         If gridView.VisibleRowCount > 0 Then
-            loadindividual("select * from tblUserMaster where UserId='" & Replace(gridView.Item(gridView.CurrentRowIndex, 0).ToString, "'", "''") & "'")
+            loadindividual("select * from tblUserMaster where UserId=?", gridView.Item(gridView.CurrentRowIndex, 0).ToString)
         End If
     End Sub
 
     Private Sub cboSearch_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSearch.SelectedIndexChanged
-        loadindividual("select * from tblUserMaster where UserName='" & Replace(cboSearch.Text, "'", "''") & "'")
+        loadindividual("select * from tblUserMaster where UserName=?", cboSearch.Text)
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click

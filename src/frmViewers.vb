@@ -15,7 +15,11 @@ Public Class frmViewers
             If cboUserName.Text = "" Then
                 mytable = getSQLResultStart("Select UserId,UserName,LogDateTime from tblUserLog order by Id Desc", False)
             Else
-                mytable = getSQLResultStart("Select UserId,UserName,LogDateTime from tblUserLog where UserName='" & Replace(cboUserName.Text, "'", "''") & "' order by Id Desc", False)
+                mytable = New DataTable
+                Dim da As New OleDb.OleDbDataAdapter("Select UserId,UserName,LogDateTime from tblUserLog where UserName=? order by Id Desc", conSoftStart)
+                da.SelectCommand.Parameters.AddWithValue("UserName", cboUserName.Text)
+                da.Fill(mytable)
+                da.Dispose()
             End If
             gridView.DataSource = mytable
             Dim a() As Integer = {100, 220, 220}
