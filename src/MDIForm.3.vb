@@ -50,7 +50,11 @@ Partial Public Class MDIForm
         Else
             FNL = Format((FirmName).Length, "00")
             FCL = Format((FirmCity).Length, "00")
-            mytable = getSQLResult("Select * from tblInfo where MB='" & Replace(MBId, "'", "''") & "' ", False)
+            mytable = New DataTable
+            Dim da As New OleDbDataAdapter("Select * from tblInfo where MB=?", conSoft)
+            da.SelectCommand.Parameters.AddWithValue("MB", MBId)
+            da.Fill(mytable)
+            da.Dispose()
             If mytable.Rows.Count > 0 Then
                 MBId2 = mytable.Rows(0).Item(0).ToString
                 CPUId2 = mytable.Rows(0).Item(1).ToString
@@ -329,7 +333,10 @@ Partial Public Class MDIForm
                     For Each Drive As String In New String() {DBLocation & "\Backup\" & LstBackup & ".Accdb", Backup1 & ":\MyDbFolder\Backup\" & LstBackup & ".Accdb", Backup2 & ":\MyDbFolder\Backup\" & LstBackup & ".Accdb"}
                         If IO.File.Exists(Drive) = True Then IO.File.Delete(Drive)
                     Next
-                    getSQLResult("Delete * from tblBackup where Sl= " & Var1 & " ", False)
+                    dbSqlCommand = New OleDbCommand("Delete * from tblBackup where Sl=?", conSoft)
+                    dbSqlCommand.Parameters.AddWithValue("Sl", Val(Var1))
+                    If conSoft.State = ConnectionState.Closed Then conSoft.Open()
+                    dbSqlCommand.ExecuteNonQuery()
                 Next
             End If
         Catch ex As Exception
