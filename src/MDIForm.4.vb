@@ -52,6 +52,10 @@ Partial Public Class MDIForm
         PrintSchoolReport(New CryFeeCertificate001, "Please enter Admission No.", "Select * from tblFeeCollection where AdmNo=? order by EntryNo", "QryFeeCollection")
     End Sub
 
+    Private Sub mnuExperienceCertificate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExperienceCertificate.Click
+        PrintSchoolReport(New CryExperienceCertificate001, "Please enter Employee Name", "Select * from tblAccountMaster where Groupp='Employee' and AccountName=?", "QryAccountMaster")
+    End Sub
+
     Private Sub mnuCrossList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCrossList.Click
         PrintSchoolReport(New CryCrossListT1_001, "Please enter Class", "Select * from tblMarks1 where Class1=? order by Sec1,Roll1", "QryMarks1")
     End Sub
