@@ -86,7 +86,7 @@ Partial Public Class MDIForm
         frmClassRoutine.Show()
     End Sub
 
-    Private Sub mnuMarksExportImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMarksExportImport.Click
+    Private Sub mnuMarksExportImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMarksExportImport.Click, mnuMarksEntry.Click
         frmMarksExportImport.MdiParent = Me
         frmMarksExportImport.Show()
     End Sub

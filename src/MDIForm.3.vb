@@ -164,7 +164,7 @@ Partial Public Class MDIForm
     End Sub
 
     ''' <summary>The menu items whose screens this edition does not have.</summary>
-    Private Sub mnuNotAvailable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPreviousBalance.Click, mnuMarksEntry.Click, mnuAttendanceEntry.Click, mnuRemarksEntry.Click, mnuHealthEntry.Click, mnuSchoolLeavingCertificate.Click, mnuBookReservation.Click, mnuBookMaster.Click, mnuClass.Click, mnuSection.Click, mnuSubject.Click, mnuClassSub.Click, mnuHeadWiseFeeCollection.Click, mnuAdmNoWiseFeeDetails.Click, mnuNewAdmissionFeeRevised.Click, ClassTeacherSignatureToolStripMenuItem.Click, mnuStudentDetails.Click, mnuICard.Click, mnuBookStock.Click, mnuBookMaxUse.Click, mnuBookUserWiseCirculation.Click
+    Private Sub mnuNotAvailable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPreviousBalance.Click, mnuAttendanceEntry.Click, mnuRemarksEntry.Click, mnuHealthEntry.Click, mnuSchoolLeavingCertificate.Click, mnuBookReservation.Click, mnuBookMaster.Click, mnuClass.Click, mnuSection.Click, mnuSubject.Click, mnuClassSub.Click, mnuHeadWiseFeeCollection.Click, mnuAdmNoWiseFeeDetails.Click, mnuNewAdmissionFeeRevised.Click, ClassTeacherSignatureToolStripMenuItem.Click, mnuStudentDetails.Click, mnuICard.Click, mnuBookStock.Click, mnuBookMaxUse.Click, mnuBookUserWiseCirculation.Click
         MsgBox("Not Available")
     End Sub
 
