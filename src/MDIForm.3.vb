@@ -414,7 +414,7 @@ Partial Public Class MDIForm
         kount = 0
     End Sub
 
-    ''' <summary>Counts the idle minutes in Label1; past eleven the session is over (frmTimeOver).</summary>
+    ''' <summary>Shows the idle minute (1 to 10) in Label1; Kount1 starts again at 0 on reaching 10, so the branch that closes the menu is not reached (nor is any frmTimeOver opened).</summary>
     Private Sub TimerTimeOver_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerTimeOver.Tick
         If Kount1 <= 10 Then
             Minute = Kount1 + 1
