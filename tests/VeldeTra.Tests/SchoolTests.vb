@@ -367,10 +367,14 @@ Public Class SchoolTests
         Menu(m, "mnuAdmitCard")
         Inputs.Enqueue(adm)
         Menu(m, "mnuCharacterCertificate")
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp) values('E0000001','SUNITA DEVI','Employee')", False)
+        Inputs.Enqueue("SUNITA DEVI")
+        Menu(m, "mnuExperienceCertificate")
         Dim reports = m.MdiChildren.OfType(Of frmReport)().ToList()
-        Assert.Equal(2, reports.Count)
+        Assert.Equal(3, reports.Count)
         Assert.IsType(Of CryAdmitCard001)(reports(0).CRV1.ReportSource)
         Assert.IsType(Of CryCharacterCertificate001)(reports(1).CRV1.ReportSource)
+        Assert.IsType(Of CryExperienceCertificate001)(reports(2).CRV1.ReportSource)
         m.Close()
     End Sub
 
@@ -424,6 +428,19 @@ Public Class SchoolTests
         Assert.Equal(20, Val(Scalar("Select LFine from tblBookCirculation where IssueNo='" & late & "'")))
         Assert.Equal("Y", Scalar("Select Available from tblBookMaster where AccessionNo='B000002'"))
         LateFineLibrary = Nothing : LateFineLibraryDays = 0
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DayBookListsTheDaysCashBookEntries()
+        Dim m = OpenSchoolMenu()
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        getSQLResult("Insert into tblCashBook(EntryNo,AcName,Dated,Debit,Credit,Mode) values('1','FEE COLLECTION','" & Format(Today, "dd-MMM-yy") & "','0','500','Cash')", False)
+        Press(m, "cmdDayBook")
+        Dim d = Child(Of frmDaySheet)(m)
+        Find(Of DateTimePicker)(d, "dtpDate").Value = Today
+        Press(d, "cmdGo")
+        Assert.Equal("500.00", Find(Of Label)(d, "lblCr").Text)
         m.Close()
     End Sub
 
