@@ -35,6 +35,7 @@ Partial Class frmMarksExportImport
         Me.Label9 = New System.Windows.Forms.Label
         Me.txtMarks = New System.Windows.Forms.TextBox
         Me.cmdExportExcel = New System.Windows.Forms.Button
+        Me.cmdImportExcel = New System.Windows.Forms.Button
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -182,6 +183,14 @@ Partial Class frmMarksExportImport
         Me.cmdExportExcel.TabIndex = 18
         Me.cmdExportExcel.Text = "&Export to Excel"
         '
+        'cmdImportExcel
+        '
+        Me.cmdImportExcel.Location = New System.Drawing.Point(236, 272)
+        Me.cmdImportExcel.Name = "cmdImportExcel"
+        Me.cmdImportExcel.Size = New System.Drawing.Size(74, 30)
+        Me.cmdImportExcel.TabIndex = 20
+        Me.cmdImportExcel.Text = "&Import"
+        '
         'DataGridView1
         '
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -215,6 +224,7 @@ Partial Class frmMarksExportImport
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.txtMarks)
         Me.Controls.Add(Me.cmdExportExcel)
+        Me.Controls.Add(Me.cmdImportExcel)
         Me.Controls.Add(Me.DataGridView1)
         Me.Name = "frmMarksExportImport"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -234,5 +244,6 @@ Partial Class frmMarksExportImport
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents cmdExportExcel As System.Windows.Forms.Button
+    Friend WithEvents cmdImportExcel As System.Windows.Forms.Button
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
 End Class

@@ -315,16 +315,30 @@ Public Class SchoolTests
         Press(nf, "cmdGo")
         Assert.Equal(2, CInt(Scalar("Select count(*) from tblMarks1 where Class1='I'")))
 
-        ' Marks come in one by one through the import's MarksSave (sheet = examination).
+        ' The class's workbook: one sheet per examination, a row per student, a column per subject.
         Menu(m, "mnuMarksExportImport")
         Dim x = Child(Of frmMarksExportImport)(m)
-        For Each mk In {New String() {first, "Periodic Test - 1", "18"}, New String() {first, "Half Yearly", "60"}, New String() {first, "Periodic Test - 2", "18"}, New String() {first, "Yearly", "62"},
-                        New String() {second, "Periodic Test - 1", "10"}, New String() {second, "Half Yearly", "40"}, New String() {second, "Periodic Test - 2", "10"}, New String() {second, "Yearly", "30"}}
-            Find(Of TextBox)(x, "txtAdmNo").Text = mk(0)
-            Find(Of TextBox)(x, "txtExcelSheetName").Text = mk(1)
-            Find(Of ComboBox)(x, "cboSubject").Text = "English"
-            Find(Of TextBox)(x, "txtMarks").Text = mk(2)
-            Run(x, "MarksSave")
+        Find(Of ComboBox)(x, "cboClass").Text = "I"
+        Find(Of ComboBox)(x, "cboSection").Text = "A"
+        Directory.CreateDirectory(Path.Combine(AppPath, "Export"))
+        Press(x, "cmdExportExcel")
+        Dim book = Path.Combine(AppPath, "Export", "Cross List of I - A (2627).xlsx")
+        Assert.True(File.Exists(book))
+        Dim xl As New Microsoft.Office.Interop.Excel.Application
+        Dim wb = xl.Workbooks.Open(book)
+        Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Sheets("Half Yearly")
+        Assert.Equal("Adm No", CStr(ws.Cells(1, 1).Value))
+        Assert.Equal(first, CStr(ws.Cells(2, 1).Value))
+        Assert.Equal("VIJAY KUMAR", CStr(ws.Cells(3, 2).Value))
+        ' Marks filled in under English (column 6) and read back by the import, sheet by sheet (sheet = examination).
+        For Each mk In {New String() {"Periodic Test - 1", "18", "10"}, New String() {"Half Yearly", "60", "40"}, New String() {"Periodic Test - 2", "18", "10"}, New String() {"Yearly", "62", "30"}}
+            ws = wb.Sheets(mk(0)) : ws.Cells(2, 6).Value = mk(1) : ws.Cells(3, 6).Value = mk(2)
+        Next
+        wb.Save() : wb.Close()
+        SetValue(x, "strDestination", book)
+        For Each ex In {"Periodic Test - 1", "Half Yearly", "Periodic Test - 2", "Yearly"}
+            Find(Of TextBox)(x, "txtExcelSheetName").Text = ex
+            Run(x, "getXlFile")
         Next
         Assert.Equal("60", Scalar("Select Ex41 from tblMarks1 where AdmNo='" & first & "'"))
 
@@ -339,21 +353,6 @@ Public Class SchoolTests
         Assert.Equal("1st", Scalar("Select Rank from tblMarks1 where AdmNo='" & first & "'"))
         Assert.Equal("2nd", Scalar("Select Rank from tblMarks1 where AdmNo='" & second & "'"))
         Assert.Equal("Pass", Scalar("Select Result from tblMarks1 where AdmNo='" & second & "'"))
-
-        ' The class's workbook, read back: one sheet per examination, a row per student.
-        Find(Of ComboBox)(x, "cboClass").Text = "I"
-        Find(Of ComboBox)(x, "cboSection").Text = "A"
-        Directory.CreateDirectory(Path.Combine(AppPath, "Export"))
-        Press(x, "cmdExportExcel")
-        Dim book = Path.Combine(AppPath, "Export", "Cross List of I - A (2627).xlsx")
-        Assert.True(File.Exists(book))
-        Dim xl As New Microsoft.Office.Interop.Excel.Application
-        Dim wb = xl.Workbooks.Open(book)
-        Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Sheets("Half Yearly")
-        Assert.Equal("Adm No", CStr(ws.Cells(1, 1).Value))
-        Assert.Equal(first, CStr(ws.Cells(2, 1).Value))
-        Assert.Equal("VIJAY KUMAR", CStr(ws.Cells(3, 2).Value))
-        wb.Close()
         PassingMarks = Nothing : PassingSubject = Nothing
         m.Close()
     End Sub
