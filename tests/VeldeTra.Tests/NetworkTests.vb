@@ -1,0 +1,152 @@
+' The network jobs: the backup e-mailed to the company, the reports e-mailed from frmEmailSend and
+' the online backup, each through its screen's own code against a Debian server started on this
+' machine for the test (aiosmtpd on port 25, pyftpdlib on port 21) at the host the program names,
+' which /etc/hosts points here.
+Imports System.IO
+Imports System.Reflection
+Imports System.Net.Sockets
+Imports VeldeTra
+
+Public Class NetworkTests
+    Implements IDisposable
+
+    Private Server As Process
+    Private ReadOnly Printed As New Text.StringBuilder
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each w In Application.OpenForms.OfType(Of Form)().ToList() : w.Close() : Next
+        If Server IsNot Nothing AndAlso Not Server.HasExited Then Server.Kill()
+        If Server IsNot Nothing Then Server.WaitForExit()
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(f As Control, name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Sub Click(f As Control, name As String)
+        Find(Of Button)(f, name).PerformClick()
+    End Sub
+
+    Private Shared Sub SetText(f As Control, name As String, text As String)
+        f.Controls.Find(name, True)(0).Text = text
+    End Sub
+
+    Private Shared Function DefaultInstance(Of T As Form)() As T
+        Dim forms = GetType(MDIForm2).Assembly.GetType("VeldeTra.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    ''' <summary>Starts a Debian python3 server and waits until it listens on the port.</summary>
+    Private Sub Serve(port As Integer, ParamArray args() As String)
+        Dim info As New ProcessStartInfo("/usr/bin/python3", "-u " & String.Join(" ", args)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
+        Server = Process.Start(info)
+        AddHandler Server.OutputDataReceived,
+            Sub(s, e)
+                SyncLock Printed
+                    Printed.AppendLine(e.Data)
+                End SyncLock
+            End Sub
+        Server.BeginOutputReadLine()
+        Server.BeginErrorReadLine()
+        For i = 1 To 100
+            Try
+                Using c As New TcpClient("127.0.0.1", port)
+                    Return
+                End Using
+            Catch ex As SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Throw New Exception("the server did not start on port " & port)
+    End Sub
+
+    Private Function Output() As String
+        For i = 1 To 50
+            SyncLock Printed
+                If Printed.ToString().Contains("END MESSAGE") Then Return Printed.ToString()
+            End SyncLock
+            Threading.Thread.Sleep(100)
+        Next
+        Return Printed.ToString()
+    End Function
+
+    ''' <summary>The main menu, as the login leaves it, on a fresh company; its Load (the licence check) left out.</summary>
+    Private Shared Function Menu() As MDIForm2
+        FreshCompany()
+        Dim m = DefaultInstance(Of MDIForm2)()
+        RemoveHandler m.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), m, "MDIForm_Load"), EventHandler)
+        m.Show()
+        FYear = "2627" : RNo = "7" : FirmName = "STAR TRADERS" : FirmCity = "PATNA"
+        UserName = "Admin" : Password = "admin" : ExitAlert = "False" : BackupOnline = ""
+        Backup1 = Path.Combine(BinDir, "Drive1") : Backup2 = Path.Combine(BinDir, "Drive2")
+        Return m
+    End Function
+
+    <Fact>
+    Public Sub BackupIsEmailedToTheCompany()
+        Dim m = Menu()
+        Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
+        m.mnuBackupEmailToCompany.PerformClick()
+        Dim f = DefaultInstance(Of frmBackupEmail)()
+        Click(f, "cmdSend")
+        Assert.Equal({"Send Email successfully."}, Seen)
+        Dim mail = Output()
+        Assert.Contains("To: support@backupdesk.example", mail)
+        Assert.Contains("Subject: Backup", mail)
+        Assert.Contains("filename=""Soft1 2627.Accdb""", mail)
+        Assert.Equal(ConnectionState.Open, conSoft.State)
+    End Sub
+
+    <Fact>
+    Public Sub QueuedReportIsEmailed()
+        Dim m = Menu()
+        Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
+        ' A workbook queued as the GST reports queue theirs.
+        Dim book = Path.Combine(BinDir, "GSTR-1.xlsx")
+        File.WriteAllText(book, "report")
+        Dim f = DefaultInstance(Of frmEmailSend)()
+        f.ListBox1.Items.Add(book)
+        f.Show()
+        SetText(f, "txtTo", "ca@example.test")
+        Click(f, "cmdSend")
+        Assert.Equal({"Email send successfully."}, Seen)
+        Dim mail = Output()
+        Assert.Contains("To: ca@example.test", mail)
+        Assert.Contains("This email can be used for demo purpose only.", mail)
+        Assert.Contains("filename=GSTR-1.xlsx", mail.Replace("""", ""))
+    End Sub
+
+    <Fact>
+    Public Sub BackupIsUploadedOnline()
+        Dim m = Menu()
+        Dim root = Path.Combine(BinDir, "FtpRoot")
+        If Directory.Exists(root) Then Directory.Delete(root, True)
+        Directory.CreateDirectory(Path.Combine(root, "httpdocs", "Backup"))
+        Serve(21, "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u FTP_USER -P FTP_PASSWORD -d """ & root & """")
+        ' The SMS gateway the setting names, for the message that follows the upload.
+        Dim gateway As New Net.HttpListener
+        gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
+        gateway.Start()
+        Dim answer = Threading.Tasks.Task.Run(
+            Sub()
+                Try
+                    While True
+                        gateway.GetContext().Response.Close()
+                    End While
+                Catch ex As Exception
+                End Try
+            End Sub)
+        Try
+            m.mnuBackupOnline.PerformClick()
+            Dim f = DefaultInstance(Of frmBackupOnline)()
+            Click(f, "cmdUploadBackup")
+        Finally
+            gateway.Close()
+        End Try
+        Assert.Equal({"Success"}, Seen)
+        Dim name = Scalar("select BackupName from tblBackup").ToString()
+        Dim uploaded = Path.Combine(root, "httpdocs", "Backup", "7-STAR TRADERS-" & name & ".Accdb")
+        Assert.Equal(File.ReadAllBytes(Path.Combine(DBLocation, "BackUp", name & ".Accdb")), File.ReadAllBytes(uploaded))
+    End Sub
+End Class
