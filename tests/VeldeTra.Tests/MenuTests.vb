@@ -87,6 +87,8 @@ Public Class MenuTests
         ' The main menu's Load checks the licence of a registered install; it is left out here.
         GetType(Form).GetEvent("Load").RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "MDIForm_Load"))
         m.Show()
+        ' The rights the Load would load for the signed-in first user (earlier tests may have changed them).
+        GetType(MDIForm2).GetMethod("loadUserRights", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {"Select * from tblUserRights where UserId='U0000001'"})
         FYear = "2627" : FYear2 = "2627" : RNo2 = "" : FirmName = "STAR TRADERS"
         UserName = "Admin" : Password = "admin" : SecurityAlert = "No"
         DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False" : UseRecycleBin = "False"
