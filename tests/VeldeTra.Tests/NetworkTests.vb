@@ -1,5 +1,5 @@
 ' The network jobs: the backup e-mailed to the company, the reports e-mailed from frmEmailSend and
-' the online backup, each through its screen's own code against a Debian server started on this
+' the online backup, and a GST-return template downloaded, each through its screen's own code against a Debian server started on this
 ' machine for the test (aiosmtpd on port 25, pyftpdlib on port 21) at the host the program names,
 ' which /etc/hosts points here.
 Imports System.IO
@@ -148,5 +148,24 @@ Public Class NetworkTests
         Dim name = Scalar("select BackupName from tblBackup").ToString()
         Dim uploaded = Path.Combine(root, "httpdocs", "Backup", "7-STAR TRADERS-" & name & ".Accdb")
         Assert.Equal(File.ReadAllBytes(Path.Combine(DBLocation, "BackUp", name & ".Accdb")), File.ReadAllBytes(uploaded))
+    End Sub
+    <Fact>
+    Public Sub GstReturnTemplateIsDownloaded()
+        FreshCompany()
+        AppStartupPath = BinDir
+        Dim local = Path.Combine(BinDir, "GST Reports", "GSTR1_2022.xlsx")
+        Dim site = Path.Combine(BinDir, "DownloadSite")
+        Directory.CreateDirectory(Path.Combine(site, "Download"))
+        File.Copy(local, Path.Combine(site, "Download", "GSTR1_2022.xlsx"), True)
+        File.Delete(local)
+        Serve(80, "-m", "http.server", "80", "--bind", "127.0.0.1", "--directory", """" & site & """")
+
+        Dim f As New frmDownload
+        f.Show()
+        SetText(f, "cboCategory", "GSTR1 2022")
+        Click(f, "cmdDownload")
+        Assert.Equal("Success", f.Controls.Find("lblMsg", True)(0).Text)
+        Assert.Equal(File.ReadAllBytes(Path.Combine(site, "Download", "GSTR1_2022.xlsx")), File.ReadAllBytes(local))
+        Assert.Empty(Seen)
     End Sub
 End Class
