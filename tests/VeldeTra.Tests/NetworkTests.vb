@@ -1,7 +1,7 @@
-' The network jobs: the backup e-mailed to the company, the reports e-mailed from frmEmailSend and
-' the online backup, and a GST-return template downloaded, each through its screen's own code against a Debian server started on this
-' machine for the test (aiosmtpd on port 25, pyftpdlib on port 21) at the host the program names,
-' which /etc/hosts points here.
+' The network jobs: the backup e-mailed to the company, the reports e-mailed from frmEmailSend, the
+' online backup and a GST-return template downloaded, each through its screen's own code against a
+' Debian server started on this machine for the test (aiosmtpd on port 25, pyftpdlib on port 21,
+' python's http.server on port 80) at the host the program names, which /etc/hosts points here.
 Imports System.IO
 Imports System.Reflection
 Imports System.Net.Sockets
