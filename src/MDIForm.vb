@@ -93,7 +93,7 @@ Partial Public Class MDIForm
         frmCompany.Show()
     End Sub
 
-    Private Sub MDIForm_Click(sender As Object, e As EventArgs) Handles Me.Click
+    Private Sub MDIForm_Click(sender As Object, e As EventArgs) Handles Me.Click, Label1.Click
         ' A mouse click or input language change resets kount. Key events reset Kount1 instead, so
         ' the two counters are tracked separately.
         kount = 0
@@ -111,6 +111,13 @@ Partial Public Class MDIForm
 
     Private Sub MDIForm_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Kount1 = 0
+    End Sub
+
+    ''' <summary>Enter in the first date of the financial year moves to the second, as in the company screens.</summary>
+    Private Sub dtpFYear1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpFYear1.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            dtpFYear2.Focus()
+        End If
     End Sub
 
 End Class
