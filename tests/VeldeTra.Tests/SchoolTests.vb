@@ -475,4 +475,33 @@ Public Class SchoolTests
         Assert.IsType(Of CryFeeNotice001)(m.MdiChildren.OfType(Of frmReport)().Concat(Application.OpenForms.OfType(Of frmReport)()).Last().CRV1.ReportSource)
         m.Close()
     End Sub
+
+    ''' <summary>The Admission template of Import from Excel, filled in under its own headers, imports each field where it belongs.</summary>
+    <Fact>
+    Public Sub AdmissionTemplateFilledInIsImported()
+        Dim m = OpenSchoolMenu()
+        Menu(m, "mnuImportFromExcel")
+        Dim x = Child(Of frmImportFromExcel)(m)
+        Directory.CreateDirectory(Path.Combine(AppPath, "Export"))
+        Try
+            Press(x, "cmdDownloadExcel")
+        Catch ex As ComponentModel.Win32Exception
+            ' Process.Start finds no program for .xlsx files on this machine; the file is written.
+        End Try
+        Dim student As New Dictionary(Of String, String) From {{"AdmNo", "25"}, {"Name", "ASHA KUMARI"}, {"Father", "RAM PRASAD"}, {"Class", "I"}, {"Section1", "B"}, {"RollNo", "7"}, {"Area", "PATNA"}}
+        Dim xl As New Microsoft.Office.Interop.Excel.Application
+        Dim wb = xl.Workbooks.Open(ExcelFileName)
+        Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Worksheets("Sheet1")
+        For c = 1 To 50
+            Dim header = CStr(ws.Cells(1, c).Value)
+            If header IsNot Nothing AndAlso student.ContainsKey(header) Then ws.Cells(2, c).Value = student(header)
+        Next
+        wb.Save() : wb.Close() : xl.Quit()
+        SetValue(x, "strDestination", ExcelFileName)
+        Find(Of TextBox)(x, "txtExcelSheetName").Text = "Sheet1"
+        Run(x, "getXlFile")
+        Dim row = getSQLResult("Select Name,Father,Class,Section1,RollNo,Area from tblAdmission where AdmNo='A0000025'", False).Rows(0)
+        Assert.Equal("Asha Kumari|Ram Prasad|I|B|7|PATNA", String.Join("|", row.ItemArray))
+        m.Close()
+    End Sub
 End Class
