@@ -97,7 +97,7 @@ Module ModFunction
         If Val(Var5) > 0 Then
             Var1 = "0" : Var2 = Val(Var5)
         Else
-            Var1 = Var5 : Var2 = "0"
+            Var1 = Mid(Var5, 2, Var5.Length) : Var2 = "0"
         End If
     End Sub
     Private Sub PurchaseAc()
