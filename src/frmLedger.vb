@@ -1,8 +1,9 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' The ledger of one account for a period: the opening balance, then every bill (tblDuesMaster),
-''' cash-book entry (tblCashBook, with its discount) and credit or debit note adjusted in the
-''' account, with the running balance. The rows are kept in tblLedger, which CryLedger001 prints.
+''' cash-book entry (tblCashBook, with its discount; for a bank, the cheques adjusted in it) and
+''' credit or debit note adjusted in the account, with the running balance. The rows are kept in
+''' tblLedger, which CryLedger001 prints.
 ''' </summary>
 Public Class frmLedger
     Private AccountNo, AccountName, Groupp, Station As String
@@ -73,7 +74,7 @@ Public Class frmLedger
         For Each r As DataRow In ParamTable("Select Dated,InvNo,DF,Debit,Credit from tblDuesMaster where AccountNo=?", AccountNo).Rows
             AddEntry(rows, r(0), 1, r(1).ToString, r(2).ToString, r(3), r(4))
         Next
-        For Each r As DataRow In ParamTable("Select Dated,EntryNo,Mode,Debit,Credit,Disc,Remarks from tblCashBook where AcNo=?", AccountNo).Rows
+        For Each r As DataRow In ParamTable("Select Dated,EntryNo,Mode,Debit,Credit,Disc,Remarks1 from tblCashBook where AcNo=?", AccountNo).Rows
             AddEntry(rows, r(0), 2, r(1).ToString, Trim(r(2).ToString & " " & r(6).ToString), r(3), r(4))
             ' The cash-book discount counts as a credit for Sundry Debtors and as a debit for the
             ' other groups, as the A/c summaries count it.
@@ -84,6 +85,11 @@ Public Class frmLedger
                     AddEntry(rows, r(0), 2, r(1).ToString, "Discount", r(5), 0)
                 End If
             End If
+        Next
+        ' A bank's side of the cheque entries adjusted in it: the entry's credit is the bank's debit,
+        ' its debit and bank charges the bank's credit, as CurrentBalance counts them.
+        For Each r As DataRow In ParamTable("Select Dated,EntryNo,Mode,Credit,Debit,BankCharges,AcName,Remarks1 from tblCashBook where AdjustBankNo=?", AccountNo).Rows
+            AddEntry(rows, r(0), 2, r(1).ToString, Trim(r(2).ToString & " " & r(6).ToString & " " & r(7).ToString), r(3), Val(r(4).ToString) + Val(r(5).ToString))
         Next
         For Each r As DataRow In ParamTable("Select Dated,InvNo,PayableAmount from tblCreditNoteMaster where AccountNo=? and Adjust='Y' and AdjustType='Adjust in A/c'", AccountNo).Rows
             AddEntry(rows, r(0), 3, r(1).ToString, "Credit Note", 0, r(2))
