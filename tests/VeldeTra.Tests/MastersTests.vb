@@ -728,4 +728,21 @@ Public Class MastersTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub TrialBalanceAgreesWhenInputTaxExceedsOutputTax()
+        Company()
+        Account("A0000001", "SHYAM & CO", "Sundry Creditors")
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','900','997','CASH','0','97')", False)
+        getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','1400','1548','CREDIT','0','148')", False)
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,Credit) values('D1','A0000001','1','" & Day & "','0','1548')", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmTrailBalance
+        f.Show()
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        ' Cash 997 + purchases 1400 + input tax 148 less output tax 97 (51 Dr) against sales 900 and the creditor's 1548.
+        Assert.Equal("2448.00", TextOf(f, "lblDr"))
+        Assert.Equal(TextOf(f, "lblDr"), TextOf(f, "lblCr"))
+        CloseAll()
+    End Sub
 End Class
