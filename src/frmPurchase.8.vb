@@ -258,6 +258,21 @@ Partial Public Class frmPurchase
 
     End Sub
 
+    Private Sub gridDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.Click
+        If flagGridClick = True Then
+            GridClick()
+            flagSave = False
+            flagSubmit = False
+        End If
+    End Sub
+    Private Sub gridDetails_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.CurrentCellChanged
+        If flagGridClick = True Then
+            GridClick()
+            flagSave = False
+            flagSubmit = False
+        End If
+    End Sub
+
     Private Sub GridClickBatch()
 
         If gridBatch.VisibleRowCount > 0 Then
