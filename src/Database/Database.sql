@@ -3251,7 +3251,9 @@ CREATE TABLE [tblVatMaster] (
   [VatPlan] TEXT COLLATE NOCASE
 );
 INSERT INTO [tblCompany] ([FirmId],[CloseYearAttempt]) VALUES ('F00001','3');
-INSERT INTO [tblControl] ([Id],[BackupMinute],[NearExpiryAlert],[GSTInclusive],[TouchPad],[AutoDuesInvNo],[CompositionScheme],[SalesChallanGSTZero],[PurchaseChallanGSTZero],[GSTAuto125],[SalesGridBatch],[PurchaseRateDisplay],[AutoUpdate],[GSTReverseCharge],[FillHSNCode]) VALUES (1,'60','False','False','False','False','False','False','False','False','False','False','False','False','False');
+-- A new company bills under GST, in the series the GST returns read; the cash book opens on Sundry Debtors and the
+-- scheme discount is in rupees on the quantity (Sales-2 prices no line without a scheme mode).
+INSERT INTO [tblControl] ([Id],[BackupMinute],[NearExpiryAlert],[GSTInclusive],[TouchPad],[AutoDuesInvNo],[CompositionScheme],[SalesChallanGSTZero],[PurchaseChallanGSTZero],[GSTAuto125],[SalesGridBatch],[PurchaseRateDisplay],[AutoUpdate],[GSTReverseCharge],[FillHSNCode],[GST],[SDF],[PDF],[CDF],[SchemeDisc]) VALUES (1,'60','False','False','False','False','False','False','False','False','False','False','False','False','False',-1,'Invoice','Invoice','Sundry Debtors','Rupees on Qty');
 -- The account groups and the Billing On rates that the code names (trial balance, balance sheet, parties).
 INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (1,'Bank A/c','Account','Show');
 INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (2,'Capital A/c','Account','Show');
@@ -3270,4 +3272,117 @@ INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (14,'Sundry 
 INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (15,'Sales Rate A','Billing On','Show');
 INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (16,'Sales Rate B','Billing On','Show');
 INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (17,'Sales Rate C','Billing On','Show');
+-- The account groups the balance sheet, trading account and cash book name besides those above.
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (18,'Direct Expenses','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (19,'Direct Income','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (20,'Fixed Assets','Account','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (21,'Loan A/c','Account','Show');
+-- The invoice series (DetailsFrom / DF) each AutoCodeInvNo and AutoCodePurNo numbers. A new company is a GST one
+-- (tblControl.GST): 'Invoice', the series the GST returns read, and 'Challan' are shown; SL 24-26 and 30-32 are the
+-- VAT series that Control Room closes under GST and shows (26 and 32 hidden) without it; the rest start closed
+-- and General Control (General Master's control room) opens them.
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (24,'Tax Invoice','Sales','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (25,'Retail Invoice','Sales','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (26,'Net Sales','Sales','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (27,'Invoice','Sales','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (28,'Challan','Sales','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (29,'Challan.','Sales','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (30,'Tax Invoice','Purchase','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (31,'Retail Invoice','Purchase','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (32,'Net Purchase','Purchase','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (33,'Invoice','Purchase','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (34,'Challan','Purchase','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (35,'Challan.','Purchase','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (36,'Packing Slip','Sales','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (37,'Mix Sale','Sales','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (38,'Sales','Sales','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (39,'Packing Slip','Purchase','Close');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (40,'Purchase','Purchase','Close');
+-- Credit and debit notes number 'Invoice' and 'Challan'; a note's line is a Return, Breakage or Expiry.
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (41,'Invoice','Credit Note','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (42,'Challan','Credit Note','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (43,'Invoice','Debit Note','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (44,'Challan','Debit Note','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (45,'Breakage','Return Mode','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (46,'Expiry','Return Mode','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (47,'Return','Return Mode','Show');
+-- The stock statement's categories (FrmStock).
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (48,'Product Wise','Stock','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (49,'Group Wise','Stock','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (50,'Godown Wise','Stock','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (51,'Batch Wise','Stock','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (52,'Near Expiry','Stock','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (53,'Short List','Stock','Show');
+-- The groups of tblGeneralMaster that the screens read, offered by General Master, where the user adds their entries.
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (54,'Author','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (55,'Book Tittle','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (56,'Broker','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (57,'Category','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (58,'City','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (59,'Company','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (60,'Composition','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (61,'Destination','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (62,'Doctor','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (63,'Godown','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (64,'Group','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (65,'HSN Code','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (66,'Hypothecation','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (67,'Insurance','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (68,'Publisher','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (69,'Purity','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (70,'Rack No','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (71,'SAC Code','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (72,'Sales Man','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (73,'Schedule Drug','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (74,'State Code','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (75,'Station','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (76,'Truck No','General','Show');
+INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (77,'Unit','General','Show');
+-- The states with their GST codes, as the program's StateCode routine (ModFunction.3.vb) names them.
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000001','Andaman And Nicobar Island','State Code','35');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000002','Andhra Pradesh (New)','State Code','37');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000003','Andhra Pradesh (Old)','State Code','28');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000004','Arunachal Pradesh','State Code','12');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000005','Assam','State Code','18');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000006','Bihar','State Code','10');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000007','Chandigarh','State Code','04');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000008','Chattisgarh','State Code','22');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000009','Dadra And Nagar Haveli','State Code','26');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000010','Daman And Diu','State Code','25');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000011','Delhi','State Code','07');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000012','Goa','State Code','30');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000013','Gujarat','State Code','24');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000014','Haryana','State Code','06');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000015','Himachal Pradesh','State Code','02');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000016','Jammu and Kashmir','State Code','01');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000017','Jharkhand','State Code','20');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000018','Karnataka','State Code','29');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000019','Kerala','State Code','32');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000020','Lakshwadeep','State Code','31');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000021','Madhya Pradesh','State Code','23');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000022','Maharashtra','State Code','27');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000023','Manipur','State Code','14');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000024','Meghlaya','State Code','17');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000025','Mizoram','State Code','15');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000026','Nagaland','State Code','13');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000027','Odisha','State Code','21');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000028','Puducherry','State Code','34');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000029','Punjab','State Code','03');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000030','Rajasthan','State Code','08');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000031','Sikkim','State Code','11');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000032','Tamil Nadu','State Code','33');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000033','Telangana','State Code','36');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000034','Tripura','State Code','16');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000035','Uttar Pradesh','State Code','09');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000036','Uttarakhand','State Code','05');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000037','West Bengal','State Code','19');
+INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000038','Ladakh','State Code','38');
+-- The GST rates the screens accept (Product Master, the sales and purchase screens), listed by Groupp 'GST'.
+INSERT INTO [tblVatMaster] ([Id],[VatPlan],[Groupp],[Per],[VATOn],[Col],[FreeQty],[Show]) VALUES (1,'0.00','GST','0.00','Rate','1',0,'True');
+INSERT INTO [tblVatMaster] ([Id],[VatPlan],[Groupp],[Per],[VATOn],[Col],[FreeQty],[Show]) VALUES (2,'3.00','GST','3.00','Rate','1',0,'True');
+INSERT INTO [tblVatMaster] ([Id],[VatPlan],[Groupp],[Per],[VATOn],[Col],[FreeQty],[Show]) VALUES (3,'5.00','GST','5.00','Rate','1',0,'True');
+INSERT INTO [tblVatMaster] ([Id],[VatPlan],[Groupp],[Per],[VATOn],[Col],[FreeQty],[Show]) VALUES (4,'12.00','GST','12.00','Rate','1',0,'True');
+INSERT INTO [tblVatMaster] ([Id],[VatPlan],[Groupp],[Per],[VATOn],[Col],[FreeQty],[Show]) VALUES (5,'18.00','GST','18.00','Rate','1',0,'True');
+INSERT INTO [tblVatMaster] ([Id],[VatPlan],[Groupp],[Per],[VATOn],[Col],[FreeQty],[Show]) VALUES (6,'28.00','GST','28.00','Rate','1',0,'True');
+INSERT INTO [tblVatMaster] ([Id],[VatPlan],[Groupp],[Per],[VATOn],[Col],[FreeQty],[Show]) VALUES (7,'40.00','GST','40.00','Rate','1',0,'True');
 COMMIT;

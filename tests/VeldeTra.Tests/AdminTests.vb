@@ -723,13 +723,11 @@ Public Class AdminTests
     <Fact>
     Public Sub GstHelpShowsTheStatesWithTheirCodes()
         Dim m = Menu()
-        getSQLResult("Insert into tblGeneralMaster(Id,Name,Groupp) values('1','Bihar','State Code')", False)
         m.mnuHelpGST.PerformClick()
         Dim g = Open(Of frmGSTHelp)()
         Find(Of ComboBox)(g, "cboCategory").Text = "State Codes"
-        Dim rows = CType(Find(Of DataGrid)(g, "gridView").DataSource, DataTable).Rows
-        Assert.Equal("Bihar", rows(0)(0).ToString)
-        Assert.Equal("10", rows(0)(1).ToString)
+        Dim rows = CType(Find(Of DataGrid)(g, "gridView").DataSource, DataTable).Rows.Cast(Of DataRow)()
+        Assert.Equal("10", rows.Single(Function(r) r(0).ToString = "Bihar")(1).ToString)
         CloseAll()
     End Sub
 

@@ -48,7 +48,7 @@ Public Class GSTTests
         Return CType(CType(Find(Of TabPage)(viewer, "QryReports").Controls(0), DataGridView).DataSource, DataTable).Rows
     End Function
 
-    ''' <summary>A company of Bihar (state code 10), its main menu dated this year, with the state and HSN masters and three parties.</summary>
+    ''' <summary>A company of Bihar (state code 10), its main menu dated this year, with the HSN master and three parties of the shipped states.</summary>
     Private Shared Sub Company()
         CloseAll()
         FreshCompany()
@@ -60,12 +60,10 @@ Public Class GSTTests
         DisplayLastEntry = "False" : DeleteAlert = "False" : ExitAlert = "False" : SecurityAlert = "No" : GSTReverseCharge = "False"
         FirmName = "RAVI TRADERS" : FirmCity = "PATNA" : RNo = "7" : FStateCode = "10" : FGSTIN = "10AAAAA0000A1Z5" : CompanyNature = ""
         getSQLResult("Update tblCompany set FirmName='RAVI TRADERS',FCity='PATNA',FGSTIN='10AAAAA0000A1Z5',CAEmail='ca@example.test',FEmailId='firm@example.test'", False)
-        getSQLResult("Insert into tblGeneralMaster(Id,Name,C1,Groupp) values(1,'BIHAR','10','State Code')", False)
-        getSQLResult("Insert into tblGeneralMaster(Id,Name,C1,Groupp) values(2,'UTTAR PRADESH','09','State Code')", False)
         getSQLResult("Insert into tblGeneralMaster(Id,Name,C1,C2,Groupp) values(3,'8471','COMPUTERS','NOS','HSN Code')", False)
-        Account("P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10")
-        Account("P002", "MOHAN LAL", "", "UTTAR PRADESH", "09")
-        Account("P003", "KANPUR TRADING", "09PQRST5678K1Z2", "UTTAR PRADESH", "09")
+        Account("P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10")
+        Account("P002", "MOHAN LAL", "", "Uttar Pradesh", "09")
+        Account("P003", "KANPUR TRADING", "09PQRST5678K1Z2", "Uttar Pradesh", "09")
     End Sub
 
     Private Shared Sub Account(no As String, name As String, gstin As String, state As String, code As String)
@@ -86,13 +84,13 @@ Public Class GSTTests
     ''' <summary>A purchase at 18% from a Bihar supplier (CGST + SGST), as the purchase screen saves it.</summary>
     Private Shared Sub Purchase(purNo As String, invNo As String, taxable As Double)
         Dim half = taxable * 0.09
-        getSQLResult("Insert into tblPurchaseMaster(PurNo,InvNo,Dated,DF,AccountNo,AccountName,TIN,State,StateCode,VatOnAmt,VatAmt,CstAmt,ExiceAmt,SurchargeAmt,CessAmt,Cess2Amt) values('" & purNo & "','" & invNo & "','" & Day & "','Invoice','P001','ASHA ENTERPRISES','10ABCDE1234F1Z5','BIHAR','10'," & taxable & "," & (2 * half) & ",0," & half & "," & half & ",0,0)", False)
+        getSQLResult("Insert into tblPurchaseMaster(PurNo,InvNo,Dated,DF,AccountNo,AccountName,TIN,State,StateCode,VatOnAmt,VatAmt,CstAmt,ExiceAmt,SurchargeAmt,CessAmt,Cess2Amt) values('" & purNo & "','" & invNo & "','" & Day & "','Invoice','P001','ASHA ENTERPRISES','10ABCDE1234F1Z5','Bihar','10'," & taxable & "," & (2 * half) & ",0," & half & "," & half & ",0,0)", False)
         getSQLResult("Insert into tblPurchaseDetails(PurNo,InvNo,Dated,DF,AccountNo,HSNCode,Category,ProductName,Qty,VAT,VATOn,CstOn,CSTValue,ExiceOn,ExiceValue,SurchargeOn,SurchargeValue,CessValue,Cess2Value) values('" & purNo & "','" & invNo & "','" & Day & "','Invoice','P001','8471','GENERAL','LAPTOP',2,'18.00'," & taxable & ",0,0," & taxable & "," & half & "," & taxable & "," & half & ",0,0)", False)
     End Sub
 
     ''' <summary>A sales return (credit note) at 18% from an unregistered buyer of another state.</summary>
     Private Shared Sub CreditNote(invNo As String, taxable As Double)
-        getSQLResult("Insert into tblCreditNoteMaster(InvNo,Dated,DetailsFrom,AccountNo,AccountName,TIN,State,StateCode,Total,VatOnAmt,VatAmt,SplDiscAmt) values('" & invNo & "','" & Day & "','Invoice','P002','MOHAN LAL','','UTTAR PRADESH','09'," & taxable & "," & taxable & "," & (taxable * 0.18) & ",0)", False)
+        getSQLResult("Insert into tblCreditNoteMaster(InvNo,Dated,DetailsFrom,AccountNo,AccountName,TIN,State,StateCode,Total,VatOnAmt,VatAmt,SplDiscAmt) values('" & invNo & "','" & Day & "','Invoice','P002','MOHAN LAL','','Uttar Pradesh','09'," & taxable & "," & taxable & "," & (taxable * 0.18) & ",0)", False)
         getSQLResult("Insert into tblCreditNoteDetails(InvNo,Dated,DetailsFrom,AccountNo,HSNCode,Qty,VAT,VATOn,Amount,CstOn,CSTValue,SplDiscValue,CessValue,Cess2Value) values('" & invNo & "','" & Day & "','Invoice','P002','8471',1,'18.00'," & taxable & "," & taxable & "," & taxable & "," & (taxable * 0.18) & ",0,0,0)", False)
     End Sub
 
@@ -115,7 +113,7 @@ Public Class GSTTests
         Dim wb = xl.Workbooks.Open(file)
         Dim ws As Excel.Worksheet = wb.Worksheets(sheet)
         Dim values As New Dictionary(Of String, String)
-        For r = 1 To 25
+        For r = 1 To 45
             For c = 1 To 14
                 values(r & "," & c) = CStr(If(ws.Cells(r, c).Value, ""))
             Next
@@ -128,8 +126,8 @@ Public Class GSTTests
     <Fact>
     Public Sub GSTFillingFillsTheGSTR1TemplateOfThePeriod()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
-        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Sale("S002", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 500, "b2cs")
         Dim f = Reports()
         Tick(f, "chkSendToCompany", False)
         Click(f, "cmdDownloadGSTR1_2022")
@@ -143,7 +141,7 @@ Public Class GSTTests
         Assert.Equal(1000D, CDec(b2b(5, 12)))
         Assert.Equal("", b2b(6, 1))
         Dim b2cs = Cells(file, "b2cs")
-        Assert.Equal("09-UTTAR PRADESH", b2cs(5, 2))
+        Assert.Equal("09-Uttar Pradesh", b2cs(5, 2))
         Assert.Equal(500D, CDec(b2cs(5, 5)))
         CloseAll()
     End Sub
@@ -151,8 +149,8 @@ Public Class GSTTests
     <Fact>
     Public Sub GSTR1Of2025SplitsHSNIntoB2BAndB2CAndQueuesTheWorkbookForEmail()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
-        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Sale("S002", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 500, "b2cs")
         Dim f = Reports()
         Tick(f, "chkGSTR1")
         Click(f, "cmdGo")
@@ -191,7 +189,7 @@ Public Class GSTTests
     <Fact>
     Public Sub GSTR3BWorkbookSetsOutwardTaxAgainstInputCredit()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
         Purchase("1", "B-77", 400)
         Dim f = Reports()
         Tick(f, "chkGSTR3B")
@@ -209,8 +207,8 @@ Public Class GSTTests
     <Fact>
     Public Sub RateWiseSummaryShowsTheRatesAndPrintsThem()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
-        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Sale("S002", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 500, "b2cs")
         Dim f = Open(Of frmGSTSummaryRateWise)()
         SetDate(f, "DtpDate1", Today.AddDays(-1))
         SetDate(f, "dtpDate2", Today)
@@ -228,8 +226,8 @@ Public Class GSTTests
     <Fact>
     Public Sub DayWiseSummaryTotalsEachDayIntoTheReport()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
-        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs", "3")
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Sale("S002", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 500, "b2cs", "3")
         Dim f = Open(Of frmGSTSummaryDayWise)()
         SetDate(f, "DtpDate1", Today)
         SetDate(f, "dtpDate2", Today)
@@ -245,7 +243,7 @@ Public Class GSTTests
     <Fact>
     Public Sub HSNReconciliationSetsSalesAgainstPurchasesOfEachCode()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
         Purchase("1", "B-77", 400)
         Dim f = Open(Of frmGSTReconciliation)()
         SetDate(f, "DtpDate1", Today.AddDays(-1))
@@ -265,9 +263,9 @@ Public Class GSTTests
     <Fact>
     Public Sub UpdateGSTINTellsB2BFromSmallAndLargeB2C()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "", "BIHAR", "10", 1000, "b2cs")
-        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500)
-        Sale("S003", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 300000)
+        Sale("S001", "P001", "ASHA ENTERPRISES", "", "Bihar", "10", 1000, "b2cs")
+        Sale("S002", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 500)
+        Sale("S003", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 300000)
         Dim f = Reports()
         Click(f, "cmdUpdate")
 
@@ -283,8 +281,8 @@ Public Class GSTTests
     <Fact>
     Public Sub TypeTwoReturnMarksInvoicesLocalOrOtherState()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
-        Sale("S002", "P003", "KANPUR TRADING", "09PQRST5678K1Z2", "UTTAR PRADESH", "09", 500)
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Sale("S002", "P003", "KANPUR TRADING", "09PQRST5678K1Z2", "Uttar Pradesh", "09", 500)
         Dim f = Reports()
         Find(Of ComboBox)(f, "cboType").Text = "Type - 2"
         Tick(f, "chkGSTR1")
@@ -300,26 +298,27 @@ Public Class GSTTests
     <Fact>
     Public Sub InterStateSummaryOfGSTR3BLeavesTheFirmsOwnStateOut()
         Company()
-        Sale("S001", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
-        Sale("S002", "P003", "KANPUR TRADING", "09PQRST5678K1Z2", "UTTAR PRADESH", "09", 800)
-        Sale("S003", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S001", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 500, "b2cs")
+        Sale("S002", "P003", "KANPUR TRADING", "09PQRST5678K1Z2", "Uttar Pradesh", "09", 800)
+        Sale("S003", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
         Dim f = Reports()
         Tick(f, "chkUpdateGSTIN", False)
         Tick(f, "chkGSTR3B")
         Click(f, "cmdGo")
 
         Dim s32 = Cells(Queued(), "3-2")
-        Assert.Equal("09 - UTTAR PRADESH", s32(4, 1))
-        Assert.Equal(500D, CDec(s32(4, 2)))
-        Assert.Equal(800D, CDec(s32(4, 6)))
-        Assert.Equal("", s32(5, 1))
+        Dim places = Enumerable.Range(1, 45).Select(Function(r) s32(r, 1)).ToList()
+        Dim up = places.IndexOf("09 - Uttar Pradesh") + 1
+        Assert.Equal(500D, CDec(s32(up, 2)))
+        Assert.Equal(800D, CDec(s32(up, 6)))
+        Assert.DoesNotContain("10 - Bihar", places)
         CloseAll()
     End Sub
 
     <Fact>
     Public Sub CreditNotesGoToTheReturnAsNotesThatReduceSales()
         Company()
-        Sale("S002", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 500, "b2cs")
+        Sale("S002", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 500, "b2cs")
         CreditNote("CN1", 200)
         Dim f = Reports()
         Tick(f, "chkSendToCompany", False)
@@ -337,7 +336,7 @@ Public Class GSTTests
     <Fact>
     Public Sub HSNValidateNamesCodesTheMasterLacks()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
         getSQLResult("Update tblSalesDetails set HSNCode='9999' where InvNo='S001'", False)
         Dim f = Reports()
         Click(f, "cmdHSNValidate")
@@ -349,7 +348,6 @@ Public Class GSTTests
     <Fact>
     Public Sub VATMasterNewUpdateWithItsCascadeAndDelete()
         Company()
-        getSQLResult("Insert into tblVatMaster(Id,For1,VatPlan,FreeQty,VATOn,Per,Col,Show) values(1,'Sales','VAT 5','False','Rate','5.00','1','True')", False)
         Dim f = Open(Of frmVATMaster)()
         Click(f, "cmdNew")
         Find(Of ComboBox)(f, "cboFor").Text = "Sales"
@@ -358,22 +356,22 @@ Public Class GSTTests
         Find(Of TextBox)(f, "txtPer").Text = "18"
         Find(Of ComboBox)(f, "cboCol").Text = "2"
         Click(f, "cmdSave")
-        Assert.Equal("18.00", Scalar("select Per from tblVatMaster where VatPlan='GST 18' and Id=2"))
+        Assert.Equal("18.00", Scalar("select Per from tblVatMaster where VatPlan='GST 18' and Id=8"))
 
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
         getSQLResult("Update tblSalesDetails set VAT='GST 18'", False)
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,SalesVAT,PurchaseVAT) values('P0000001','LAPTOP','GST 18','GST 18')", False)
         Click(f, "cmdUpdate")
         Find(Of TextBox)(f, "txtPlanName").Text = "GST 18 GOODS"
         Click(f, "cmdSave")
-        Assert.Equal("GST 18 GOODS", Scalar("select VatPlan from tblVatMaster where Id=2"))
+        Assert.Equal("GST 18 GOODS", Scalar("select VatPlan from tblVatMaster where Id=8"))
         Assert.Equal("GST 18 GOODS", Scalar("select VAT from tblSalesDetails where InvNo='S001'"))
         Assert.Equal("GST 18 GOODS", Scalar("select SalesVAT from tblProductMaster"))
         Assert.Equal("GST 18 GOODS", Scalar("select PurchaseVAT from tblProductMaster"))
 
         Click(f, "cmdDelete")
-        Assert.Equal(0, CInt(Scalar("select count(*) from tblVatMaster where Id=2")))
-        Assert.Equal("VAT 5", Find(Of TextBox)(f, "txtPlanName").Text)
+        Assert.Equal(0, CInt(Scalar("select count(*) from tblVatMaster where Id=8")))
+        Assert.Equal("40.00", Find(Of TextBox)(f, "txtPlanName").Text)
         Assert.Empty(Seen)
         CloseAll()
     End Sub
@@ -381,9 +379,9 @@ Public Class GSTTests
     <Fact>
     Public Sub VATReportPartyWiseShowsEachPartysBillsAndPrintsThem()
         Company()
-        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 1000)
-        Sale("S002", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "BIHAR", "10", 500)
-        Sale("S003", "P002", "MOHAN LAL", "", "UTTAR PRADESH", "09", 100, "b2cs")
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Sale("S002", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 500)
+        Sale("S003", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 100, "b2cs")
         Dim f = Open(Of frmVatReports)()
         Find(Of ComboBox)(f, "cboDetailsFrom").Text = "All"
         Find(Of ComboBox)(f, "cboCategory").Text = "Party Wise"

@@ -501,6 +501,7 @@ Public Class MastersTests
         Dim f As New frmRegisterNew
         f.Show()
         Find(Of RadioButton)(f, "rdoSales").Checked = True
+        SetText(f, "cboDetailsFrom", "Invoice")
         SetDate(f, "DtpDate1", Today.AddDays(-1))
         SetDate(f, "dtpDate2", Today)
         Click(f, "cmdGo")

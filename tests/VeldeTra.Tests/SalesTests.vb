@@ -609,6 +609,7 @@ Public Class SalesTests
         CloseAll()
         Dim r = DefaultInstance(Of frmRegisterRiceMeal)()
         r.Show()
+        SetText(r, "cboDetailsFrom", SDF)
         Picker(r, "DtpDate1").Value = Today.AddDays(-1)
         Picker(r, "dtpDate2").Value = Today
         Click(r, "cmdGo")
