@@ -53,19 +53,22 @@ Public Class PurchaseTests
 
     Private Shared ReadOnly Day As String = Format(Today, "dd-MMM-yy")
 
-    ''' <summary>A company of this year with a supplier, a customer and two GST products, and the rights the screens ask for.</summary>
-    Private Shared Sub Company()
+    ''' <summary>A company of this year with a supplier, a customer and two GST products, and the rights the screens ask for;
+    ''' shipped: on the series its template ships (Invoice), with none added.</summary>
+    Private Shared Sub Company(Optional shipped As Boolean = False)
         FreshCompany()
         Dim m = DefaultInstance(Of MDIForm2)()
         SetDate(m, "dtpFYear1", Today.AddMonths(-6))
         SetDate(m, "dtpFYear2", Today.AddMonths(6))
         SetDate(m, "dtpToday", Today)
         Dim h = m.Controls.Find("dtpToday", True)(0).Handle
-        FYear = "2627" : GST = "True" : PDF = "Purchase" : DisplayLastEntry = "False" : AutoBatch = "False"
+        FYear = "2627" : GST = "True" : PDF = If(shipped, "Invoice", "Purchase") : DisplayLastEntry = "False" : AutoBatch = "False"
         PurchaseNew = "True" : PurchaseUpdate = "True" : PurchaseDelete = "True" : PurchasePrint = "True" : PurchaseSearch = "True"
         UseRecycleBin = "False" : DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False"
-        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Purchase','Purchase','Show')", False)
-        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Invoice','Purchase','Show')", False)
+        If Not shipped Then
+            getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Purchase','Purchase','Show')", False)
+            getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Invoice','Purchase','Show')", False)
+        End If
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr,CreditLimit,CreditDays,LockingDays,BillsForLocking) values('A0000001','RAM SUPPLIERS','Sundry Creditors','N','Show','Main Road','Patna','Local','Bihar','Yes','0','0','0','30','0','0')", False)
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr,CreditLimit,CreditDays,LockingDays,BillsForLocking) values('A0000002','SHYAM STORES','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0','0','30','0','0')", False)
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,PurchaseVat,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000001','PARACETAMOL','12','12','CIPLA','Medicine','10','N','Show','Yes')", False)
@@ -449,4 +452,26 @@ Public Class PurchaseTests
     Private Shared Function Scalar1(sql As String) As Object
         Return getSQLResult1(sql, False).Rows(0)(0)
     End Function
+
+    <Fact>
+    Public Sub PurchaseLinePickedInTheGridOfASavedBillIsChanged()
+        Company(True)
+        Bill()
+        CloseAll()
+        Dim f As New frmPurchase
+        f.Show()
+        SetText(f, "txtSearch", "RS-101")
+        Click(f, "cmdSearch")
+        Click(f, "cmdUpdate")
+        Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
+        Assert.Equal("PARACETAMOL", Find(Of ComboBox)(f, "cboProductName").Text)
+        Click(f, "cmdModify")
+        SetText(f, "txtQty", "20")
+        Click(f, "cmdOk")
+        Assert.Equal(20D, CDec(Scalar("Select Qty from tblPurchaseDetails where PurNo='I00001' and Sl=1")))
+        Assert.Equal(300D, CDec(Scalar("Select Total from tblPurchaseMaster where PurNo='I00001'")))
+        Assert.Equal(CDec(Scalar("Select PayableAmount from tblPurchaseMaster where PurNo='I00001'")), CDec(Scalar("Select Credit from tblDuesMaster where InvNo='I00001'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
