@@ -318,12 +318,13 @@ Partial Public Class frmCreditNote
             If mytable.Rows.Count < 0 Then
                 Delete()
             Else
-                ' After a line is removed, the item count, amount in words, tax and master totals
+                ' After a line is removed, the item count, tax, amount in words and master totals
                 ' are rebuilt from the remaining rows. flagSubmit is cleared first.
                 flagSubmit = False
                 CountItem()
-                NumToWord()
                 TaxCalculation()
+                PayAmount = txtPayableAmount.Text
+                NumToWord()
                 Submit()
                 txtFormat()
             End If

@@ -290,8 +290,9 @@ Partial Public Class frmDebitNote
             Else
                 flagSubmit = False
                 CountItem()
-                NumToWord()
                 TaxCalculation()
+                PayAmount = txtPayableAmount.Text
+                NumToWord()
                 Submit()
                 txtFormat()
             End If

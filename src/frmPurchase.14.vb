@@ -122,8 +122,9 @@ Partial Public Class frmPurchase
             Else
                 flagSubmit = False
                 CountItem()
-                Call NumToWord()
                 TaxCalculation()
+                PayAmount = txtPayableAmount.Text
+                Call NumToWord()
                 Submit()
                 txtFormat()
             End If
