@@ -119,8 +119,9 @@ Partial Public Class frmSales1
         End If
         flagSubmit = False
         CountItem()
-        NumToWord()
         TaxCalculation()
+        PayAmount = txtPayableAmount.Text
+        NumToWord()
         Submit()
         txtFormat()
 AAA:

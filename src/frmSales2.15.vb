@@ -23,8 +23,9 @@ Partial Public Class frmSales2
             Else
                 flagSubmit = False
                 CountItem()
-                NumToWord()
                 TaxCalculation()
+                PayAmount = txtPayableAmount.Text
+                NumToWord()
                 Submit()
                 txtFormat()
             End If

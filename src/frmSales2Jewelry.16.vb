@@ -113,8 +113,9 @@ Partial Public Class frmSales2Jewelry
             ' These steps run only after the grid has been refilled without the removed line.
             flagSubmit = False
             CountItem()
-            NumToWord()
             TaxCalculation()
+            PayAmount = txtPayableAmount.Text
+            NumToWord()
             Submit()
             txtFormat()
         End If

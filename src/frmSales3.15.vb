@@ -121,12 +121,13 @@ Partial Public Class frmSales3
             Delete()
             DeleteDues()
         Else
-            ' Totals are recomputed from the reduced grid in this order: item count, amount in
-            ' words, tax, then Submit.
+            ' Totals are recomputed from the reduced grid in this order: item count, tax, amount
+            ' in words, then Submit.
             flagSubmit = False
             CountItem()
-            NumToWord()
             TaxCalculation()
+            PayAmount = txtPayableAmount.Text
+            NumToWord()
             Submit()
             txtFormat()
         End If
