@@ -1185,12 +1185,12 @@ Public Class frmRegisterNew
         GridClickPurchase()
     End Sub
     ''' <summary>
-    ''' Column 1 is PurNo in the purchase layout.
+    ''' Column 1 is PurNo in the purchase layout; the credit- and debit-note layouts have InvNo in column 0.
     ''' </summary>
     Private Sub GridClickPurchase()
         If gridPurchase.VisibleRowCount > 0 Then
             i = gridPurchase.CurrentRowIndex
-            SearchNo = gridPurchase.Item(i, 1).ToString
+            SearchNo = gridPurchase.Item(i, IIf(rdoPurchase.Checked = True, 1, 0)).ToString
         Else
             SearchNo = ""
         End If

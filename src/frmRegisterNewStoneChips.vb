@@ -562,7 +562,7 @@ Public Class frmRegisterNewStoneChips
     Private Sub GridClickPurchase()
         If gridPurchase.VisibleRowCount > 0 Then
             i = gridPurchase.CurrentRowIndex
-            SearchNo = gridPurchase.Item(i, 0).ToString
+            SearchNo = gridPurchase.Item(i, 1).ToString
         Else
             SearchNo = ""
         End If
