@@ -556,7 +556,7 @@ Partial Public Class MDIForm2
                              CessOnAmt & "','" & _
                              CessAmt & "','" & _
                              SchemeAmt & "','" & _
-                             Var1 & "','" & _
+                             SqlText(ReturnType) & "','" & _
                              SqlText(TotalCB) & "','" & _
                              SqlText(TotalQty) & "','" & _
                              Cess2OnAmt & "','" & _
