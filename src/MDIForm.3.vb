@@ -379,7 +379,7 @@ Partial Public Class MDIForm
     Private Sub mnuSoftwareUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSoftwareUpdate.Click
         Dim proc As System.Diagnostics.Process
         proc = New System.Diagnostics.Process
-        proc.StartInfo.FileName = System.Windows.Forms.Application.StartupPath & "\Update.exe"
+        proc.StartInfo.FileName = System.Windows.Forms.Application.StartupPath & "/Update.exe"
         proc.Start()
         End
     End Sub

@@ -188,7 +188,7 @@ Partial Public Class MDIForm1
     ''' </summary>
     Private Sub mnuUpdateNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuUpdateNow.Click
         Dim proc As New System.Diagnostics.Process
-        proc.StartInfo.FileName = Application.StartupPath & "\Update.exe"
+        proc.StartInfo.FileName = Application.StartupPath & "/Update.exe"
         ' Start throws if Update.exe is not present, and nothing here catches it. When Start
         ' succeeds, End stops the process at once without raising FormClosing or FormClosed on
         ' open forms, so unsaved work in child windows is lost.

@@ -7,7 +7,7 @@ Partial Public Class MDIForm2
     Private Sub mnuSoftwareUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSoftwareUpdate.Click
         Dim proc As System.Diagnostics.Process
         proc = New System.Diagnostics.Process
-        proc.StartInfo.FileName = System.Windows.Forms.Application.StartupPath & "\Update.exe"
+        proc.StartInfo.FileName = System.Windows.Forms.Application.StartupPath & "/Update.exe"
         ' End stops the application at once, without raising FormClosing on the open forms, so the
         ' updater runs on its own.
         proc.Start()

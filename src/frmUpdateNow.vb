@@ -133,7 +133,7 @@ Public Class frmUpdateNow
 
 
             Dim pr As New Process()
-            pr.StartInfo.FileName = Application.StartupPath & "\VeldeTra.exe" 'Set fileName 
+            pr.StartInfo.FileName = Application.StartupPath & "/VeldeTra.exe" 'Set fileName 
 
             pr.Start()
             End

@@ -168,4 +168,24 @@ Public Class NetworkTests
         Assert.Equal(File.ReadAllBytes(Path.Combine(site, "Download", "GSTR1_2022.xlsx")), File.ReadAllBytes(local))
         Assert.Empty(Seen)
     End Sub
+
+    <Fact>
+    Public Sub UpdateExeOpensTheUpdateScreen()
+        FreshCompany()
+        getSQLResultStart("Update tblUser set YearCode='2627'", False)
+        Dim remote = ""
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick,
+            Sub()
+                Dim f = Application.OpenForms.OfType(Of frmUpdateNow)().FirstOrDefault()
+                If f Is Nothing Then Return
+                t.Stop()
+                remote = f.txtRemoteFile.Text
+                Click(f, "cmdExit")
+            End Sub
+        t.Start()
+        ' What Software Update starts: Update.exe beside VeldeTra.exe.
+        Assembly.LoadFrom(Path.Combine(BinDir, "Update.exe")).EntryPoint.Invoke(Nothing, Nothing)
+        Assert.Equal("http://updates.example/Update//PATH.zip", remote)
+    End Sub
 End Class
