@@ -365,6 +365,7 @@ Public Class frmLogin2
                     DBLocation = Application.StartupPath & "/Database/"
                 End If
                 AppPath = Application.StartupPath
+                AppStartupPath = Application.StartupPath
 
 
                 dtpOPDate.Text = Strings.Format(Today, "dd-MMM-yy")

@@ -152,7 +152,11 @@ Public Class NetworkTests
     <Fact>
     Public Sub GstReturnTemplateIsDownloaded()
         FreshCompany()
-        AppStartupPath = BinDir
+        getSQLResultStart("Update tblUser set YearCode='2627'", False)
+        AppStartupPath = Nothing
+        ' The login sets the program's paths.
+        DefaultInstance(Of frmLogin2)().Show()
+        DefaultInstance(Of frmLogin2)().Close()
         Dim local = Path.Combine(BinDir, "GST Reports", "GSTR1_2022.xlsx")
         Dim site = Path.Combine(BinDir, "DownloadSite")
         Directory.CreateDirectory(Path.Combine(site, "Download"))
