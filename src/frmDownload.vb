@@ -196,8 +196,8 @@ Public Class frmDownload
             ListBox1.Items.Add(FI)
         Next
         For i = 0 To ListBox1.Items.Count - 1
-            Dim destinationFile As String = DestinationPath & ListBox1.Items(i).ToString()
-            Dim sourceFile As String = Sourcepath & ListBox1.Items(i).ToString()
+            Dim destinationFile As String = DestinationPath & ListBox1.Items(i).Name
+            Dim sourceFile As String = Sourcepath & ListBox1.Items(i).Name
             FileCopy(sourceFile, destinationFile)
             Kill(sourceFile)
         Next

@@ -96,8 +96,8 @@ Public Class frmUpdateNow
         Next
 
         For i = 0 To ListBox1.Items.Count - 1
-            Dim Destanation_Path As String = File_Location & ListBox1.Items(i).ToString
-            Dim Clip_Path As String = Temp_File_Location & ListBox1.Items(i).ToString
+            Dim Destanation_Path As String = File_Location & ListBox1.Items(i).Name
+            Dim Clip_Path As String = Temp_File_Location & ListBox1.Items(i).Name
             FileCopy(Clip_Path, Destanation_Path)
             Kill(Clip_Path)
         Next

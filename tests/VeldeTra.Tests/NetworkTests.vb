@@ -192,4 +192,34 @@ Public Class NetworkTests
         Assembly.LoadFrom(Path.Combine(BinDir, "Update.exe")).EntryPoint.Invoke(Nothing, Nothing)
         Assert.Equal("http://updates.example/Update//PATH.zip", remote)
     End Sub
+
+    <Fact>
+    Public Sub UpdateAndSoftwareAreDownloadedIntoTheProgramFolders()
+        FreshCompany()
+        Dim site = Path.Combine(BinDir, "DownloadSite")
+        Directory.CreateDirectory(Path.Combine(site, "Download"))
+        Directory.CreateDirectory(Path.Combine(site, "Update"))
+        File.WriteAllText(Path.Combine(site, "Download", "AnyDesk.exe"), "set-up")
+        For Each old In {Path.Combine(site, "Update", "Update.zip"), Path.Combine(BinDir, "Notes.txt"), Path.Combine(BinDir, "Files", "Softwares", "AnyDesk.exe")}
+            File.Delete(old)
+        Next
+        Using z = IO.Compression.ZipFile.Open(Path.Combine(site, "Update", "Update.zip"), IO.Compression.ZipArchiveMode.Create)
+            Using w As New StreamWriter(z.CreateEntry("Notes.txt").Open())
+                w.Write("updated")
+            End Using
+        End Using
+        Serve(80, "-m", "http.server", "80", "--bind", "127.0.0.1", "--directory", """" & site & """")
+
+        Dim f As New frmDownload
+        f.Show()
+        SetText(f, "cboCategory", "Downloader")
+        Click(f, "cmdDownload")
+        Assert.Equal({"Update Successfully."}, Seen)
+        Assert.Equal("updated", File.ReadAllText(Path.Combine(BinDir, "Notes.txt")))
+        Dim s As New frmSoftwareDownload
+        s.Show()
+        Find(Of CheckBox)(s, "chkAnyDesk").Checked = True
+        Click(s, "cmdGo")
+        Assert.Equal("set-up", File.ReadAllText(Path.Combine(BinDir, "Files", "Softwares", "AnyDesk.exe")))
+    End Sub
 End Class
