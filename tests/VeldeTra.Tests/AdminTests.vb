@@ -750,4 +750,20 @@ Public Class AdminTests
         Assert.True(m.TimerTimeOver.Enabled)
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub SmsPanelBalanceFallsWithEachMessageSent()
+        Dim m = Menu()
+        Dim gateway As New Gateway.SmsGateway(Global.VeldeTra.My.MySettings.Default.SMSGateway, 100)
+        gateway.Start()
+        m.mnuSMSPanel.PerformClick()
+        Dim p = Open(Of frmSMSPanel)()
+        SetText(p, "txtMobileNo", "9000000001,9000000002")
+        SetText(p, "txtMessage", "Diwali offer")
+        Click(p, "cmdSend")
+        Click(p, "cmdBalance")
+        gateway.Stop()
+        Assert.Equal("Balance : 98", TextOf(p, "lblBalance"))
+        CloseAll()
+    End Sub
 End Class
