@@ -228,19 +228,19 @@ Partial Public Class MDIForm1
                 FSO1 = CreateObject("Scripting.FileSystemObject")
                 FSO2 = CreateObject("Scripting.FileSystemObject")
 
-                file = Application.StartupPath & "\Backup\" & LstBackup & ".Accdb"
-                file1 = "C:\MyDbFolder\Backup\" & LstBackup & ".Accdb"
-                file2 = "D:\MyDbFolder\Backup\" & LstBackup & ".Accdb"
+                file = Application.StartupPath & "\BackUp\" & LstBackup & ".Accdb"
+                file1 = "C:\MyDBFolder\BackUp\" & LstBackup & ".Accdb"
+                file2 = "D:\MyDBFolder\BackUp\" & LstBackup & ".Accdb"
                 ' Each folder is checked on its own, so a missing copy in one folder does not stop
                 ' the others or the row delete.
                 If System.IO.File.Exists(file) Then
-                    FSO.GetFile(Application.StartupPath & "\Backup\" & LstBackup & ".Accdb").Delete()
+                    FSO.GetFile(Application.StartupPath & "\BackUp\" & LstBackup & ".Accdb").Delete()
                 End If
                 If System.IO.File.Exists(file1) Then
-                    FSO1.GetFile("C:\MyDbFolder\Backup\" & LstBackup & ".Accdb").Delete()
+                    FSO1.GetFile("C:\MyDBFolder\BackUp\" & LstBackup & ".Accdb").Delete()
                 End If
                 If System.IO.File.Exists(file2) Then
-                    FSO2.GetFile("D:\MyDbFolder\Backup\" & LstBackup & ".Accdb").Delete()
+                    FSO2.GetFile("D:\MyDBFolder\BackUp\" & LstBackup & ".Accdb").Delete()
 
                 End If
 
@@ -355,9 +355,9 @@ Partial Public Class MDIForm1
         Dim MyData As String
         Dim MyData1 As String
 
-        MyData = "C:\MyDBFolder\Backup"
-        MyData1 = "D:\MyDBFolder\Backup"
-        MyDirectory = Application.StartupPath & "\Backup"
+        MyData = "C:\MyDBFolder\BackUp"
+        MyData1 = "D:\MyDBFolder\BackUp"
+        MyDirectory = Application.StartupPath & "\BackUp"
 
         If System.IO.Directory.Exists(MyDirectory) Then
         Else
@@ -372,20 +372,20 @@ Partial Public Class MDIForm1
 
 
                 MkDir("D:\MyDBFolder")
-                MkDir("D:\MyDBFolder\Backup")
+                MkDir("D:\MyDBFolder\BackUp")
 
 
             End If
         Else
 
             MkDir("C:\MyDBFolder")
-            MkDir("C:\MyDBFolder\Backup")
+            MkDir("C:\MyDBFolder\BackUp")
             If System.IO.Directory.Exists(MyData1) Then
             Else
 
 
                 MkDir("D:\MyDBFolder")
-                MkDir("D:\MyDBFolder\Backup")
+                MkDir("D:\MyDBFolder\BackUp")
 
             End If
         End If
