@@ -409,9 +409,8 @@ Public Class AdminTests
     Public Sub InvoiceAndCashBookNumbersAreReset()
         Dim m = Menu()
         SalesPrefix = ""
-        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Tax Invoice','Sales','Show')", False)
-        For Each x In {New With {.No = "T00005", .Day = "01-May-2026"}, New With {.No = "T00009", .Day = "02-May-2026"}}
-            getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,DetailsFrom,DeleteMode) values('" & x.No & "',#" & x.Day & "#,'SHYAM','Tax Invoice','N')", False)
+        For Each x In {New With {.No = "I00005", .Day = "01-May-2026"}, New With {.No = "I00009", .Day = "02-May-2026"}}
+            getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,DetailsFrom,DeleteMode) values('" & x.No & "',#" & x.Day & "#,'SHYAM','Invoice','N')", False)
             getSQLResult("Insert into tblSalesDetails(InvNo,Dated,AccountName,DeleteMode) values('" & x.No & "',#" & x.Day & "#,'SHYAM','N')", False)
             getSQLResult("Insert into tblDuesMaster(InvNo,Dated,AccountName,DF,FYear,Debit) values('" & x.No & "',#" & x.Day & "#,'SHYAM','Sales','2627',100)", False)
         Next
@@ -423,15 +422,15 @@ Public Class AdminTests
         m.Close()
         Dim r = DefaultInstance(Of frmResetInvNoCashBookNo)()
         r.Show()
-        Find(Of ComboBox)(r, "cboDetailsFrom").Text = "Tax Invoice"
-        SetText(r, "txtInvNoStart", "T00005")
-        SetText(r, "txtInvNoEnd", "T00009")
+        Find(Of ComboBox)(r, "cboDetailsFrom").Text = "Invoice"
+        SetText(r, "txtInvNoStart", "I00005")
+        SetText(r, "txtInvNoEnd", "I00009")
         Inputs.Enqueue("admin")
         Click(r, "cmdGo")
         Assert.Equal("Update successfully.", TextOf(r, "lblMsg"))
-        Assert.Equal("T00006", Scalar("Select InvNo from tblSalesMaster where Dated=#02-May-2026#").ToString)
-        Assert.Equal("T00006", Scalar("Select InvNo from tblSalesDetails where Dated=#02-May-2026#").ToString)
-        Assert.Equal("T00006", Scalar("Select InvNo from tblDuesMaster where Dated=#02-May-2026#").ToString)
+        Assert.Equal("I00006", Scalar("Select InvNo from tblSalesMaster where Dated=#02-May-2026#").ToString)
+        Assert.Equal("I00006", Scalar("Select InvNo from tblSalesDetails where Dated=#02-May-2026#").ToString)
+        Assert.Equal("I00006", Scalar("Select InvNo from tblDuesMaster where Dated=#02-May-2026#").ToString)
 
         Inputs.Enqueue("admin")
         Click(r, "cmdCashBookReconciliation")

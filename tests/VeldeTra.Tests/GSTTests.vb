@@ -60,7 +60,7 @@ Public Class GSTTests
         DisplayLastEntry = "False" : DeleteAlert = "False" : ExitAlert = "False" : SecurityAlert = "No" : GSTReverseCharge = "False"
         FirmName = "RAVI TRADERS" : FirmCity = "PATNA" : RNo = "7" : FStateCode = "10" : FGSTIN = "10AAAAA0000A1Z5" : CompanyNature = ""
         getSQLResult("Update tblCompany set FirmName='RAVI TRADERS',FCity='PATNA',FGSTIN='10AAAAA0000A1Z5',CAEmail='ca@example.test',FEmailId='firm@example.test'", False)
-        getSQLResult("Insert into tblGeneralMaster(Id,Name,C1,C2,Groupp) values(3,'8471','COMPUTERS','NOS','HSN Code')", False)
+        GeneralEntry("HSN Code", "8471", "COMPUTERS", "NOS")
         Account("P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10")
         Account("P002", "MOHAN LAL", "", "Uttar Pradesh", "09")
         Account("P003", "KANPUR TRADING", "09PQRST5678K1Z2", "Uttar Pradesh", "09")

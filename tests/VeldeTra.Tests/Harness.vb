@@ -55,6 +55,20 @@ Public Module Harness
         Return t.Rows(0)(0)
     End Function
 
+    ''' <summary>An entry of General Master (an HSN code, a godown, a labour category...) made as the user makes it: New, its group, its name and values, Save.</summary>
+    Public Sub GeneralEntry(group As String, name As String, Optional c1 As String = "", Optional c2 As String = "")
+        GeneralNew = "True"
+        Dim f As New frmGeneralMaster
+        f.Show()
+        CType(f.Controls.Find("cmdNew", True)(0), Button).PerformClick()
+        f.Controls.Find("cboGroup", True)(0).Text = group
+        f.Controls.Find("txtName", True)(0).Text = name
+        f.Controls.Find("txtC1", True)(0).Text = c1
+        f.Controls.Find("txtC2", True)(0).Text = c2
+        CType(f.Controls.Find("cmdSave", True)(0), Button).PerformClick()
+        f.Close()
+    End Sub
+
     Private Sub StartAnswering()
         If DialogTimer IsNot Nothing Then Return
         DialogTimer = New Timer With {.Interval = 50}

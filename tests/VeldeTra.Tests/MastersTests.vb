@@ -54,19 +54,6 @@ Public Class MastersTests
         Return f.Controls.Find(name, True)(0).Text
     End Function
 
-    ''' <summary>A group of tblGroupMaster the company template ships, added when it is not there.</summary>
-    Private Shared Sub Group(name As String, groupp As String)
-        If CInt(Scalar("Select count(*) from tblGroupMaster where Name='" & name & "' and Groupp='" & groupp & "'")) = 0 Then
-            getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status,ODr,OCr,CDr,CCr) values('" & name & "','" & groupp & "','Show',0,0,0,0)", False)
-        End If
-    End Sub
-
-    Private Shared Sub AccountGroups()
-        For Each g In {"Sundry Debtors", "Sundry Creditors", "Cash In Hand", "Sales Accounts", "Purchase Accounts", "Duties and Taxes", "Indirect Expenses", "Indirect Income", "Opening Stock", "Closing Stock"}
-            Group(g, "Account")
-        Next
-    End Sub
-
     Private Shared Sub Account(no As String, name As String, group As String, Optional odr As String = "0", Optional ocr As String = "0")
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,ODr,OCr,DeleteMode,Address1) values('" & no & "','" & name & "','" & group & "','" & odr & "','" & ocr & "','N','Main Road')", False)
     End Sub
@@ -147,7 +134,6 @@ Public Class MastersTests
     Public Sub GeneralMasterValueIsAddedAndRenamedWhereUsed()
         Company()
         GeneralNew = "True" : GeneralUpdate = "True" : GeneralGrid = "True"
-        Group("Company", "General")
         Dim f As New frmGeneralMaster
         f.Show()
         Click(f, "cmdNew")
@@ -258,7 +244,6 @@ Public Class MastersTests
     <Fact>
     Public Sub CashInHandCountsCashSalesPurchasesAndCashBook()
         Company()
-        AccountGroups()
         Account("A0000001", "RAM TRADERS", "Sundry Creditors")
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode) values('1','" & Day & "','500','500','CASH')", False)
         getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode) values('1','" & Day & "','120','120','CASH')", False)
@@ -275,7 +260,6 @@ Public Class MastersTests
     <Fact>
     Public Sub TrialBalanceTotalsAgree()
         Company()
-        AccountGroups()
         Account("A0000001", "SHYAM & CO", "Sundry Creditors")
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','100','100','CASH','0','0')", False)
         getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','500','500','CREDIT','0','0')", False)
@@ -366,7 +350,6 @@ Public Class MastersTests
     <Fact>
     Public Sub TradingAccountShowsTheGrossProfit()
         Company()
-        AccountGroups()
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','900','900','CASH','0','0')", False)
         getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','600','600','CASH','0','0')", False)
         CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
@@ -454,9 +437,6 @@ Public Class MastersTests
     Public Sub AccountIsSavedFromTheAccountMaster()
         Company()
         AccountNew = "True" : AccountUpdate = "True" : FStateCode = "10"
-        Group("Sundry Debtors", "Account")
-        Group("Sales Rate A", "Billing On")
-        getSQLResult("Insert into tblGeneralMaster(Id,Name,Groupp,C1) values('G0000001','Bihar','State Code','10')", False)
         Dim f As New frmAccountMaster
         f.Show()
         Click(f, "cmdNew")
@@ -532,8 +512,8 @@ Public Class MastersTests
     Public Sub GodownTransferIsRecorded()
         Company()
         GodownNew = "True"
-        getSQLResult("Insert into tblGeneralMaster(Id,Name,Groupp) values('G0000001','MAIN','Godown')", False)
-        getSQLResult("Insert into tblGeneralMaster(Id,Name,Groupp) values('G0000002','SHOP','Godown')", False)
+        GeneralEntry("Godown", "MAIN")
+        GeneralEntry("Godown", "SHOP")
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000001','SOAP','N')", False)
         getSQLResult("Insert into tblStockMaster(BatchId,ProductId,BatchNo1,OpeningQty,DeleteMode) values('B0000001','P0000001','1','10','N')", False)
         Dim f As New frmGodown
@@ -614,7 +594,6 @@ Public Class MastersTests
     <Fact>
     Public Sub BalanceSheetSidesAgree()
         Company()
-        AccountGroups()
         Account("A0000001", "SHYAM & CO", "Sundry Creditors")
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','100','100','CASH','0','0')", False)
         getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','500','500','CREDIT','0','0')", False)
@@ -668,7 +647,6 @@ Public Class MastersTests
     <Fact>
     Public Sub AccountSummaryListsTheAccountsWithDues()
         Company()
-        AccountGroups()
         Account("A0000001", "RAM TRADERS", "Sundry Debtors")
         Account("A0000002", "SHYAM STORES", "Sundry Debtors")
         getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,Credit) values('D1','A0000001','S1','" & Day & "','1000','0')", False)
@@ -712,7 +690,6 @@ Public Class MastersTests
     <Fact>
     Public Sub CashInHandSummaryGivesTheClosingCashOfEachDay()
         Company()
-        AccountGroups()
         CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
         FirmName = "TEST FIRM" : FAddress1 = "MAIN ROAD"
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,PayableAmount,InvMode) values('1','" & Format(Today.AddDays(-1), "dd-MMM-yy") & "','500','CASH')", False)

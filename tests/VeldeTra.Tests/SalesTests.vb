@@ -63,16 +63,13 @@ Public Class SalesTests
         Picker(m, "dtpFYear2").Value = Today.AddMonths(6)
         Picker(m, "dtpToday").Value = Today
         Dim h = m.Controls.Find("dtpToday", True)(0).Handle
-        FYear = "2627" : GST = "True" : SDF = "Tax Invoice" : SInvMode = "CREDIT" : SalesPrefix = "" : DisplayLastEntry = "False"
+        FYear = "2627" : GST = "True" : SDF = "Invoice" : SInvMode = "CREDIT" : SalesPrefix = "" : DisplayLastEntry = "False"
         Mode = "Professional" : StockMaintenance = "True" : NegativeSales = "True" : NegativeSalesAlert = "False" : GoInLoss = "True" : GoInLossAlert = "False"
         Sales = "True" : SalesNew = "True" : SalesUpdate = "True" : SalesDelete = "True" : SalesPrint = "True" : SalesSearch = "True"
         Sales2 = "True" : Sales2New = "True" : Sales2Update = "True" : Sales2Delete = "True" : Sales2Print = "True" : Sales2Search = "True"
         UseRecycleBin = "False" : DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False" : SMSFacility = "False"
         VaccantInv = "False" : UserCategory = "Admin" : CompanyNature = "FMCG Retail" : DosBasedPrinting = "False" : DuplicateCopies = "False"
         CalculateSales2Stock = "True" : CalculateSales3Stock = "True" : SearchNo = "" : SchemeDisc = "Rupees on Qty"
-        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Tax Invoice','Sales','Show')", False)
-        getSQLResult("Insert into tblVatMaster(VatPlan,Groupp,Show) values('12','GST','True')", False)
-        getSQLResult("Insert into tblVatMaster(VatPlan,Groupp,Show) values('5','GST','True')", False)
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,CreditLimit,LockingDays,BillsForLocking,CreditDays,ODr,OCr) values('A0000002','SHYAM STORES','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0','0','0','0','0')", False)
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,HSNCode,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000001','PARACETAMOL','12','3004','CIPLA','Medicine','10','N','Show','Yes')", False)
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,HSNCode,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000002','COUGH SYRUP','5','3004','CIPLA','Medicine','10','N','Show','Yes')", False)
@@ -127,12 +124,12 @@ Public Class SalesTests
         Company()
         Dim f = Invoice()
         Dim inv = GetText(f, "txtInvNo")
-        Assert.Equal("T00001", inv)
-        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='T00001'")))
-        Assert.Equal("2", CStr(Scalar("Select Items from tblSalesMaster where InvNo='T00001'")))
-        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
+        Assert.Equal("I00001", inv)
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='I00001'")))
+        Assert.Equal("2", CStr(Scalar("Select Items from tblSalesMaster where InvNo='I00001'")))
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='I00001'"))
         Assert.Equal(Math.Round(150D * 1.12D + 200D * 1.05D, 0), payable)
-        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='T00001'")))
+        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='I00001'")))
         Assert.Equal(90D, CDec(Scalar("Select CQty from tblStockMaster where BatchId='B0000001'")))
         Assert.Equal(46D, CDec(Scalar("Select CQty from tblStockMaster where BatchId='B0000002'")))
         Assert.Empty(Seen)
@@ -142,7 +139,7 @@ Public Class SalesTests
         DisplayLastEntry = "True"
         f = DefaultInstance(Of frmSales1)()
         f.Show()
-        Assert.Equal("T00001", GetText(f, "txtInvNo"))
+        Assert.Equal("I00001", GetText(f, "txtInvNo"))
         Assert.Equal("SHYAM STORES", GetText(f, "cboAccountName"))
         Assert.Equal(payable, CDec(GetText(f, "txtPayableAmount")))
         Assert.Equal(2, CType(Find(Of DataGrid)(f, "gridDetails").DataSource, DataTable).Rows.Count)
@@ -150,26 +147,26 @@ Public Class SalesTests
         ' Updated: the remark is edited in place, a third line is added, and stock and dues follow.
         SetText(f, "txtRemarks", "Delivered")
         Press(f, "txtRemarks_KeyDown", Keys.Enter)
-        Assert.Equal("Delivered", CStr(Scalar("Select Remarks from tblSalesMaster where InvNo='T00001'")))
+        Assert.Equal("Delivered", CStr(Scalar("Select Remarks from tblSalesMaster where InvNo='I00001'")))
         Click(f, "cmdUpdate")
         Click(f, "cmdAdd")
         Line(f, "COUGH SYRUP", "B1", "50", "2")
-        Assert.Equal(3, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='T00001'")))
-        payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
+        Assert.Equal(3, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='I00001'")))
+        payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='I00001'"))
         Assert.Equal(Math.Round(150D * 1.12D + 300D * 1.05D, 0), payable)
-        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='T00001'")))
+        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='I00001'")))
         Assert.Equal(44D, CDec(Scalar("Select CQty from tblStockMaster where BatchId='B0000002'")))
 
         ' Printed (previewed): the invoice's data reaches the report window.
         Click(f, "cmdPreview")
         Assert.Equal(3, ReportRows("QrySalesDetails").Count)
-        Assert.Equal("Y", CStr(Scalar("Select Print from tblSalesMaster where InvNo='T00001'")))
+        Assert.Equal("Y", CStr(Scalar("Select Print from tblSalesMaster where InvNo='I00001'")))
 
         ' Deleted: lines, header and dues go, and the batches are open for sale again.
         Click(f, "cmdDelete")
-        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='T00001'")))
-        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster where InvNo='T00001'")))
-        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='T00001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='I00001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster where InvNo='I00001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='I00001'")))
         Assert.Equal("N", CStr(Scalar("Select FullSale from tblStockMaster where BatchId='B0000002'")))
         Assert.Empty(Seen)
         CloseAll()
@@ -179,7 +176,7 @@ Public Class SalesTests
         Company()
         Mode = "Educational"
         For i = 1 To 100
-            getSQLResult("Insert into tblSalesMaster(InvNo,DetailsFrom) values('E" & i & "','Tax Invoice')", False)
+            getSQLResult("Insert into tblSalesMaster(InvNo,DetailsFrom) values('E" & i & "','Invoice')", False)
         Next
         Dim f = DefaultInstance(Of frmSales1)()
         f.Show()
@@ -242,16 +239,15 @@ Public Class SalesTests
     <Fact>
     Public Sub SalesInvoiceIsMovedToAnotherSeriesWithItsLinesAndDues()
         Company()
-        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Retail Invoice','Sales','Show')", False)
         Dim f = Invoice()
         Click(f, "cmdTransfer")
-        SetText(f, "cboDetailsFrom2", "Retail Invoice")
+        SetText(f, "cboDetailsFrom2", "Challan")
         Click(f, "cmdTransfer")
         Assert.Equal({"Transfer successfully."}, Seen.ToArray())
-        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster where InvNo='T00001'")))
-        Assert.Equal("Retail Invoice", CStr(Scalar("Select DetailsFrom from tblSalesMaster where InvNo='R00001'")))
-        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='R00001' and DetailsFrom='Retail Invoice'")))
-        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='R00001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster where InvNo='I00001'")))
+        Assert.Equal("Challan", CStr(Scalar("Select DetailsFrom from tblSalesMaster where InvNo='C00001'")))
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails where InvNo='C00001' and DetailsFrom='Challan'")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='C00001'")))
         CloseAll()
     End Sub
 
@@ -514,7 +510,7 @@ Public Class SalesTests
         Company()
         AdjustmentNew = "True" : AdjustmentUpdate = "True" : AdjustmentDelete = "True"
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status) values('A0000003','MOHAN CONTRACTOR','Sundry Creditors','N','Show')", False)
-        getSQLResult("Insert into tblGeneralMaster(Name,Groupp,C1,C2) values('Loading','Labor Category','6','10')", False)
+        GeneralEntry("Category", "Loading", "6", "10")
         Dim f = DefaultInstance(Of frmLaborEntry)()
         f.Show()
         Click(f, "cmdNew")
@@ -557,8 +553,8 @@ Public Class SalesTests
     Public Sub StoneChipsTruckAndDestinationAreFilledIntoTheInvoice()
         Company()
         CompanyNature = "Stone Chips"
-        getSQLResult("Insert into tblGeneralMaster(Name,Groupp,C1,C2) values('BR01 GA 1234','Truck No','BR01','RAMESH')", False)
-        getSQLResult("Insert into tblGeneralMaster(Name,Groupp,C1,C2) values('GAYA','Destination','120','')", False)
+        GeneralEntry("Truck No", "BR01 GA 1234", "BR01", "RAMESH")
+        GeneralEntry("Destination", "GAYA", "120")
         Dim f = NewInvoice()
         SetText(f, "txtA1", "BR01")
         WhenOpen(Of frmStoneChips)(Sub(d)
@@ -581,7 +577,7 @@ Public Class SalesTests
     Public Sub StoneChipsRegisterListsThePeriodsInvoicesAndOpensTheChosenOne()
         Company()
         Dim inv = Invoice()
-        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='I00001'"))
         CloseAll()
         Dim r = DefaultInstance(Of frmRegisterNewStoneChips)()
         r.Show()
@@ -595,7 +591,7 @@ Public Class SalesTests
         Click(r, "cmdSearch")
         Dim f = DefaultInstance(Of frmSales1)()
         Assert.True(f.Visible)
-        Assert.Equal("T00001", GetText(f, "txtInvNo"))
+        Assert.Equal("I00001", GetText(f, "txtInvNo"))
         Assert.Equal("SHYAM STORES", GetText(f, "cboAccountName"))
         Assert.Empty(Seen)
         CloseAll()
@@ -605,7 +601,7 @@ Public Class SalesTests
     Public Sub RiceMealRegisterListsThePeriodsSalesWithTheirTotal()
         Company()
         Invoice()
-        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='T00001'"))
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='I00001'"))
         CloseAll()
         Dim r = DefaultInstance(Of frmRegisterRiceMeal)()
         r.Show()
@@ -672,7 +668,7 @@ Public Class SalesTests
         Assert.True(sales.Visible)
         Dim rows = CType(sales.DataSource, DataTable).Rows
         Assert.Equal(1, rows.Count)
-        Assert.Equal("T00001", CStr(rows(0)("InvNo")))
+        Assert.Equal("I00001", CStr(rows(0)("InvNo")))
         Assert.Equal(10D, CDec(rows(0)("Qty")))
         Press(f, "txtMrp_KeyDown", Keys.F7)
         Dim purchases = Find(Of DataGrid)(f, "gridLastPurDetails")
@@ -688,7 +684,7 @@ Public Class SalesTests
     Public Sub JewelleryInvoiceIsSavedWithItsProductGroupAndDeleted()
         Company()
         CompanyNature = "Jewelry Wholesale / Distributor"
-        getSQLResult("Insert into tblGeneralMaster(Name,Groupp) values('Medicine','Group')", False)
+        GeneralEntry("Group", "Medicine")
         Dim f = DefaultInstance(Of frmSales2Jewelry)()
         NewInvoiceOn(f)
         SetText(f, "cboGroupp", "Medicine")
