@@ -218,4 +218,19 @@ Public Class StartTests
         gateway.Close()
         f.Close()
     End Sub
+    <Fact>
+    Public Sub ANewCompanyNumbersItsFirstInvoiceBillAndNotesInTheSeriesItShips()
+        FreshCompany()
+        loadindividualControl("Select * from tblControl")
+        Mode = "Professional" : DisplayLastEntry = "False" : SearchNo = ""
+        SalesNew = "True" : PurchaseNew = "True" : CreditNoteNew = "True" : DebitNoteNew = "True"
+        Dim sales As New frmSales1, bill As New frmPurchase, credit As New frmCreditNote, debit As New frmDebitNote
+        For Each f As Form In {sales, bill, credit, debit}
+            f.Show()
+            Find(Of Button)(f, "cmdNew").PerformClick()
+        Next
+        Assert.Equal({"I00001", "I00001", "I00001", "I00001"}, {Find(Of TextBox)(sales, "txtInvNo").Text, Find(Of TextBox)(bill, "txtPurNo").Text, Find(Of TextBox)(credit, "txtInvNo").Text, Find(Of TextBox)(debit, "txtInvNo").Text})
+        Assert.Empty(Seen)
+        For Each f As Form In {sales, bill, credit, debit} : f.Close() : Next
+    End Sub
 End Class
