@@ -53,22 +53,17 @@ Public Class PurchaseTests
 
     Private Shared ReadOnly Day As String = Format(Today, "dd-MMM-yy")
 
-    ''' <summary>A company of this year with a supplier, a customer and two GST products, and the rights the screens ask for;
-    ''' shipped: on the series its template ships (Invoice), with none added.</summary>
-    Private Shared Sub Company(Optional shipped As Boolean = False)
+    ''' <summary>A company of this year with a supplier, a customer and two GST products, and the rights the screens ask for.</summary>
+    Private Shared Sub Company()
         FreshCompany()
         Dim m = DefaultInstance(Of MDIForm2)()
         SetDate(m, "dtpFYear1", Today.AddMonths(-6))
         SetDate(m, "dtpFYear2", Today.AddMonths(6))
         SetDate(m, "dtpToday", Today)
         Dim h = m.Controls.Find("dtpToday", True)(0).Handle
-        FYear = "2627" : GST = "True" : PDF = If(shipped, "Invoice", "Purchase") : DisplayLastEntry = "False" : AutoBatch = "False"
+        FYear = "2627" : GST = "True" : PDF = "Invoice" : DisplayLastEntry = "False" : AutoBatch = "False"
         PurchaseNew = "True" : PurchaseUpdate = "True" : PurchaseDelete = "True" : PurchasePrint = "True" : PurchaseSearch = "True"
         UseRecycleBin = "False" : DeleteAlert = "False" : ExitAlert = "False" : BackgroundMusic = "False"
-        If Not shipped Then
-            getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Purchase','Purchase','Show')", False)
-            getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Invoice','Purchase','Show')", False)
-        End If
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr,CreditLimit,CreditDays,LockingDays,BillsForLocking) values('A0000001','RAM SUPPLIERS','Sundry Creditors','N','Show','Main Road','Patna','Local','Bihar','Yes','0','0','0','30','0','0')", False)
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr,CreditLimit,CreditDays,LockingDays,BillsForLocking) values('A0000002','SHYAM STORES','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0','0','30','0','0')", False)
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,PurchaseVat,Company,Groupp,CBPack,DeleteMode,Status,AllowInInv) values('P0000001','PARACETAMOL','12','12','CIPLA','Medicine','10','N','Show','Yes')", False)
@@ -108,16 +103,16 @@ Public Class PurchaseTests
     Public Sub PurchaseBillOfTwoItemsIsSavedWithItsBatchesStockAndDues()
         Company()
         Dim f = Bill()
-        Assert.Equal("P00001", Find(Of TextBox)(f, "txtPurNo").Text)
-        Assert.Equal(2, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='P00001'")))
-        Assert.Equal("2", CStr(Scalar("Select Items from tblPurchaseMaster where PurNo='P00001'")))
-        Assert.Equal("RS-101", CStr(Scalar("Select InvNo from tblPurchaseMaster where PurNo='P00001'")))
-        Assert.Equal(2, CInt(Scalar("Select count(*) from tblStockMaster where PurNo='P00001' and DetailsFrom='Purchase'")))
+        Assert.Equal("I00001", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='I00001'")))
+        Assert.Equal("2", CStr(Scalar("Select Items from tblPurchaseMaster where PurNo='I00001'")))
+        Assert.Equal("RS-101", CStr(Scalar("Select InvNo from tblPurchaseMaster where PurNo='I00001'")))
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblStockMaster where PurNo='I00001' and DetailsFrom='Purchase'")))
         Assert.Equal(10D, CDec(Scalar("Select PurchaseRate from tblStockMaster where BatchNo1='A1' and ProductId='P0000001'")))
         ProductId = "P0000001" : StockOnDate = ""
         CurrentQtyNew()
         Assert.Equal(10D, CDec(Val(CurrQty)))
-        Assert.Equal(CDec(Scalar("Select PayableAmount from tblPurchaseMaster where PurNo='P00001'")), CDec(Scalar("Select Credit from tblDuesMaster where DF='Purchase' and InvNo='P00001'")))
+        Assert.Equal(CDec(Scalar("Select PayableAmount from tblPurchaseMaster where PurNo='I00001'")), CDec(Scalar("Select Credit from tblDuesMaster where DF='Purchase' and InvNo='I00001'")))
         Assert.Empty(Seen)
         CloseAll()
     End Sub
@@ -126,7 +121,7 @@ Public Class PurchaseTests
     Public Sub PurchaseBillTaxTotalsFollowItsGstSlabs()
         Company()
         Bill()
-        Dim m = getSQLResult("Select Total,VatOnAmt,VatAmt,GST2,GST3,CGST2,SGST2,CGST3,SGST3,GSTTotal2,GSTTotal3,CGSTTotal,PayableAmount,RoundOff from tblPurchaseMaster where PurNo='P00001'", False).Rows(0)
+        Dim m = getSQLResult("Select Total,VatOnAmt,VatAmt,GST2,GST3,CGST2,SGST2,CGST3,SGST3,GSTTotal2,GSTTotal3,CGSTTotal,PayableAmount,RoundOff from tblPurchaseMaster where PurNo='I00001'", False).Rows(0)
         Assert.Equal(200D, CDec(m("Total")))
         Assert.Equal(200D, CDec(m("VatOnAmt")))
         Assert.Equal(17D, CDec(m("VatAmt")))
@@ -150,12 +145,12 @@ Public Class PurchaseTests
         Dim f = Bill()
         SetText(f, "txtLessAmount", "7")
         Press(f, "txtLessAmount_KeyDown", Keys.Enter)
-        Assert.Equal(210D, CDec(Scalar("Select Credit from tblDuesMaster where DF='Purchase' and InvNo='P00001'")))
+        Assert.Equal(210D, CDec(Scalar("Select Credit from tblDuesMaster where DF='Purchase' and InvNo='I00001'")))
         SetText(f, "cboMode", "CASH")
         SetText(f, "txtLessAmount", "8")
         Press(f, "txtLessAmount_KeyDown", Keys.Enter)
-        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='P00001'")))
-        Assert.Equal("CASH", CStr(Scalar("Select InvMode from tblPurchaseMaster where PurNo='P00001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='I00001'")))
+        Assert.Equal("CASH", CStr(Scalar("Select InvMode from tblPurchaseMaster where PurNo='I00001'")))
         Assert.Empty(Seen)
         CloseAll()
     End Sub
@@ -169,7 +164,7 @@ Public Class PurchaseTests
         f.Show()
         SetText(f, "txtSearch", "RS-101")
         Click(f, "cmdSearch")
-        Assert.Equal("P00001", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal("I00001", Find(Of TextBox)(f, "txtPurNo").Text)
         Assert.Equal("RAM SUPPLIERS", Find(Of ComboBox)(f, "cboAccountName").Text)
         Assert.Equal(217D, CDec(Find(Of TextBox)(f, "txtPayableAmount").Text))
         Assert.Equal(2, CType(Find(Of DataGrid)(f, "gridDetails").DataSource, DataTable).Rows.Count)
@@ -189,10 +184,10 @@ Public Class PurchaseTests
         Click(f, "cmdLast")
         Assert.Equal("RS-102", Find(Of TextBox)(f, "txtInvNo").Text)
         Click(f, "cmdPrev")
-        Assert.Equal("P00001", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal("I00001", Find(Of TextBox)(f, "txtPurNo").Text)
         Assert.Equal("RS-101", Find(Of TextBox)(f, "txtInvNo").Text)
         Click(f, "cmdNext")
-        Assert.Equal("P00002", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal("I00002", Find(Of TextBox)(f, "txtPurNo").Text)
         Assert.Empty(Seen)
         CloseAll()
     End Sub
@@ -203,13 +198,13 @@ Public Class PurchaseTests
         Dim f = Bill()
         Click(f, "cmdUpdate")
         Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
-        Run(f, "GridClick")
         Assert.Equal("PARACETAMOL", Find(Of ComboBox)(f, "cboProductName").Text)
         Click(f, "cmdModify")
         SetText(f, "txtQty", "20")
         Click(f, "cmdOk")
-        Assert.Equal(20D, CDec(Scalar("Select Qty from tblPurchaseDetails where PurNo='P00001' and Sl=1")))
-        Assert.Equal(300D, CDec(Scalar("Select Total from tblPurchaseMaster where PurNo='P00001'")))
+        Assert.Equal(20D, CDec(Scalar("Select Qty from tblPurchaseDetails where PurNo='I00001' and Sl=1")))
+        Assert.Equal(300D, CDec(Scalar("Select Total from tblPurchaseMaster where PurNo='I00001'")))
+        Assert.Equal(CDec(Scalar("Select PayableAmount from tblPurchaseMaster where PurNo='I00001'")), CDec(Scalar("Select Credit from tblDuesMaster where InvNo='I00001'")))
         Assert.Equal(2, CInt(Scalar("Select count(*) from tblStockMaster")))
         Assert.Empty(Seen)
         CloseAll()
@@ -222,8 +217,8 @@ Public Class PurchaseTests
         Click(f, "CmdPrint")
         Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
         Dim master = CType(CType(Find(Of TabPage)(viewer, "QrySalesMaster").Controls(0), DataGridView).DataSource, DataTable)
-        Assert.Equal("P00001", CStr(master.Rows(0)("PurNo")))
-        Assert.Equal("Purchase", CStr(master.Rows(0)("FH1")))
+        Assert.Equal("I00001", CStr(master.Rows(0)("PurNo")))
+        Assert.Equal("Invoice", CStr(master.Rows(0)("FH1")))
         Dim lines = CType(CType(Find(Of TabPage)(viewer, "QrySalesDetails").Controls(0), DataGridView).DataSource, DataTable)
         Assert.Equal(2, lines.Rows.Count)
         Assert.Empty(Seen)
@@ -235,12 +230,12 @@ Public Class PurchaseTests
         Company()
         Dim f = Bill()
         Click(f, "cmdTransfer")
-        SetText(f, "cboDetailsFrom2", "Invoice")
+        SetText(f, "cboDetailsFrom2", "Challan")
         Click(f, "cmdTransfer")
-        Assert.Equal("Invoice", CStr(Scalar("Select DF from tblPurchaseMaster where PurNo='I00001'")))
-        Assert.Equal(2, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='I00001'")))
-        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='I00001' and DF='Purchase'")))
-        Assert.Equal(0, CInt(Scalar("Select count(*) from tblPurchaseMaster where PurNo='P00001'")))
+        Assert.Equal("Challan", CStr(Scalar("Select DF from tblPurchaseMaster where PurNo='C00001'")))
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='C00001'")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='C00001' and DF='Purchase'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblPurchaseMaster where PurNo='I00001'")))
         CloseAll()
     End Sub
 
@@ -267,7 +262,7 @@ Public Class PurchaseTests
         Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
         Run(f, "GridClick")
         Click(f, "cmdCancel")
-        Assert.Equal(1, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='P00001'")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='I00001'")))
         Assert.Equal(1, CInt(Scalar("Select count(*) from tblStockMaster where BatchId='" & a1 & "'")))
         Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 0
         Run(f, "GridClick")
@@ -308,7 +303,6 @@ Public Class PurchaseTests
         SDF = "Invoice" : StockMaintenance = "True"
         CreditNoteNew = "True" : CreditNoteDelete = "True" : CreditNotePrint = "True" : CreditNoteAdjust = "True"
         DebitNoteNew = "True" : DebitNoteDelete = "True" : DebitNotePrint = "True" : DebitNoteAdjust = "True"
-        getSQLResult("Insert into tblGroupMaster(Name,Groupp,Status) values('Invoice','" & book & "','Show')", False)
         getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,Mrp,SRateA,PurchaseRate,NetRate,OpeningQty,Cst,Exice,Surcharge) values('B0000001','P0000001','PARACETAMOL','A1','20','15','10','10','50','0','0','0')", False)
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountNo,AccountName,PayableAmount) values('S00001','" & Day & "','A0000002','SHYAM STORES','500')", False)
         getSQLResult("Insert into tblPurchaseMaster(PurNo,DF,Dated,AccountNo,AccountName,PayableAmount) values('P00001','Purchase','" & Day & "','A0000001','RAM SUPPLIERS','500')", False)
@@ -452,26 +446,4 @@ Public Class PurchaseTests
     Private Shared Function Scalar1(sql As String) As Object
         Return getSQLResult1(sql, False).Rows(0)(0)
     End Function
-
-    <Fact>
-    Public Sub PurchaseLinePickedInTheGridOfASavedBillIsChanged()
-        Company(True)
-        Bill()
-        CloseAll()
-        Dim f As New frmPurchase
-        f.Show()
-        SetText(f, "txtSearch", "RS-101")
-        Click(f, "cmdSearch")
-        Click(f, "cmdUpdate")
-        Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
-        Assert.Equal("PARACETAMOL", Find(Of ComboBox)(f, "cboProductName").Text)
-        Click(f, "cmdModify")
-        SetText(f, "txtQty", "20")
-        Click(f, "cmdOk")
-        Assert.Equal(20D, CDec(Scalar("Select Qty from tblPurchaseDetails where PurNo='I00001' and Sl=1")))
-        Assert.Equal(300D, CDec(Scalar("Select Total from tblPurchaseMaster where PurNo='I00001'")))
-        Assert.Equal(CDec(Scalar("Select PayableAmount from tblPurchaseMaster where PurNo='I00001'")), CDec(Scalar("Select Credit from tblDuesMaster where InvNo='I00001'")))
-        Assert.Empty(Seen)
-        CloseAll()
-    End Sub
 End Class
