@@ -574,7 +574,7 @@ Partial Public Class frmProduct
       ' The warehouse list is queried only while FlagProductGodown is True. Clearing the flag
       ' makes later focus events reuse the loaded items until something sets it True again.
       If FlagProductGodown = True Then
-         FillCombo(cboGodown, conSoft, "select Name from tblGeneralMaster where Group = 'Godown' order by Name ", "Name", "")
+         FillCombo(cboGodown, conSoft, "select Name from tblGeneralMaster where Groupp = 'Godown' order by Name ", "Name", "")
          FlagProductGodown = False
       End If
       ' The list drops down on every focus, whether or not it was just reloaded.
