@@ -54,6 +54,7 @@ Public Class frmBackupEmail
             End If
 
             SMTP_Send.Send(Message)
+            Message.Attachments.Dispose() ' lets go of the attached files, the year's database among them, as .NET's MailMessage.Dispose does (Mono's does not)
             MsgBox("Send Email successfully.")
             StartingConnection1()
         Catch
