@@ -5,5 +5,11 @@ Partial Public Class frmUserRights
         loadFirstUser("select * from tblUserRights where UserId='U0000001'")
         ' Doubling each single quote keeps the user id inside the SQL string literal.
         loadNewUser("select * from tblUserRights where UserId='" & Replace(UserIdForRights, "'", "''") & "'")
+        ' Mono's ToolStripMenuItem ignores CheckOnClick on an item with a drop-down (Sales, Purchase,
+        ' CashBook...), so such an item toggles on its own Click here, as .NET's does.
+        For Each mnu As ToolStripMenuItem In {FileMenu, ViewMenu, ToolStripMenuItem3, ToolsMenu}.SelectMany(Function(t) t.DropDownItems.OfType(Of ToolStripMenuItem)()).Where(Function(x) x.HasDropDownItems AndAlso x.CheckOnClick)
+            mnu.CheckOnClick = False
+            AddHandler mnu.Click, Sub() mnu.Checked = Not mnu.Checked
+        Next
     End Sub
 End Class
