@@ -88,8 +88,8 @@ Partial Public Class MDIForm2
                     Dim File2 As Object
                     Dim File3 As Object
                     Dim Drive1 As String = DBLocation & "\BackUp\" & LstBackup & ".Accdb"
-                    Dim Drive2 As String = Backup1 & ":\MyDBFolder\BackUp\" & LstBackup & ".Accdb"
-                    Dim Drive3 As String = Backup2 & ":\MyDBFolder\BackUp\" & LstBackup & ".Accdb"
+                    Dim Drive2 As String = IO.Path.GetFullPath(Backup1 & ":\MyDBFolder\BackUp\" & LstBackup & ".Accdb")
+                    Dim Drive3 As String = IO.Path.GetFullPath(Backup2 & ":\MyDBFolder\BackUp\" & LstBackup & ".Accdb")
                     FileSystemObject1 = CreateObject("Scripting.FileSystemObject")
                     FileSystemObject2 = CreateObject("Scripting.FileSystemObject")
                     FileSystemObject3 = CreateObject("Scripting.FileSystemObject")
@@ -200,8 +200,10 @@ Partial Public Class MDIForm2
             ' A blank backup drive setting falls back to C for primary and D for secondary.
             If Backup1 = "" Then Backup1 = "C"
             If Backup2 = "" Then Backup2 = "D"
-            Dim DbFolder As String = Backup1 + ":\MyDBFolder\BackUp"
-            Dim Dbfolder1 As String = Backup2 + ":\MyDBFolder\BackUp"
+            ' Full paths: a drive letter is no root under Mono, where the folder checks and MkDir would
+            ' take "C:\MyDBFolder" as one name while FileCopy maps it to C:/MyDBFolder.
+            Dim DbFolder As String = IO.Path.GetFullPath(Backup1 + ":\MyDBFolder\BackUp")
+            Dim Dbfolder1 As String = IO.Path.GetFullPath(Backup2 + ":\MyDBFolder\BackUp")
             Dim DbFolder2 As String = DBLocation & "\BackUp"
             If IO.Directory.Exists(DbFolder2) Then
             Else
@@ -212,8 +214,8 @@ Partial Public Class MDIForm2
             Try
                 If IO.Directory.Exists(DbFolder) Then
                 Else
-                    MkDir(Backup1 + ":\MyDBFolder") 'Main folder
-                    MkDir(Backup1 + ":\MyDBFolder\BackUp") 'sub folder
+                    MkDir(IO.Path.GetFullPath(Backup1 + ":\MyDBFolder")) 'Main folder
+                    MkDir(DbFolder) 'sub folder
                 End If
             Catch
                 MsgBox("Plese set the Primary backup drive from Control Room.")
@@ -221,8 +223,8 @@ Partial Public Class MDIForm2
             Try
                 If IO.Directory.Exists(Dbfolder1) Then
                 Else
-                    MkDir(Backup2 + ":\MyDBFolder")
-                    MkDir(Backup2 + ":\MyDBFolder\BackUp") 'sub folder
+                    MkDir(IO.Path.GetFullPath(Backup2 + ":\MyDBFolder"))
+                    MkDir(Dbfolder1) 'sub folder
                 End If
             Catch
                 MsgBox("Plese set the Secondary backup drive from Control Room.")
@@ -250,7 +252,9 @@ Partial Public Class MDIForm2
             ' Hyphens are used in the time because a colon is not allowed in a file name.
             Dim MyDate = Format(StrDateTime, "dd-MMM-yy hh-mm-ss")
             FolderPath = DBLocation & "\BackUp\" & dbname & " " & MyDate & ".Accdb"
-            BackupName = FolderPath
+            ' The stored name has no folder and no extension, whichever copy below fails. BackupDelete
+            ' adds both back for each of the three folders, so the two must build the same names.
+            BackupName = dbname & " " & MyDate
             FolderPath1 = Backup1 + ":\MyDBFolder\BackUp\" & dbname & " " & MyDate & ".Accdb"
             FolderPath2 = Backup2 + ":\MyDBFolder\BackUp\" & dbname & " " & MyDate & ".Accdb"
 
@@ -260,10 +264,6 @@ Partial Public Class MDIForm2
             FileCopy(MyPath, FolderPath)
             FileCopy(MyPath, FolderPath1)
             FileCopy(MyPath, FolderPath2)
-
-            ' The stored name has no folder and no extension. BackupDelete adds both back for each
-            ' of the three folders, so the two must build the same names.
-            BackupName = dbname & " " & MyDate
         Catch
             MsgBox("Plese set the drive for backup from Control Room.")
         End Try
