@@ -107,8 +107,8 @@ Public Class AdminTests
         Dim r = Open(Of frmUserRights)()
         Assert.Equal("U0000002", UserIdForRights)
         Assert.False(r.mnuSales.Checked)
-        r.mnuSales.Checked = True
-        r.mnuCashBook.Checked = True
+        r.mnuSales.PerformClick()
+        r.mnuCashBook.PerformClick()
         Click(r, "cmdSave")
         Run(m, "loadUserRights", "select * from tblUserRights where UserId='U0000002'")
         Assert.Equal("True", Sales)

@@ -79,7 +79,11 @@ Public Class NetworkTests
         m.Show()
         FYear = "2627" : RNo = "7" : FirmName = "STAR TRADERS" : FirmCity = "PATNA"
         UserName = "Admin" : Password = "admin" : ExitAlert = "False" : BackupOnline = ""
-        Backup1 = Path.Combine(BinDir, "Drive1") : Backup2 = Path.Combine(BinDir, "Drive2")
+        ' The backup drives of a new company, C and D: here the folders C: and D: of the working folder.
+        Backup1 = "" : Backup2 = ""
+        For Each d In {"C:", "D:"}
+            If Directory.Exists(d) Then Directory.Delete(d, True)
+        Next
         Return m
     End Function
 
@@ -221,5 +225,23 @@ Public Class NetworkTests
         Find(Of CheckBox)(s, "chkAnyDesk").Checked = True
         Click(s, "cmdGo")
         Assert.Equal("set-up", File.ReadAllText(Path.Combine(BinDir, "Files", "Softwares", "AnyDesk.exe")))
+    End Sub
+
+    <Fact>
+    Public Sub RestoreAfterTheBackupIsEmailedBringsTheEarlierDataBack()
+        Dim m = Menu()
+        Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
+        getSQLResult("Insert into tblLetter(RefNo,To1,DeleteMode) values('L1','Before','N')", False)
+        m.mnuBackup.PerformClick()
+        m.mnuBackupEmailToCompany.PerformClick()
+        Click(DefaultInstance(Of frmBackupEmail)(), "cmdSend")
+        Assert.Equal({"Send Email successfully."}, Seen)
+        getSQLResult("Insert into tblLetter(RefNo,To1,DeleteMode) values('L2','After','N')", False)
+        m.mnuRestore.PerformClick()
+        Dim r = DefaultInstance(Of frmRestore)()
+        Find(Of ListBox)(r, "FileListBox1").SelectedIndex = 0
+        Click(r, "cmdRestore")
+        Assert.Equal("Restore successfully.", r.Controls.Find("lblMsg", True)(0).Text)
+        Assert.Equal({"Before"}, getSQLResult("Select To1 from tblLetter", False).Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString))
     End Sub
 End Class
