@@ -276,9 +276,9 @@ Partial Public Class MDIForm
         Try
             If Backup1 = "" Then Backup1 = "C"
             If Backup2 = "" Then Backup2 = "D"
-            Dim DbFolder As String = Backup1 + ":\MyDBFolder\Backup"
-            Dim Dbfolder1 As String = Backup2 + ":\MyDBFolder\Backup"
-            Dim DbFolder2 As String = DBLocation & "\Backup"
+            Dim DbFolder As String = IO.Path.GetFullPath(Backup1 + ":\MyDBFolder\BackUp")
+            Dim Dbfolder1 As String = IO.Path.GetFullPath(Backup2 + ":\MyDBFolder\BackUp")
+            Dim DbFolder2 As String = DBLocation & "\BackUp"
             If IO.Directory.Exists(DbFolder2) Then
             Else
                 MkDir(DbFolder2)
@@ -286,8 +286,8 @@ Partial Public Class MDIForm
             Try
                 If IO.Directory.Exists(DbFolder) Then
                 Else
-                    MkDir(Backup1 + ":\MyDBFolder")
-                    MkDir(Backup1 + ":\MyDBFolder\Backup")
+                    MkDir(IO.Path.GetFullPath(Backup1 + ":\MyDBFolder"))
+                    MkDir(DbFolder)
                 End If
             Catch
                 MsgBox("Plese set the Primary backup drive from Control Room.")
@@ -295,8 +295,8 @@ Partial Public Class MDIForm
             Try
                 If IO.Directory.Exists(Dbfolder1) Then
                 Else
-                    MkDir(Backup2 + ":\MyDBFolder")
-                    MkDir(Backup2 + ":\MyDBFolder\Backup")
+                    MkDir(IO.Path.GetFullPath(Backup2 + ":\MyDBFolder"))
+                    MkDir(Dbfolder1)
                 End If
             Catch
                 MsgBox("Plese set the Secondary backup drive from Control Room.")
@@ -317,11 +317,10 @@ Partial Public Class MDIForm
             Dim FolderPath As String = DBLocation & "\BackUp\" & dbname & " " & MyDate & ".Accdb"
             Dim FolderPath1 As String = Backup1 + ":\MyDBFolder\BackUp\" & dbname & " " & MyDate & ".Accdb"
             Dim FolderPath2 As String = Backup2 + ":\MyDBFolder\BackUp\" & dbname & " " & MyDate & ".Accdb"
-            BackupName = FolderPath
+            BackupName = dbname & " " & MyDate
             FileCopy(MyPath, FolderPath)
             FileCopy(MyPath, FolderPath1)
             FileCopy(MyPath, FolderPath2)
-            BackupName = dbname & " " & MyDate
         Catch
             MsgBox("Plese set the drive for backup from Control Room.")
         End Try
@@ -335,7 +334,7 @@ Partial Public Class MDIForm
                 For i = 0 To n
                     Var1 = mytable.Rows(i).Item(0).ToString
                     LstBackup = mytable.Rows(i).Item(1).ToString
-                    For Each Drive As String In New String() {DBLocation & "\Backup\" & LstBackup & ".Accdb", Backup1 & ":\MyDbFolder\Backup\" & LstBackup & ".Accdb", Backup2 & ":\MyDbFolder\Backup\" & LstBackup & ".Accdb"}
+                    For Each Drive As String In New String() {DBLocation & "\BackUp\" & LstBackup & ".Accdb", IO.Path.GetFullPath(Backup1 & ":\MyDBFolder\BackUp\" & LstBackup & ".Accdb"), IO.Path.GetFullPath(Backup2 & ":\MyDBFolder\BackUp\" & LstBackup & ".Accdb")}
                         If IO.File.Exists(Drive) = True Then IO.File.Delete(Drive)
                     Next
                     dbSqlCommand = New OleDbCommand("Delete * from tblBackup where Sl=?", conSoft)

@@ -229,18 +229,18 @@ Partial Public Class MDIForm1
                 FSO2 = CreateObject("Scripting.FileSystemObject")
 
                 file = Application.StartupPath & "\BackUp\" & LstBackup & ".Accdb"
-                file1 = "C:\MyDBFolder\BackUp\" & LstBackup & ".Accdb"
-                file2 = "D:\MyDBFolder\BackUp\" & LstBackup & ".Accdb"
+                file1 = IO.Path.GetFullPath("C:\MyDBFolder\BackUp\" & LstBackup & ".Accdb")
+                file2 = IO.Path.GetFullPath("D:\MyDBFolder\BackUp\" & LstBackup & ".Accdb")
                 ' Each folder is checked on its own, so a missing copy in one folder does not stop
                 ' the others or the row delete.
                 If System.IO.File.Exists(file) Then
                     FSO.GetFile(Application.StartupPath & "\BackUp\" & LstBackup & ".Accdb").Delete()
                 End If
                 If System.IO.File.Exists(file1) Then
-                    FSO1.GetFile("C:\MyDBFolder\BackUp\" & LstBackup & ".Accdb").Delete()
+                    FSO1.GetFile(file1).Delete()
                 End If
                 If System.IO.File.Exists(file2) Then
-                    FSO2.GetFile("D:\MyDBFolder\BackUp\" & LstBackup & ".Accdb").Delete()
+                    FSO2.GetFile(file2).Delete()
 
                 End If
 
@@ -355,8 +355,8 @@ Partial Public Class MDIForm1
         Dim MyData As String
         Dim MyData1 As String
 
-        MyData = "C:\MyDBFolder\BackUp"
-        MyData1 = "D:\MyDBFolder\BackUp"
+        MyData = IO.Path.GetFullPath("C:\MyDBFolder\BackUp")
+        MyData1 = IO.Path.GetFullPath("D:\MyDBFolder\BackUp")
         MyDirectory = Application.StartupPath & "\BackUp"
 
         If System.IO.Directory.Exists(MyDirectory) Then
@@ -371,21 +371,21 @@ Partial Public Class MDIForm1
             Else
 
 
-                MkDir("D:\MyDBFolder")
-                MkDir("D:\MyDBFolder\BackUp")
+                MkDir(IO.Path.GetFullPath("D:\MyDBFolder"))
+                MkDir(MyData1)
 
 
             End If
         Else
 
-            MkDir("C:\MyDBFolder")
-            MkDir("C:\MyDBFolder\BackUp")
+            MkDir(IO.Path.GetFullPath("C:\MyDBFolder"))
+            MkDir(MyData)
             If System.IO.Directory.Exists(MyData1) Then
             Else
 
 
-                MkDir("D:\MyDBFolder")
-                MkDir("D:\MyDBFolder\BackUp")
+                MkDir(IO.Path.GetFullPath("D:\MyDBFolder"))
+                MkDir(MyData1)
 
             End If
         End If
