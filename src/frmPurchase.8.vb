@@ -258,14 +258,7 @@ Partial Public Class frmPurchase
 
     End Sub
 
-    Private Sub gridDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.Click
-        If flagGridClick = True Then
-            GridClick()
-            flagSave = False
-            flagSubmit = False
-        End If
-    End Sub
-    Private Sub gridDetails_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.CurrentCellChanged
+    Private Sub gridDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridDetails.Click, gridDetails.CurrentCellChanged
         If flagGridClick = True Then
             GridClick()
             flagSave = False
