@@ -704,22 +704,7 @@ Public Class SalesTests
 
     <Fact>
     Public Sub DataTransferMovesTwoInvoicesWithTheirLinesAndTotalsIntoSales3()
-        ' The company's lists come from the shipped template; the test enters only the customer, the products and their batches.
-        CloseAll()
-        FreshCompany()
-        Dim m = DefaultInstance(Of MDIForm2)()
-        Picker(m, "dtpFYear1").Value = Today.AddMonths(-6)
-        Picker(m, "dtpFYear2").Value = Today.AddMonths(6)
-        Picker(m, "dtpToday").Value = Today
-        ' The shipped settings, with the stock kept and counted with Sales-3's lines (Control Room), and the sales rights.
-        loadindividualControl("Select * from tblControl")
-        FYear = "2627" : Mode = "Professional" : UserCategory = "Admin" : CompanyNature = "FMCG Retail" : StockMaintenance = "True" : CalculateSales3Stock = "True"
-        Sales = "True" : SalesNew = "True" : SalesUpdate = "True" : SalesDelete = "True" : SalesPrint = "True" : SalesSearch = "True"
-        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,BillingType,State,CreditAllow,CreditLimit,LockingDays,BillsForLocking,CreditDays,ODr,OCr) values('A0000001','SHYAM STORES','Sundry Debtors','N','Show','Station Road','Local','Bihar','Yes','0','0','0','0','0','0')", False)
-        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,CBPack,DeleteMode,Status,AllowInInv) values('P0000001','PARACETAMOL','12.00','10','N','Show','Yes')", False)
-        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,GST,CBPack,DeleteMode,Status,AllowInInv) values('P0000002','COUGH SYRUP','5.00','10','N','Show','Yes')", False)
-        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,MRP,SRateA,PurchaseRate,NetRate,OpeningQty,CQty,FullSale,DeleteMode) values('B0000001','P0000001','PARACETAMOL','A1','20','15','10','10','100','100','N','N')", False)
-        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,MRP,SRateA,PurchaseRate,NetRate,OpeningQty,CQty,FullSale,DeleteMode) values('B0000002','P0000002','COUGH SYRUP','B1','60','50','40','40','50','50','N','N')", False)
+        Company()
         Invoice()
         CloseAll()
         Invoice()
@@ -732,6 +717,7 @@ Public Class SalesTests
         Raise(f, "gridBatch_Click")
         CloseAll()
         Dim payable = Math.Round(150D * 1.12D + 200D * 1.05D, 0)
+        Dim m = DefaultInstance(Of MDIForm2)()
         Run(m, "mnuDataTransfer_Click", m, EventArgs.Empty)
         Assert.Contains("Data Transfer successfully.", Seen)
         For Each inv In {"I00001", "I00002"}
