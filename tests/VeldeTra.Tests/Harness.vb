@@ -57,7 +57,8 @@ Public Module Harness
 
     ''' <summary>An entry of General Master (an HSN code, a godown, a labour category...) made as the user makes it: New, its group, its name and values, Save.</summary>
     Public Sub GeneralEntry(group As String, name As String, Optional c1 As String = "", Optional c2 As String = "")
-        GeneralNew = "True"
+        ' The name is kept as typed, whatever text case an earlier test's Control Room left loaded.
+        GeneralNew = "True" : TextCase = ""
         Dim f As New frmGeneralMaster
         f.Show()
         CType(f.Controls.Find("cmdNew", True)(0), Button).PerformClick()
