@@ -1,7 +1,8 @@
 ' The network jobs: the backup e-mailed to the company, the reports e-mailed from frmEmailSend, the
-' online backup and a GST-return template downloaded, each through its screen's own code against a
-' Debian server started on this machine for the test (aiosmtpd on port 25, pyftpdlib on port 21,
-' python's http.server on port 80) at the host the program names, which /etc/hosts points here.
+' online backup, a GST-return template and the audio prompts downloaded, each through its screen's own
+' code against a Debian server started on this machine for the test (aiosmtpd on port 25, pyftpdlib on
+' port 21, python's http.server on port 80, and over HTTPS on 443) at the host the program names, which
+' /etc/hosts points here.
 Imports System.IO
 Imports System.Reflection
 Imports System.Net.Sockets
@@ -175,6 +176,43 @@ Public Class NetworkTests
         Assert.Equal("Success", f.Controls.Find("lblMsg", True)(0).Text)
         Assert.Equal(File.ReadAllBytes(Path.Combine(site, "Download", "GSTR1_2022.xlsx")), File.ReadAllBytes(local))
         Assert.Empty(Seen)
+    End Sub
+
+    <Fact>
+    Public Sub AudioPromptsAreDownloadedFromTheMediaHost()
+        FreshCompany()
+        getSQLResultStart("Update tblUser set YearCode='2627'", False)
+        AppStartupPath = Nothing
+        ' The login sets the program's paths.
+        DefaultInstance(Of frmLogin2)().Show()
+        DefaultInstance(Of frmLogin2)().Close()
+        ' The media host's certificate, made here once and trusted by Mono for the user the tests run as;
+        ' its subject is its own, as cert-sync drops an earlier certificate of the same subject.
+        Dim certs = Directory.CreateDirectory(Path.Combine(BinDir, "MediaCert")).FullName
+        Using p = Process.Start(New ProcessStartInfo("/bin/sh", "-c ""[ -f cert.pem ] || openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=media.example/O=" & Guid.NewGuid().ToString("N") &
+                                                     " -addext subjectAltName=DNS:media.example -keyout key.pem -out cert.pem 2>/dev/null; cert-sync --user cert.pem >/dev/null""") With {.UseShellExecute = False, .WorkingDirectory = certs})
+            p.WaitForExit()
+        End Using
+        ' The site serves each prompt that Audio Files asks for (one it lacked would end the click in a 404 WebException).
+        Dim names = ("AccountGroupS AccountMaster AccountNameS AccountNameT AddressT BatchEscape BatchNoT BillingOnS CashCreditModeS CBPackT CompanyNameS CreditAmountT " &
+            "DataDelete DataSave DataUpdate DateT DebitAmountT DiscT DLNoT DueDateT EmailIdT FreeQtyT GeneralMaster GroupS GSTNoT GSTT HSNCodeS InvoiceNoT LotNoT MobileNoT " &
+            "ModeS MRPT OpeningQtyT PcsT ProductMaster ProductNameS ProductNameT PurchaseRateT QtyT RemarksT Sales SalesManS SalesQtyT SalesRateT SchemeT SizeT StateS StationS TypeT").Split(" "c)
+        Dim site = Path.Combine(BinDir, "MediaSite")
+        Dim local = Directory.CreateDirectory(Path.Combine(BinDir, "Files", "Audio")).FullName
+        Directory.CreateDirectory(Path.Combine(site, "Audio", "Business"))
+        For Each n In names
+            File.WriteAllText(Path.Combine(site, "Audio", "Business", n & ".mp3"), "prompt " & n)
+            File.Delete(Path.Combine(local, n & ".mp3"))
+        Next
+        Serve(443, """" & Path.Combine(BinDir, "MediaHost.py") & """", """" & certs & "/cert.pem""", """" & certs & "/key.pem""", """" & site & """")
+
+        Dim f As New frmDownload
+        f.Show()
+        SetText(f, "cboCategory", "Audio Files")
+        Click(f, "cmdDownload")
+        For Each n In names
+            Assert.Equal("prompt " & n, File.ReadAllText(Path.Combine(local, n & ".mp3")))
+        Next
     End Sub
 
     <Fact>
