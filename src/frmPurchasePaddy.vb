@@ -89,7 +89,7 @@ Public Class frmPurchasePaddy
         mytable = getSQLResult("Select max(InvNo) from tblPurchasePaddy where DF='" & cboDF.Text & "'", False)
         Var1 = mytable.Rows(0).Item(0).ToString
         If Var1 = "" Then
-            If cboDF.Text = "Challan." Then txtInvNo.Text = "H00001" Else If cboDF.Text = "Invoice" Then txtInvNo.Text = "I00001"
+            If cboDF.Text = "Challan." Then txtInvNo.Text = "H00001" Else If cboDF.Text = "Invoice" Then txtInvNo.Text = "I00001" Else If cboDF.Text = "Challan" Then txtInvNo.Text = "C00001"
         Else
             Var2 = Mid(Var1, 2, Var1.Length)
             Var3 = Mid(Var1, 1, 1)
@@ -741,6 +741,8 @@ Public Class frmPurchasePaddy
                     txtInvNo.Text = "H00001"
                 ElseIf cboDF.Text = "Invoice" Then
                     txtInvNo.Text = "I00001"
+                ElseIf cboDF.Text = "Challan" Then
+                    txtInvNo.Text = "C00001"
                 End If
             Else
                 Var1 = txtInvNo.Text

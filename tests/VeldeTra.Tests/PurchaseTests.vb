@@ -297,6 +297,30 @@ Public Class PurchaseTests
         CloseAll()
     End Sub
 
+    <Fact>
+    Public Sub PaddyPurchaseChallansAreNumbered()
+        Company()
+        AdjustmentNew = "True"
+        Dim f As New frmPurchasePaddy
+        f.Show()
+        SetText(f, "cboDF", "Challan")
+        For i = 1 To 2
+            Click(f, "cmdNew")
+            SetText(f, "cboAccountName", "RAM SUPPLIERS")
+            Raise(f, "cboAccountName_SelectedIndexChanged")
+            SetText(f, "cboMode", "CREDIT")
+            SetText(f, "txtLamba", "40")
+            SetText(f, "txtGrossWeight", "5000")
+            SetText(f, "txtTyreWeight", "1000")
+            SetText(f, "txtRate", "20")
+            Press(f, "txtRate_KeyDown", Keys.Enter)
+            Click(f, "cmdSave")
+        Next
+        Assert.Equal("C00001 C00002", String.Join(" ", getSQLResult("Select InvNo from tblPurchasePaddy order by InvNo", False).Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString)))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
     ''' <summary>The notes: their book, a batch of stock and the bills they are set against.</summary>
     Private Shared Sub Notes(book As String)
         Company()
