@@ -1034,8 +1034,9 @@ Public Class frmOrderBook
         Else
             flagSubmit = False
             CountItem()
-            NumToWord()
             TaxCalculation()
+            PayAmount = Val(txtPaybleAmount.Text)
+            NumToWord()
             Submit()
             txtFormat()
         End If

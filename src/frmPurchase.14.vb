@@ -175,7 +175,7 @@ Partial Public Class frmPurchase
                         FlagDeleteBatch = False
                     ElseIf isidexist("select count(BatchId) from tblAdjustment where BatchId = '" & batchIdText & "' ") = True Then
                         FlagDeleteBatch = False
-                    ElseIf isidexist("select count(BatchId) from tblPurchaseDetails where BatchId = '" & batchIdText & "' and  PurNo <> '" & purNoText & "' ") = True Then
+                    ElseIf isidexist("select count(BatchId) from tblPurchaseDetails where BatchId = '" & batchIdText & "' ") = True Then
                         FlagDeleteBatch = False
                     End If
 

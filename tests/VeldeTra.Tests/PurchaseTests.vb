@@ -274,6 +274,24 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseLineRemovedKeepsTheBatchAnotherLineOfTheBillHolds()
+        Company()
+        Dim f = Bill()
+        Click(f, "cmdAdd")
+        Line(f, "PARACETAMOL", "A1", "10", "5")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblStockMaster where BatchNo1='A1'")))
+        Click(f, "cmdUpdate")
+        Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 0
+        Run(f, "GridClick")
+        Click(f, "cmdCancel")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblStockMaster where BatchNo1='A1'")))
+        ProductId = "P0000001" : StockOnDate = ""
+        CurrentQtyNew()
+        Assert.Equal(10D, CDec(Val(CurrQty)))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub PaddyPurchaseIsSavedWithItsDues()
         Company()
         AdjustmentNew = "True"

@@ -476,6 +476,33 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub OrderLineRemovedLeavesTheWordsOfTheNewTotal()
+        Company()
+        OrderBookNew = "True" : OrderBookUpdate = "True"
+        Dim f = DefaultInstance(Of frmOrderBook)()
+        f.Show()
+        Click(f, "cmdNew")
+        Raise(f, "cboAccountName_GotFocus")
+        SetText(f, "cboAccountName", "SHYAM STORES")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        For Each p In {"PARACETAMOL", "COUGH SYRUP"}
+            If p = "COUGH SYRUP" Then Click(f, "cmdAdd")
+            Raise(f, "cboProductName_GotFocus")
+            SetText(f, "cboProductName", p)
+            Raise(f, "cboProductName_SelectedIndexChanged")
+            SetText(f, "txtRate", "200")
+            SetText(f, "txtQty", "10")
+            Click(f, "cmdOk")
+        Next
+        Click(f, "cmdUpdate")
+        Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
+        Click(f, "cmdCancel")
+        Assert.Equal(2000D, CDec(GetText(f, "txtPaybleAmount")))
+        Assert.Equal("Two Thousand  Rupees Only.", CStr(Scalar("Select InWords from tblOrderMaster where InvNo='O-00001'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub BiltyIsSavedPrintedAndDeleted()
         Company()
         CashBookNew = "True" : CashBookUpdate = "True" : CashBookGrid = "True"
