@@ -33,12 +33,9 @@ Public Class frmCashInHandSummary
     Private Sub CashInHandSummary()
         j = DateDiff(DateInterval.Day, dtpFrom.Value, dtpTo.Value)
         dtpOpDate1.Value = dtpFrom.Value
-        ' The start date itself is never computed, because the date is advanced before each call.
-        ' From 1 Apr to 5 Apr gives j = 4 and rows for 2 to 5 Apr only. If To is on or before
-        ' From, the loop does not run and no rows are written.
-        For i = 0 To j - 1
-            dtpOpDate1.Value = DateAdd(DateInterval.Day, 1, dtpOpDate1.Value)
+        For i = 0 To j
             Call CashInHand()
+            dtpOpDate1.Value = DateAdd(DateInterval.Day, 1, dtpOpDate1.Value)
         Next
     End Sub
     ''' <summary>

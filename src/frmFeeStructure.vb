@@ -397,6 +397,11 @@ Partial Public Class frmFeeStructure
             lblPM02.Visible = True
             txtHead02.Visible = True
         End If
+        If lblHead03.Text <> "" Then
+            lblHead03.Visible = True
+            lblPM03.Visible = True
+            txtHead03.Visible = True
+        End If
         ' Every line here only switches controls on, never off. A head whose name label is blank
         ' keeps whatever visibility it already had, and one shown earlier stays shown after
         ' LoadHead blanks its label.

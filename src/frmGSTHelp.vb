@@ -6,7 +6,7 @@ Public Class frmGSTHelp
     Dim mytable As DataTable
 
     Private Sub frmGSTHelp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lblFirm.Text = "GSTIN : " & FGSTIN
+        lblFirm.Text = FGSTIN
         cboCategory.SelectedIndex = 0
     End Sub
 

@@ -696,7 +696,7 @@ Public Class MastersTests
         getSQLResult("Insert into tblCashBook(EntryNo,Dated,Debit,Credit,Mode) values('1','" & Day & "','120','0','Cash')", False)
         Dim f As New frmCashInHandSummary
         f.Show()
-        SetDate(f, "dtpFrom", Today.AddDays(-2))
+        SetDate(f, "dtpFrom", Today.AddDays(-1))
         SetDate(f, "dtpTo", Today)
         Click(f, "cmdGo")
         Dim rows = CType(Find(Of DataGrid)(f, "GridLegder").DataSource, DataTable).Rows
@@ -704,6 +704,28 @@ Public Class MastersTests
         Assert.Equal(500D, CDec(rows(0)("Closing Cash In Hand")))
         Assert.Equal(380D, CDec(rows(1)("Closing Cash In Hand")))
         Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+    <Fact>
+    Public Sub CashInHandSummaryGivesARowForOneDay()
+        Company()
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        CashBookNew = "True" : SMSFacility = "False"
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        Dim c As New frmCashBook
+        c.Show()
+        Click(c, "CmdNew")
+        SetText(c, "cboAccountName", "RAM TRADERS")
+        SetText(c, "txtCredit", "250")
+        Click(c, "cmdSave")
+        Dim f As New frmCashInHandSummary
+        f.Show()
+        SetDate(f, "dtpFrom", Today)
+        SetDate(f, "dtpTo", Today)
+        Click(f, "cmdGo")
+        Dim rows = CType(Find(Of DataGrid)(f, "GridLegder").DataSource, DataTable).Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal(250D, CDec(rows(0)("Closing Cash In Hand")))
         CloseAll()
     End Sub
     <Fact>

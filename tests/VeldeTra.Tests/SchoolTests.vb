@@ -168,6 +168,27 @@ Public Class SchoolTests
         m.Close()
     End Sub
 
+    <Fact>
+    Public Sub FeeStructureShowsAndSavesTheThirdHead()
+        Dim m = OpenSchoolMenu()
+        Menu(m, "mnuFeeHead")
+        Dim h = Child(Of frmFeeHead)(m)
+        Find(Of TextBox)(h, "txtHead03").Text = "Computer Fee"
+        Find(Of ComboBox)(h, "cboPayMode03").Text = "Monthly"
+        Press(h, "cmdSave")
+        h.Close()
+        Menu(m, "mnuFeeStructure")
+        Dim s = Child(Of frmFeeStructure)(m)
+        Assert.True(Find(Of TextBox)(s, "txtHead03").Visible)
+        Press(s, "cmdNew")
+        Find(Of ComboBox)(s, "cboSession1").Text = "New Session"
+        Find(Of ComboBox)(s, "cboClass").Text = "I"
+        Find(Of TextBox)(s, "txtHead03").Text = "200"
+        Press(s, "cmdSave")
+        Assert.Equal("200.00", Scalar("Select Head03 from tblFeeStructure where Class='I'"))
+        m.Close()
+    End Sub
+
     ''' <summary>
     ''' The rule of the fee months: a Monthly head is due once for each month from M1 to M2 in
     ''' April-to-March order, a head due in a named month only when that month is among them; the
