@@ -154,14 +154,19 @@ Public Class NetworkTests
         Dim uploaded = Path.Combine(root, "httpdocs", "Backup", "7-STAR TRADERS-" & name & ".Accdb")
         Assert.Equal(File.ReadAllBytes(Path.Combine(DBLocation, "BackUp", name & ".Accdb")), File.ReadAllBytes(uploaded))
     End Sub
-    <Fact>
-    Public Sub GstReturnTemplateIsDownloaded()
+    ''' <summary>A company made afresh, and the login's paths (AppPath, AppStartupPath) set as the login sets them.</summary>
+    Private Shared Sub LoggedIn()
         FreshCompany()
         getSQLResultStart("Update tblUser set YearCode='2627'", False)
         AppStartupPath = Nothing
         ' The login sets the program's paths.
         DefaultInstance(Of frmLogin2)().Show()
         DefaultInstance(Of frmLogin2)().Close()
+    End Sub
+
+    <Fact>
+    Public Sub GstReturnTemplateIsDownloaded()
+        LoggedIn()
         Dim local = Path.Combine(BinDir, "GST Reports", "GSTR1_2022.xlsx")
         Dim site = Path.Combine(BinDir, "DownloadSite")
         Directory.CreateDirectory(Path.Combine(site, "Download"))
@@ -180,12 +185,7 @@ Public Class NetworkTests
 
     <Fact>
     Public Sub AudioPromptsAreDownloadedFromTheMediaHost()
-        FreshCompany()
-        getSQLResultStart("Update tblUser set YearCode='2627'", False)
-        AppStartupPath = Nothing
-        ' The login sets the program's paths.
-        DefaultInstance(Of frmLogin2)().Show()
-        DefaultInstance(Of frmLogin2)().Close()
+        LoggedIn()
         ' The media host's certificate, made here once and trusted by Mono for the user the tests run as;
         ' its subject is its own, as cert-sync drops an earlier certificate of the same subject.
         Dim certs = Directory.CreateDirectory(Path.Combine(BinDir, "MediaCert")).FullName

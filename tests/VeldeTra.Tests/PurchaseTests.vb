@@ -298,16 +298,7 @@ Public Class PurchaseTests
         Dim f As New frmPurchasePaddy
         f.Show()
         SetText(f, "cboDF", "Invoice")
-        Click(f, "cmdNew")
-        SetText(f, "cboAccountName", "RAM SUPPLIERS")
-        Raise(f, "cboAccountName_SelectedIndexChanged")
-        SetText(f, "cboMode", "CREDIT")
-        SetText(f, "txtLamba", "40")
-        SetText(f, "txtGrossWeight", "5000")
-        SetText(f, "txtTyreWeight", "1000")
-        SetText(f, "txtRate", "20")
-        Press(f, "txtRate_KeyDown", Keys.Enter)
-        Click(f, "cmdSave")
+        SavePaddy(f)
         Assert.Equal(4000D, CDec(Scalar("Select PaddyWeight from tblPurchasePaddy where InvNo='I00001'")))
         Assert.Equal(80000D, CDec(Scalar("Select NetPayable from tblPurchasePaddy where InvNo='I00001'")))
         Assert.Equal(80000D, CDec(Scalar("Select Credit from tblDuesMaster where DF='Purchase' and InvNo='I00001'")))
@@ -322,21 +313,25 @@ Public Class PurchaseTests
         Dim f As New frmPurchasePaddy
         f.Show()
         SetText(f, "cboDF", "Challan")
-        For i = 1 To 2
-            Click(f, "cmdNew")
-            SetText(f, "cboAccountName", "RAM SUPPLIERS")
-            Raise(f, "cboAccountName_SelectedIndexChanged")
-            SetText(f, "cboMode", "CREDIT")
-            SetText(f, "txtLamba", "40")
-            SetText(f, "txtGrossWeight", "5000")
-            SetText(f, "txtTyreWeight", "1000")
-            SetText(f, "txtRate", "20")
-            Press(f, "txtRate_KeyDown", Keys.Enter)
-            Click(f, "cmdSave")
-        Next
+        SavePaddy(f)
+        SavePaddy(f)
         Assert.Equal("C00001 C00002", String.Join(" ", getSQLResult("Select InvNo from tblPurchasePaddy order by InvNo", False).Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString)))
         Assert.Empty(Seen)
         CloseAll()
+    End Sub
+
+    ''' <summary>A paddy entry in the chosen series through the screen's buttons: RAM SUPPLIERS on credit, 4000 kg net at 20.</summary>
+    Private Shared Sub SavePaddy(f As frmPurchasePaddy)
+        Click(f, "cmdNew")
+        SetText(f, "cboAccountName", "RAM SUPPLIERS")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        SetText(f, "cboMode", "CREDIT")
+        SetText(f, "txtLamba", "40")
+        SetText(f, "txtGrossWeight", "5000")
+        SetText(f, "txtTyreWeight", "1000")
+        SetText(f, "txtRate", "20")
+        Press(f, "txtRate_KeyDown", Keys.Enter)
+        Click(f, "cmdSave")
     End Sub
 
     ''' <summary>The notes: their book, a batch of stock and the bills they are set against.</summary>

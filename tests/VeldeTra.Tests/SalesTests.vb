@@ -441,18 +441,16 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
-    <Fact>
-    Public Sub OrderOfTwoItemsIsSavedPrintedAndDeleted()
-        Company()
-        OrderBookNew = "True" : OrderBookUpdate = "True" : OrderBookDelete = "True" : OrderBookPrint = "True" : OrderBookSearch = "True"
+    ''' <summary>A new order for SHYAM STORES through Order Book's buttons, a line for each product, rate and quantity.</summary>
+    Private Shared Function Order(ParamArray lines As String()()) As frmOrderBook
         Dim f = DefaultInstance(Of frmOrderBook)()
         f.Show()
         Click(f, "cmdNew")
         Raise(f, "cboAccountName_GotFocus")
         SetText(f, "cboAccountName", "SHYAM STORES")
         Raise(f, "cboAccountName_SelectedIndexChanged")
-        For Each l In {({"PARACETAMOL", "15", "10"}), ({"COUGH SYRUP", "50", "4"})}
-            If l(0) = "COUGH SYRUP" Then Click(f, "cmdAdd")
+        For Each l In lines
+            If l IsNot lines(0) Then Click(f, "cmdAdd")
             Raise(f, "cboProductName_GotFocus")
             SetText(f, "cboProductName", l(0))
             Raise(f, "cboProductName_SelectedIndexChanged")
@@ -460,6 +458,14 @@ Public Class SalesTests
             SetText(f, "txtQty", l(2))
             Click(f, "cmdOk")
         Next
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub OrderOfTwoItemsIsSavedPrintedAndDeleted()
+        Company()
+        OrderBookNew = "True" : OrderBookUpdate = "True" : OrderBookDelete = "True" : OrderBookPrint = "True" : OrderBookSearch = "True"
+        Dim f = Order({"PARACETAMOL", "15", "10"}, {"COUGH SYRUP", "50", "4"})
         Dim inv = GetText(f, "txtInvNo")
         Assert.Equal("O-00001", inv)
         Assert.Equal(2, CInt(Scalar("Select count(*) from tblOrderDetails where InvNo='O-00001'")))
@@ -479,21 +485,7 @@ Public Class SalesTests
     Public Sub OrderLineRemovedLeavesTheWordsOfTheNewTotal()
         Company()
         OrderBookNew = "True" : OrderBookUpdate = "True"
-        Dim f = DefaultInstance(Of frmOrderBook)()
-        f.Show()
-        Click(f, "cmdNew")
-        Raise(f, "cboAccountName_GotFocus")
-        SetText(f, "cboAccountName", "SHYAM STORES")
-        Raise(f, "cboAccountName_SelectedIndexChanged")
-        For Each p In {"PARACETAMOL", "COUGH SYRUP"}
-            If p = "COUGH SYRUP" Then Click(f, "cmdAdd")
-            Raise(f, "cboProductName_GotFocus")
-            SetText(f, "cboProductName", p)
-            Raise(f, "cboProductName_SelectedIndexChanged")
-            SetText(f, "txtRate", "200")
-            SetText(f, "txtQty", "10")
-            Click(f, "cmdOk")
-        Next
+        Dim f = Order({"PARACETAMOL", "200", "10"}, {"COUGH SYRUP", "200", "10"})
         Click(f, "cmdUpdate")
         Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
         Click(f, "cmdCancel")
