@@ -1157,7 +1157,6 @@ Partial Class frmFeeStructure
         Me.txtHead03.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtHead03.Location = New System.Drawing.Point(270, 70)
         Me.txtHead03.Name = "txtHead03"
-        Me.txtHead03.ReadOnly = True
         Me.txtHead03.Size = New System.Drawing.Size(68, 23)
         Me.txtHead03.TabIndex = 626
         Me.txtHead03.Visible = False

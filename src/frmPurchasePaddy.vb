@@ -716,6 +716,11 @@ Public Class frmPurchasePaddy
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "H" & txtSearch.Text
                 End If
+            ElseIf cboDF.Text = "Challan" Then
+                If Var1 <> "C" Then
+                    txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
+                    txtSearch.Text = "C" & txtSearch.Text
+                End If
             End If
             loadindividual("select * from tblPurchasePaddy where InvNo='" & txtSearch.Text & "' ")
         Else

@@ -316,6 +316,9 @@ Public Class PurchaseTests
         SavePaddy(f)
         SavePaddy(f)
         Assert.Equal("C00001 C00002", String.Join(" ", getSQLResult("Select InvNo from tblPurchasePaddy order by InvNo", False).Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString)))
+        SetText(f, "txtSearch", "1")
+        Click(f, "cmdSearch")
+        Assert.Equal("C00001", Find(Of TextBox)(f, "txtInvNo").Text)
         Assert.Empty(Seen)
         CloseAll()
     End Sub

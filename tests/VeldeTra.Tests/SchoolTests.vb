@@ -180,6 +180,7 @@ Public Class SchoolTests
         Menu(m, "mnuFeeStructure")
         Dim s = Child(Of frmFeeStructure)(m)
         Assert.True(Find(Of TextBox)(s, "txtHead03").Visible)
+        Assert.False(Find(Of TextBox)(s, "txtHead03").ReadOnly)
         Press(s, "cmdNew")
         Find(Of ComboBox)(s, "cboSession1").Text = "New Session"
         Find(Of ComboBox)(s, "cboClass").Text = "I"
