@@ -18,6 +18,9 @@ Public Module Harness
 
     ''' <summary>The first start: the shipped databases as a new machine has them, no company yet.</summary>
     Public Sub FirstStart()
+        ' The forms of earlier tests are finalized now, while nothing draws: libgdiplus frees a
+        ' font on the finalizer thread unsafely against text being measured on this one.
+        GC.Collect() : GC.WaitForPendingFinalizers()
         StartAnswering()
         CloseConnections()
         Dim db = Path.Combine(BinDir, "Database")
