@@ -81,6 +81,8 @@ Public Class Form1
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conSoftSQL.Close()
         End Try
     End Sub
 
