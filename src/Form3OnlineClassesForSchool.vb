@@ -56,7 +56,11 @@ Public Class Form3OnlineClassesForSchool
     Private Sub cmdWeb_Click(sender As Object, e As EventArgs) Handles cmdWeb.Click
         ' The shell opens the text with its registered handler, which is the default browser for a
         ' web address.
-        Process.Start(TextBox1.Text)
+        Try
+            Process.Start(TextBox1.Text)
+        Catch ex As Exception
+            MsgBox(Err.Description)
+        End Try
     End Sub
 
     Private Sub cmdPDF_Click(sender As Object, e As EventArgs) Handles cmdPDF.Click
@@ -76,7 +80,7 @@ Public Class Form3OnlineClassesForSchool
                 AxAcroPDF1.LoadFile(TextboxPath.Text.ToString)
                 AxAcroPDF1.src = OpenFileDialog1.FileName.ToString
             Catch ex As Exception
-
+                MsgBox(Err.Description)
             End Try
 
         End If
