@@ -22,13 +22,12 @@ Public Class Form2
     Private Sub cmdUpdate_Click(sender As Object, e As EventArgs) Handles cmdUpdate.Click
         If txtQuery.Text <> "" Then
             Try
-                getSQLResultWithSQL(txtQuery.Text, False)
+                If getSQLResultWithSQL(txtQuery.Text, False) IsNot Nothing Then lblMsg.Text = "Update  Successfully."
 
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally
             End Try
-            lblMsg.Text = "Update  Successfully."
         End If
 
     End Sub
@@ -113,13 +112,19 @@ Public Class Form2
         Dim tblExcel As DataTable
         tblExcel = New DataTable
         Dim cmd As SqlDataAdapter
-        If conSoftSQL.State = ConnectionState.Closed Then
-            conSoftSQL.Open()
+        Try
+            If conSoftSQL.State = ConnectionState.Closed Then
+                conSoftSQL.Open()
 
-        End If
-        cmd = New SqlDataAdapter(txtQuery.Text, conSoftSQL)
-        cmd.Fill(tblExcel)
-        conSoftSQL.Close()
+            End If
+            cmd = New SqlDataAdapter(txtQuery.Text, conSoftSQL)
+            cmd.Fill(tblExcel)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            conSoftSQL.Close()
+        End Try
         ExcelFileName = AppPath + "\Export\Excel data on " + Var1 + ".xlsx"
 
         ExportToExcelNew(tblExcel)
@@ -160,7 +165,6 @@ Public Class Form2
 
             txtExcelSheetName.Text = "Sheet1"
             getXlFile()
-            MsgBox("Success!")
         End If
     End Sub
     Private Sub getXlFile()
@@ -255,6 +259,7 @@ Public Class Form2
                         appExcel.Quit()
 
                         KillExcelProcess()
+                        MsgBox("Success!")
                     End If 'If rngTemp.Rows.Count > 0 Then
                 End If 'If rngTemp.Columns.Count > 0 Then
             Else

@@ -20,12 +20,11 @@ Public Class Form5ValradorPromotional
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         If txtQuery.Text <> "" Then
             Try
-                getSQLResultWithSQLPromotional(txtQuery.Text, False)
+                If getSQLResultWithSQLPromotional(txtQuery.Text, False) IsNot Nothing Then lblMsg.Text = "Update  Successfully."
             Catch ex As Exception
                 MsgBox(ex.Message())
             Finally
             End Try
-            lblMsg.Text = "Update  Successfully."
         End If
     End Sub
 
@@ -94,10 +93,16 @@ Public Class Form5ValradorPromotional
         Var1 = Format(Now, "dd-MMM-yy hh-mm-ss")
         dt = New DataTable
         ' State 0 is ConnectionState.Closed, so the connection is opened only when it is closed.
-        If conSoftSQLPromotional.State = 0 Then conSoftSQLPromotional.Open()
-        Sda = New SqlDataAdapter(txtQuery.Text, conSoftSQLPromotional)
-        Sda.Fill(dt)
-        conSoftSQLPromotional.Close()
+        Try
+            If conSoftSQLPromotional.State = 0 Then conSoftSQLPromotional.Open()
+            Sda = New SqlDataAdapter(txtQuery.Text, conSoftSQLPromotional)
+            Sda.Fill(dt)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            conSoftSQLPromotional.Close()
+        End Try
 
         ExcelFileName = AppPath + "\Export\Excel data on " + Var1 + ".xlsx"
 
@@ -348,6 +353,7 @@ Public Class Form5ValradorPromotional
                         Workbook.Close()
                         xlApp.Quit()
                         KillExcelProcess()
+                        lblMsg.Text = "Imported"
                     End If
                 End If
             Else
@@ -390,7 +396,6 @@ Public Class Form5ValradorPromotional
     Private Sub cmdImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImport.Click
         lblMsg.Text = ""
         ImportExcel()
-        lblMsg.Text = "Imported"
     End Sub
 
     Private Sub cmdWhatsApp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWhatsApp.Click
