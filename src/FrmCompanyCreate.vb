@@ -94,12 +94,6 @@ Public Class frmCompanyCreate
 
         txtCompany.Text = UCase(txtCompany.Text)
         txtCity.Text = UCase(txtCity.Text)
-        ' These labels are written back into the boxes, so Submit stores them as part of the
-        ' values. Any exit after this point leaves the labels in place. A second attempt then
-        ' fails the 10-digit check above, because the mobile box now holds 21 characters.
-        txtMobileNo1.Text = "Mobile No. " + txtMobileNo1.Text
-        txtGSTIN.Text = "GSTIN : " + txtGSTIN.Text
-        txtEmail.Text = "Email Id : " + txtEmail.Text
 
         If txtAddress2.Text = "" Then
             txtAddress2.Text = txtCity.Text
@@ -126,6 +120,12 @@ Public Class frmCompanyCreate
                 Exit Sub
             End If
         End Try
+        ' These labels are written back into the boxes, so Submit stores them as part of the
+        ' values. They are added only after the drive check, so an exit there leaves the boxes
+        ' as typed.
+        txtMobileNo1.Text = "Mobile No. " + txtMobileNo1.Text
+        txtGSTIN.Text = "GSTIN : " + txtGSTIN.Text
+        txtEmail.Text = "Email Id : " + txtEmail.Text
 
         CreateDatabase()
 
@@ -137,6 +137,12 @@ Public Class frmCompanyCreate
         FirmCity = txtCity.Text
 
         Submit()
+        If flagInsert = False Then
+            txtMobileNo1.Text = Mid(txtMobileNo1.Text, Len("Mobile No. ") + 1)
+            txtGSTIN.Text = Mid(txtGSTIN.Text, Len("GSTIN : ") + 1)
+            txtEmail.Text = Mid(txtEmail.Text, Len("Email Id : ") + 1)
+            Exit Sub
+        End If
         getSQLResult("Insert into tblInfo(MB,CPU) values( '" & MBId & "','" & CPUId & "')", False)
         ' CreateDatabase set DBLocation to the startup Database folder. Blanking it here means
         ' tblUser records an empty location for the default choice.
@@ -248,10 +254,11 @@ Public Class frmCompanyCreate
 
     ''' <summary>
     ''' Writes the form into tblCompany in both the main and the reports database. Errors are shown
-    ''' in a message box and swallowed, so CmdSave_Click goes on with its remaining inserts even
-    ''' when this update fails.
+    ''' in a message box and leave flagInsert False, so CmdSave_Click stops before its remaining
+    ''' inserts when this update fails.
     ''' </summary>
     Private Sub Submit()
+        flagInsert = False
         Try
             ' StateCode reads the state name from Var1 and leaves the code in Var2. Calling it
             ' here makes the stored code follow the final state text, even when that text was
@@ -294,9 +301,10 @@ Public Class frmCompanyCreate
                                  & "',FNL='" & FNL _
                                  & "',FCL='" & FCL _
                                  & "'"
-            getSQLResult(strQuery, False)
+            If getSQLResult(strQuery, False) Is Nothing Then Exit Sub
             getSQLResultReports(strQuery, False)
             txtMsg.Text = "Create company Successfully."
+            flagInsert = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -568,6 +576,8 @@ Public Class frmCompanyCreate
 
             If txtProprietor.Visible = True And CompanyStopProprietor = "True" Then
                 txtProprietor.Focus()
+            ElseIf txtAddress1.Visible = True And CompanyStopAddress1 = "True" Then
+                txtAddress1.Focus()
             ElseIf txtAddress2.Visible = True And CompanyStopAddress2 = "True" Then
                 txtAddress2.Focus()
             ElseIf txtCity.Visible = True And CompanyStopCity = "True" Then
@@ -685,6 +695,8 @@ Public Class frmCompanyCreate
                 txtDLNo.Focus()
             ElseIf txtTinNo.Visible = True And CompanyStopTINNo = "True" Then
                 txtTinNo.Focus()
+            ElseIf txtCSTNo.Visible = True And CompanyStopCSTNo = "True" Then
+                txtCSTNo.Focus()
             ElseIf txtEmail.Visible = True And CompanyStopEmail = "True" Then
                 txtEmail.Focus()
             ElseIf txtCSTNo.Visible = True And CompanyStopCSTNo = "True" Then
@@ -1084,14 +1096,17 @@ Public Class frmCompanyCreate
         dbSqlCommand.CommandText = strQuery
         dbSqlCommand.Connection = conSoft
         dbSqlCommand.Parameters.Add(New OleDbParameter("@Logo", OleDbType.VarBinary, Integer.MaxValue, "Logo"))
-        ' lblPhoto.Text must hold the path picked in cmdBrowse_Click. There is no Try here, so an
-        ' empty path (the load handler clears it) or a missing file raises an error out of this
-        ' handler.
+        ' lblPhoto.Text must hold the path picked in cmdBrowse_Click. An empty path (the load
+        ' handler clears it) or a missing file is reported and nothing is stored.
+        If Not File.Exists(lblPhoto.Text) Then
+            MsgBox("Please select an image file")
+            Exit Sub
+        End If
         Dim fInfo As New FileInfo(lblPhoto.Text)
         Dim fStream As New FileStream(lblPhoto.Text, FileMode.Open)
         ' The array is sized to the file length; a 2048-byte file gives indexes 0 to 2047.
         Dim myData(fInfo.Length - 1) As Byte
-        Debug.WriteLine(fStream.Read(myData, 0, fInfo.Length))
+        fStream.Read(myData, 0, fInfo.Length)
         fStream.Close()
 
         Dim sUnicodeEncoding As String
@@ -1104,7 +1119,7 @@ Public Class frmCompanyCreate
 
         dbSqlCommand.ExecuteNonQuery()
         ' The label that held the path now holds a status text. A second click without browsing
-        ' again tries to open that text as a file.
+        ' again is reported as having no file chosen.
         lblPhoto.Text = "Insert Successfully."
 
 
