@@ -470,7 +470,7 @@ Partial Class MDIForm
         'mnuAccountMaster
         '
         Me.mnuAccountMaster.Name = "mnuAccountMaster"
-        Me.mnuAccountMaster.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
+        Me.mnuAccountMaster.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) Or System.Windows.Forms.Keys.A), System.Windows.Forms.Keys)
         Me.mnuAccountMaster.Size = New System.Drawing.Size(207, 22)
         Me.mnuAccountMaster.Text = "Account Master"
         '
