@@ -2,6 +2,7 @@ Partial Public Class MDIForm2
     Inherits System.Windows.Forms.Form
 
     Private Sub MDIForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim rightsLoaded As Boolean = False
         Try
 
 
@@ -37,6 +38,7 @@ Partial Public Class MDIForm2
 
             ' Doubling single quotes stops the user id from closing the SQL string literal.
             loadUserRights("Select * from tblUserRights where UserId= '" & Replace(UserId, "'", "''") & "' ")
+            rightsLoaded = True
             If FastTrack = "True" Then chkFastTrack.Visible = True
             If OpenDefaultPage = "Sales-1" Then
                 mnuSales_Click(Me, e)
@@ -82,8 +84,10 @@ Partial Public Class MDIForm2
 
 
         Catch ex As Exception
-            ' An error stops the remaining steps, but the form still opens after the message.
+            ' An error stops the remaining steps, but the form still opens after the message, with the
+            ' user rights loaded.
             MsgBox(Err.Description)
+            If Not rightsLoaded Then loadUserRights("Select * from tblUserRights where UserId= '" & Replace(UserId, "'", "''") & "' ")
 
         End Try
 
