@@ -315,9 +315,11 @@ Partial Public Class MDIForm1
     End Sub
 
     Private Sub mnuRemarksSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRemarksSetting.Click
-        ' InputBox returns an empty string on Cancel, so cancelling still runs the update and
-        ' clears the stored remarks.
-        Remarks = InputBox("Please enter Remarks")
+        ' InputBox returns an empty string on Cancel, so an empty answer leaves the stored remarks
+        ' as they are.
+        Dim NewRemarks As String = InputBox("Please enter Remarks")
+        If NewRemarks = "" Then Exit Sub
+        Remarks = NewRemarks
         ' Single quotes are doubled so they stay inside the SQL string literal. With no WHERE
         ' clause, every row in tblControl receives the same remarks.
         getSQLResult("Update tblControl set Remarks='" & Replace(Remarks, "'", "''") & "'", False)

@@ -143,7 +143,9 @@ Partial Public Class MDIForm2
     ''' also keeps the text in Remarks.
     ''' </summary>
     Private Sub mnuRemarksSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRemarksSetting.Click
-        Remarks = InputBox("Please enter Remarks")
+        Dim NewRemarks As String = InputBox("Please enter Remarks")
+        If NewRemarks = "" Then Exit Sub
+        Remarks = NewRemarks
         ' Doubling single quotes keeps a quote typed in the remarks inside the SQL string literal.
         getSQLResult("Update tblControl set Remarks='" & Replace(Remarks, "'", "''") & "'", False)
     End Sub
@@ -384,26 +386,26 @@ Partial Public Class MDIForm2
     ''' </summary>
     Private Sub mnuPriceUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPriceUpdate.Click
         Var1 = InputBox("Please enter Gold Price")
-        If Val(Var1) <> "0" Then
+        If IsNumeric(Var1) AndAlso Val(Var1) <> "0" Then
             ' The value is stored as text with two decimals, so 1250 is saved as "1250.00".
             Var1 = Format(CDec(Var1), "0.00")
             getSQLResult("Update tblGeneralMaster set C1='" & Var1 & "' where Name='Gold'", False)
         End If
 
         Var1 = InputBox("Please enter Gold Making Charge")
-        If Val(Var1) <> "0" Then
+        If IsNumeric(Var1) AndAlso Val(Var1) <> "0" Then
             Var1 = Format(CDec(Var1), "0.00")
             getSQLResult("Update tblGeneralMaster set C2='" & Var1 & "' where Name='Gold'", False)
         End If
 
         Var1 = InputBox("Please enter Silver Price")
-        If Val(Var1) <> "0" Then
+        If IsNumeric(Var1) AndAlso Val(Var1) <> "0" Then
             Var1 = Format(CDec(Var1), "0.00")
             getSQLResult("Update tblGeneralMaster set C1='" & Var1 & "' where Name='Silver'", False)
         End If
 
         Var1 = InputBox("Please enter Silver Making Charge")
-        If Val(Var1) <> "0" Then
+        If IsNumeric(Var1) AndAlso Val(Var1) <> "0" Then
             Var1 = Format(CDec(Var1), "0.00")
             getSQLResult("Update tblGeneralMaster set C2='" & Var1 & "' where Name='Silver'", False)
         End If
