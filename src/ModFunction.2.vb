@@ -81,6 +81,8 @@ Partial Module ModFunction
         End Try
     End Function
 
+    Private creatingFinancialYear As Boolean
+
     Public Function getSQLResultStart(ByVal cmdSqlText As String, Optional ByVal initFlag As Boolean = False) As DataTable
         Try
             If conSoftStart.State = ConnectionState.Closed Then conSoftStart.Open()
@@ -95,10 +97,15 @@ Partial Module ModFunction
             getSQLResultStart = dbDataTable
         Catch ex As Exception
             ' A missing tblFinancialYear is not reported. It builds the register through
-            ' CreateFinancialYear, which calls back into this function, so the table must exist
-            ' after the CREATE TABLE or the loop can repeat.
-            If Err.Description = "The Microsoft Access database engine cannot find the input table or query 'tblFinancialYear'. Make sure it exists and that its name is spelled correctly." Then
-                CreateFinancialYear()
+            ' CreateFinancialYear, which calls back into this function. If the table is still
+            ' missing during that build, the error is shown instead of building again.
+            If Err.Description = "The Microsoft Access database engine cannot find the input table or query 'tblFinancialYear'. Make sure it exists and that its name is spelled correctly." AndAlso Not creatingFinancialYear Then
+                creatingFinancialYear = True
+                Try
+                    CreateFinancialYear()
+                Finally
+                    creatingFinancialYear = False
+                End Try
             Else
                 MsgBox(Err.Description)
             End If
@@ -118,9 +125,9 @@ Partial Module ModFunction
         getSQLResultStart("Alter TABLE tblUser Add Status Varchar(255)")
         getSQLResultStart("Update tblUser set Status='Active'")
         mytable = getSQLResultStart("Select * from tblFinancialYear")
-        ' If the register already has rows, nothing is inserted, so a second call never adds
-        ' duplicate years.
-        If mytable.Rows.Count > 0 Then Exit Sub
+        ' If the register already has rows, or cannot be read, nothing is inserted, so a second
+        ' call never adds duplicate years.
+        If mytable Is Nothing OrElse mytable.Rows.Count > 0 Then Exit Sub
         Var1 = AppPath + "\Database\Soft1 1718.Accdb"
         If File.Exists(Var1) Then
             ' The DBName digits give the April-to-March span, e.g. 'Soft1 1718' covers 01-Apr-17
@@ -374,9 +381,8 @@ Partial Module ModFunction
                 ts1.MappingName = dt.TableName.ToString
                 If Not .TableStyles.Contains(TableName) Then
                     .TableStyles.Add(ts1)
-                    ' This reads the first table style, so it expects the newly added style to be
-                    ' at index 0.
-                    Colst = dg.TableStyles(0).GridColumnStyles
+                    ' This reads the column styles of the newly added style.
+                    Colst = ts1.GridColumnStyles
                     With Colst
                         ' GridColWidth is indexed by column position and needs one entry per
                         ' column in dt. A short array or missing column style gives two messages
