@@ -106,9 +106,9 @@ Partial Module ModFunction
         Dim numb As Long
         Dim numk As Long
 
-        ' Val returns a number, and it is stored as its string form so the digit count below can
-        ' split lakhs from the last five digits.
-        NumVal = Val(PayAmount)
+        ' Val returns a number, rounded to whole rupees and stored as its string form so the digit
+        ' count below can split lakhs from the last five digits.
+        NumVal = CStr(CLng(Val(PayAmount)))
         Str_temp = Mid(NumVal, 1, 1)
 
         ' A leading minus sign is dropped, so a negative amount is written the same as its
@@ -124,8 +124,8 @@ Partial Module ModFunction
 
             ' The last five digits, 34567 in the example, are worded by NUMBERTOWORD.
             numb = Mid(NumVal, StartPos, NumVal.Length)
-            ' The leading digits give the lakh count, 12 in the example. Only counts 1 to 100 get
-            ' a word below, and 100 is written as one crore.
+            ' The leading digits give the lakh count, 12 in the example. Counts 1 to 99 get a
+            ' lakh word below, and 100 or more is written in crore and lakh words.
             numk = Mid(NumVal, 1, LacLen)
 
             If numk = 1 Then
@@ -165,7 +165,7 @@ Partial Module ModFunction
             ElseIf numk = 18 Then
                 lc = "Eighteen Lac "
             ElseIf numk = 19 Then
-                lc = "Ninteen Lac "
+                lc = "Nineteen Lac "
             ElseIf numk = 20 Then
                 lc = "Twenty Lac "
             ElseIf numk = 21 Then
@@ -307,7 +307,7 @@ Partial Module ModFunction
             ElseIf numk = 89 Then
                 lc = "Eighty Nine Lac "
             ElseIf numk = 90 Then
-                lc = "Ninty Lac "
+                lc = "Ninety Lac "
             ElseIf numk = 91 Then
                 lc = "Ninety One Lac "
             ElseIf numk = 92 Then
@@ -328,15 +328,23 @@ Partial Module ModFunction
                 lc = "Ninety Nine Lac "
             ElseIf numk = 100 Then
                 lc = "One Crore "
+            ElseIf numk > 100 Then
+                lc = Trim(NUMBERTOWORD(numk \ 100)) & " Crore "
+                If numk Mod 100 <> 0 Then
+                    lc = lc & Trim(NUMBERTOWORD(numk Mod 100)) & " Lac "
+                End If
             End If
         Else
             ' Up to five digits there is no lakh part, and lc stays unset.
             numb = Val(NumVal)
         End If
 
-        ' An amount that is exactly a whole hundred from 100 to 900 gets fixed text. It skips lc,
-        ' NUMBERTOWORD and the word RUPEES.
-        If numb = 100 Then
+        ' An amount with no lakh part that is exactly a whole hundred from 100 to 900 gets fixed
+        ' text. It skips NUMBERTOWORD and the word RUPEES.
+        If lc <> "" Then
+            ' lc ends in a space, so it joins straight onto the words for the last five digits.
+            InWords = lc & NUMBERTOWORD(numb) & " RUPEES ONLY."
+        ElseIf numb = 100 Then
             InWords = "ONE HUNDRED ONLY"
         ElseIf numb = 200 Then
             InWords = "TWO HUNDRED ONLY"
@@ -355,8 +363,7 @@ Partial Module ModFunction
         ElseIf numb = 900 Then
             InWords = "NINE HUNDRED ONLY"
         Else
-            ' lc already ends in a space, so it joins straight onto the words for the last five
-            ' digits.
+            ' With no lakh part lc is empty, so only the last five digits are worded.
             InWords = lc & NUMBERTOWORD(numb) & " RUPEES ONLY."
         End If
         ' The lakh words are in mixed case, so this makes the whole result upper case.

@@ -495,6 +495,16 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub OrderOfOneLakhAndAHundredIsWrittenInLakhWords()
+        Company()
+        OrderBookNew = "True" : OrderBookUpdate = "True"
+        Dim f = Order({"PARACETAMOL", "1001", "100"})
+        Click(f, "cmdUpdate")
+        Assert.Equal("One Lac  One Hundred  Rupees Only.", CStr(Scalar("Select InWords from tblOrderMaster where InvNo='O-00001'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub BiltyIsSavedPrintedAndDeleted()
         Company()
         CashBookNew = "True" : CashBookUpdate = "True" : CashBookGrid = "True"
