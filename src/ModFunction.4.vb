@@ -110,6 +110,7 @@ Partial Module ModFunction
                     If CompanyNature = "FMCG Wholesale / Distributor" Then
                         If Not Val(CurrQty) = "0" Then
                             CurrentQtyCase()
+                        Else : CurrQtyCB = "0.0" : CurrQtyCase = "0"
                         End If
                     Else : CurrQtyCase = Var3
                     End If
@@ -125,7 +126,9 @@ Partial Module ModFunction
             getSQLResult("Update tblGroupMaster set CDr=" & Var2 & ", CCr='" & Var3 & "' where Name='Opening Stock'", False)
             mytable = getSQLResult("select Sum(CValue) from tblStockMaster", False) 'Closing Stock
             Var1 = Val(mytable.Rows(0).Item(0).ToString())
-            If Val(Var1) > 0 Then Var3 = "0.00" : Var2 = Val(Var1)
+            ' A negative closing stock stays on the debit side, where the trading account and the
+            ' balance sheet read it.
+            Var3 = "0.00" : Var2 = Val(Var1)
             getSQLResult("Update tblGroupMaster set CDr=" & Var2 & ", CCr='" & Var3 & "' where Name='Closing Stock'", False)
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -195,7 +198,7 @@ Partial Module ModFunction
     End Function
     Private Sub IndirectExpanse()
         mytable = getSQLResult("select Sum(BankCharges) from tblCashBook", False)
-        Var5 = Format(Val(Var1) + Val(mytable.Rows(0).Item(0).ToString()), "0.00")
+        Var5 = Format(Val(Var1) - Val(Var2) + Val(mytable.Rows(0).Item(0).ToString()), "0.00")
         mytable = getSQLResult("select Sum(Disc) from tblCashBook where AcGroup='Sundry Debtors'", False)
         Var5 = Format(Val(Var5) + Val(mytable.Rows(0).Item(0).ToString()), "0.00")
         mytable = getSQLResult("select Sum(Debit),Sum(Credit) from tblCashBook where AcGroup='Employee'", False)
@@ -218,22 +221,22 @@ Partial Module ModFunction
         End If
         If Val(Var5) > 0 Then
             Var1 = Val(Var5) : Var2 = "0.00"
-        Else : Var1 = "0.00" : Var2 = Val(Var5)
+        Else : Var1 = "0.00" : Var2 = -Val(Var5)
         End If
     End Sub
     Private Sub IndirectIncome()
         mytable = getSQLResult("select Sum(Disc) from tblCashBook where AcGroup='Sundry Creditors'", False)
-        Var5 = Format(Val(mytable.Rows(0).Item(0).ToString()), "0.00")
+        Var5 = Format(Val(Var2) - Val(Var1) + Val(mytable.Rows(0).Item(0).ToString()), "0.00")
         mytable = getSQLResult("select Sum(LessAmt) from tblPurchaseMaster", False)
         Var5 = Format(Val(Var5) + Val(mytable.Rows(0).Item(0).ToString()), "0.00")
         mytable = getSQLResult("select Sum(Interest) from tblCashBook where AcGroup='Sundry Debtors' ", False)
         Var5 = Format(Val(Var5) + Val(mytable.Rows(0).Item(0).ToString()), "0.00")
-        If Val(Var5) > 0 Then Var1 = Val(Var5) : Var2 = "0.00" Else Var1 = "0.00" : Var2 = Val(Var5)
+        If Val(Var5) > 0 Then Var2 = Val(Var5) : Var1 = "0.00" Else Var2 = "0.00" : Var1 = -Val(Var5)
     End Sub
     Public Sub CapitalAccount()
         Var4 = Format(Val(Var1) + Val(ODr), "0.00")
         Var3 = Format(Val(Var2) + Val(OCr), "0.00")
         Var5 = Val(Var4) - Val(Var3)
-        If Val(Var5) > 0 Then Var2 = Var5 : Var1 = "0" Else Var2 = "0" : Var1 = Val(Var5)
+        If Val(Var5) > 0 Then Var1 = Var5 : Var2 = "0" Else Var1 = "0" : Var2 = -Val(Var5)
     End Sub
 End Module

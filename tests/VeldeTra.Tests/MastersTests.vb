@@ -276,6 +276,23 @@ Public Class MastersTests
     End Sub
 
     <Fact>
+    Public Sub TrialBalanceAgreesWithADiscountReceived()
+        Company()
+        Account("A0000001", "SHYAM & CO", "Sundry Creditors")
+        getSQLResult("Insert into tblPurchaseMaster(InvNo,Dated,Total,LessAmt,PayableAmount,InvMode,SplDiscAmt,VatAmt) values('1','" & Day & "','500','50','450','CREDIT','0','0')", False)
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,Credit) values('D1','A0000001','1','" & Day & "','0','450')", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmTrailBalance
+        f.Show()
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        ' Purchases 500 against the creditor's 450 and the discount of 50 received, an income.
+        Assert.Equal("500.00", TextOf(f, "lblDr"))
+        Assert.Equal(TextOf(f, "lblDr"), TextOf(f, "lblCr"))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub InterestIsChargedAfterTheGraceDays()
         Company()
         FirmName = "TEST FIRM"
