@@ -79,7 +79,7 @@ Module ModFunction
         mytable = getSQLResult("select Sum(VatAmt) from tblCreditNoteMaster ", False)
         Var3 = Format(Val(Var3) + Val(mytable.Rows(0)(0).ToString), "0.00")
         mytable = getSQLResult("select Sum(VatAmt) from tblSalesMaster ", False)
-        Var4 = Format(Val(ODr) + Val(Var2) + Val(mytable.Rows(0)(0).ToString), "0.00")
+        Var4 = Format(Val(OCr) + Val(Var2) + Val(mytable.Rows(0)(0).ToString), "0.00")
         mytable = getSQLResult("select Sum(VatAmt) from tblDebitNoteMaster ", False)
         Var4 = Format(Val(Var4) + Val(mytable.Rows(0)(0).ToString), "0.00")
 
@@ -112,7 +112,7 @@ Module ModFunction
         If Val(Var5) > 0 Then
             Var2 = "0" : Var1 = Var5
         Else
-            Var2 = Val(Var5) : Var1 = "0"
+            Var2 = -Val(Var5) : Var1 = "0"
         End If
     End Sub
     Private Sub SalesAc()
@@ -134,7 +134,7 @@ Module ModFunction
         If Val(Var5) > 0 Then
             Var2 = Val(Var5) : Var1 = "0"
         Else
-            Var2 = "0" : Var1 = Var5
+            Var2 = "0" : Var1 = -Val(Var5)
         End If
     End Sub
     Public Function CurrentBalance()
@@ -192,7 +192,7 @@ Module ModFunction
             End If
 
         ElseIf Groupp = "Duties and Taxes" Then
-            CBalance = Val(Val(Val(ODr) + Val(DuesDr) + CashCr) + Val(BankDr) + Val(DN) + Val(Disc)) - Val(Val(OCr) + Val(DuesCr) + Val(CashDr) + Val(BankCr) + Val(ChequeReturnDr) + Val(BankCharges))
+            CBalance = Val(Val(OCr) + Val(DuesCr) + Val(CashCr) + Val(BankCr) + Val(ChequeReturnDr) + Val(BankCharges)) - Val(Val(Val(ODr) + Val(DuesDr) + CashDr) + Val(BankDr) + Val(DN) + Val(Disc))
             Var1 = Mid(CBalance, 1, 1)
             If Var1 = "-" Then
                 CBalance = Mid(CBalance, 2, CBalance.Length)

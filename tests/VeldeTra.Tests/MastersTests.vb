@@ -762,4 +762,20 @@ Public Class MastersTests
         Assert.Equal(TextOf(f, "lblDr"), TextOf(f, "lblCr"))
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub TrialBalanceAgreesWhenTaxDueIsPaidInCash()
+        Company()
+        Account("A0000001", "GST PAYABLE", "Duties and Taxes", "0", "300")
+        getSQLResult("Update tblGroupMaster set ODr='300',OCr='0' where Name='Cash In Hand'", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,AcGroup,Dated,Debit,Credit,Disc,Interest,BankCharges,Mode,ChequeReturn) values('1','A0000001','Duties and Taxes','" & Day & "','100','0','0','0','0','Cash',False)", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmTrailBalance
+        f.Show()
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        ' Tax of 300 due, 100 of it paid: 200 left in cash against 200 still due.
+        Assert.Equal("200.00", TextOf(f, "lblDr"))
+        Assert.Equal(TextOf(f, "lblDr"), TextOf(f, "lblCr"))
+        CloseAll()
+    End Sub
 End Class
