@@ -3,6 +3,7 @@ Imports System.Data.OleDb
 Imports Microsoft.Office.Interop
 Public Class Form5ValradorPromotional
     Dim strDestination As String
+    Dim existingExcel As Process() = {}
     Dim ValradorIdNew As String
     Dim UserNameNew As String
     Dim ValradorIdUpdate As String
@@ -187,6 +188,7 @@ Public Class Form5ValradorPromotional
             If strDestination <> "" And txtExcelSheetName.Text <> "" Then
 
 
+                existingExcel = Process.GetProcessesByName("EXCEL")
                 Dim xlApp As New Excel.ApplicationClass
                 Dim Workbook As Excel.Workbook
                 Dim WorkSheet As Excel.Worksheet
@@ -382,12 +384,11 @@ Public Class Form5ValradorPromotional
         Dim ex As Exception
 
         Try
-            ' This ends every process named EXCEL that the current account can reach, not only the
-            ' one started above.
+            ' This ends the processes named EXCEL that weren't running before the import began.
             myProcesses = Process.GetProcessesByName("EXCEL")
-            'loop through all running excel processes and kill them
+            'loop through the excel processes started since and kill them
             For Each myProcess In myProcesses
-                myProcess.Kill()
+                If Array.FindIndex(existingExcel, Function(x) x.Id = myProcess.Id) < 0 Then myProcess.Kill()
             Next
         Catch ex
         End Try
@@ -438,6 +439,7 @@ Public Class Form5ValradorPromotional
             If strDestination <> "" And txtExcelSheetName.Text <> "" Then
 
 
+                existingExcel = Process.GetProcessesByName("EXCEL")
                 Dim xlApp As New Excel.ApplicationClass
                 Dim Workbook As Excel.Workbook
                 Dim WorkSheet As Excel.Worksheet

@@ -9,7 +9,12 @@ Partial Module ModFunction
         Dim c As Integer
         Dim fin As String = ""
         Dim objExcel As Object
-        objExcel = CreateObject("Excel.Application")
+        Dim existingExcel As Process() = Process.GetProcessesByName("EXCEL")
+        Try
+            objExcel = CreateObject("Excel.Application")
+        Catch
+            objExcel = Nothing
+        End Try
 
         If objExcel Is Nothing Then
 
@@ -63,7 +68,7 @@ Partial Module ModFunction
 
             For Each p As Process In oProcess
 
-                p.Kill()
+                If Array.FindIndex(existingExcel, Function(x) x.Id = p.Id) < 0 Then p.Kill()
 
             Next
 
@@ -94,16 +99,18 @@ Partial Module ModFunction
         End If
 
         URL = My.Settings.SMSGateway & "/sms/user/balance_check.php?username=" & SMSUserName & "&pass=" & SMSPassword
-        Dim webclient As New System.Net.WebClient
-        Dim reader As System.IO.Stream = webclient.OpenRead(URL)
-        Dim streamreader As System.IO.StreamReader
-        streamreader = New System.IO.StreamReader(reader)
+        Using webclient As New System.Net.WebClient
+            Using reader As System.IO.Stream = webclient.OpenRead(URL)
+                Dim streamreader As System.IO.StreamReader
+                streamreader = New System.IO.StreamReader(reader)
 
-        Dim a As String
-        a = streamreader.ReadToEnd()
-        reader.Close()
-        streamreader.Close()
-        Var1 = a
+                Dim a As String
+                a = streamreader.ReadToEnd()
+                reader.Close()
+                streamreader.Close()
+                Var1 = a
+            End Using
+        End Using
     End Sub
     Private Sub Downloader()
         RemoteFile = "http://erp-updates.example/Update/Update.zip"
@@ -144,7 +151,12 @@ Partial Module ModFunction
         Dim ToFile As String
         FromFile = Updaterto
         ToFile = Updaterfrom
+        Err.Clear()
         FileCopy(ToFile, FromFile)
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+            Exit Sub
+        End If
         Kill(ToFile)
         Kill(Application.StartupPath() & "\Download\Update.zip")
     End Sub

@@ -232,7 +232,12 @@ Partial Public Class frmGSTReconciliation
         Dim proo As System.Diagnostics.Process
         Dim headername As String = ""
 
-        objExcel = CreateObject("Excel.Application")
+        Dim existingExcel As Process() = Process.GetProcessesByName("EXCEL")
+        Try
+            objExcel = CreateObject("Excel.Application")
+        Catch
+            objExcel = Nothing
+        End Try
         If objExcel Is Nothing Then
             MsgBox("It appears that Excel is not installed on this machine. This operation requires MS Excel to be installed on this machine.", MsgBoxStyle.Critical)
         Else
@@ -275,11 +280,11 @@ Partial Public Class frmGSTReconciliation
                 MsgBox(ex.Message)
             End Try
 
-            ' This runs after both success and failure, and ends every process named EXCEL on the
-            ' machine, not only the one created above.
+            ' This runs after both success and failure, and ends the processes named EXCEL that were
+            ' not running before the export.
             pro = Process.GetProcessesByName("EXCEL")
             For Each proo In pro
-                proo.Kill()
+                If Array.FindIndex(existingExcel, Function(x) x.Id = proo.Id) < 0 Then proo.Kill()
             Next
         End If
     End Sub

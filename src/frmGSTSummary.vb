@@ -40,7 +40,13 @@ Public Class frmGSTSummary
     Public Sub ExportToExcel(ByRef objDT As DataTable)
         Dim sheetName As String = ""
         ' Late binding through CreateObject, so no Excel type library is needed at compile time.
-        Dim objExcel = CreateObject("Excel.Application")
+        Dim existingExcel As Process() = Process.GetProcessesByName("EXCEL")
+        Dim objExcel As Object
+        Try
+            objExcel = CreateObject("Excel.Application")
+        Catch
+            objExcel = Nothing
+        End Try
         If objExcel Is Nothing Then
             MsgBox("It appears that Excel is not installed on this machine. This operation requires MS Excel to be installed on this machine.", MsgBoxStyle.Critical)
 
@@ -93,11 +99,11 @@ Public Class frmGSTSummary
 
         'Kill hidden excel process
         Dim ExcelProc() As Process
-        ' This ends every process named EXCEL on the machine, including any the user opened, not
-        ' only the one started above.
+        ' This ends the processes named EXCEL that were not running before the export, so the user's
+        ' own workbooks stay open.
         ExcelProc = Process.GetProcessesByName("EXCEL") 'All processes called "Excel"
         For Each clsProcess As Process In ExcelProc
-            clsProcess.Kill()
+            If Array.FindIndex(existingExcel, Function(x) x.Id = clsProcess.Id) < 0 Then clsProcess.Kill()
         Next
 
     End Sub

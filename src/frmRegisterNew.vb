@@ -1066,7 +1066,13 @@ Public Class frmRegisterNew
         Dim ColName As String = ""
         ' Late binding through the ProgID needs no Excel interop reference at build time; every
         ' member used below is resolved at run time.
-        Dim objExcel As Object = CreateObject("Excel.Application")
+        Dim existingExcel As Process() = Process.GetProcessesByName("EXCEL")
+        Dim objExcel As Object
+        Try
+            objExcel = CreateObject("Excel.Application")
+        Catch
+            objExcel = Nothing
+        End Try
         If objExcel Is Nothing Then
             MsgBox("It appears that Excel is not installed on this machine. This operation requires MS Excel to be installed on this machine.", MsgBoxStyle.Critical)
             Exit Sub
@@ -1120,12 +1126,12 @@ Public Class frmRegisterNew
             MsgBox(ex.Message)
         End Try
         Dim xlApp As Process()
-        ' This ends every process named EXCEL on the machine, not only the instance created above,
-        ' and it runs after the Catch as well.
+        ' This ends the processes named EXCEL that were not running before the export, so the user's
+        ' own workbooks stay open, and it runs after the Catch as well.
         xlApp = Diagnostics.Process.GetProcessesByName("EXCEL")
         Dim xlAp As Process
         For Each xlAp In xlApp
-            xlAp.Kill()
+            If Array.FindIndex(existingExcel, Function(x) x.Id = xlAp.Id) < 0 Then xlAp.Kill()
         Next
     End Sub
 

@@ -464,7 +464,12 @@ Public Class frmRegisterNewStoneChips
         Dim FileName As String = ""
 
         'Start a new workbook in Excel. If Excel not installed, trap error and exit
-        oExcel = CreateObject("Excel.Application")
+        Dim existingExcel As Process() = Process.GetProcessesByName("EXCEL")
+        Try
+            oExcel = CreateObject("Excel.Application")
+        Catch
+            oExcel = Nothing
+        End Try
         If oExcel Is Nothing Then
             MsgBox("It appears that Excel is not installed on this machine. This operation requires MS Excel to be installed on this machine.", MsgBoxStyle.Critical)
         Else
@@ -507,7 +512,7 @@ Public Class frmRegisterNewStoneChips
             Dim xlp As Process() = Process.GetProcessesByName(("EXCEL"))
 
             For Each p As Process In xlp
-                p.Kill()
+                If Array.FindIndex(existingExcel, Function(x) x.Id = p.Id) < 0 Then p.Kill()
             Next
         End If
     End Sub
