@@ -695,10 +695,14 @@ Partial Module ModFunction
 
     Public Sub FillComboStart(ByRef Combo As ComboBox, ByVal Cnn As OleDb.OleDbConnection, ByVal SQL As String, ByVal DisplayMember As String, Optional ByVal ValueMember As String = "")
         On Error Resume Next
-        ' Same steps as FillCombo, but rows come from conSoftStart.
+        ' Same steps as FillCombo, but rows come from conSoftStart and a failed query is shown.
         Dim da As New OleDb.OleDbDataAdapter(SQL, conSoftStart)
         Dim dt As New DataTable
         da.Fill(dt)
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description, MsgBoxStyle.OkOnly)
+            Err.Clear()
+        End If
 
         With Combo
             .Items.Clear()
