@@ -1146,7 +1146,7 @@ Public Class frmCompanyCreate
         nonNumberEntered = False
         ' Digits from the main row or the number pad, and Backspace, are let through. Every other
         ' key, Enter and Up included, sets the flag so that KeyPress suppresses its character.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -1169,7 +1169,7 @@ Public Class frmCompanyCreate
 
     Private Sub txtFDate22_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFDate22.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True

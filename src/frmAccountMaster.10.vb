@@ -97,9 +97,9 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtCreditLimit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCreditLimit.KeyDown
         nonNumberEntered = False
-        ' KeyCode ignores modifier keys, so each test here compares only the key itself. Enter and
+        ' KeyCode ignores modifier keys, so Shift is tested on its own beside the key. Enter and
         ' Up are not in the allowed set, so they also set the flag before navigation runs.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     ' Keys.Decimal is the keypad period and Keys.OemPeriod is the main-keyboard
@@ -199,7 +199,7 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtCreditDays_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCreditDays.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True

@@ -11,7 +11,7 @@ Partial Public Class frmAccountMaster
         nonNumberEntered = False
         ' Top-row digits and keypad digits pass. Backspace also passes so text can be deleted.
         ' Every other key marks its character for suppression.
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back Then
                 nonNumberEntered = True
             End If
@@ -104,7 +104,7 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtBillsForLocking_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBillsForLocking.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back Then
                 nonNumberEntered = True
             End If
@@ -350,7 +350,7 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtCredit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCredit.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back Then
                 If Not e.KeyCode = Keys.Decimal Then
                     If Not e.KeyCode = Keys.OemPeriod Then
@@ -409,7 +409,7 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtDrAmt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDebit.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back Then
                 If Not e.KeyCode = Keys.Decimal Then
                     If Not e.KeyCode = Keys.OemPeriod Then

@@ -461,7 +461,7 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtAreaSl_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAreaSl.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
+        If e.KeyCode < 48 OrElse e.KeyCode > 57 OrElse e.Shift Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> 8 Then
                     nonNumberEntered = True
@@ -485,7 +485,7 @@ Partial Public Class frmAccountMaster
     ''' </summary>
     Private Sub txtMarzine_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMarzine.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
+        If e.KeyCode < 48 OrElse e.KeyCode > 57 OrElse e.Shift Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> 8 Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -220,9 +220,9 @@ Partial Public Class frmAccountMaster
         ' every keystroke after it.
         nonNumberEntered = False
         ' The keys let through are the top-row digits 0-9, the keypad digits, Backspace, the
-        ' keypad decimal point and the main period key. The test uses KeyCode, so modifiers are
-        ' ignored. For example, Shift+1 passes as D1.
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        ' keypad decimal point and the main period key. A digit key with Shift, such as Shift+1,
+        ' is flagged.
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

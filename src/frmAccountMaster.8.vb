@@ -193,7 +193,6 @@ Partial Public Class frmAccountMaster
             ' goes on to the further checks below.
             Case Is < Keys.D0, Is > Keys.D9
                 ' Number-pad digits (Keys.NumPad0 to NumPad9, 96 to 105) also count as numbers.
-                ' Only KeyCode is tested, not the Shift state.
                 If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                     If e.KeyCode <> Keys.Back Then
                         ' Backspace, the number-pad decimal and the main period key are also
@@ -206,6 +205,9 @@ Partial Public Class frmAccountMaster
                         End If
                     End If
                 End If
+            Case Else
+                ' A shifted digit gives a symbol, not a digit.
+                nonNumberEntered = e.Shift
         End Select
 
 

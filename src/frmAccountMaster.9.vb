@@ -9,7 +9,7 @@ Partial Public Class frmAccountMaster
         ' the top row or the keypad, Backspace and the keypad decimal key count as numeric.
         ' Everything else sets it, including Enter, Up and the period on the main keyboard.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -491,7 +491,7 @@ Partial Public Class frmAdmissionMaster
     ''' <summary>Amounts take digits and the decimal point only.</summary>
     Private Sub Amount_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRebate.KeyDown, txtRebateHostel.KeyDown, txtRebateTransport.KeyDown, txtSecurityMoney.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back And e.KeyCode <> Keys.Decimal And e.KeyCode <> Keys.OemPeriod Then
                     nonNumberEntered = True

@@ -721,7 +721,7 @@ Public Class frmBilty
         ' handlers must stay attached for the filter to work. Digits, keypad digits, Backspace and
         ' both period keys pass. Minus does not, so negative amounts cannot be typed.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -740,7 +740,7 @@ Public Class frmBilty
     End Sub
     Private Sub txtFreight_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtFreight.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -763,7 +763,7 @@ Public Class frmBilty
     End Sub
     Private Sub txtKanta_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtKanta.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -784,7 +784,7 @@ Public Class frmBilty
     End Sub
     Private Sub txtGR_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtGR.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -803,7 +803,7 @@ Public Class frmBilty
     End Sub
     Private Sub txtCGSTPer_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCGSTPer.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -824,7 +824,7 @@ Public Class frmBilty
     End Sub
     Private Sub txtIGSTPer_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtIGSTPer.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -845,7 +845,7 @@ Public Class frmBilty
     End Sub
     Private Sub txtAdvance_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtAdvance.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -419,7 +419,7 @@ Public Class frmBookCirculation
         nonNumberEntered = False
         ' KeyDown decides and KeyPress suppresses: any key other than a digit or Backspace sets
         ' nonNumberEntered, and the KeyPress handler then drops the character.
-        If Not ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9)) Then
+        If Not ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9 AndAlso Not e.Shift) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9)) Then
             If Not (e.KeyCode = Keys.Back) Then
                 nonNumberEntered = True
             End If
@@ -474,7 +474,7 @@ Public Class frmBookCirculation
 
     Private Sub txtUserNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtUserNo.KeyDown
         nonNumberEntered = False
-        If Not ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9)) Then
+        If Not ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9 AndAlso Not e.Shift) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9)) Then
             If Not (e.KeyCode = Keys.Back) Then
                 nonNumberEntered = True
             End If
@@ -674,7 +674,7 @@ Public Class frmBookCirculation
 
     Private Sub txtSearchIssueNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSearchIssueNo.KeyDown
         nonNumberEntered = False
-        If Not ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9)) Then
+        If Not ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9 AndAlso Not e.Shift) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9)) Then
             If Not (e.KeyCode = Keys.Back) Then
                 nonNumberEntered = True
             End If
@@ -790,7 +790,7 @@ Public Class frmBookCirculation
 
     Private Sub txtLDays_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLDays.KeyDown
         nonNumberEntered = False
-        If Not ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9)) Then
+        If Not ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9 AndAlso Not e.Shift) OrElse (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9)) Then
             If Not (e.KeyCode = Keys.Back) Then
                 nonNumberEntered = True
             End If

@@ -40,7 +40,7 @@ Partial Public Class frmCashBook
         ' keypad digits, Backspace and the keypad decimal point. The main-keyboard period key is
         ' not in the list.
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso _
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift) AndAlso _
         (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
             If e.KeyCode <> Keys.Back Then
                 If e.KeyCode <> Keys.Decimal Then
@@ -234,7 +234,7 @@ Partial Public Class frmCashBook
 
     Private Sub txtCredit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCredit.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso _
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift) AndAlso _
         (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
             If e.KeyCode <> Keys.Back Then
                 If e.KeyCode <> Keys.Decimal Then
@@ -290,7 +290,7 @@ Partial Public Class frmCashBook
 
     Private Sub txtDisc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDisc.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) _
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift) _
        AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
             If e.KeyCode <> Keys.Back Then
                 If e.KeyCode <> Keys.Decimal Then
@@ -634,7 +634,7 @@ Partial Public Class frmCashBook
 
     Private Sub txtBankCharges_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBankCharges.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) AndAlso _
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift) AndAlso _
         (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
             If e.KeyCode <> Keys.Back Then
                 If e.KeyCode <> Keys.Decimal Then

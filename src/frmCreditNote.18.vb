@@ -10,7 +10,7 @@ Partial Public Class frmCreditNote
         ' Key codes 48-57 are the top-row digits and 96-105 the keypad digits. Backspace is
         ' also let through; any other key, including Enter, arrows and function keys, leaves
         ' the flag True.
-        If Not ((e.KeyCode >= 48 And e.KeyCode <= 57)) Then
+        If Not ((e.KeyCode >= 48 And e.KeyCode <= 57)) Or e.Shift Then
             If Not ((e.KeyCode >= 96 And e.KeyCode <= 105)) Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -109,7 +109,7 @@ Partial Public Class frmCreditNote
 
     Private Sub txtBonus2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBonus2.KeyDown
         nonNumberEntered = False
-        If Not ((e.KeyCode >= 48 And e.KeyCode <= 57)) Then
+        If Not ((e.KeyCode >= 48 And e.KeyCode <= 57)) Or e.Shift Then
             If Not ((e.KeyCode >= 96 And e.KeyCode <= 105)) Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -194,7 +194,7 @@ Partial Public Class frmCreditNote
 
         ' The discount field also lets through both decimal point keys, keypad and main
         ' keyboard, so fractional values can be typed. The bonus fields do not.
-        If Not ((e.KeyCode >= 48 And e.KeyCode <= 57)) Then
+        If Not ((e.KeyCode >= 48 And e.KeyCode <= 57)) Or e.Shift Then
             If Not ((e.KeyCode >= 96 And e.KeyCode <= 105)) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

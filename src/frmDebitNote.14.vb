@@ -163,7 +163,7 @@ Partial Public Class frmDebitNote
         ' Reset on every key. It becomes True for any key that is not a top-row or keypad digit,
         ' Backspace, or a decimal-point key, so Enter and the arrow keys also set it.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -310,7 +310,7 @@ Partial Public Class frmDebitNote
         ' Unlike the rate box, Decimal and OemPeriod are flagged here, so only whole numbers count
         ' as numeric keys.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -390,7 +390,7 @@ Partial Public Class frmDebitNote
     Private Sub txtRpl_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRpl.KeyDown
         ' Same numeric-key rule as Free: digits and Backspace only.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True

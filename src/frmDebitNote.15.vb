@@ -2,9 +2,8 @@ Partial Public Class frmDebitNote
     Inherits System.Windows.Forms.Form
     Private Sub txtBonus1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBonus1.KeyDown
         nonNumberEntered = False
-        ' KeyCode carries no modifier bits, so Shift+5 still reads as D5 and leaves the flag
-        ' False; the range checks only look at which physical key was pressed.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        ' KeyCode carries no modifier bits, so Shift is tested apart and Shift+5 sets the flag.
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -98,7 +97,7 @@ Partial Public Class frmDebitNote
     End Sub
     Private Sub txtBonus2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBonus2.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -175,7 +174,7 @@ Partial Public Class frmDebitNote
     End Sub
     Private Sub txtDisc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDisc.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     ' Unlike the bonus boxes, the discount box also accepts the numpad Decimal key

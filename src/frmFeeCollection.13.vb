@@ -627,7 +627,7 @@ Partial Public Class frmFeeCollection
         ' KeyDown only records whether the key is allowed. KeyPress then blocks the character,
         ' because KeyDown alone cannot stop it being typed. Digits, Backspace and the keypad
         ' decimal are allowed. The main-keyboard period is not.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -213,7 +213,7 @@ Partial Public Class frmFeeStructure
     ''' <summary>Enter moves to the next amount (the last one saves), Up to the one before.</summary>
     Private Sub txtHead_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtHead01.KeyDown, txtHead02.KeyDown, txtHead03.KeyDown, txtHead04.KeyDown, txtHead05.KeyDown, txtHead06.KeyDown, txtHead07.KeyDown, txtHead08.KeyDown, txtHead09.KeyDown, txtHead10.KeyDown, txtHead11.KeyDown, txtHead12.KeyDown, txtHead13.KeyDown, txtHead14.KeyDown, txtHead15.KeyDown, txtHead16.KeyDown, txtHead17.KeyDown, txtHead18.KeyDown, txtHead19.KeyDown, txtHead20.KeyDown, txtHead21.KeyDown, txtHead22.KeyDown, txtHead23.KeyDown, txtHead24.KeyDown, txtHead25.KeyDown, txtHead26.KeyDown, txtHead27.KeyDown, txtHead28.KeyDown, txtHead29.KeyDown, txtHead30.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back And e.KeyCode <> Keys.Decimal And e.KeyCode <> Keys.OemPeriod Then
                     nonNumberEntered = True

@@ -320,7 +320,7 @@ Public Class frmInterest
         nonNumberEntered = False
         ' 48–57 are top-row digits, 96–105 keypad digits, and 8 is Backspace; the decimal point is
         ' also let through. Any other key sets the flag so KeyPress discards its character.
-        If Not ((e.KeyCode >= 48 AndAlso e.KeyCode <= 57)) Then
+        If Not ((e.KeyCode >= 48 AndAlso e.KeyCode <= 57)) OrElse e.Shift Then
             If Not ((e.KeyCode >= 96 AndAlso e.KeyCode <= 105)) Then
                 If e.KeyCode <> 8 AndAlso e.KeyCode <> Keys.Decimal AndAlso e.KeyCode <> Keys.OemPeriod Then
                     nonNumberEntered = True
@@ -341,7 +341,7 @@ Public Class frmInterest
 
     Private Sub txtGDays_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtGDays.KeyDown
         nonNumberEntered = False
-        If Not ((e.KeyCode >= 48 AndAlso e.KeyCode <= 57)) Then
+        If Not ((e.KeyCode >= 48 AndAlso e.KeyCode <= 57)) OrElse e.Shift Then
             If Not ((e.KeyCode >= 96 AndAlso e.KeyCode <= 105)) Then
                 If e.KeyCode <> 8 AndAlso e.KeyCode <> Keys.Decimal AndAlso e.KeyCode <> Keys.OemPeriod Then
                     nonNumberEntered = True

@@ -472,7 +472,7 @@ Public Class frmLaborEntry
         ' KeyDown runs before KeyPress, so this flag lets KeyPress cancel the character. Digits,
         ' keypad digits, backspace and the decimal point are allowed.
         nonNumberEntered = False
-        If Not ((e.KeyCode >= Keys.D0) AndAlso (e.KeyCode <= Keys.D9)) Then
+        If Not ((e.KeyCode >= Keys.D0) AndAlso (e.KeyCode <= Keys.D9)) OrElse e.Shift Then
             If Not ((e.KeyCode >= Keys.NumPad0) AndAlso (e.KeyCode <= Keys.NumPad9)) Then
                 If Not (e.KeyCode = Keys.Back) Then
                     If Not (e.KeyCode = Keys.Decimal) Then
@@ -503,7 +503,7 @@ Public Class frmLaborEntry
 
     Private Sub txtRate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRate.KeyDown
         nonNumberEntered = False
-        If Not ((e.KeyCode >= Keys.D0) AndAlso (e.KeyCode <= Keys.D9)) Then
+        If Not ((e.KeyCode >= Keys.D0) AndAlso (e.KeyCode <= Keys.D9)) OrElse e.Shift Then
             If Not ((e.KeyCode >= Keys.NumPad0) AndAlso (e.KeyCode <= Keys.NumPad9)) Then
                 If Not (e.KeyCode = Keys.Back) Then
                     If Not (e.KeyCode = Keys.Decimal) Then
@@ -552,7 +552,7 @@ Public Class frmLaborEntry
 
     Private Sub txtWeight_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtWeight.KeyDown
         nonNumberEntered = False
-        If Not ((e.KeyCode >= Keys.D0) AndAlso (e.KeyCode <= Keys.D9)) Then
+        If Not ((e.KeyCode >= Keys.D0) AndAlso (e.KeyCode <= Keys.D9)) OrElse e.Shift Then
             If Not ((e.KeyCode >= Keys.NumPad0) AndAlso (e.KeyCode <= Keys.NumPad9)) Then
                 If Not (e.KeyCode = Keys.Back) Then
                     If Not (e.KeyCode = Keys.Decimal) Then

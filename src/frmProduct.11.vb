@@ -163,7 +163,7 @@ Partial Public Class frmProduct
         ' KeyDown fires before KeyPress, so this sets the flag that txtCess_KeyPress reads to drop
         ' the character. Only top-row digits, keypad digits, Backspace, Keys.Decimal and key code
         ' 190 leave it False. Enter and the arrow keys set it True, but they are handled below.
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -275,7 +275,7 @@ Partial Public Class frmProduct
 
     Private Sub txtGST_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtGST.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -82,10 +82,10 @@ Partial Public Class frmProduct
     ''' </summary>
     Private Sub txtMinMarzine_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMinimumMarzine.KeyDown
         nonNumberEntered = False
-        ' KeyCode carries no modifier bits, so Shift with a digit key still counts as a digit
-        ' here. Keys.D0 to Keys.D9 and Keys.NumPad0 to Keys.NumPad9 are each contiguous ranges,
+        ' KeyCode carries no modifier bits, so Shift is tested apart and a shifted digit key is
+        ' flagged. Keys.D0 to Keys.D9 and Keys.NumPad0 to Keys.NumPad9 are each contiguous ranges,
         ' which is why range comparisons are used.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     ' Keys.Decimal is the keypad point and Keys.OemPeriod is the main keyboard
@@ -163,7 +163,7 @@ Partial Public Class frmProduct
     ''' </summary>
     Private Sub txtMinimumQty_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMinimumQty.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -232,7 +232,7 @@ Partial Public Class frmProduct
     ''' </summary>
     Private Sub txtMaximumQty_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMaximumQty.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True

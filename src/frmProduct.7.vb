@@ -298,7 +298,7 @@ Partial Public Class frmProduct
         ' Flags every key except top-row digits, keypad digits, Backspace and the two period keys.
         ' Enter and the arrow keys are flagged too.
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9) Or e.Shift Then
             If (e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -356,7 +356,7 @@ Partial Public Class frmProduct
     End Sub
     Private Sub txtSalesRateA_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSalesRateA.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9) Or e.Shift Then
             If (e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -340,7 +340,7 @@ Partial Public Class frmPurchase
     Private Sub TxtMRP_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMrp.KeyDown
         ' Reset on every key, so a rejected key never blocks the next one.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then 'Determine whether the keystroke is a number from the top of the keyboard.
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then 'Determine whether the keystroke is a number from the top of the keyboard.
             'Determine whether the keystroke is a number from the keypad.
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 'Determine whether the keystroke is a backspace.

@@ -299,7 +299,7 @@ Partial Public Class frmPurchase
         ' This flag is reset on every key. Top-row and keypad digits, Backspace and both period
         ' keys count as numeric. Enter, arrows and F8 set it to True.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
 
                 If e.KeyCode <> Keys.Back Then
@@ -402,7 +402,7 @@ Partial Public Class frmPurchase
     End Sub
     Private Sub txtSRateB_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSRateB.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
 
                 If e.KeyCode <> Keys.Back Then
@@ -450,7 +450,7 @@ Partial Public Class frmPurchase
     End Sub
     Private Sub txtSRateC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSRateC.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
 
                 If e.KeyCode <> Keys.Back Then
@@ -501,7 +501,7 @@ Partial Public Class frmPurchase
     ''' </summary>
     Private Sub txtSDisc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSDisc.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
 
                 If e.KeyCode <> Keys.Back Then

@@ -11,7 +11,7 @@ Partial Public Class frmPurchase
     Private Sub txtSBonus1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSBonus1.KeyDown
         nonNumberEntered = False
         ' Determine whether keystroke is a number from the top of the keyboard.
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             ' Determine whether keystroke is a number from the keypad.
             If e.KeyCode < System.Windows.Forms.Keys.NumPad0 Or e.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 ' Determine whether keystroke is a backspace.
@@ -54,7 +54,7 @@ Partial Public Class frmPurchase
     Private Sub txtSBonus2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSBonus2.KeyDown
         nonNumberEntered = False
         ' Determine whether keystroke is a number from the top of the keyboard.
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             ' Determine whether keystroke is a number from the keypad.
             If e.KeyCode < System.Windows.Forms.Keys.NumPad0 Or e.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 ' Determine whether keystroke is a backspace.
@@ -97,7 +97,7 @@ Partial Public Class frmPurchase
     Private Sub txtSCst_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSCst.KeyDown
         nonNumberEntered = False
         ' Determine whether keystroke is a number from the top of the keyboard.
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             ' Determine whether keystroke is a number from the keypad.
             If e.KeyCode < System.Windows.Forms.Keys.NumPad0 Or e.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 ' Determine whether keystroke is a backspace.
@@ -143,7 +143,7 @@ Partial Public Class frmPurchase
     Private Sub txtSExice_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSExice.KeyDown
         nonNumberEntered = False
         ' Determine whether keystroke is a number from the top of the keyboard.
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             ' Determine whether keystroke is a number from the keypad.
             If e.KeyCode < System.Windows.Forms.Keys.NumPad0 Or e.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 ' Determine whether keystroke is a backspace.
@@ -190,7 +190,7 @@ Partial Public Class frmPurchase
     Private Sub txtSSurcharge_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSSurcharge.KeyDown
         nonNumberEntered = False
         ' Determine whether keystroke is a number from the top of the keyboard.
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             ' Determine whether keystroke is a number from the keypad.
             If e.KeyCode < System.Windows.Forms.Keys.NumPad0 Or e.KeyCode > System.Windows.Forms.Keys.NumPad9 Then
                 ' Determine whether keystroke is a backspace.

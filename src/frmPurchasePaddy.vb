@@ -439,7 +439,7 @@ Public Class frmPurchasePaddy
     End Sub
     Private Sub txtLamba_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtLamba.KeyDown
         nonNumberEntered = False
-        If Not (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) Then
+        If Not (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse e.Shift Then
             If Not (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -389,7 +389,7 @@ Partial Public Class frmRetailSale
         ' swallows the character. Allowed keys are top-row digits, keypad digits, Backspace,
         ' keypad decimal and period.
         nonNumberEntered = False
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

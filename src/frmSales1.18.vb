@@ -13,7 +13,7 @@ Partial Public Class frmSales1
         ' flagged too, so their characters are swallowed.
         nonNumberEntered = False
 
-        If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+        If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
 
         Else
 
@@ -171,7 +171,7 @@ Partial Public Class frmSales1
     Private Sub txtQty_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtQty.KeyDown
         nonNumberEntered = False
 
-        If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+        If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
 
         Else
 

@@ -229,6 +229,7 @@ Partial Public Class frmSales1
         nonNumberEntered = False
         Select Case e.KeyCode
             Case Keys.D0 To Keys.D9
+                nonNumberEntered = e.Shift
             Case Keys.NumPad0 To Keys.NumPad9
             Case Keys.Back
             Case Keys.Decimal

@@ -238,7 +238,7 @@ Partial Public Class frmSales2
         ' txtMrp_KeyPress drop the character. Digits, keypad digits, Backspace and both decimal
         ' point keys get through.
         nonNumberEntered = False
-        If e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9 Then
+        If e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9 AndAlso Not e.Shift Then
         ElseIf e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9 Then
         ElseIf e.KeyCode <> Keys.Back Then
             If e.KeyCode <> Keys.Decimal Then

@@ -7,7 +7,7 @@ Partial Public Class frmSales2
         ' A key outside the allowed set (top-row digits, keypad digits, Backspace, keypad point,
         ' period, minus and keypad minus) sets nonNumberEntered here. KeyDown fires before
         ' KeyPress, so txtQty_KeyPress can then drop the character.
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -5,7 +5,7 @@ Partial Public Class frmSales2
         ' The flag is reset on every key press. It is then set for anything but top-row digits,
         ' numpad digits and Backspace, so this field accepts whole numbers only.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
 
                 If e.KeyCode <> Keys.Back Then
@@ -97,7 +97,7 @@ Partial Public Class frmSales2
         ' Same as the bonus field, but Decimal and OemPeriod are also allowed, so a fractional
         ' discount can be typed.
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
 
                 If e.KeyCode <> Keys.Back Then

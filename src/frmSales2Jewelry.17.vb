@@ -10,7 +10,7 @@ Partial Public Class frmSales2Jewelry
         ' nonNumberEntered and swallows the character. Allowed keys are top-row and keypad digits,
         ' Backspace, decimal point, period and minus. Every other key, Enter included, is marked
         ' as non-numeric.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

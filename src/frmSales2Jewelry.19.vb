@@ -7,7 +7,7 @@ Partial Public Class frmSales2Jewelry
         ' (8), keypad decimal (110) and the period key (190). Every other key, including Enter and
         ' the function keys, sets nonNumberEntered. The flag is cleared on each keystroke first,
         ' so it only ever reflects the most recent key.
-        If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
+        If e.KeyCode < 48 OrElse e.KeyCode > 57 OrElse e.Shift Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> 8 Then
                     If e.KeyCode <> 110 Then
@@ -94,7 +94,7 @@ Partial Public Class frmSales2Jewelry
 
     Private Sub txtDisc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDisc.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
+        If e.KeyCode < 48 OrElse e.KeyCode > 57 OrElse e.Shift Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> 8 Then
                     If e.KeyCode <> 110 Then

@@ -15,7 +15,7 @@ Partial Public Class frmSales3
 
         ' Allowed keys are top-row digits (48-57), keypad digits (96-105), Backspace, decimal
         ' point, period and both minus keys. Every other key, Enter included, sets the flag.
-        If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
+        If e.KeyCode < 48 OrElse e.KeyCode > 57 OrElse e.Shift Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then

@@ -10,7 +10,7 @@ Partial Public Class frmSales3
         ' Key codes 48–57 are the top-row digits and 96–105 are the numeric keypad digits. Every
         ' other key except Backspace sets nonNumberEntered, including Enter, arrows and function
         ' keys.
-        If (e.KeyCode < 48 OrElse e.KeyCode > 57) Then
+        If (e.KeyCode < 48 OrElse e.KeyCode > 57) OrElse e.Shift Then
             If (e.KeyCode < 96 OrElse e.KeyCode > 105) Then
                 If Not (e.KeyCode = Keys.Back) Then
                     nonNumberEntered = True
@@ -122,7 +122,7 @@ Partial Public Class frmSales3
 
     Private Sub txtBonus2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBonus2.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < 48 OrElse e.KeyCode > 57) Then
+        If (e.KeyCode < 48 OrElse e.KeyCode > 57) OrElse e.Shift Then
             If (e.KeyCode < 96 OrElse e.KeyCode > 105) Then
                 If Not (e.KeyCode = Keys.Back) Then
                     nonNumberEntered = True
@@ -213,7 +213,7 @@ Partial Public Class frmSales3
 
     Private Sub txtDisc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDisc.KeyDown
         nonNumberEntered = False
-        If (e.KeyCode < 48 OrElse e.KeyCode > 57) Then
+        If (e.KeyCode < 48 OrElse e.KeyCode > 57) OrElse e.Shift Then
             If (e.KeyCode < 96 OrElse e.KeyCode > 105) Then
                 If Not (e.KeyCode = Keys.Back) Then
                     ' Unlike the bonus fields, the discount also accepts the keypad decimal point

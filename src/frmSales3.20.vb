@@ -290,10 +290,10 @@ Partial Public Class frmSales3
     Private Sub txtCB_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCB.KeyDown
         ' Top-row digits, keypad digits and Backspace are accepted. Any other key, including the
         ' decimal point, Delete, Enter and arrows, marks the key as non-numeric. KeyCode ignores
-        ' modifiers, so Shift with a digit still counts as a digit.
+        ' modifiers, so Shift is tested apart and Shift with a digit is marked too.
         nonNumberEntered = False
 
-        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) Then
+        If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9) OrElse e.Shift Then
             If (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True

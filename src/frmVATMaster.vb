@@ -462,7 +462,7 @@ Public Class frmVATMaster
         ' KeyDown fires before KeyPress for the same key, so the flag set here decides whether
         ' txtPer_KeyPress discards the character. Allowed keys are the top-row digits, keypad
         ' digits, Backspace, keypad decimal and period.
-        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 Or e.KeyCode > Keys.D9 Or e.Shift Then
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
