@@ -126,7 +126,7 @@ Partial Public Class frmAccountMaster
 
     Private Sub fillgridDues()
         Try
-            strQuery = "select InvNo,Dated,DueDate,Debit, Credit,Remarks,OpDate as [OpeningDate],Company from tblDuesMaster where AccountNo = '" & Me.txtAcNo.Text & "' and FullPaid ='N' order by DuesId desc"
+            strQuery = "select InvNo,Dated,DueDate,Debit, Credit,Remarks,OpDate as [OpeningDate],Company from tblDuesMaster where AccountNo = '" & Replace(Me.txtAcNo.Text, "'", "''") & "' and FullPaid ='N' order by DuesId desc"
             mytable = getSQLResult(strQuery, False)
             Me.gridDues.DataSource = mytable
             Dim expr() As Integer = {70, 90, 90, 70, 70, 140, 90, 100}
@@ -168,7 +168,7 @@ Partial Public Class frmAccountMaster
             End If
             strQuery = "Delete * from tblDuesMaster where DuesId = ? and InvNo = ? and Dated = ? and AccountNo = ?"
             ExecuteWithParameters(strQuery, DuesId, Me.txtInvNo.Text, Me.dtpDated.Value.Date, Me.txtAcNo.Text)
-            LoadDues("SELECT * FROM tblDuesMaster order by DuesId")
+            LoadDues("SELECT * FROM tblDuesMaster where AccountNo = ? order by DuesId", Me.txtAcNo.Text)
             Me.lblMsg.Text = "Delete successfully."
             If BackgroundMusic = "True" Then
                 Var1 = Application.StartupPath + "\Files\Audio\DataDelete.mp3"
