@@ -146,7 +146,7 @@ Public Class frmAttendance
                     Exit Sub
                 End If
             End If
-            Call getSQLResult("Delete * from tblEmployeeAttendance where Id='" & txtId.Text & " ' ", False)
+            Call getSQLResult("Delete * from tblEmployeeAttendance where Id='" & txtId.Text & "' ", False)
             ' After a delete, the form shows the record with the highest remaining Id.
             Call MaxCode()
             If txtId.Text <> "" Then
@@ -306,6 +306,8 @@ Public Class frmAttendance
         cmdDelete.Enabled = True
         cmdGrid.Enabled = True
         cmdSave.Enabled = False
+        flagInsert = False
+        flagUpdate = False
         Call OnlyRead(True)
         Call EnabledTruePanel1(False)
     End Sub

@@ -479,6 +479,29 @@ Public Class SchoolTests
         m.Close()
     End Sub
 
+    ''' <summary>Searching for a record during New leaves New, so Update then saves over the record found.</summary>
+    <Fact>
+    Public Sub StaffAttendanceFoundDuringNewIsUpdated()
+        Dim m = OpenSchoolMenu()
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp) values('E0000001','SUNITA DEVI','Employee')", False)
+        Menu(m, "mnuEmployeeAttendance")
+        Dim t = Child(Of frmAttendance)(m)
+        Press(t, "cmdNew")
+        Find(Of ComboBox)(t, "cboEmployeeName").Text = "SUNITA DEVI"
+        Find(Of TextBox)(t, "txtDays").Text = "26"
+        Press(t, "cmdSave")
+        Press(t, "cmdNew")
+        Dim search = Find(Of ComboBox)(t, "cboSearch")
+        Run(t, "cboSearch_GotFocus1", search, EventArgs.Empty)
+        Run(t, "cboSearch_SelectedIndexChanged1", search, EventArgs.Empty)
+        Press(t, "cmdUpdate")
+        Find(Of TextBox)(t, "txtDays").Text = "24"
+        Press(t, "cmdSave")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblEmployeeAttendance")))
+        Assert.Equal("24", Scalar("Select Days from tblEmployeeAttendance where EmployeeName='SUNITA DEVI'"))
+        m.Close()
+    End Sub
+
     <Fact>
     Public Sub FeeNoticeListsWhatEachStudentOwesUpToTheMonth()
         Dim m = OpenSchoolMenu()
