@@ -30,7 +30,8 @@ Public Class frmBackupEmail
             SMTP_Send.Host = txtHost.Text
             SMTP_Send.UseDefaultCredentials = False
             SMTP_Send.Credentials = Credential
-            Dim Message As New MailMessage(txtFrom.Text, txtTo.Text)
+            Using Message As New MailMessage()
+            Try
             Message.Subject = txtSubject.Text
             Message.Body = txtBody.Text
 
@@ -43,8 +44,7 @@ Public Class frmBackupEmail
                 Message.To.Add(MultiEmailString(ctr))
             Next
 
-            ' Replaces the sender set by the constructor, adding txtTeam as the display name with
-            ' UTF-8 encoding.
+            ' The sender, with txtTeam as the display name in UTF-8 encoding.
             Message.From = New MailAddress(txtFrom.Text, txtTeam.Text, System.Text.Encoding.UTF8)
 
             If ListBox1.Items.Count <> 0 Then
@@ -54,7 +54,11 @@ Public Class frmBackupEmail
             End If
 
             SMTP_Send.Send(Message)
+            Finally
             Message.Attachments.Dispose() ' lets go of the attached files, the year's database among them, as .NET's MailMessage.Dispose does (Mono's does not)
+            SMTP_Send.Dispose()
+            End Try
+            End Using
             MsgBox("Send Email successfully.")
             StartingConnection1()
         Catch

@@ -282,4 +282,23 @@ Public Class NetworkTests
         Assert.Equal("Restore successfully.", r.Controls.Find("lblMsg", True)(0).Text)
         Assert.Equal({"Before"}, getSQLResult("Select To1 from tblLetter", False).Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString))
     End Sub
+
+    <Fact>
+    Public Sub RestoreAfterABackupEmailThatFailedBringsTheEarlierDataBack()
+        ' No mail server listens, so the send fails.
+        Dim m = Menu()
+        getSQLResult("Insert into tblLetter(RefNo,To1,DeleteMode) values('L1','Before','N')", False)
+        m.mnuBackup.PerformClick()
+        getSQLResult("Insert into tblLetter(RefNo,To1,DeleteMode) values('L2','After','N')", False)
+        m.mnuBackupEmailToCompany.PerformClick()
+        Click(DefaultInstance(Of frmBackupEmail)(), "cmdSend")
+        Assert.Single(Seen)
+        Assert.NotEqual("Send Email successfully.", Seen(0))
+        m.mnuRestore.PerformClick()
+        Dim r = DefaultInstance(Of frmRestore)()
+        Find(Of ListBox)(r, "FileListBox1").SelectedIndex = 0
+        Click(r, "cmdRestore")
+        Assert.Equal("Restore successfully.", r.Controls.Find("lblMsg", True)(0).Text)
+        Assert.Equal({"Before"}, getSQLResult("Select To1 from tblLetter", False).Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString))
+    End Sub
 End Class
