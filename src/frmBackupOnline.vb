@@ -20,6 +20,10 @@ Public Class frmBackupOnline
 
 
             mytable = getSQLResult("Select BackupName,BackupDateTime,SL from tblBackup order by SL desc", False)
+            If mytable.Rows.Count = 0 Then
+                MsgBox("No backup found.")
+                Exit Sub
+            End If
             BackupName = mytable.Rows(0)(0).ToString()
 
             Dim FirstBackupLocation As String = DBLocation + "BackUp\" & BackupName & ".Accdb"
@@ -66,7 +70,7 @@ Public Class frmBackupOnline
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim AppExl As [Object]
         Dim NewSheet As [Object]
-        Dim RecordCount As Int16 = 0
+        Dim RecordCount As Int32 = 0
         AppExl = CreateObject("Excel.Application")
         NewSheet = AppExl.Workbooks.Add
         Using objReader As New System.IO.StreamReader("E:\ABC1.txt")
@@ -81,7 +85,6 @@ Public Class frmBackupOnline
         End Using
         AppExl.Visible = True
         NewSheet = Nothing
-        AppExl.Quit()
         AppExl = Nothing
     End Sub
 
