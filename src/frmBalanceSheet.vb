@@ -57,6 +57,7 @@ Public Class frmBalanceSheet
         lblOpeningStockAmount.Text = "0.00"
         lblPurchaseAccountAmount.Text = "0.00"
         lblSalesAccountAmount.Text = "0.00"
+        txtDirectExpenseAmount.Text = "0.00"
 
 
         lblClosingStock.Visible = False
@@ -68,7 +69,7 @@ Public Class frmBalanceSheet
         lblClosingStockAssestAmount.Text = "0.00"
 
         lblIndirectExapnseAmount.Text = "0.00"
-        lblIndirectExapnse.Text = "0.00"
+        lblIndirectIncomeAmount.Text = "0.00"
 
 
         lblCapitalAccount.Visible = False
@@ -191,7 +192,7 @@ Public Class frmBalanceSheet
                     ElseIf Var1 = "Indirect Expenses" Then
                         lblIndirectExapnseAmount.Text = Format(Val(Var2), "0.00")
                     ElseIf Var1 = "Indirect Income" Then
-                        lblIndirectIncomeAmount.Text = Format(Val(Var2), "0.00")
+                        lblIndirectIncomeAmount.Text = Format(Val(Var3), "0.00")
 
                     ElseIf Var1 = "Capital A/c" Then
 
@@ -306,13 +307,15 @@ Public Class frmBalanceSheet
             lblTotal1.Text = Format(Val(lblOpeningStockAmount.Text) + Val(lblPurchaseAccountAmount.Text) + Val(txtDirectExpenseAmount.Text), "0.00")
             lblTotal2.Text = Format(Val(lblSalesAccountAmount.Text) + Val(lblClosingStockAmount.Text), "0.00")
 
-            ' Only one of gross loss or gross profit is written per run. A tie falls into the
-            ' profit branch with 0.00.
+            ' One of gross loss or gross profit is written per run and the other is set to 0.00.
+            ' A tie falls into the profit branch with 0.00.
             If Val(lblTotal1.Text) > Val(lblTotal2.Text) Then
                 lblGrossLossAmount.Text = Format(Val(lblTotal1.Text) - Val(lblTotal2.Text), "0.00")
+                lblGrossProfitAmount.Text = "0.00"
                 lblTotal2.Text = lblTotal1.Text
             Else
                 lblGrossProfitAmount.Text = Format(Val(lblTotal2.Text) - Val(lblTotal1.Text), "0.00")
+                lblGrossLossAmount.Text = "0.00"
                 lblTotal1.Text = lblTotal2.Text
 
             End If
@@ -325,11 +328,17 @@ Public Class frmBalanceSheet
                 lblNetLossAmount.Text = Format(Val(lblTotal1.Text) - Val(lblTotal2.Text), "0.00")
                 lblNetLoss.Visible = True
                 lblNetLossAmount.Visible = True
+                lblNetProfitAmount.Text = "0.00"
+                lblNetProfit.Visible = False
+                lblNetProfitAmount.Visible = False
                 lblTotal2.Text = lblTotal1.Text
             Else
                 lblNetProfitAmount.Text = Format(Val(lblTotal2.Text) - Val(lblTotal1.Text), "0.00")
                 lblNetProfit.Visible = True
                 lblNetProfitAmount.Visible = True
+                lblNetLossAmount.Text = "0.00"
+                lblNetLoss.Visible = False
+                lblNetLossAmount.Visible = False
                 lblTotal1.Text = lblTotal2.Text
             End If
 
@@ -339,7 +348,7 @@ Public Class frmBalanceSheet
             lblTotal1.Text = Format(Val(lblNetProfitAmount.Text) + Val(lblCapitalAccountAmount.Text) + Val(lblLoanAccountAmount.Text) + Val(lblSundryCreditorsAmount.Text) + Val(lblSundryDebtorsAssestAmount.Text) + Val(lblCashInHandAssestAmount.Text) + Val(lblClosingStockAssestAmount.Text) + Val(lblBankAccountAssestAmount.Text) + Val(lblFixedAssestAssestAmount.Text) + Val(lblDutiesAndTaxesAssestAmount.Text), "0.00")
             ' Right-column total: net loss plus every right-column amount, including the
             ' "(Liabilities)" rows placed there.
-            lblTotal2.Text = Format(Val(lblNetLossAmount.Text) + Val(lblClosingStockAmount.Text) + Val(lblSundryDebtorsAmount.Text) + Val(lblCashInHandAmount.Text) + Val(lblBankAccountAmount.Text) + Val(lblDutiesAndTaxesAmount.Text) + Val(lblSundryCreditorLablitiesAmount.Text) + Val(lblLoanAccountLiabilitiesAmount.Text) + Val(lblCapitalAccountLiabilitiesAmount.Text), "0.00")
+            lblTotal2.Text = Format(Val(lblNetLossAmount.Text) + Val(lblClosingStockAmount.Text) + Val(lblSundryDebtorsAmount.Text) + Val(lblCashInHandAmount.Text) + Val(lblFixedAssestAmount.Text) + Val(lblBankAccountAmount.Text) + Val(lblDutiesAndTaxesAmount.Text) + Val(lblSundryCreditorLablitiesAmount.Text) + Val(lblLoanAccountLiabilitiesAmount.Text) + Val(lblCapitalAccountLiabilitiesAmount.Text), "0.00")
 
 
             ' The panel stays hidden until the first successful Fill. An exception before this

@@ -629,6 +629,21 @@ Public Class MastersTests
         CloseAll()
     End Sub
     <Fact>
+    Public Sub BalanceSheetSidesAgreeWithAFixedAssetBoughtForCash()
+        Company()
+        Account("A0000001", "OFFICE FURNITURE", "Fixed Assets")
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,AcGroup,Dated,Debit,Credit,Disc,Interest,BankCharges,Mode,ChequeReturn) values('1','A0000001','Fixed Assets','" & Day & "','300','0','0','0','0','Cash',False)", False)
+        CalculateSales2Stock = "False" : CalculateSales3Stock = "False"
+        Dim f As New frmBalanceSheet
+        f.Show()
+        Find(Of CheckBox)(f, "chkUpdate").Checked = True
+        Click(f, "cmdGo")
+        Assert.Equal("300.00", TextOf(f, "lblFixedAssestAmount"))
+        Assert.Equal("300.00", TextOf(f, "lblTotal2"))
+        Assert.Equal(TextOf(f, "lblTotal1"), TextOf(f, "lblTotal2"))
+        CloseAll()
+    End Sub
+    <Fact>
     Public Sub StockStatementIsWrittenLineByLine()
         Company()
         getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000001','SOAP','N')", False)
