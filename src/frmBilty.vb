@@ -97,10 +97,12 @@ Public Class frmBilty
         Else
             txtCGSTPer.Text = "0.00"
         End If
-        ' The amount is recomputed only for a non-zero percent. With a zero percent, a loaded
-        ' amount stays as it is, and an empty one becomes 0.00 below.
+        ' The amount is recomputed for a non-zero percent. With a zero percent the amount
+        ' becomes 0.00.
         If Not Val(txtCGSTPer.Text) = CDbl("0") Then
             txtCGSTAmount.Text = CStr(Val(Var1) * Val(txtCGSTPer.Text) / 100)
+        Else
+            txtCGSTAmount.Text = "0.00"
         End If
         If Not txtCGSTAmount.Text = "" Then
             txtCGSTAmount.Text = Format(CDec(txtCGSTAmount.Text), "0.00")
@@ -120,6 +122,8 @@ Public Class frmBilty
         ' Same rule as CGST. IGST is charged on the same base, independently of CGST and SGST.
         If Not Val(txtIGSTPer.Text) = CDbl("0") Then
             txtIGSTAmount.Text = CStr(Val(Var1) * Val(txtIGSTPer.Text) / 100)
+        Else
+            txtIGSTAmount.Text = "0.00"
         End If
         If Not txtIGSTAmount.Text = "" Then
             txtIGSTAmount.Text = Format(CDec(txtIGSTAmount.Text), "0.00")
@@ -492,6 +496,8 @@ Public Class frmBilty
         cmdSave.Enabled = False
         ReadOnlyPanel1(True)
         EnabledTruePanel1(False)
+        flagInsert = False
+        flagUpdate = False
     End Sub
 
     Private Sub gridView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gridView.Click
@@ -553,12 +559,12 @@ Public Class frmBilty
             txtSearch.Text = UCase(txtSearch.Text)
             Var1 = Mid(txtSearch.Text, 1, 1)
             ' A value starting with B is used as a full EntryNo. Anything else is read as the bare
-            ' number and padded, e.g. 42 becomes B0000042. CDec throws if that part is not
-            ' numeric.
+            ' number and padded, e.g. 42 becomes B0000042. Text that is not numeric is read
+            ' as 0.
             If Var1 = "B" Then
                 loadindividual("Select * from tblBilty where EntryNo='" & SqlText(txtSearch.Text) & "'")
             Else
-                txtSearch.Text = "B" & Format(CDec(txtSearch.Text), "0000000")
+                txtSearch.Text = "B" & Format(Val(txtSearch.Text), "0000000")
                 loadindividual("Select * from tblBilty where EntryNo='" & txtSearch.Text & "'")
             End If
         Else
@@ -819,7 +825,7 @@ Public Class frmBilty
             txtIGSTPer.Focus()
         ElseIf e.KeyCode = Keys.Up Then
             txtformat()
-            txtKanta.Focus()
+            txtGR.Focus()
         End If
     End Sub
     Private Sub txtIGSTPer_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtIGSTPer.KeyDown
@@ -908,12 +914,12 @@ Public Class frmBilty
     End Sub
     Private Sub txtSealNo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSealNo.KeyDown
         If e.KeyCode = Keys.Enter Then
-            txtInvNo.Text = UCase(txtInvNo.Text)
+            txtSealNo.Text = UCase(txtSealNo.Text)
             ' Enter on the last field saves directly. When neither flag is set, Submit runs no
             ' query and only resets the buttons.
             CmdSave_Click(Me, e)
         ElseIf e.KeyCode = Keys.Up Then
-            txtInvNo.Text = UCase(txtInvNo.Text)
+            txtSealNo.Text = UCase(txtSealNo.Text)
             cboGSTINPaidBy.Focus()
         End If
     End Sub

@@ -535,6 +535,29 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub BiltyTaxSetToNilOnUpdateLeavesTheTotal()
+        Company()
+        CashBookNew = "True" : CashBookUpdate = "True" : CashBookGrid = "True"
+        Dim f = DefaultInstance(Of frmBilty)()
+        f.Show()
+        Click(f, "CmdNew")
+        SetText(f, "txtFrom", "Patna")
+        SetText(f, "txtTo", "Gaya")
+        SetText(f, "txtConsignor", "RAM SUPPLIERS")
+        SetText(f, "txtConsignee", "SHYAM STORES")
+        SetText(f, "txtFreight", "1000")
+        SetText(f, "txtCGSTPer", "5")
+        Click(f, "cmdSave")
+        Assert.Equal(1100D, CDec(Scalar("Select Total from tblBilty where EntryNo='B0000001'")))
+        Click(f, "CmdUpdate")
+        SetText(f, "txtCGSTPer", "0")
+        Click(f, "cmdSave")
+        Assert.Equal(0D, CDec(Scalar("Select CGSTAmount from tblBilty where EntryNo='B0000001'")))
+        Assert.Equal(1000D, CDec(Scalar("Select Total from tblBilty where EntryNo='B0000001'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub LaborEntryIsSavedAtTheBagSizesRateAndDeleted()
         Company()
         AdjustmentNew = "True" : AdjustmentUpdate = "True" : AdjustmentDelete = "True"
