@@ -132,8 +132,8 @@ Public Class frmBookCirculation
                 strQuery = "insert into tblBookCirculation(UIdNew,UNameNew,IssueNo,Dated,DueDate,UserNo,Name,AccessionNo,Tittle,Author,AlmirahNo,Renewal,Category) values(?,?,?,?,?,?,?,?,?,?,?,?,?)"
                 values = New Object() {UserId, UserName, txtIssueNo.Text, dtpDated.Text, dtpDueDate.Text, txtUserNo.Text, txtName.Text, txtAccessionNo.Text, txtTittle.Text, txtAuthor.Text, txtAlmirahNo.Text, Renewal, cboCategory.Text}
             ElseIf flagInsert = False Then
-                strQuery = "update tblBookCirculation set UIdUpdate=?,UIdUpdate=?, Dated=?,DueDate=?,UserNo=?,Name=?,AccessionNo=?,Tittle=?,Author=?,AlmirahNo=?,Renewal=?,Category=? where IssueNo=?  "
-                values = New Object() {UserId, UserName, dtpDated.Text, dtpDueDate.Text, txtUserNo.Text, txtName.Text, txtAccessionNo.Text, txtTittle.Text, txtAuthor.Text, txtAlmirahNo.Text, Renewal, cboCategory.Text, txtIssueNo.Text}
+                strQuery = "update tblBookCirculation set UIdUpdate=?, Dated=?,DueDate=?,UserNo=?,Name=?,AccessionNo=?,Tittle=?,Author=?,AlmirahNo=?,Renewal=?,Category=? where IssueNo=?  "
+                values = New Object() {UserId, dtpDated.Text, dtpDueDate.Text, txtUserNo.Text, txtName.Text, txtAccessionNo.Text, txtTittle.Text, txtAuthor.Text, txtAlmirahNo.Text, Renewal, cboCategory.Text, txtIssueNo.Text}
             End If
             ExecuteParams(strQuery, values)
 
@@ -202,6 +202,7 @@ Public Class frmBookCirculation
             End If
             strQuery = "Delete * from tblBookCirculation where IssueNo=?  "
             ExecuteParams(strQuery, txtIssueNo.Text)
+            ExecuteParams("Update tblBookMaster set Available='Y' where AccessionNo=? ", txtAccessionNo.Text)
             ' After a delete, the form shows the newest remaining issue, or blank fields if the
             ' table is empty.
             MaxCode()
@@ -611,14 +612,19 @@ Public Class frmBookCirculation
     End Sub
 
     Private Sub txtLateFine_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLFine.LostFocus
-        If Not txtLFine.Text = "" Then
-            ' Normalises the fine to two decimals. An empty box is left as it is.
+        If Not txtLFine.Text = "" AndAlso IsNumeric(txtLFine.Text) Then
+            ' Normalises the fine to two decimals. An empty or non-numeric box is left as it is.
             txtLFine.Text = Format(CDec(txtLFine.Text), "0.00")
         End If
     End Sub
 
     Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
         txtSearchIssueNo.Text = UCase(txtSearchIssueNo.Text)
+        If txtSearchIssueNo.Text = "" Then
+            MsgBox("Please enter Issue No.")
+            txtSearchIssueNo.Focus()
+            Exit Sub
+        End If
         Dim prefix As String = Mid(txtSearchIssueNo.Text, 1, 1)
         If prefix = "I" Then
             If CountExists("select count(IssueNo) from tblBookCirculation where  IssueNo = ? and Received ='Y' ", txtSearchIssueNo.Text) Then
@@ -690,7 +696,7 @@ Public Class frmBookCirculation
     ''' old issue reads as received.
     ''' </summary>
     Private Sub cmdRenewal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRenewal.Click
-        If CountExists("select count(IssueNo) from tblBookCirculation where  IssueNo = ? and Received ='Y' ", txtSearchIssueNo.Text) Then
+        If CountExists("select count(IssueNo) from tblBookCirculation where  IssueNo = ? and Received ='Y' ", txtIssueNo.Text) Then
             MsgBox("Sorry! This book have already received.")
             txtSearchIssueNo.Focus()
             Exit Sub
@@ -870,7 +876,7 @@ Public Class frmBookCirculation
             dbSqlCommand.CommandText = "SELECT Photo1 FROM tblAdmission WHERE AdmNo = ?"
             dbSqlCommand.Parameters.AddWithValue("@AdmNo", txtUserNo.Text)
             dbSqlCommand.Connection = conSoft
-            Dim myData As OleDbDataReader = dbSqlCommand.ExecuteReader
+            Using myData As OleDbDataReader = dbSqlCommand.ExecuteReader
             myData.Read()
             Dim Img As Long
             Dim ByteOfImage() As Byte
@@ -884,6 +890,7 @@ Public Class frmBookCirculation
             PictureBox11.BackgroundImageLayout = ImageLayout.Stretch
             PictureBox11.Image = PhoImg
             PictureBox11.Visible = True
+            End Using
         Catch ex As Exception
             ' A null Photo1 fails with this cast message and is reported as "Photo not available".
             ' Any other error shows its own message.
@@ -893,6 +900,8 @@ Public Class frmBookCirculation
             Else
                 MsgBox(ex.Message)
             End If
+        Finally
+            dbSqlCommand.Dispose()
         End Try
     End Sub
 

@@ -452,6 +452,32 @@ Public Class SchoolTests
         m.Close()
     End Sub
 
+    ''' <summary>An issue not yet received is edited, then deleted: the book can be issued again.</summary>
+    <Fact>
+    Public Sub BookIssueIsUpdatedAndDeletedAndTheBookIsFreed()
+        Dim m = OpenSchoolMenu()
+        Menu(m, "mnuAdmission")
+        Dim adm = Admit(Child(Of frmAdmissionMaster)(m), "ASHA KUMARI", "RAM PRASAD", "1")
+        getSQLResult("Insert into tblBookMaster(AccessionNo,Tittle,Author1,Available,Status) values('B000001','Panchatantra','Vishnu Sharma','Y','Show')", False)
+        Menu(m, "mnuBookCirculation")
+        Dim b = Child(Of frmBookCirculation)(m)
+        Press(b, "cmdNew")
+        Find(Of TextBox)(b, "txtUserNo").Text = adm
+        Enter(b, "txtUserNo_KeyDown", "txtUserNo")
+        Find(Of TextBox)(b, "txtAccessionNo").Text = "B000001"
+        Enter(b, "txtAccessionNo_KeyDown", "txtAccessionNo")
+        Dim issue = Find(Of TextBox)(b, "txtIssueNo").Text
+        Press(b, "cmdUpdate")
+        Find(Of TextBox)(b, "txtAlmirahNo").Text = "R-7"
+        Press(b, "cmdSave")
+        Assert.Equal("R-7", Scalar("Select AlmirahNo from tblBookCirculation where IssueNo='" & issue & "'"))
+        Answers.Enqueue("Yes")
+        Press(b, "cmdDelete")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblBookCirculation")))
+        Assert.Equal("Y", Scalar("Select Available from tblBookMaster where AccessionNo='B000001'"))
+        m.Close()
+    End Sub
+
     <Fact>
     Public Sub DayBookListsTheDaysCashBookEntries()
         Dim m = OpenSchoolMenu()
