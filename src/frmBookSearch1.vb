@@ -87,6 +87,7 @@ Public Class frmBookSearch1
         ElseIf cboCategory.Text = "Publisher" Then
             FillCombo(cboSearch, conSoft, "select Name from tblGeneralMaster Where  Groupp='Publisher'  order by Name ", "Name", "")
         Else
+            cboCategory.Focus()
             MsgBox("Please select search by")
             Exit Sub
         End If
