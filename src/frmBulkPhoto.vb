@@ -3,6 +3,8 @@ Imports System.Text
 
 Public Class frmBulkPhoto
 
+    Private bPhotoFailed As Boolean
+
 
     Private Sub frmBulkPhoto_Load(sender As Object, e As EventArgs) Handles Me.Load
         lblMsg.Text = ""
@@ -45,6 +47,7 @@ Public Class frmBulkPhoto
 
         End If
         lblMsg.Text = "Please wait..."
+        bPhotoFailed = False
         mytable = getSQLResult("Select AdmNo from tblAdmission where Class='" & Replace(cboClass.Text, "'", "''") & "'", False)
         For i = 0 To mytable.Rows.Count - 1
             Var1 = mytable.Rows(i).Item(0).ToString
@@ -54,16 +57,20 @@ Public Class frmBulkPhoto
             Call InsertPhoto()
         Next
         lblMsg.Text = ""
-        MsgBox("Success")
+        If bPhotoFailed Then
+            MsgBox("Completed, but some photos were not stored.")
+        Else
+            MsgBox("Success")
+        End If
 
     End Sub
 
     Private Sub InsertPhoto()
 
 
-        ' An error in one student's photo doesn't stop the batch; the failing statement is
-        ' skipped.
-        On Error Resume Next
+        ' An error in one student's photo doesn't stop the batch; that student is
+        ' reported and skipped.
+        On Error GoTo PhotoErr
 
         If Var2 = "5806" Then
             Var2 = Var2
@@ -107,11 +114,11 @@ Public Class frmBulkPhoto
             oFileinfo = New System.IO.FileInfo(Var4)
 
 
-            oFileStrm = New System.IO.FileStream(Var4, FileMode.Open)
+            oFileStrm = New System.IO.FileStream(Var4, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
 
             bImgData = New Byte(oFileinfo.Length - 1) {}
 
-            Debug.WriteLine(oFileStrm.Read(bImgData, 0, oFileinfo.Length))
+            oFileStrm.Read(bImgData, 0, oFileinfo.Length)
 
             oFileStrm.Close()
             oEncoding = New System.Text.ASCIIEncoding()
@@ -127,6 +134,9 @@ Public Class frmBulkPhoto
         End If
 
         Exit Sub
+PhotoErr:
+        bPhotoFailed = True
+        MsgBox("Admission No. " & Var1 & " photo not stored: " & Err.Description)
 
     End Sub
 
