@@ -13,7 +13,7 @@ Public Class frmCall
     Dim dbSqlCommand As OleDbCommand
     ''' <summary>
     ''' True from New until Save. Submit uses it to choose INSERT over UPDATE. flagUpdate is set by
-    ''' Update and cleared after every Save attempt that reaches Submit.
+    ''' Update and cleared after every successful Save.
     ''' </summary>
     Dim flagInsert As Boolean = False
     Dim flagUpdate As Boolean = False
@@ -335,6 +335,8 @@ Public Class frmCall
                 lblMsg.Text = "Update Successfully."
                 cmdUpdate.Focus()
             End If
+            flagInsert = False
+            flagUpdate = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -429,6 +431,7 @@ Public Class frmCall
                 txtName.Text = DR.Item("Name").ToString
                 txtPost.Text = DR.Item("Post").ToString
                 txtOrganization.Text = DR.Item("Organization").ToString
+                txtNature.Text = DR.Item("Nature").ToString
                 txtAddress.Text = DR.Item("Address").ToString
                 txtCity.Text = DR.Item("City").ToString
                 cboState.Text = DR.Item("State").ToString
@@ -472,6 +475,7 @@ Public Class frmCall
         txtName.Text = ""
         txtPost.Text = ""
         txtOrganization.Text = ""
+        txtNature.Text = ""
         txtAddress.Text = ""
         txtCity.Text = ""
         cboState.Text = ""
@@ -622,7 +626,6 @@ Public Class frmCall
             txtEmailId.Text = LCase(txtEmailId.Text)
             txtName.Text = StrConv(txtName.Text, vbProperCase)
             Submit()
-            flagUpdate = False
         Else
             MsgBox("Invalid Update")
         End If

@@ -523,6 +523,26 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub F11InRemarksAfterACallIsSavedDoesNotSaveItAgain()
+        Menu()
+        getSQLResult("Update tblControl set ValradorId='VR0001',ValradorUserName='Sales Desk'", False)
+        Dim c = DefaultInstance(Of frmCall)()
+        c.Show()
+        Click(c, "cmdNew")
+        For Each box In {"cboCategory=B2B", "txtName=Mohan Lal", "txtMobileNo1=9876543210", "txtCity=Patna", "cboProduct=GST Filling", "txtConversation=Wants a demo",
+                         "txtOrganization=Lal Stores", "cboState=Bihar", "cboSoftwareUsing=No", "cboDemo=Yes", "cboProspect=Hot", "cboReVisit=Yes", "txtRemarks=Shop of two counters"}
+            SetText(c, box.Split("="c)(0), box.Split("="c)(1))
+        Next
+        Click(c, "cmdSubmit")
+        Assert.Equal("Save Successfully.", TextOf(c, "lblMsg"))
+        ' Remarks, read-only now, still takes the focus and its F11.
+        Run(c, "txtRemarks_KeyDown", c, New KeyEventArgs(Keys.F11))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblCall")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblCallFollowUp")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub CrmSavesALeadWithItsFollowUpAndFindsIt()
         Dim m = Menu()
         ValradorId = "VR0001" : ValradorUserName = "Sales Desk"
