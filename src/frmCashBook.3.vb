@@ -269,7 +269,7 @@ Partial Public Class frmCashBook
                 Else
                     lblAdjustInvNo.Visible = False
                     cboAdjustInvNo.Visible = False
-
+                    cmdAdjust.Visible = False
                 End If
                 If AcGroup = "Sundry Debtors" Then
                     txtDebit.ReadOnly = True
@@ -295,6 +295,7 @@ Partial Public Class frmCashBook
                 DealerType = ""
                 lblAdjustInvNo.Visible = False
                 cboAdjustInvNo.Visible = False
+                cmdAdjust.Visible = False
             End If
         Catch
             MsgBox(Err.Description)
@@ -352,6 +353,7 @@ Partial Public Class frmCashBook
             ' ClearText runs before AutoCode so the new entry number is not wiped.
             AutoCode()
             strQuery = "Delete from tblCashBookAdjust where EntryNo='" & Replace(txtEntryNo.Text, "'", "''") & "' "
+            ModFunction.getSQLResult(strQuery)
             cboMode.Text = "Cash"
             VisibleOk()
             flagInsert = True
@@ -414,9 +416,9 @@ Partial Public Class frmCashBook
             End If
         End If
 
-        ' This compares account groups, not accounts. With Cash mode BankGroup is blank, so it
-        ' also stops the save when the account name was not found and AcGroup is blank.
-        If AcGroup = BankGroup Then MsgBox("A/c and Adjustment A/c is same.") : Exit Sub
+        ' This compares account numbers. With Cash mode AdjBankNo is blank, so it
+        ' also stops the save when the account name was not found and AcNo is blank.
+        If AcNo = AdjBankNo Then MsgBox("A/c and Adjustment A/c is same.") : Exit Sub
 
         ' Each part is added to Remarks2 with a leading space, and only when it is filled or
         ' non-zero.

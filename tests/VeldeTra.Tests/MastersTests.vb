@@ -339,6 +339,24 @@ Public Class MastersTests
         Assert.Equal(0, CType(Find(Of ComboBox)(f, "cboAdjustInvNo").DataSource, DataTable).Rows.Count)
         CloseAll()
     End Sub
+    <Fact>
+    Public Sub FundTransferBetweenTwoBanksIsSaved()
+        Company()
+        CashBookNew = "True" : SMSFacility = "False"
+        Account("A0000001", "STATE BANK", "Bank A/c")
+        Account("A0000002", "CITY BANK", "Bank A/c")
+        Dim f As New frmCashBook
+        f.Show()
+        Click(f, "CmdNew")
+        SetText(f, "cboAccountName", "STATE BANK")
+        SetText(f, "cboMode", "Fund Transfer")
+        SetText(f, "cboAdjustInBank", "CITY BANK")
+        SetText(f, "txtDebit", "500")
+        Click(f, "cmdSave")
+        Assert.Empty(Seen)
+        Assert.Equal("A0000002", CStr(Scalar("Select AdjustBankNo from tblCashBook where AcNo='A0000001'")))
+        CloseAll()
+    End Sub
 
     <Fact>
     Public Sub StockReportOfACompany()
