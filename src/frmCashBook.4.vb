@@ -267,7 +267,7 @@ Partial Public Class frmCashBook
         ' Enter on the last field saves, passing the key arguments in place of click arguments.
         If e.KeyCode = Keys.Enter Then Call CmdSave_Click(Me, e)
         If e.KeyCode = Keys.Up Then
-            If cboMode.Text = "Cheque" Or cboMode.Text = "Draft" Or cboMode.Text = "NEFT" Or cboMode.Text = "RTGS" Then
+            If cboMode.Text = "Cheque" Or cboMode.Text = "Draft" Or cboMode.Text = "NEFT" Or cboMode.Text = "RTGS" Or cboMode.Text = "Fund Transfer" Then
                 cboAdjustInBank.Focus()
             Else
                 txtDisc.Focus()
@@ -404,11 +404,14 @@ Partial Public Class frmCashBook
                 ' Quotes are doubled because this branch passes the user's text into the query
                 ' unchanged.
                 loadindividual("Select * from tblCashBook where EntryNo='" & Replace(txtSearch.Text, "'", "''") & "'")
-            Else
+            ElseIf IsNumeric(txtSearch.Text) Then
                 ' Input without the "M" prefix is read as a bare number and padded, e.g. "42"
                 ' becomes "M0000042".
                 txtSearch.Text = "M" & Format(CDec(txtSearch.Text), "0000000")
                 loadindividual("Select * from tblCashBook where EntryNo='" & txtSearch.Text & "'")
+            Else
+                MsgBox("Please enter Receipt. No ")
+                txtSearch.Focus()
             End If
         Else
             MsgBox("Please enter Receipt. No ")
@@ -431,7 +434,7 @@ Partial Public Class frmCashBook
                 getSQLResult("Update tblCompany set FH2='Duplicate Copy'", False)
                 Print()
             Else
-                getSQLResult("Update tblCompany set FH1=''", False)
+                getSQLResult("Update tblCompany set FH2=''", False)
                 Print()
             End If
         Else
