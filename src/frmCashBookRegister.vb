@@ -58,7 +58,7 @@ Public Class frmCashBookRegister
                 gridPurchase.BringToFront()
 
                 '======================================= Sum ==================================================
-                mytable = getSQLResult("select Sum(Debit),Sum(Credit) from  tblCashBook where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+                mytable = getSQLResult("select Sum(Debit),Sum(Credit) from  tblCashBook where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
                 ' A Sum over only Null values comes back as DBNull, ToString gives "" and Val
                 ' gives 0, so the label shows "0.00". 1234.5 is shown as "1234.50".
                 lblDebit.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
@@ -167,8 +167,10 @@ Public Class frmCashBookRegister
             Where = " Groupp='Contractor' "
         ElseIf cboCategory.Text = "Duties and Taxes" Then
             Where = " Groupp='Duties and Taxes' "
+        ElseIf cboCategory.Text <> "" Then
+            Where = " Groupp='" & cboCategory.Text.Replace("'", "''") & "' "
         Else
-            Where = ""
+            Where = " 1=1 "
         End If
 
         ' "All" drops the group filter entirely. With SecurityAlert "Yes", accounts marked 'Hide'
