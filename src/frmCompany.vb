@@ -352,6 +352,8 @@ Public Class frmCompany
         If e.KeyCode = Keys.Enter Then
             If txtProprietor.Visible = True And CompanyStopProprietor = "True" Then
                 txtProprietor.Focus()
+            ElseIf txtAddress1.Visible = True And CompanyStopAddress1 = "True" Then
+                txtAddress1.Focus()
             ElseIf txtAddress2.Visible = True And CompanyStopAddress2 = "True" Then
                 txtAddress2.Focus()
             ElseIf txtCity.Visible = True And CompanyStopCity = "True" Then
@@ -464,6 +466,8 @@ Public Class frmCompany
                 txtDLNo.Focus()
             ElseIf txtTinNo.Visible = True And CompanyStopTINNo = "True" Then
                 txtTinNo.Focus()
+            ElseIf txtCSTNo.Visible = True And CompanyStopCSTNo = "True" Then
+                txtCSTNo.Focus()
             ElseIf txtEmail.Visible = True And CompanyStopEmail = "True" Then
                 txtEmail.Focus()
             ElseIf txtCSTNo.Visible = True And CompanyStopCSTNo = "True" Then
@@ -918,8 +922,8 @@ Public Class frmCompany
         ' An upper bound of Length - 1 gives exactly Length bytes; an empty file gives a
         ' zero-length array.
         Dim myData(oFileInfo.Length - 1) As Byte
-        ' A single Read fills the buffer; the returned count only goes to the debug output.
-        Debug.WriteLine(oFileStream.Read(myData, 0, oFileInfo.Length))
+        ' A single Read fills the buffer; the returned count is not used.
+        oFileStream.Read(myData, 0, oFileInfo.Length)
         oFileStream.Close()
         Dim asciiStr As New ASCIIEncoding
         Dim str As String = asciiStr.GetString(myData)
@@ -938,7 +942,7 @@ Public Class frmCompany
         Dim oFileInfo As New FileInfo(lblPhoto.Text)
         Dim oFileStream As New FileStream(lblPhoto.Text, FileMode.Open)
         Dim myData(oFileInfo.Length - 1) As Byte
-        Debug.WriteLine(oFileStream.Read(myData, 0, oFileInfo.Length))
+        oFileStream.Read(myData, 0, oFileInfo.Length)
         oFileStream.Close()
         Dim asciiStr As New ASCIIEncoding
         Dim str As String = asciiStr.GetString(myData)

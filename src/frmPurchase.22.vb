@@ -61,7 +61,7 @@ Partial Public Class frmPurchase
                         Dim fi As New System.IO.FileInfo(FinalInsert)
                         Dim fs As New System.IO.FileStream(FinalInsert, IO.FileMode.Open)
                         Dim data(fi.Length - 1) As Byte
-                        Debug.WriteLine(fs.Read(data, 0, fi.Length))
+                        fs.Read(data, 0, fi.Length)
                         fs.Close()
                         Dim ascii As System.Text.ASCIIEncoding = New System.Text.ASCIIEncoding()
                         Dim str As String = ascii.GetString(data)

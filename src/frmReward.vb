@@ -264,7 +264,7 @@ Public Class frmReward
         ' data(999), which has 1000 elements. CInt throws OverflowException for files above
         ' Integer.MaxValue bytes.
         Dim data(CInt(numBytes - 1)) As Byte
-        Debug.WriteLine(fStream.Read(data, 0, CInt(fInfo.Length)))
+        fStream.Read(data, 0, CInt(fInfo.Length))
         fStream.Close()
 
         Dim enc As New System.Text.ASCIIEncoding()
