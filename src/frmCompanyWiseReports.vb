@@ -312,10 +312,10 @@ Public Class frmCompanyWiseReports
                 Where = " and Company='" & SqlText(cboCompany.Text) & "'"
             End If
             If cboAccountName.Text <> "" Then
-                Where = " and AccountName='" & SqlText(cboAccountName.Text) & "'"
+                Where = Where & " and AccountName='" & SqlText(cboAccountName.Text) & "'"
             End If
             If cboStation.Text <> "" Then
-                Where = " and Station='" & SqlText(cboStation.Text) & "'"
+                Where = Where & " and Station='" & SqlText(cboStation.Text) & "'"
             End If
             getSQLResult("Update tblCompany set FH5='Period from " & dtpDate1.Text & " to " & dtpDate2.Text & " of Company " & SqlText(cboCompany.Text) & "'", False)
             ' Rows are ordered by date, invoice and SL, so each invoice's lines stay together in
@@ -563,7 +563,11 @@ Public Class frmCompanyWiseReports
             For k = 0 To mytable1.Rows.Count - 1
                 AC = mytable1.Rows(k).Item(0).ToString
                 Address2 = mytable1.Rows(k).Item(1).ToString & ", " & mytable1.Rows(k).Item(2).ToString
-                mytable2 = getSQLResult("select ProductId,ProductName,CBPack from tblProductMaster where Company='" & SqlText(cboCompany.Text) & "' ", False)
+                If rdoGroupWise.Checked = True Then
+                    mytable2 = getSQLResult("select ProductId,ProductName,CBPack from tblProductMaster where Groupp='" & SqlText(cboCompany.Text) & "' ", False)
+                Else
+                    mytable2 = getSQLResult("select ProductId,ProductName,CBPack from tblProductMaster where Company='" & SqlText(cboCompany.Text) & "' ", False)
+                End If
                 For m = 0 To mytable2.Rows.Count - 1
                     ProductId = mytable2.Rows(m).Item(0).ToString
                     ProductName = mytable2.Rows(m).Item(1).ToString
