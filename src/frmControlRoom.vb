@@ -14,6 +14,7 @@ Public Class frmControlRoom
     Dim dbSqlCommand As OleDbCommand
     Private flagInsert As Boolean = False
     Private nonNumberEntered As Boolean = False
+    Private submitOk As Boolean = False
 
     Private Sub FrmControlRoom_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only the first tblUser row is read, but the SelectedIndexChanged handlers update every
@@ -117,9 +118,10 @@ Public Class frmControlRoom
     ''' The form's CancelButton is CmdSave, so Esc also runs this handler and saves before closing.
     ''' </summary>
     Private Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSave.Click
-        ' Submit reports no outcome. When one of its checks fails, the steps below still run and
-        ' the form still closes.
+        ' Submit sets submitOk. When one of its checks or the update fails, the steps below are
+        ' skipped and the form stays open.
         Submit()
+        If Not submitOk Then Exit Sub
         ' Runs after Submit so it reads the row just written.
         loadindividualControl("Select * from tblControl")
         If (chkFastTrack.Checked = True) Then
@@ -172,6 +174,7 @@ Public Class frmControlRoom
         Return Replace(value, "'", "''")
     End Function
     Private Sub Submit()
+        submitOk = False
         Try
             ' Checks run in screen order and stop at the first empty field, which gets the focus.
             ' Pen drive, default page, language, the prefixes, the decimals, backup online and
@@ -244,8 +247,9 @@ Public Class frmControlRoom
             ' and others quoted (TouchPad='True'), so changing the quoting changes the literal
             ' type sent for that column. Only the row with Id '1' is updated.
             strQuery = "update tblControl set NegativeSalesAlert=" & chkNegativeSalesAlert.Checked & ",GoInLossAlert=" & chkGoInLossAlert.Checked & ",DeleteAlert=" & chkDeleteAlert.Checked & ",ExitAlert=" & chkExitAlert.Checked & ",SMSFacility=" & chkSMSFacility.Checked & ",EmailFacility=" & chkEmailFacility.Checked & ",BarCodeFacility=" & chkBarCodeFacility.Checked & ",NegativeSales=" & chkNegativeSales.Checked & ",GoInLoss=" & chkGoInLoss.Checked & " ,FillVacantInv=" & chkFillVacantInv.Checked & ",UseRecycleBin=" & chkUseRecycleBin.Checked & ",BGMusic=" & chkBGMusic.Checked & ",VATAfterDisc=" & chkVATAfterDisc.Checked & ",BackupMinute='" & SqlText(txtBackupMinute.Text) & "',Backup1='" & SqlText(cboBackup1.Text) & "',Backup2='" & SqlText(cboBackup2.Text) & "',PenDriveBackup='" & SqlText(cboPenDriveBackup.Text) & "',TextCase='" & SqlText(cboTextCase.Text) & "',SInvMode='" & SqlText(cboSInvMode.Text) & "',PInvMode='" & SqlText(cboPInvMode.Text) & "',SDF='" & SqlText(cboSDF.Text) & "',PDF='" & SqlText(cboPDF.Text) & "',CDF='" & SqlText(cboCDF.Text) & "',MRPDisc=" & chkMRPDisc.Checked & ",SchemeDisc='" & SqlText(cboSchemeDisc.Text) & "',BatchNoDropDown=" & chkBatchNoDropDown.Checked & ",ImageStyleButton=" & chkImageStyleButton.Checked & ",LastSalesDetailsDisplay=" & chkLastSalesDetailsDisplay.Checked & ",LastPurDetailsDisplay=" & chkLastPurDetailsDisplay.Checked & ",SalesBatchAscending=" & chkSalesBatchAscending.Checked & ",DisplayLastEntry=" & chkDisplayLastEntry.Checked & ",ScreenResolution='" & SqlText(cboScreenResolution.Text) & "',GST=" & chkGST.Checked & ",GSTInclusive='" & ChkGSTInclusive.Checked & "',AutoBatch=" & chkAutoBatch.Checked & ",FastTrack=" & chkFastTrack.Checked & ",CalculateSales2Stock=" & chkCalculateSales2Stock.Checked & ",CalculateSales3Stock=" & chkCalculateSales3Stock.Checked & ",StockMaintenance=" & chkStockMaintenance.Checked & ",LetterHeadPrefix='" & SqlText(txtLetterHeadPrefix.Text) & "',SalesPrefix='" & SqlText(txtSalesPrefix.Text) & "',BackupOnline='" & SqlText(txtBackupOnline.Text) & "',Scrolling='" & SqlText(cboScrolling.Text) & "',OpenDefaultPage='" & SqlText(cboOpenDefaultPage.Text) & "',TouchPad='" & chkTouckPad.Checked & "' ,AutoDuesInvNo='" & ChkAutoDuesInvNo.Checked & "',CompositionScheme='" & ChkCompositionScheme.Checked & "',SalesChallanGSTZero='" & chkSalesChallanGSTZero.Checked & "',PurchaseChallanGSTZero='" & chkPurchaseChallanGSTZero.Checked & "',GSTAuto125='" & chkGSTAuto125.Checked & "',SalesGridBatch='" & chkSalesGridBatch.Checked & "',SalesRateDecimal='" & SqlText(txtSalesRateDecimal.Text) & "' ,PurchaseRateDecimal='" & SqlText(txtPurchaseRateDecimal.Text) & "',NearExpiryAlert='" & chkNearExpiryAlert.Checked & "',PurchaseRateDisplay='" & chkPurchaseRateDisplay.Checked & "',DownloadFile='" & SqlText(txtDownloadFile.Text) & "',Language1='" & SqlText(cboLanguage.Text) & "',AutoUpdate='" & chkAutoUpdate.Checked & "',GSTReverseCharge='" & chkGSTReverseCharge.Checked & "',FillHSNCode='" & chkFillHSNCode.Checked & "'  where Id='1' "
-            getSQLResult(strQuery, False)
+            If getSQLResult(strQuery, False) Is Nothing Then Exit Sub
             lblMsg.Text = "Update successfully."
+            submitOk = True
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -267,9 +271,9 @@ Public Class frmControlRoom
     Private Sub txtBackupMinute_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBackupMinute.KeyDown
         nonNumberEntered = False
         ' KeyPress carries no KeyCode, so the decision is made here and read in KeyPress for the
-        ' same keystroke. Top-row digits, keypad digits and Backspace pass. With MaxLength 3 the
+        ' same keystroke. Unshifted top-row digits, keypad digits and Backspace pass. With MaxLength 3 the
         ' largest entry is 999.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.Shift OrElse e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
             ' Determine whether the keystroke is a number from the numeric keypad.
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 ' Determine whether the keystroke is a backspace.

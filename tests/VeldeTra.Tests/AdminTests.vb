@@ -467,6 +467,20 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub ControlRoomStaysOpenWhileAChoiceIsMissing()
+        Dim m = Menu()
+        m.mnuControlRoom.PerformClick()
+        Dim c = Open(Of frmControlRoom)()
+        SetText(c, "txtSalesPrefix", "S/")
+        Find(Of ComboBox)(c, "cboBackup1").Text = ""
+        Click(c, "CmdSave")
+        Assert.Contains("Please select Primary Backup drive.", Seen)
+        Assert.True(c.Visible)
+        Assert.Equal("S/", TextOf(c, "txtSalesPrefix"))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub AnOldYearsFileIsImported()
         Dim m = Menu()
         ' The old year: a file of the older version, with an account of its own (numbered A + five digits).
