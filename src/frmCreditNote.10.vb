@@ -111,7 +111,7 @@ Partial Public Class frmCreditNote
                     DiscMark = DiscMark + "+" + txtDisc2.Text
                 End If
                 If Not Val(txtDisc3.Text) = "0" Then
-                    var2 = Val(var2) - Val(Var1)
+                    var2 = Val(txtAmount.Text) - Val(Var1)
                     Var1 = Val(Var1) + Val(var2) * Val(txtDisc3.Text) / 100
                     DiscMark = DiscMark + "+" + txtDisc3.Text
                 End If
@@ -154,7 +154,7 @@ Partial Public Class frmCreditNote
                 VatValue = Val(VatOn) * Val(PercentAs) / 100
             ElseIf VatOnAs = "MRP Inclusive" Then
                 VatOn = Val(txtMrp.Text) * Val(QtyAs)
-                VatOn = Val(VatOn) * Val(PercentAs) / Val(PercentAs) + 100
+                VatOn = Val(VatOn) * 100 / (Val(PercentAs) + 100)
                 VatValue = Val(VatOn) * Val(PercentAs) / 100
             ElseIf VatOnAs = "Rate" Then
                 ' With VatAfterDisc on, VAT is charged on the value after the special discount.
@@ -205,7 +205,7 @@ Partial Public Class frmCreditNote
         Else
             If Not Val(txtSurcharge.Text) = "0" Then
                 SurchargeOn = Val(txtAmount.Text)
-                SurchargeValue = Val(txtQty.Text) * Val(txtSurcharge.Text) / 100
+                SurchargeValue = Val(SurchargeOn) * Val(txtSurcharge.Text) / 100
                 SurchargeMark = "S*"
             End If
         End If
@@ -213,7 +213,7 @@ Partial Public Class frmCreditNote
         'Exice
         If Not Val(txtExice.Text) = "0" Then
             ExiceOn = Val(txtAmount.Text)
-            ExiceValue = Val(ExiceOn) * Val(txtExice.Text)
+            ExiceValue = Val(ExiceOn) * Val(txtExice.Text) / 100
             ExiceMark = "E*"
         End If
 

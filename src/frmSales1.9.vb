@@ -219,8 +219,7 @@ Partial Public Class frmSales1
             End If
         End If
 
-        ' With CST, the surcharge is a percent of the amount. Without CST, it is a percent of the
-        ' quantity.
+        ' With or without CST, the surcharge is a percent of the amount.
         If Val(Me.txtCst.Text) <> "0" Then
             CstOn = Val(Me.txtAmount.Text)
             CstValue = Val(CstOn) * Val(Me.txtCst.Text) / 100
@@ -233,7 +232,7 @@ Partial Public Class frmSales1
         Else
             If Val(Me.txtSurcharge.Text) <> "0" Then
                 SurchargeOn = Val(Me.txtAmount.Text)
-                SurchargeValue = Val(Me.txtQty.Text) * Val(Me.txtSurcharge.Text) / 100
+                SurchargeValue = Val(SurchargeOn) * Val(Me.txtSurcharge.Text) / 100
                 Cst_S = "S*"
             End If
         End If

@@ -178,8 +178,7 @@ Partial Public Class frmSales2
             End If
         End If
 
-        ' With CST set, the surcharge is a percentage of the amount. Without it, the surcharge is
-        ' a percentage of the quantity.
+        ' With or without CST, the surcharge is a percentage of the amount.
         If Val(txtCst.Text) <> "0" Then
             CstOn = Val(txtAmount.Text)
             CstValue = Val(CstOn) * Val(txtCst.Text) / 100
@@ -192,7 +191,7 @@ Partial Public Class frmSales2
         Else
             If Val(txtSurcharge.Text) <> "0" Then
                 SurchargeOn = Val(txtAmount.Text)
-                SurchargeValue = Val(txtQty.Text) * Val(txtSurcharge.Text) / 100
+                SurchargeValue = Val(SurchargeOn) * Val(txtSurcharge.Text) / 100
                 claim = "S*"
             End If
         End If

@@ -198,9 +198,7 @@ Partial Public Class frmSales2Jewelry
         Else
             If Val(txtSurcharge.Text) <> "0" Then
                 SurchargeOn = Val(txtAmount.Text)
-                ' With no CST, the surcharge is a percentage of the quantity, not of the amount.
-                ' SurchargeOn still records the amount.
-                SurchargeValue = Val(txtQty.Text) * Val(txtSurcharge.Text) / 100
+                SurchargeValue = Val(SurchargeOn) * Val(txtSurcharge.Text) / 100
                 strVatCST = "S*"
             End If
         End If

@@ -131,7 +131,7 @@ Partial Public Class frmSales3
                     DiscMark = DiscMark & "+" & txtDisc2.Text
                 End If
                 If Val(txtDisc3.Text) <> "0" Then
-                    var2 = Val(var2) - Val(ModFunction.Var1)
+                    var2 = Val(txtAmount.Text) - Val(ModFunction.Var1)
                     ModFunction.Var1 = Val(ModFunction.Var1) + Val(var2) * Val(txtDisc3.Text) / 100
                     DiscMark = DiscMark & "+" & txtDisc3.Text
                 End If
@@ -254,7 +254,7 @@ Partial Public Class frmSales3
         Else
             If Val(txtSurcharge.Text) <> "0" Then
                 SurchargeOn = Val(txtAmount.Text)
-                SurchargeValue = Val(txtQty.Text) * Val(txtSurcharge.Text) / 100
+                SurchargeValue = Val(SurchargeOn) * Val(txtSurcharge.Text) / 100
                 SurchargeVatPrintMark = "S*"
             End If
         End If

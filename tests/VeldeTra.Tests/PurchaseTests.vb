@@ -393,6 +393,30 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub CreditNoteGoesWhenItsOnlyLineIsCancelled()
+        Notes("Credit Note")
+        Dim f As New frmCreditNote
+        Note(f, "SHYAM STORES")
+        Click(f, "cmdCancel")
+        Raise(f, "gridDetails_Click")
+        Click(f, "cmdCancel")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblCreditNoteDetails")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblCreditNoteMaster")))
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub CreditNoteChargesExciseAsAPercentOfTheAmount()
+        Notes("Credit Note")
+        GST = "False" : SchemeDisc = "Rupees on Qty"
+        getSQLResult("Update tblStockMaster set Exice='10' where BatchId='B0000001'", False)
+        Dim f As New frmCreditNote
+        Note(f, "SHYAM STORES")
+        Assert.Equal(3D, CDec(Scalar("Select ExiceAmt from tblCreditNoteMaster where InvNo='I00001'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub DebitNoteIsSavedAdjustedPrintedAndDeleted()
         Notes("Debit Note")
         Dim f As New frmDebitNote
