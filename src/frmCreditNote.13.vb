@@ -221,10 +221,9 @@ Partial Public Class frmCreditNote
     Private Sub fillLastSalesF4()
         Dim iWidth() As Integer
         Try
-            ' The first half of the union is limited to this account, but the second table is
-            ' filtered by product only. The grid therefore mixes this customer's credit notes with
-            ' every account's rows from tblCreditNoteDetails2.
-            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblCreditNoteDetails where (AccountNo='" & Replace(txtAccountNo.Text, "'", "''") & "' and ProductId = '" & Replace(ProductId, "'", "''") & "') UNION All Select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblCreditNoteDetails2 where  ProductId = '" & Replace(ProductId, "'", "''") & "' order by Dated desc"
+            ' Both halves of the union are filtered by product only, so the grid lists every
+            ' account's rows from tblCreditNoteDetails and tblCreditNoteDetails2.
+            strQuery = "select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblCreditNoteDetails where (ProductId = '" & Replace(ProductId, "'", "''") & "') UNION All Select InvNo,Dated,BatchNo1,Exp,Mrp,Rate,Qty,Free,Bonus1,Bonus2,SplDisc as [Disc] from tblCreditNoteDetails2 where  ProductId = '" & Replace(ProductId, "'", "''") & "' order by Dated desc"
             mytable = getSQLResult(strQuery, False)
             Me.gridLastSaleDetails.DataSource = mytable
             iWidth = New Integer() {90, 90, 100, 100, 80, 80, 70, 70, 60, 60, 60}
