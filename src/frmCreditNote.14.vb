@@ -42,7 +42,7 @@ Partial Public Class frmCreditNote
                 ' 100 + 100*10/100 = 110. NetRate comes from loadNetRate, so that lookup has to
                 ' run before this one.
                 If Val(GenricMarzine) <> "0" And cboVat.Text = "STF" Then
-                    txtRate.Text = Val(NetRate) + Val(NetRate * Val(GenricMarzine) / 100)
+                    txtRate.Text = Val(NetRate) + Val(Val(NetRate) * Val(GenricMarzine) / 100)
                 End If
 
 
@@ -301,10 +301,10 @@ Partial Public Class frmCreditNote
                 CreditAllow = row.Item("CreditAllow").ToString
                 CashDisc = row.Item("CashDisc").ToString
                 CreditDisc = row.Item("CreditDisc").ToString
-                CreditLimit = row.Item("CreditLimit")
+                CreditLimit = CInt(Val(row.Item("CreditLimit").ToString))
                 CreditDays = row.Item("CreditDays").ToString
-                LockingDays = row.Item("Lockingdays")
-                BillsForLocking = row.Item("BillsForLocking")
+                LockingDays = CInt(Val(row.Item("Lockingdays").ToString))
+                BillsForLocking = CInt(Val(row.Item("BillsForLocking").ToString))
                 txtTransport.Text = row.Item("Transport").ToString
                 GenricMarzine = row.Item("Marzine").ToString
                 LastRate = row.Item("LastRate").ToString
@@ -323,6 +323,10 @@ Partial Public Class frmCreditNote
             Else
                 Type = ""
                 DL = ""
+                City = ""
+                Station = ""
+                CreditDays = ""
+                CreditLimit = 0
                 txtAccountNo.Text = ""
                 cboAccountName.Text = ""
                 txtAddress1.Text = ""
@@ -370,10 +374,10 @@ Partial Public Class frmCreditNote
                 CreditAllow = row.Item("CreditAllow").ToString.ToString
                 CashDisc = row.Item("CashDisc").ToString.ToString
                 CreditDisc = row.Item("CreditDisc").ToString.ToString
-                CreditLimit = row.Item("CreditLimit").ToString.ToString
+                CreditLimit = CInt(Val(row.Item("CreditLimit").ToString.ToString))
                 CreditDays = row.Item("CreditDays").ToString.ToString
-                LockingDays = row.Item("Lockingdays").ToString.ToString
-                BillsForLocking = row.Item("BillsForLocking").ToString.ToString
+                LockingDays = CInt(Val(row.Item("Lockingdays").ToString.ToString))
+                BillsForLocking = CInt(Val(row.Item("BillsForLocking").ToString.ToString))
                 SMSMobileNo = row.Item("ContactNo1").ToString
 
                 da.Dispose()
@@ -561,6 +565,11 @@ Partial Public Class frmCreditNote
                 End If
             End If
 
+            For Each rpt As IDisposable In New IDisposable() {CryGSCN_101, CryGSCN_102, CryGCCN_101, CryGCCN_102}
+                If rpt IsNot frmR.CRV1.ReportSource Then rpt.Dispose()
+            Next
+            AddHandler frmR.FormClosed, AddressOf ReportFormClosed
+
             frmR.CRV1.RefreshReport()
             frmR.Show()
             ' The viewer is refreshed and shown before PrintReport sends the report to the
@@ -569,6 +578,11 @@ Partial Public Class frmCreditNote
         Catch ePrint As Exception
             MsgBox(ePrint.Message)
         End Try
+    End Sub
+
+    Private Sub ReportFormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        Dim rpt As IDisposable = TryCast(CType(sender, frmReport).CRV1.ReportSource, IDisposable)
+        If rpt IsNot Nothing Then rpt.Dispose()
     End Sub
 
     ''' <summary>
