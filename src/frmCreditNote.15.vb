@@ -25,7 +25,7 @@ Partial Public Class frmCreditNote
             If SMSURL <> "" Then
                 ' Fields F1 to F4 carry the account, payable amount, note number and date, in that
                 ' order.
-                SMSMessage = "&F1=" & cboAccountName.Text & "&F2=" & txtPayableAmount.Text & "&F3=" & txtInvNo.Text & "&F4=" & dtpDated.Text & ""
+                SMSMessage = "&F1=" & Uri.EscapeDataString(cboAccountName.Text) & "&F2=" & Uri.EscapeDataString(txtPayableAmount.Text) & "&F3=" & Uri.EscapeDataString(txtInvNo.Text) & "&F4=" & Uri.EscapeDataString(dtpDated.Text) & ""
                 SendSMS()
                 ' The cash book entry is marked as sent once SendSMS returns.
                 getSQLResult("Update tblCashBook set SMS='Y' where EntryNo='" & Replace(txtInvNo.Text, "'", "''") & "'", False)
@@ -315,7 +315,7 @@ Partial Public Class frmCreditNote
         Else
             DeleteProduct()
             fillgrid()
-            If mytable.Rows.Count < 0 Then
+            If mytable.Rows.Count = 0 Then
                 Delete()
             Else
                 ' After a line is removed, the item count, tax, amount in words and master totals
