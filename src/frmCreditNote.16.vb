@@ -111,9 +111,9 @@ Partial Public Class frmCreditNote
                 nonNumberEntered = True
         End Select
         If e.KeyCode = Keys.Enter Then
-            If txtMrp.Text <> "" Then
+            If txtMrp.Text <> "" AndAlso IsNumeric(txtMrp.Text) Then
                 ' Rounds the shown value to two places, e.g. "12.5" becomes "12.50". Text that is
-                ' not a number, such as a lone ".", makes CDec throw.
+                ' not a number, such as a lone ".", is left as typed.
                 txtMrp.Text = Format(CDec(Me.txtMrp.Text), "0.00")
             End If
             ' Enter moves to the first later field that is both visible and has its SalesStop flag
@@ -450,6 +450,7 @@ Partial Public Class frmCreditNote
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
                     NewValue = "P00001"
                 End If
+                txtInvNo.Text = NewValue
 
             Else
                 ' Example: "I00041" splits into "I" and "00041", then 41 + 1 = 42 gives "00042",
@@ -534,6 +535,7 @@ Partial Public Class frmCreditNote
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
                     NewValue = "P00001"
                 End If
+                txtInvNo.Text = NewValue
 
             Else
                 strFirstWord = Mid(strOldValue, 1, 1)
