@@ -184,8 +184,13 @@ Partial Public Class frmCreditNote
         End If
         If e.KeyCode = Keys.Enter Then
             If txtRate.Text <> "" Then
-                ' Rounds the entered rate to two places, so "12.5" becomes "12.50". CDec throws on
-                ' text that is not a number, such as "1.2.3".
+                ' Rounds the entered rate to two places, so "12.5" becomes "12.50". Text that is
+                ' not a number, such as "1.2.3", is rejected and focus stays on the rate.
+                If Not IsNumeric(txtRate.Text) Then
+                    MsgBox("Invalid rate.")
+                    txtRate.Focus()
+                    Exit Sub
+                End If
                 txtRate.Text = Format(CDec(txtRate.Text), "0.00")
             End If
             ' For textile wholesale, the general stop chain is skipped. Meter items get size 1 and

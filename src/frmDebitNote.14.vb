@@ -175,8 +175,13 @@ Partial Public Class frmDebitNote
             End If
         End If
         If e.KeyCode = Keys.Enter Then
-            ' Shown with two decimals, so 12.5 becomes 12.50. Text that CDec cannot read raises an
-            ' error at this point.
+            ' Shown with two decimals, so 12.5 becomes 12.50. Text that is not a number is
+            ' rejected and focus stays on the rate.
+            If txtRate.Text <> "" And Not IsNumeric(txtRate.Text) Then
+                MsgBox("Invalid rate.")
+                txtRate.Focus()
+                Exit Sub
+            End If
             If txtRate.Text <> "" Then txtRate.Text = Format(CDec(txtRate.Text), "0.00")
             ' For textile businesses, a Meter unit sets Size1 to 1 and skips it. If Size2 is not a
             ' visible stop, focus stays on the rate. Other units go straight to quantity, whatever
