@@ -35,7 +35,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -343,7 +343,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -368,10 +368,10 @@ Partial Public Class frmCreditNote
 
     Private Sub txtDiscPercent_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDiscPercent.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If txtDiscPercent.Text <> "0.00" Then
+            If txtDiscPercent.Text <> "0.00" Or Val(txtDiscAmount.Text) <> 0 Then
                 If txtDiscPercent.Text <> "" Then
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(Val(txtDiscPercent.Text), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
