@@ -178,10 +178,9 @@ Partial Public Class frmCreditNote
                 If CompanyNature <> "Textile Wholesale / Distributor" Then txtQty.Text = Val(txtSize1.Text) * Val(txtSize2.Text) * Val(txtCB.Text)
             Else
                 If CompanyNature = "Medicine Retail" Then
-                    ' Medicine retail divides CB by the pack size, so 25 / 10 = 2.50. CbPack must
-                    ' be nonzero: dividing by a zero Val gives infinity, which CDec cannot
-                    ' convert.
-                    txtQty.Text = Format$(CDec(Val(txtCB.Text) / Val(CbPack)), "0.00")
+                    ' Medicine retail divides CB by the pack size, so 25 / 10 = 2.50. An empty or
+                    ' zero pack size leaves the quantity as it is.
+                    If Val(CbPack) <> 0 Then txtQty.Text = Format$(CDec(Val(txtCB.Text) / Val(CbPack)), "0.00")
                 Else
                     ' Other natures multiply instead, so pack 12 × CB 3 = 36.
                     If CompanyNature <> "Textile Wholesale / Distributor" Then txtQty.Text = Val(CbPack) * Val(txtCB.Text)
