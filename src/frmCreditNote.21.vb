@@ -37,7 +37,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 ' The three step-discount boxes share SalesStopStepDisc, so they become stops
@@ -98,7 +98,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -164,7 +164,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -225,7 +225,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -286,7 +286,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()

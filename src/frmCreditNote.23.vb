@@ -135,7 +135,7 @@ Partial Public Class frmCreditNote
             ' them is a stop, focus goes to txtQty without a visibility or setting check.
             If cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -192,7 +192,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -249,7 +249,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -308,7 +308,7 @@ Partial Public Class frmCreditNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
