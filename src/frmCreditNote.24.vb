@@ -232,7 +232,7 @@ Partial Public Class frmCreditNote
                         txtSize2.Focus()
                         Exit Sub
                     ElseIf txtSize1.Text <> "1" Then
-                        If txtCB.Text <> "" Then
+                        If cboC1.Text <> "" Then
                             Var1 = "+"
                         Else
                             Var1 = ""
@@ -241,10 +241,10 @@ Partial Public Class frmCreditNote
                         ' example "3*40".
                         cboC1.Text = cboC1.Text + Var1 + txtSize1.Text + "*" + txtSize2.Text
                         txtCB.Text = Val(txtCB.Text) + Val(txtSize1.Text)
-                        ' The product is taken from the two texts before Val runs, so both Size
-                        ' boxes must hold plain numbers at this point. With Size1 "3" and Size2
+                        ' Val reads each Size box before the product is taken, so an empty or
+                        ' non-numeric box counts as 0. With Size1 "3" and Size2
                         ' "40", txtCB rises by 3 and txtQty by 120.
-                        txtQty.Text = Val(txtQty.Text) + Val(txtSize1.Text * txtSize2.Text)
+                        txtQty.Text = Val(txtQty.Text) + Val(txtSize1.Text) * Val(txtSize2.Text)
                         txtSize2.Text = ""
                         txtSize2.Focus()
                         Exit Sub
