@@ -136,9 +136,9 @@ Partial Public Class frmCreditNote
         End If
         ' Plus is decided before an empty free quantity is defaulted to "0" below. An empty field
         ' therefore leaves Plus holding whatever it had from the previous call.
-        If Not txtFree.Text = "" Then
+        If Not txtFree.Text = "" AndAlso Not Val(txtFree.Text) = 0 Then
             Plus = "+"
-        ElseIf txtFree.Text = "0.00" Then
+        ElseIf Not txtFree.Text = "" Then
             Plus = ""
         End If
         ' txtRpl, txtFree and txtCB default to a plain "0". They are not reformatted to two
