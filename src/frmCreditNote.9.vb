@@ -40,6 +40,7 @@ Partial Public Class frmCreditNote
         SurchargeMark = ""
         CstMark = ""
         DiscMark = ""
+        Disc = "0"
 
 
         ' When no slab is chosen, the rate picks one: above 1000 gets 12%, otherwise 5%.

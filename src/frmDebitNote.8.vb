@@ -49,6 +49,7 @@ Partial Public Class frmDebitNote
         SurchargeMark = ""
         CstMark = ""
         DiscMark = ""
+        Disc = "0"
 
         If GSTAuto125 = "True" Then
             ' GST is filled in only when none is chosen. A rate above 1000 gets 12%, otherwise 5%.
