@@ -59,15 +59,19 @@ Public Class frmDayWiseSaleSummary
                 d1 = dtp1New.Value
                 strQuery = "select Sum(LessAmt) from tblSalesMaster where Dated = # " & dtp1New.Text & " # " & Where & "  Union All select LessAmt from tblSalesMaster3 where Dated = # " & dtp1New.Text & " # "
                 mytable = getSQLResult(strQuery, False)
-                lblProfit.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
+                Dim lessTotal As Decimal = 0
+                For i = 0 To mytable.Rows.Count - 1
+                    lessTotal = lessTotal + CDec(Val(mytable.Rows(i).Item(0).ToString))
+                Next
+                lblProfit.Text = Format(lessTotal, "0.00")
 
                 strQuery = "select PayableAmount from tblSalesMaster where Dated = # " & dtp1New.Text & " #  " & Where & "   Union All  select PayableAmount from tblSalesMaster3 where Dated = # " & dtp1New.Text & " # "
                 mytable = getSQLResult(strQuery, False)
-                j = 0
+                Dim payTotal As Decimal = 0
                 For i = 0 To mytable.Rows.Count - 1
-                    j = j + CInt(mytable.Rows(i).Item(0).ToString)
+                    payTotal = payTotal + CDec(Val(mytable.Rows(i).Item(0).ToString))
                 Next
-                lblPayble.Text = j
+                lblPayble.Text = Format(payTotal, "0.00")
                 lblPayble.Text = Format(CDec(lblPayble.Text), "0.00")
 
                 ' A day is listed only when its discount or its payable amount is nonzero.
