@@ -187,13 +187,12 @@ Partial Public Class frmDebitNote
                 CreditAllow = MydataRow("CreditAllow").ToString()
                 CashDisc = MydataRow("CashDisc").ToString()
                 CreditDisc = MydataRow("CreditDisc").ToString()
-                ' CInt on a null or non-numeric CreditLimit, Lockingdays or BillsForLocking throws
-                ' into the Catch. The fields after it, such as Transport, then keep their earlier
-                ' values.
-                CreditLimit = CInt(MydataRow("CreditLimit"))
+                ' A null or non-numeric CreditLimit, Lockingdays or BillsForLocking is read as 0,
+                ' so the fields after it, such as Transport, are still loaded.
+                CreditLimit = CInt(Val(MydataRow("CreditLimit").ToString()))
                 CreditDays = MydataRow("CreditDays").ToString()
-                LockingDays = CInt(MydataRow("Lockingdays"))
-                BillsForLocking = CInt(MydataRow("BillsForLocking"))
+                LockingDays = CInt(Val(MydataRow("Lockingdays").ToString()))
+                BillsForLocking = CInt(Val(MydataRow("BillsForLocking").ToString()))
                 txtTransport.Text = MydataRow("Transport").ToString()
                 GenricMarzine = MydataRow("Marzine").ToString()
                 LastRate = MydataRow("LastRate").ToString()
@@ -214,6 +213,10 @@ Partial Public Class frmDebitNote
             Else
                 Type = ""
                 DL = ""
+                City = ""
+                Station = ""
+                CreditDays = ""
+                CreditLimit = 0
                 txtAccountNo.Text = ""
                 cboAccountName.Text = ""
                 txtAddress1.Text = ""
@@ -261,12 +264,12 @@ Partial Public Class frmDebitNote
                 CreditAllow = MydataRow("CreditAllow").ToString().ToString()
                 CashDisc = MydataRow("CashDisc").ToString().ToString()
                 CreditDisc = MydataRow("CreditDisc").ToString().ToString()
-                ' The value goes through ToString first, so a null column becomes "" and CInt
-                ' throws into the Catch.
-                CreditLimit = CInt(MydataRow("CreditLimit").ToString().ToString())
+                ' The value goes through ToString first, so a null column becomes "", which Val
+                ' reads as 0.
+                CreditLimit = CInt(Val(MydataRow("CreditLimit").ToString().ToString()))
                 CreditDays = MydataRow("CreditDays").ToString().ToString()
-                LockingDays = CInt(MydataRow("Lockingdays").ToString().ToString())
-                BillsForLocking = CInt(MydataRow("BillsForLocking").ToString().ToString())
+                LockingDays = CInt(Val(MydataRow("Lockingdays").ToString().ToString()))
+                BillsForLocking = CInt(Val(MydataRow("BillsForLocking").ToString().ToString()))
                 SMSMobileNo = MydataRow("ContactNo1").ToString()
                 MydataAdapter7.Dispose()
                 MyTable3.Dispose()
@@ -426,9 +429,23 @@ Partial Public Class frmDebitNote
             objForm.CRV1.RefreshReport()
             objForm.Show()
             objForm.CRV1.PrintReport()
+            For Each rpt As ReportDocument In New ReportDocument() {rptGSCN101, rptGSCN102, rptGSCN103, rptGCCN101, rptGCCN102}
+                If rpt IsNot objForm.CRV1.ReportSource Then
+                    rpt.Close()
+                    rpt.Dispose()
+                End If
+            Next
+            AddHandler objForm.FormClosed, AddressOf ReportForm_FormClosed
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+    Private Sub ReportForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        Dim rpt As ReportDocument = TryCast(CType(sender, frmReport).CRV1.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            rpt.Close()
+            rpt.Dispose()
+        End If
     End Sub
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         ' Editing needs a loaded note number. Navigation and New/Delete are disabled so the record
@@ -521,8 +538,8 @@ Partial Public Class frmDebitNote
         If FlagcomboAccount = False Then
             Exit Sub
         End If
-        ' The lookup does not reset CreditDays when no account matches, so the previous account's
-        ' value then drives the due date.
+        ' The lookup resets CreditDays when no account matches, so the default then drives the
+        ' due date.
         loadindividualAccountName("select * from tblAccountMaster where AccountName= '" & Replace(cboAccountName.Text, "'", "''") & "'  ")
         ' Groupp is set after the lookup, so it replaces any Groupp value the lookup left.
         Groupp = "Sundry Creditors"
@@ -568,7 +585,7 @@ Partial Public Class frmDebitNote
             ' The message is built and sent only when SMSAuthetication leaves a non-empty SMSURL.
             If SMSURL <> "" Then
                 ' The note fields are passed as the query-string parameters F1 to F4.
-                SMSMessage = "&F1=" & cboAccountName.Text & "&F2=" & txtPayableAmount.Text & "&F3=" & txtInvNo.Text & "&F4=" & dtpDated.Text + ""
+                SMSMessage = "&F1=" & Uri.EscapeDataString(cboAccountName.Text) & "&F2=" & Uri.EscapeDataString(txtPayableAmount.Text) & "&F3=" & Uri.EscapeDataString(txtInvNo.Text) & "&F4=" & Uri.EscapeDataString(dtpDated.Text) + ""
                 SendSMS()
                 ' The cash-book row whose EntryNo equals the note number is marked as notified.
                 getSQLResult("Update tblCashBook set SMS='Y' where EntryNo='" & Replace(txtInvNo.Text, "'", "''") & "'", False)

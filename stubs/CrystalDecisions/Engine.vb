@@ -51,6 +51,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
             mSource = Table.ToTables(val)
         End Sub
 
+        ''' <summary>Lets go of the data handed to the report.</summary>
+        Public Sub Close()
+            mSource = New List(Of DataTable)
+        End Sub
+
         ''' <summary>Every table handed to the report, in the order given: first the report's own
         ''' data source, then each of its database tables' sources.</summary>
         Friend Function HandedTables() As List(Of DataTable)
