@@ -285,7 +285,7 @@ Partial Public Class frmDebitNote
             ' without it.
             DeleteProduct()
             fillgrid()
-            If mytable.Rows.Count < 0 Then
+            If mytable.Rows.Count = 0 Then
                 Delete()
             Else
                 flagSubmit = False

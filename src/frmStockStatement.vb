@@ -829,7 +829,7 @@ Public Class frmStockStatement
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         DeleteProduct()
         fillgrid()
-        If mytable.Rows.Count < 0 Then
+        If mytable.Rows.Count = 0 Then
             Delete()
         Else
             flagSubmit = False

@@ -439,6 +439,19 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub DebitNoteGoesWhenItsOnlyLineIsCancelled()
+        Notes("Debit Note")
+        Dim f As New frmDebitNote
+        Note(f, "RAM SUPPLIERS")
+        Click(f, "cmdCancel")
+        Raise(f, "gridDetails_Click")
+        Click(f, "cmdCancel")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDebitNoteDetails")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDebitNoteMaster")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub DebitNoteIsNotAdjustedAgainstAnotherSuppliersBill()
         Notes("Debit Note")
         getSQLResult("Insert into tblPurchaseMaster(PurNo,DF,Dated,AccountNo,AccountName) values('P00002','Purchase','" & Day & "','A0000009','OTHER SUPPLIER')", False)
