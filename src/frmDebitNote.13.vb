@@ -22,8 +22,8 @@ Partial Public Class frmDebitNote
         If e.KeyCode = Keys.Enter Then
             If txtMrp.Text <> "" Then
                 ' For example, "12.5" becomes "12.50". The key filter allows several periods, so
-                ' text such as "." or "1.2.3" reaches CDec and throws.
-                txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
+                ' text such as "." or "1.2.3" is left as typed.
+                If IsNumeric(txtMrp.Text) Then txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
             End If
             ' The first visible field whose stop setting is the string "True" takes focus. If none
             ' qualifies, Enter commits the line through cmdOk_Click. The order here is the entry
@@ -356,6 +356,7 @@ Partial Public Class frmDebitNote
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
                     var = "P00001"
                 End If
+                txtInvNo.Text = var
             Else
                 cnt = Mid(strValue, 1, 1)
                 strValue = Mid(strValue, 2, strValue.Length)
@@ -413,6 +414,7 @@ Partial Public Class frmDebitNote
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
                     var = "P00001"
                 End If
+                txtInvNo.Text = var
             Else
                 cnt = Mid(strValue, 1, 1)
                 strValue = Mid(strValue, 2, strValue.Length)
