@@ -42,7 +42,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
 
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
@@ -371,7 +371,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
 
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
@@ -395,17 +395,17 @@ Partial Public Class frmDebitNote
 
     Private Sub txtDiscPercent_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtDiscPercent.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' Only the exact text "0.00" skips the recalculation. Texts like "0" or "0.0" still
-            ' run the full pass and get reformatted.
-            If txtDiscPercent.Text <> "0.00" Then
+            ' The exact text "0.00" skips the recalculation only while no discount amount is
+            ' left. Texts like "0" or "0.0" still run the full pass and get reformatted.
+            If txtDiscPercent.Text <> "0.00" Or Val(txtDiscAmount.Text) <> 0 Then
                 If txtDiscPercent.Text <> "" Then
                     ' The discount is the base times the percent over 100. For example, a base of
                     ' 2500.00 at 4 percent gives 100.00. Val reads a blank or non-numeric base as
                     ' 0, so a bad base gives a zero amount, not an error.
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    ' CDec is stricter than Val here: a percent that is not a number raises an
-                    ' error, and by then the amount has already been written.
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    ' The percent is read with Val as above, so a percent that is not a number is
+                    ' formatted from its leading digits, matching the amount already written.
+                    txtDiscPercent.Text = Format(Val(txtDiscPercent.Text), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     ' An empty percent puts an unformatted "0" in both boxes, and the tax and
