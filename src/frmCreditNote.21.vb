@@ -130,8 +130,9 @@ Partial Public Class frmCreditNote
             If txtCst.Text <> "" Then
                 ' The typed value is rewritten with exactly two decimals before focus leaves. The
                 ' next field and cmdOk_Click therefore read the formatted text: "7.5" becomes
-                ' "7.50" and "3.456" becomes "3.46". If CDec cannot convert the text, it raises an
-                ' exception here, and then neither the focus move nor the OK call runs.
+                ' "7.50" and "3.456" becomes "3.46". Text that is not a number keeps the cursor
+                ' here with the text selected, and neither the focus move nor the OK call runs.
+                If Not IsNumeric(txtCst.Text) Then txtCst.SelectAll() : Exit Sub
                 txtCst.Text = Format(CDec(txtCst.Text), "0.00")
             End If
             If txtExice.Visible = True And SalesStopExice = "True" Then
@@ -194,6 +195,7 @@ Partial Public Class frmCreditNote
         If e.KeyCode = Keys.Enter Then
             ' An empty box is skipped so that CDec never sees "".
             If txtExice.Text <> "" Then
+                If Not IsNumeric(txtExice.Text) Then txtExice.SelectAll() : Exit Sub
                 txtExice.Text = Format(CDec(txtExice.Text), "0.00")
             End If
             If txtSurcharge.Visible = True And SalesStopSurcharge = "True" Then
@@ -255,6 +257,7 @@ Partial Public Class frmCreditNote
         If e.KeyCode = Keys.Enter Then
             ' Formatting happens before the commit so the saved line holds two decimals.
             If txtSurcharge.Text <> "" Then
+                If Not IsNumeric(txtSurcharge.Text) Then txtSurcharge.SelectAll() : Exit Sub
                 txtSurcharge.Text = Format(CDec(txtSurcharge.Text), "0.00")
             End If
             ' This call is unconditional, unlike the other handlers, because no later field

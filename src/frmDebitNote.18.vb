@@ -46,7 +46,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -103,7 +103,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -128,14 +128,22 @@ Partial Public Class frmDebitNote
 
     Private Sub txtCst_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCst.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' Only empty text skips the formatting. Any other text that is not a number makes CDec
-            ' throw here, before focus moves. CDec reads the text with the current culture's
-            ' decimal separator.
+            ' Only empty text skips the formatting. Any other text that is not a number keeps the
+            ' cursor in this field with the text selected. CDec reads the text with the current
+            ' culture's decimal separator.
             If txtCst.Text <> "" Then
                 ' The value is formatted before focus moves or cmdOk_Click runs, so the
                 ' two-decimal value is what gets read. For example "12.5" becomes "12.50", "3"
                 ' becomes "3.00" and "2.456" becomes "2.46".
-                txtCst.Text = Format(CDec(txtCst.Text), "0.00")
+                Try
+                    txtCst.Text = Format(CDec(txtCst.Text), "0.00")
+                Catch ex As InvalidCastException
+                    txtCst.SelectAll()
+                    Exit Sub
+                Catch ex As OverflowException
+                    txtCst.SelectAll()
+                    Exit Sub
+                End Try
             End If
             ' Excise, then surcharge, are the only fields after CST, so the chain is short. With
             ' both skipped, Enter submits.
@@ -169,7 +177,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -195,6 +203,7 @@ Partial Public Class frmDebitNote
         If e.KeyCode = Keys.Enter Then
             ' Same two-decimal formatting and CDec rule as the CST field.
             If txtExice.Text <> "" Then
+                If Not IsNumeric(txtExice.Text) Then txtExice.SelectAll() : Exit Sub
                 txtExice.Text = Format(CDec(txtExice.Text), "0.00")
             End If
             ' Surcharge is the only field after excise.
@@ -226,7 +235,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -252,6 +261,7 @@ Partial Public Class frmDebitNote
         If e.KeyCode = Keys.Enter Then
             ' Same two-decimal formatting and CDec rule as the CST field.
             If txtSurcharge.Text <> "" Then
+                If Not IsNumeric(txtSurcharge.Text) Then txtSurcharge.SelectAll() : Exit Sub
                 txtSurcharge.Text = Format(CDec(txtSurcharge.Text), "0.00")
             End If
             ' Surcharge ends every forward chain, so Enter here always submits after formatting,
@@ -284,7 +294,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
