@@ -136,7 +136,7 @@ Partial Public Class frmDebitNote
         ElseIf e.KeyCode = Keys.Up Then
             If cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -196,7 +196,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -255,7 +255,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -313,7 +313,7 @@ Partial Public Class frmDebitNote
                 txtC2.Focus()
             ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
                 cboC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()

@@ -723,7 +723,7 @@ Partial Public Class frmDebitNote
                 cmdOk_Click(Me, e)
             End If
         ElseIf e.KeyCode = Keys.Up Then
-            If txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            If txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
