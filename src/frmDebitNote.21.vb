@@ -116,9 +116,9 @@ Partial Public Class frmDebitNote
                     ' Enter with a size adds one more entry until an empty size is entered.
                     txtSize2.Focus() : Exit Sub
                 ElseIf txtSize1.Text <> "1" Then
-                    ' For any count other than 1, the entry is written as count*size. Here the "+"
-                    ' separator depends on txtCB already holding text, not on cboC1.
-                    If txtCB.Text <> "" Then Var1 = "+" Else Var1 = ""
+                    ' For any count other than 1, the entry is written as count*size. Here too the "+"
+                    ' separator depends on cboC1 already holding earlier entries.
+                    If cboC1.Text <> "" Then Var1 = "+" Else Var1 = ""
                     ' For example, with CB and Qty empty, count 3 and size 40 give "3*40", CB 3
                     ' and Qty 120. If count 1 and size 38 follow, the result is "3*40+38", CB 4
                     ' and Qty 158.
