@@ -130,12 +130,12 @@ Partial Public Class frmDebitNote
         Else : txtPayableAmount.Text = "0.00"
         End If
 
-        ' Plus is set before txtFree gets its default. Any text, even "0", gives "+", while an
-        ' empty field leaves Plus as it was.
-        If txtFree.Text <> "" Then
-            Plus = "+"
-        ElseIf txtFree.Text = "0.00" Then
+        ' Plus is set before txtFree gets its default. A zero quantity clears it, other text gives
+        ' "+", while an empty field leaves Plus as it was.
+        If txtFree.Text <> "" AndAlso Val(txtFree.Text) = 0 Then
             Plus = ""
+        ElseIf txtFree.Text <> "" Then
+            Plus = "+"
         End If
 
         ' The quantity boxes and txtCB default to "0" without decimals and are not reformatted.
