@@ -103,7 +103,7 @@ Partial Public Class frmDebitNote
                     DiscMark = DiscMark & "+" & txtDisc2.Text
                 End If
                 If Val(txtDisc3.Text) <> "0" Then
-                    var2 = CStr(Val(var2) - Val(Var1))
+                    var2 = CStr(Val(txtAmount.Text) - Val(Var1))
                     Var1 = CStr(Val(Var1) + Val(var2) * Val(txtDisc3.Text) / 100)
                     DiscMark = DiscMark & "+" & txtDisc3.Text
                 End If
@@ -146,7 +146,7 @@ Partial Public Class frmDebitNote
                 VatValue = CStr(Val(VatOn) * Val(VatPer) / 100)
             ElseIf TVatOn = "MRP Inclusive" Then
                 VatOn = CStr(Val(txtMrp.Text) * Val(dTotalValue))
-                VatOn = CStr(Val(VatOn) * Val(VatPer) / Val(VatPer) + 100)
+                VatOn = CStr(Val(VatOn) * 100 / (Val(VatPer) + 100))
                 VatValue = CStr(Val(VatOn) * Val(VatPer) / 100)
             ElseIf TVatOn = "Rate" Then
                 ' With VAtAfterDisc on, the special discount is taken off the tax base.
@@ -199,7 +199,7 @@ Partial Public Class frmDebitNote
         End If
         If Val(txtExice.Text) <> "0" Then
             ExiceOn = CStr(Val(txtAmount.Text))
-            ExiceValue = CStr(Val(ExiceOn) * Val(txtExice.Text))
+            ExiceValue = CStr(Val(ExiceOn) * Val(txtExice.Text) / 100)
             E = "E*"
 
         End If
