@@ -141,7 +141,11 @@ Public Class frmDownload
         If IO.File.Exists(Var1) Then Exit Sub
         Var1 = RemoteFile + FileName + ".mp3"
         Var2 = DownloadFile + FileName + ".mp3"
-        My.Computer.Network.DownloadFile(Var1, Var2, Nothing, Nothing, True, 5000, True)
+        Try
+            My.Computer.Network.DownloadFile(Var1, Var2, Nothing, Nothing, True, 5000, True)
+        Catch
+            lblMsg.Text = Err.Description
+        End Try
     End Sub
     Private Sub GSTR1_2022()
         Try
@@ -182,8 +186,26 @@ Public Class frmDownload
     End Sub
     Sub UnZip()
         System.IO.Directory.CreateDirectory(outputFolder)
-        shObj.NameSpace(outputFolder).CopyHere(shObj.NameSpace(inputZip).Items, 4)
+        Dim zipItems As Object = shObj.NameSpace(inputZip).Items
+        shObj.NameSpace(outputFolder).CopyHere(zipItems, 4)
+        For Each zipItem As Object In zipItems
+            Dim target As String = IO.Path.Combine(outputFolder, IO.Path.GetFileName(zipItem.Path))
+            Do Until IsExtracted(target)
+                Threading.Thread.Sleep(100)
+            Loop
+        Next
     End Sub
+    Friend Shared Function IsExtracted(ByVal target As String) As Boolean
+        If IO.Directory.Exists(target) Then Return True
+        If Not IO.File.Exists(target) Then Return False
+        Try
+            Using fs As New IO.FileStream(target, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+            End Using
+            Return True
+        Catch ex As IO.IOException
+            Return False
+        End Try
+    End Function
     Private Sub PasteFiles()
         On Error Resume Next
         Dim Sourcepath As String = Application.StartupPath + "\Download\"
@@ -195,14 +217,24 @@ Public Class frmDownload
         For Each FI In aryFi
             ListBox1.Items.Add(FI)
         Next
+        Dim copyFailed As Boolean = False
         For i = 0 To ListBox1.Items.Count - 1
             Dim destinationFile As String = DestinationPath & ListBox1.Items(i).Name
             Dim sourceFile As String = Sourcepath & ListBox1.Items(i).Name
+            Err.Clear()
             FileCopy(sourceFile, destinationFile)
-            Kill(sourceFile)
+            If Err.Number <> 0 Then
+                copyFailed = True
+            Else
+                Kill(sourceFile)
+            End If
         Next
         Kill(DestinationPath + "Update.zip")
-        MessageBox.Show("Update Successfully.")
+        If copyFailed Then
+            MessageBox.Show("Update could not be completed.")
+        Else
+            MessageBox.Show("Update Successfully.")
+        End If
     End Sub
     Private Sub cboCategory_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCategory.GotFocus
         cboCategory.DroppedDown = True

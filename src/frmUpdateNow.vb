@@ -75,6 +75,12 @@ Public Class frmUpdateNow
         'copy the files
         '(4) Do not display a progress dialog box.
         objdest.CopyHere(items.Items, 4)
+        ' The shell copies on its own, so wait until each item is there and no longer written.
+        For Each item As Object In items.Items
+            Do Until frmDownload.IsExtracted(IO.Path.Combine(outputFolder, IO.Path.GetFileName(item.Path)))
+                Threading.Thread.Sleep(100)
+            Loop
+        Next
 
     End Sub
 
@@ -95,16 +101,26 @@ Public Class frmUpdateNow
             ListBox1.Items.Add(file)
         Next
 
+        Dim copyFailed As Boolean = False
         For i = 0 To ListBox1.Items.Count - 1
             Dim Destanation_Path As String = File_Location & ListBox1.Items(i).Name
             Dim Clip_Path As String = Temp_File_Location & ListBox1.Items(i).Name
+            Err.Clear()
             FileCopy(Clip_Path, Destanation_Path)
-            Kill(Clip_Path)
+            If Err.Number <> 0 Then
+                copyFailed = True
+            Else
+                Kill(Clip_Path)
+            End If
         Next
 
         Kill(File_Location & "PATH.zip")
 
-        MessageBox.Show("Update Successfully.")
+        If copyFailed Then
+            MessageBox.Show("Update could not be completed.")
+        Else
+            MessageBox.Show("Update Successfully.")
+        End If
 
     End Sub
 

@@ -193,7 +193,7 @@ Public Class NetworkTests
                                                      " -addext subjectAltName=DNS:media.example -keyout key.pem -out cert.pem 2>/dev/null; cert-sync --user cert.pem >/dev/null""") With {.UseShellExecute = False, .WorkingDirectory = certs})
             p.WaitForExit()
         End Using
-        ' The site serves each prompt that Audio Files asks for (one it lacked would end the click in a 404 WebException).
+        ' The site serves each prompt that Audio Files asks for (one it lacks is skipped, and the others still come).
         Dim names = ("AccountGroupS AccountMaster AccountNameS AccountNameT AddressT BatchEscape BatchNoT BillingOnS CashCreditModeS CBPackT CompanyNameS CreditAmountT " &
             "DataDelete DataSave DataUpdate DateT DebitAmountT DiscT DLNoT DueDateT EmailIdT FreeQtyT GeneralMaster GroupS GSTNoT GSTT HSNCodeS InvoiceNoT LotNoT MobileNoT " &
             "ModeS MRPT OpeningQtyT PcsT ProductMaster ProductNameS ProductNameT PurchaseRateT QtyT RemarksT Sales SalesManS SalesQtyT SalesRateT SchemeT SizeT StateS StationS TypeT").Split(" "c)
