@@ -24,9 +24,10 @@ Public Class frmEmailSend
                 txtTo.Focus()
                 Exit Sub
             End If
-            ' Appended to the box itself, so each click without settings adds it again.
+            ' Added to the outgoing text only, so the box keeps what was typed.
+            Dim bodyText As String = txtBody.Text
             If FlagEmail = False Then
-                txtBody.Text = txtBody.Text & "        This email can be used for demo purpose only."
+                bodyText = bodyText & "        This email can be used for demo purpose only."
             End If
 
             Dim smtp As New System.Net.Mail.SmtpClient
@@ -35,10 +36,10 @@ Public Class frmEmailSend
             smtp.UseDefaultCredentials = False
             smtp.Credentials = objNet
 
-            Dim oMsg As System.Net.Mail.MailMessage
-            oMsg = New System.Net.Mail.MailMessage(txtURL.Text, txtTo.Text)
+            Using oMsg As New System.Net.Mail.MailMessage()
+            Try
             oMsg.Subject = txtSubject.Text
-            oMsg.Body = txtBody.Text
+            oMsg.Body = bodyText
 
             Dim str1() As String = txtTo.Text.Split(",")
             ' Byte counter: over 256 recipients or attachments overflows into the Catch.
@@ -56,7 +57,11 @@ Public Class frmEmailSend
                 Next
             End If
             smtp.Send(oMsg)
+            Finally
+            oMsg.Attachments.Dispose() ' lets go of the attached files, as .NET's MailMessage.Dispose does (Mono's does not)
+            End Try
             MsgBox("Email send successfully.")
+            End Using
 
         Catch
             ' Any failure, from address parsing to the server, only shows its message.

@@ -123,6 +123,18 @@ Public Class NetworkTests
     End Sub
 
     <Fact>
+    Public Sub EachRecipientOfAReportIsAddressedOnce()
+        Dim m = Menu()
+        Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
+        Dim f = DefaultInstance(Of frmEmailSend)()
+        f.Show()
+        SetText(f, "txtTo", "ca@example.test,firm@example.test")
+        Click(f, "cmdSend")
+        Assert.Equal({"Email send successfully."}, Seen)
+        Assert.Equal("ca@example.test, firm@example.test", Text.RegularExpressions.Regex.Match(Output(), "^To: (.*?)\r?$", Text.RegularExpressions.RegexOptions.Multiline).Groups(1).Value)
+    End Sub
+
+    <Fact>
     Public Sub BackupIsUploadedOnline()
         Dim m = Menu()
         Dim root = Path.Combine(BinDir, "FtpRoot")
