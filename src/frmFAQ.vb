@@ -77,12 +77,12 @@ Public Class frmFAQ
     Private Sub cboCategory_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCategory.SelectedIndexChanged
         ' Clear must run before filling, because the fill routines set only the rows they use.
         Clear()
-        ' Entries in the list other than "General Master", including the two blank items, leave
-        ' every row empty after Clear.
+        ' Entries in the list other than "General Master" and "Product Master", including the two
+        ' blank items, leave every row empty after Clear.
         If cboCategory.Text = "General Master" Then
             GeneralMaster()
         ElseIf cboCategory.Text = "Product Master" Then
-            GeneralMaster()
+            ProductMaster()
         End If
 
     End Sub
