@@ -152,13 +152,13 @@ Partial Public Class frmFeeCollection
                     End If
                 End If
                 If cboEx1.Text <> "" And cboEx1.Text <> "No" Then
-                    Against = Against & ", " & cboEx1.Text
+                    Against = Against & IIf(Against = "", "", ", ") & cboEx1.Text
                 End If
                 If cboEx2.Text <> "" And cboEx2.Text <> "No" Then
-                    Against = Against & ", " & cboEx2.Text
+                    Against = Against & IIf(Against = "", "", ", ") & cboEx2.Text
                 End If
                 If cboEx3.Text <> "" And cboEx3.Text <> "No" Then
-                    Against = Against & ", " & cboEx3.Text
+                    Against = Against & IIf(Against = "", "", ", ") & cboEx3.Text
                 End If
 
                 If ServiceCharge = "" Then ServiceCharge = "0.00"
@@ -378,8 +378,9 @@ Partial Public Class frmFeeCollection
             Dim i As Integer
             i = gridView.CurrentRowIndex
             rowcounter = i
-            ' Column 0 of the grid holds EntryNo. Loading a row switches the form to update mode.
-            ModFunction.strQuery = "select * from tblFeeCollection where EntryNo ='" & gridView.Item(i, 0) & "'"
+            ' Column 0 of the grid holds EntryNo and column 13 its AdmissionStatus. Loading a row switches
+            ' the form to update mode.
+            ModFunction.strQuery = "select * from tblFeeCollection where EntryNo ='" & gridView.Item(i, 0) & "' and AdmissionStatus='" & gridView.Item(i, 13) & "'"
             loadindividual(ModFunction.strQuery)
             flagInsert = False
         End If

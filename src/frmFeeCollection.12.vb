@@ -10,7 +10,7 @@ Partial Public Class frmFeeCollection
         Try
 
             ' The highest EntryNo is listed first.
-            strQuery = "select EntryNo,Dated,Against,AdmNo,Name,Class1,Section1,RollNo,BackPay,Total,Paid,Dues,Remarks from tblFeeCollection " & _
+            strQuery = "select EntryNo,Dated,Against,AdmNo,Name,Class1,Section1,RollNo,BackPay,Total,Paid,Dues,Remarks,AdmissionStatus from tblFeeCollection " & _
             " order by EntryNo desc"
             mytable = getSQLResult(strQuery, False)
             gridView.DataSource = mytable

@@ -283,6 +283,25 @@ Public Class SchoolTests
         m.Close()
     End Sub
 
+    ''' <summary>New and old admissions number their receipts apart, so one EntryNo can be in both: the grid loads the row clicked.</summary>
+    <Fact>
+    Public Sub FeeGridLoadsTheReceiptOfTheRowClicked()
+        Dim m = OpenSchoolMenu()
+        getSQLResult("Insert into tblFeeCollection(EntryNo,AdmNo,Name,Class1,AdmissionStatus) values('E0000001','A0000001','ASHA KUMARI','I','New Admission')", False)
+        getSQLResult("Insert into tblFeeCollection(EntryNo,AdmNo,Name,Class1,AdmissionStatus) values('E0000001','A0000002','VIJAY KUMAR','I','Old Admission')", False)
+        Menu(m, "mnuFeeCollection")
+        Dim f = Child(Of frmFeeCollection)(m)
+        Press(f, "cmdGrid")
+        Dim grid = Find(Of DataGrid)(f, "gridView")
+        Dim rows = CType(grid.DataSource, DataTable).Rows
+        For Each name In {"VIJAY KUMAR", "ASHA KUMARI"}
+            grid.CurrentRowIndex = Enumerable.Range(0, rows.Count).First(Function(r) rows(r)("Name").ToString = name)
+            Run(f, "gridView_Click", grid, EventArgs.Empty)
+            Assert.Equal(name, Find(Of ComboBox)(f, "cboName").Text)
+        Next
+        m.Close()
+    End Sub
+
     <Fact>
     Public Sub MiscDuesAreEnteredAndShownAtTheFeeCounter()
         Dim m = OpenSchoolMenu()
