@@ -306,6 +306,7 @@ Partial Public Class frmFeeCollection
                 ' from the previous student.
                 Conti = ""
                 txtAdmNo.Text = ""
+                cboName.Text = ""
                 cboFather.Text = ""
                 txtClass.Text = ""
                 txtSection.Text = ""
@@ -475,12 +476,16 @@ Partial Public Class frmFeeCollection
                 Me.cboName.Focus()
                 Exit Sub
             End If
-            var = Mid(txtAdmNo.Text, 1, 1)
+            var = UCase(Mid(txtAdmNo.Text, 1, 1))
             If var = "A" Then
                 Call loadName("Select * from tblAdmission where AdmNo='" & Replace(txtAdmNo.Text, "'", "''") & "'")
             Else
                 ' Input without a leading "A" is read as a number and padded to seven digits, for
                 ' example 42 becomes A0000042. CInt needs the text to be numeric here.
+                If Not IsNumeric(txtAdmNo.Text) Then
+                    MsgBox("This Admission No is not registered.")
+                    Exit Sub
+                End If
                 txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
                 Call loadName("Select * from tblAdmission where AdmNo='" & txtAdmNo.Text & "'")
             End If
