@@ -6,8 +6,8 @@ Partial Public Class frmFeeCollection
     Private Sub cboM1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboM1.KeyDown
         If e.KeyCode = Keys.Enter Then
             If cboM1.Text <> "No" And cboM1.Text <> "" Then
-                ' A "Y" status blocks moving on until another month is chosen.
-                If Me.txtPaidStatus.Text <> "Y" Then
+                ' A "Paid" status blocks moving on until another month is chosen.
+                If Me.txtPaidStatus.Text <> "Paid" Then
                     If cboM1.Text <> "No" And cboM1.Text <> "" Then
                         cboM2.Focus()
                     Else
@@ -221,11 +221,25 @@ Partial Public Class frmFeeCollection
             ' shown.
             If Me.chkPreview.Checked = True Then frm.Show()
             frm.CRV1.PrintReport()
+            For Each rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument In New CrystalDecisions.CrystalReports.Engine.ReportDocument() {crpFeeCollection1, crpFeeCollection2, crpFeeCollection3, crpFeeCollection4, crpFeeCollection5, FeeCollection06, crpFeeCollectionNewS1, crpFeeCollectionNewO1}
+                If rpt IsNot frm.CRV1.ReportSource Then rpt.Close() : rpt.Dispose()
+            Next
+            If Me.chkPreview.Checked = True Then
+                AddHandler frm.FormClosed, AddressOf ReportForm_FormClosed
+            Else
+                ReportForm_FormClosed(frm, Nothing)
+                frm.Dispose()
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
 
+    End Sub
+
+    Private Sub ReportForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CType(sender, frmReport).CRV1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then rpt.Close() : rpt.Dispose()
     End Sub
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
@@ -457,14 +471,19 @@ Partial Public Class frmFeeCollection
 
     Private Sub txtAdmNo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAdmNo.LostFocus
         If txtAdmNo.Text <> "" Then
-            ' The prefix test is case-sensitive, so "a12" takes the numeric branch.
-            var = Mid(txtAdmNo.Text, 1, 1)
+            ' The prefix test ignores case, so "a12" is treated as prefixed.
+            var = UCase(Mid(txtAdmNo.Text, 1, 1))
             If var = "A" Then
                 Call Me.loadName("Select * from tblAdmission where AdmNo='" & SqlLiteralText(txtAdmNo.Text) & "'")
             Else
                 ' A bare number is padded to seven digits and prefixed: "42" becomes "A0000042".
-                ' Text that is neither prefixed nor numeric makes CInt throw here.
-                txtAdmNo.Text = "A" & Format(CInt(txtAdmNo.Text), "0000000")
+                ' Text that is neither prefixed nor numeric is reported and not looked up.
+                Dim admNum As Integer
+                If Not Integer.TryParse(txtAdmNo.Text, admNum) Then
+                    MsgBox("Invalid Admission No.")
+                    Exit Sub
+                End If
+                txtAdmNo.Text = "A" & Format(admNum, "0000000")
 
                 Call Me.loadName("Select * from tblAdmission where AdmNo='" & SqlLiteralText(txtAdmNo.Text) & "'")
             End If

@@ -283,6 +283,34 @@ Public Class SchoolTests
         m.Close()
     End Sub
 
+    ''' <summary>A month already paid, chosen again at the counter, is blocked: Enter on the first month says so and does not move on to the second.</summary>
+    <Fact>
+    Public Sub FeeMonthAlreadyPaidIsBlockedOnEnter()
+        Dim m = OpenSchoolMenu()
+        FeeSetUp(m)
+        Menu(m, "mnuAdmission")
+        Dim adm = Admit(Child(Of frmAdmissionMaster)(m), "ASHA KUMARI", "RAM PRASAD", "1")
+        Menu(m, "mnuFeeCollection")
+        Dim f = Child(Of frmFeeCollection)(m)
+        Press(f, "cmdNew")
+        Find(Of TextBox)(f, "txtAdmNo").Text = adm
+        Enter(f, "txtAdmNo_KeyDown", "txtAdmNo")
+        Find(Of ComboBox)(f, "cboM2").SelectedItem = "Jun"
+        Find(Of ComboBox)(f, "cboPrev").Text = "No"
+        Press(f, "cmdSave")
+        Assert.Equal("Paid", Scalar("Select PaidMay from tblFeeStatus where AdmNo='" & adm & "'"))
+
+        Press(f, "cmdNew")
+        Find(Of TextBox)(f, "txtAdmNo").Text = adm
+        Enter(f, "txtAdmNo_KeyDown", "txtAdmNo")
+        Assert.Equal("Jul", Find(Of ComboBox)(f, "cboM1").Text)
+        Find(Of ComboBox)(f, "cboM1").SelectedItem = "May"
+        Seen.Clear()
+        Enter(f, "cboM1_KeyDown", "cboM1")
+        Assert.Equal({"No Dues of This Month."}, Seen)
+        m.Close()
+    End Sub
+
     ''' <summary>New and old admissions number their receipts apart, so one EntryNo can be in both: the grid loads the row clicked.</summary>
     <Fact>
     Public Sub FeeGridLoadsTheReceiptOfTheRowClicked()
