@@ -56,6 +56,7 @@ Partial Public Class frmFeeCollection
         dtpDated.Enabled = True
         cboName.Enabled = True
         cboFather.Enabled = True
+        cboM1.Enabled = True
         cboM2.Enabled = True
         cboPrev.Enabled = True
 
