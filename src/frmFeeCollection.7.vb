@@ -56,6 +56,7 @@ Partial Public Class frmFeeCollection
                 ElseIf isidexist("select count(PaidMay) from tblFeeStatus where  AdmNo = '" & SqlLiteral(txtAdmNo.Text) & "'  and PaidMay='N' ") Then 'If Paid status = "N" then Exists = "true"
                     MsgBox("Payment of May is not clear.")
                     cboM1.Focus()
+                    flagExit = True
                     Exit Sub
                 ElseIf isidexist("select count(PaidJun) from tblFeeStatus where  AdmNo = '" & SqlLiteral(txtAdmNo.Text) & "'  and PaidJun='N' ") Then 'If Paid status = "N" then Exists = "true"
                     MsgBox("Payment of Jun is not clear.")
