@@ -662,6 +662,20 @@ Partial Public Class frmFeeNotice
             Feb = True
             Mar = True
             VarMonth = "4"
+        ElseIf M1 = "Dec" And M2 = "Apr" Then
+            Apr = True
+            May = False
+            Jun = False
+            Jul = False
+            Aug = False
+            Sep = False
+            Oct = False
+            Nov = False
+            Dec = True
+            Jan = True
+            Feb = True
+            Mar = True
+            VarMonth = "5"
         ElseIf M1 = "Jan" And M2 = "Jan" Then
             Apr = False
             May = False
@@ -747,6 +761,20 @@ Partial Public Class frmFeeNotice
             Feb = True
             Mar = True
             VarMonth = "2"
+        ElseIf M1 = "Feb" And M2 = "Apr" Then
+            Apr = True
+            May = False
+            Jun = False
+            Jul = False
+            Aug = False
+            Sep = False
+            Oct = False
+            Nov = False
+            Dec = False
+            Jan = False
+            Feb = True
+            Mar = True
+            VarMonth = "3"
         ElseIf M1 = "Mar" And M2 = "Mar" Then
             Apr = False
             May = False
