@@ -37,12 +37,16 @@ Public Class frmGSTFilling
 
         ' The query values are joined without URL encoding, so a value holding "&", "=" or "#"
         ' would split or cut the query.
-        client = New WebClient
-        dataStream = client.OpenRead(Var1)
-        str1 = New StreamReader(dataStream)
-        strWords = str1.ReadToEnd
-        dataStream.Close()
-        str1.Close()
+        Try
+            client = New WebClient
+            dataStream = client.OpenRead(Var1)
+            str1 = New StreamReader(dataStream)
+            strWords = str1.ReadToEnd
+        Finally
+            If dataStream IsNot Nothing Then dataStream.Close()
+            If str1 IsNot Nothing Then str1.Close()
+            If client IsNot Nothing Then client.Dispose()
+        End Try
 
         'AUTHTOKEN
         Var2 = "https://api.taxprogsp.co.in/taxpayerapi/dec/v1.0/authenticate?action=AUTHTOKEN&aspid=" & aspid & "&password=" & pswd & "&gstin=" & gstin & "&username=" & uname & "&OTP=575757"
