@@ -287,6 +287,9 @@ Public Class frmGSTR1_2022
                 sheet.Cells(j, 8) = (DataGridView1.Item(7, i).Value.ToString)
                 sheet.Cells(j, 9) = (DataGridView1.Item(8, i).Value.ToString)
                 sheet.Cells(j, 10) = (DataGridView1.Item(9, i).Value.ToString)
+                sheet.Cells(j, 11) = (DataGridView1.Item(10, i).Value.ToString)
+                sheet.Cells(j, 12) = (DataGridView1.Item(11, i).Value.ToString)
+                sheet.Cells(j, 13) = (DataGridView1.Item(12, i).Value.ToString)
 
                 j = j + 1
             Next

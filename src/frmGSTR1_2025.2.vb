@@ -6,6 +6,7 @@ Partial Public Class frmGSTR1_2025
     ''' Fills the "docs" sheet from the document summary report.
     ''' </summary>
     Private Sub ExcelSheetdocs()
+        Dim books As Microsoft.Office.Interop.Excel.Workbooks = Nothing
         Try
             ' This must run before the query, because it is what writes the rows into tblReports.
             FillSales_docs()
@@ -16,7 +17,8 @@ Partial Public Class frmGSTR1_2025
             DataGridView1.DataSource = mytable
             excel = New Microsoft.Office.Interop.Excel.Application
 
-            excel.Workbooks.Open(GSTR1GovtExcelName)
+            books = excel.Workbooks
+            books.Open(GSTR1GovtExcelName)
             ' The new Application has no other workbook open, so ActiveWorkbook is the template
             ' that was just opened.
             workbook = excel.ActiveWorkbook
@@ -60,11 +62,29 @@ Partial Public Class frmGSTR1_2025
             workbook = Nothing
             runtime.InteropServices.Marshal.ReleaseComObject(sheet)
             sheet = Nothing
+            runtime.InteropServices.Marshal.ReleaseComObject(r)
+            r = Nothing
+            runtime.InteropServices.Marshal.ReleaseComObject(books)
+            books = Nothing
 
         Catch ex As Exception
-            ' On any error, the message is shown and the method returns. The save, quit and
-            ' release steps after the failing line do not run.
+            ' On any error, the message is shown and the method returns without saving. The
+            ' workbook is closed and Excel is quit and released.
             MsgBox(Err.Description)
+            If workbook IsNot Nothing Then
+                workbook.Close(False)
+                runtime.InteropServices.Marshal.ReleaseComObject(workbook)
+                workbook = Nothing
+            End If
+            If books IsNot Nothing Then
+                runtime.InteropServices.Marshal.ReleaseComObject(books)
+                books = Nothing
+            End If
+            If excel IsNot Nothing Then
+                excel.Quit()
+                runtime.InteropServices.Marshal.ReleaseComObject(excel)
+                excel = Nothing
+            End If
         End Try
     End Sub
     ''' <summary>
@@ -260,6 +280,9 @@ Partial Public Class frmGSTR1_2025
                 sheet.Cells(j, 8) = DataGridView1.Item(7, i).Value.ToString
                 sheet.Cells(j, 9) = DataGridView1.Item(8, i).Value.ToString
                 sheet.Cells(j, 10) = DataGridView1.Item(9, i).Value.ToString
+                sheet.Cells(j, 11) = DataGridView1.Item(10, i).Value.ToString
+                sheet.Cells(j, 12) = DataGridView1.Item(11, i).Value.ToString
+                sheet.Cells(j, 13) = DataGridView1.Item(12, i).Value.ToString
                 j = j + 1
             Next
             workbook.Save()

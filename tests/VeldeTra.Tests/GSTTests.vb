@@ -334,6 +334,22 @@ Public Class GSTTests
     End Sub
 
     <Fact>
+    Public Sub CreditNotesOfThe2025ReturnCarryTheirTaxableValue()
+        Company()
+        CreditNote("CN1", 200)
+        Dim f = Reports()
+        Tick(f, "chkGSTR1")
+        Click(f, "cmdGo")
+
+        Dim cdnur = Cells(Queued(), "cdnur")
+        Assert.Equal("CN1", cdnur(5, 2))
+        Assert.Equal(18D, CDec(cdnur(5, 10)))
+        Assert.Equal(200D, CDec(cdnur(5, 11)))
+        Assert.Equal("N", cdnur(5, 13))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub HSNValidateNamesCodesTheMasterLacks()
         Company()
         Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
