@@ -149,6 +149,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -206,6 +207,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     Private Sub ExcelSheetexemp()
@@ -249,6 +251,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -305,6 +308,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -361,6 +365,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -410,6 +415,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -461,6 +467,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -518,7 +525,27 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
+    End Sub
+    Private Sub CloseExcelAfterError()
+        Try
+            If workbook IsNot Nothing Then workbook.Close(False)
+        Catch
+        End Try
+        Try
+            If excel IsNot Nothing Then excel.Quit()
+        Catch
+        End Try
+        Try
+            If sheet IsNot Nothing Then Runtime.InteropServices.Marshal.ReleaseComObject(sheet)
+            If workbook IsNot Nothing Then Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
+            If excel IsNot Nothing Then Runtime.InteropServices.Marshal.ReleaseComObject(excel)
+        Catch
+        End Try
+        sheet = Nothing
+        workbook = Nothing
+        excel = Nothing
     End Sub
     ''' <summary>
     ''' Builds one tblReports row per invoice and rate for sales where TIN is not empty. It reads

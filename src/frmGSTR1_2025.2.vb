@@ -141,6 +141,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -195,6 +196,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -241,6 +243,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -299,6 +302,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     ''' <summary>
@@ -357,6 +361,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
 End Class

@@ -66,6 +66,7 @@ Partial Public Class frmGSTR1_2025
         Catch
             ' Any failure shows the error text and ends this export.
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     Private Sub ExcelSheetb2cl()
@@ -131,6 +132,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
     Private Sub ExcelSheetb2b()
@@ -139,6 +141,7 @@ Partial Public Class frmGSTR1_2025
 
 
             FillSales_b2b()
+            If b2bFillFailed Then Exit Sub
             ' Ordering by invoice number and then rate keeps all the rate rows of one invoice next
             ' to each other.
             strQuery = "Select  T1 as [GTSIN/UIN of Recipant],T8 as [Receiver Name],T2 as [Invoice Number],T7 as [Invoice Date],C1 as [Invoice Value],T3 as [Place of Supply],T4 as [Reverse Charge], C5 as [App% of Tax Rate Type], T5 as [Invoice Type],T6 as [E-commerce GSTIN], C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount] from tblReports order by T2,C2"
@@ -199,9 +202,31 @@ Partial Public Class frmGSTR1_2025
 
         Catch
             MsgBox(Err.Description)
+            CloseExcelAfterError()
         End Try
     End Sub
+    Private b2bFillFailed As Boolean
+    Private Sub CloseExcelAfterError()
+        Try
+            If workbook IsNot Nothing Then workbook.Close(False)
+        Catch
+        End Try
+        Try
+            If excel IsNot Nothing Then excel.Quit()
+        Catch
+        End Try
+        Try
+            If sheet IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(sheet)
+            If workbook IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
+            If excel IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excel)
+        Catch
+        End Try
+        sheet = Nothing
+        workbook = Nothing
+        excel = Nothing
+    End Sub
     Private Sub FillSales_b2b()
+        b2bFillFailed = False
         Try
 
             ' tblReports is emptied before filling, so it only ever holds the rows of the current
@@ -341,6 +366,7 @@ Partial Public Class frmGSTR1_2025
 
             ' A failure stops the fill partway through. tblReports keeps only the rows that were
             ' inserted before the error.
+            b2bFillFailed = True
             MsgBox(ex.Message)
 
 
