@@ -22,7 +22,7 @@ Partial Public Class frmGSTR1_2025
             mytable2 = getSQLResult("select Name,C1,C2 from tblGeneralMaster where Groupp='HSN Code' or Groupp='SAC Code'")
             For i = 0 To mytable2.Rows.Count - 1
                 Var1 = mytable2.Rows(i).Item(0).ToString
-                Var2 = mytable2.Rows(i).Item(1).ToString
+                Var2 = mytable2.Rows(i).Item(1).ToString.Replace("'", "''")
                 Var4 = mytable2.Rows(i).Item(2).ToString
                 GST = "0"
                 For j = 1 To 6
@@ -134,7 +134,7 @@ Partial Public Class frmGSTR1_2025
             mytable2 = getSQLResult("select count(InvNo) from tblSalesMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " #  " & Where)
             Var3 = mytable2.Rows(0).Item(0).ToString()
 
-            Var4 = Val(Val(Mid(Var2, 2, Var1.Length)) - Val(Mid(Var1, 2, Var1.Length))) - Val(Var3) + 1
+            Var4 = Val(Val(Mid(Var2, 2, Var2.Length)) - Val(Mid(Var1, 2, Var1.Length))) - Val(Var3) + 1
 
             strQuery = "Insert into tblReports(T1,T2,T3,T4,T5) values('Invoices for outward supply','" & Var1 & "','" & Var2 & "','" & Var3 & "','" & Var4 & "')"
             getSQLResultReports(strQuery)
@@ -159,8 +159,12 @@ Partial Public Class frmGSTR1_2025
             excel.Workbooks.Open(FileName)
             workbook = excel.ActiveWorkbook
             Dim wkSheetCount As Integer
-            wkSheetCount = CInt(TextBox2.Text)
-            sheet = workbook.Worksheets(wkSheetCount)
+            If IsNumeric(TextBox2.Text) Then
+                wkSheetCount = CInt(TextBox2.Text)
+                sheet = workbook.Worksheets(wkSheetCount)
+            Else
+                sheet = workbook.Worksheets(TextBox2.Text)
+            End If
             r = sheet.UsedRange
             array = r.Value
             RowCount = array.GetUpperBound(0)
