@@ -121,7 +121,7 @@ Partial Public Class frmGSTReconciliation
                 InvNo = mytable2.Rows(i)(3).ToString
                 StateAndStateCode = mytable2.Rows(i)(4).ToString
                 TaxableValue = Format(CType(Val(mytable2.Rows(i)(5).ToString) + Val(mytable2.Rows(i)(6).ToString), Decimal), "0.00")
-                Var4 = mytable2.Rows(i)(6).ToString
+                Var4 = mytable2.Rows(i)(7).ToString
                 Var6 = Val(Var6) + 1
                 Var5 = Var6
                 If FStateCode = StateAndStateCode Then
