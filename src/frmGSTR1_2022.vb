@@ -1175,9 +1175,9 @@ Public Class frmGSTR1_2022
             mytable2 = getSQLResult("select count(InvNo) from tblSalesMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " #  " & Where, False)
             Var3 = mytable2.Rows(0).Item(0).ToString
             ' Cancelled is the span of serial numbers minus the invoices found. Mid drops the
-            ' first character and keeps up to Var1.Length characters of each number. For example,
-            ' min "S001", max "S010" and 8 invoices give 10 - 1 - 8 + 1 = 2.
-            Var4 = Val(Val(Mid(Var2, 2, Var1.Length)) - Val(Mid(Var1, 2, Var1.Length))) - Val(Var3) + 1
+            ' first character of each number. For example, min "S001", max "S010" and 8 invoices
+            ' give 10 - 1 - 8 + 1 = 2.
+            Var4 = Val(Val(Mid(Var2, 2, Var2.Length)) - Val(Mid(Var1, 2, Var1.Length))) - Val(Var3) + 1
             strQuery = "Insert into tblReports(T1,T2,T3,T4,T5) values('Invoices for outward supply','" & SqlText(Var1) & "','" & SqlText(Var2) & "','" & Var3 & "','" & Var4 & "')"
             getSQLResultReports(strQuery, False)
         Catch ex As Exception

@@ -35,7 +35,7 @@ Partial Public Class frmGSTReconciliation
             ' example, "A001" to "A120" with 118 invoices gives 120 - 1 - 118 + 1 = 2 missing.
             ' With no invoices in the range, min and max come back empty and Val turns them into
             ' 0, so the figure shows 1.
-            Var4 = Val(Val(Mid(Var2, 2, Var1.Length)) - Val(Mid(Var1, 2, Var1.Length))) - Val(Var3) + 1
+            Var4 = Val(Val(Mid(Var2, 2, Var2.Length)) - Val(Mid(Var1, 2, Var1.Length))) - Val(Var3) + 1
 
             strQuery = "Insert into tblReports(T1,T2,T3,T4,T5) values('Invoice for outward supply','" & Replace(Var1, "'", "''") & "','" & Replace(Var2, "'", "''") & "','" & Replace(Var3, "'", "''") & "','" & Var4 & "')"
             Call getSQLResultReports(strQuery, False)
