@@ -4,6 +4,7 @@ Partial Public Class frmGSTReconciliation
     Inherits System.Windows.Forms.Form
 
     Private Sub GSTR1()
+        Dim obj_Excel As Excel.Application = Nothing
         Try
             ''''''''''''''Export data in excel......
             Var1 = Format(Now, "dd-MMM-yy hh-mm-ss tt")
@@ -15,7 +16,7 @@ Partial Public Class frmGSTReconciliation
             ' not change the saved path.
             ExcelFileName = AppPath & "\GST Reports\GSTR-1  -  " & Var1 & ".xlsx"
 
-            Dim obj_Excel As New Excel.Application
+            obj_Excel = New Excel.Application
             Dim obj_WorkBook As Excel.Workbook = obj_Excel.Workbooks.Add(Missing.Value)
             ' Sheet names are looked up without regard to case, so "sheet1" here and "Sheet1"
             ' below find the same default sheet of the new workbook.
@@ -362,6 +363,7 @@ Partial Public Class frmGSTReconciliation
             releaseObject(obj_Excel)
             releaseObject(obj_WorkBook)
             releaseObject(obj_WorkSheet)
+            obj_Excel = Nothing
             ' This opens the saved file with whatever application Windows associates with .xlsx.
             Process.Start(ExcelFileName)
 
@@ -369,6 +371,14 @@ Partial Public Class frmGSTReconciliation
             ' Inside a Catch block, Err is set from the caught exception, so this shows ex's
             ' message.
             MsgBox(Err.Description)
+            If obj_Excel IsNot Nothing Then
+                Try
+                    obj_Excel.DisplayAlerts = False
+                    obj_Excel.Quit()
+                    releaseObject(obj_Excel)
+                Catch
+                End Try
+            End If
         End Try
     End Sub
 
