@@ -10,6 +10,8 @@ Partial Public Class frmGSTReconciliation
     'FUNCTION FOR CREATING AN EXCEL REPORT FOR GSTR-3B
     '**************************************************************************************
     Private Sub GSTR3B()
+        Dim xlApp As Excel.Application = Nothing
+        Dim xlWorkBook As Excel.Workbook = Nothing
         Try
             'THIS SECTION IS FOR GETTING FILENAME WITH CURRENT DATE & TIME AND THEN MERGE DATE INTO  FILENAME
             Var1 = (Format(Now, "dd-MMM-yy hh-mm-ss tt"))
@@ -22,8 +24,8 @@ Partial Public Class frmGSTReconciliation
             '---------------------------------------------------------------------------------------------
             Dim misValue As Object = System.Reflection.Missing.Value
             Dim NewStyle As Excel.Style
-            Dim xlApp As New Excel.Application
-            Dim xlWorkBook As Excel.Workbook = xlApp.Workbooks.Add(misValue)
+            xlApp = New Excel.Application
+            xlWorkBook = xlApp.Workbooks.Add(misValue)
             ' This relies on a new workbook having a default sheet named Sheet1.
             Dim xlWorkSheet As Excel.Worksheet = xlWorkBook.Sheets("sheet1")
             ' The style name must match the "NewStyle" string assigned to the heading cells below.
@@ -142,11 +144,21 @@ Partial Public Class frmGSTReconciliation
             releaseObject(xlApp)
             releaseObject(xlWorkBook)
             releaseObject(xlWorkSheet)
+            xlWorkBook = Nothing
+            xlApp = Nothing
 
             'THIS PORTION IS FOR AUTOMATICALLY OPEN THE FILE
             Process.Start(ExcelFileName)
         Catch ex As Exception
             MsgBox(Err.Description)
+            If xlWorkBook IsNot Nothing Then
+                xlWorkBook.Close(False)
+                releaseObject(xlWorkBook)
+            End If
+            If xlApp IsNot Nothing Then
+                xlApp.Quit()
+                releaseObject(xlApp)
+            End If
         End Try
     End Sub
 #End Region

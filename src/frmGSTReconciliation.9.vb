@@ -3,6 +3,8 @@ Partial Public Class frmGSTReconciliation
     Inherits System.Windows.Forms.Form
 
     Private Sub GSTR2()
+        Dim xlApp As Excel.Application = Nothing
+        Dim xlWorkBook As Excel.Workbook = Nothing
         Try
             ' Colons are not allowed in Windows file names, so the time part uses hyphens. The
             ' file name carries the month of the start date and the export time, so repeated
@@ -11,8 +13,6 @@ Partial Public Class frmGSTReconciliation
             Var1 = "(" + Format(CDate(DtpDate1.Text), "MMMM-yy") + ")  " + Var1
             ExcelFileName = AppPath + "\GST Reports\" + "GSTR-2  -  " + Var1 + ".xlsx"
 
-            Dim xlApp As Excel.Application
-            Dim xlWorkBook As Excel.Workbook
             Dim xlWorkSheet As Excel.Worksheet
             Dim misValue As Object = Reflection.Missing.Value
             Dim MyStyle As Excel.Style
@@ -126,10 +126,20 @@ Partial Public Class frmGSTReconciliation
             releaseObject(xlApp)
             releaseObject(xlWorkBook)
             releaseObject(xlWorkSheet)
+            xlWorkBook = Nothing
+            xlApp = Nothing
             ' This opens the workbook with whatever program Windows associates with .xlsx.
             Process.Start(ExcelFileName)
         Catch ex As Exception
             MsgBox(Err.Description)
+            If xlWorkBook IsNot Nothing Then
+                xlWorkBook.Close(False)
+                releaseObject(xlWorkBook)
+            End If
+            If xlApp IsNot Nothing Then
+                xlApp.Quit()
+                releaseObject(xlApp)
+            End If
         End Try
     End Sub
     Private Sub releaseObject(ByVal obj As Object)
