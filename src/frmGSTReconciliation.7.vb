@@ -63,8 +63,8 @@ Partial Public Class frmGSTReconciliation
 
                 For TmpCol = 0 To DataGridView1.ColumnCount - 1
 
-                    ' The header row is written inside the data loops, so a section whose table
-                    ' returns no rows gets no header either.
+                    ' The header row is written inside the data loops; FillSales_docs always
+                    ' writes one row, so docs gets its header.
                     For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
                         obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
                         obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
@@ -102,16 +102,15 @@ Partial Public Class frmGSTReconciliation
 
             DataGridView1.DataSource = mytable
 
+            For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
+                obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
+                obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
+            Next
             For TmpRow = 0 To DataGridView1.RowCount - 2
 
                 For TmpCol = 0 To DataGridView1.ColumnCount - 1
 
-                    For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
-                        obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
-                        obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
-
-                        obj_WorkSheet.Cells(TmpRow + 2, TmpCol + 1) = DataGridView1.Item(TmpCol, TmpRow).Value.ToString()
-                    Next
+                    obj_WorkSheet.Cells(TmpRow + 2, TmpCol + 1) = DataGridView1.Item(TmpCol, TmpRow).Value.ToString()
                 Next
             Next
 
@@ -212,16 +211,15 @@ Partial Public Class frmGSTReconciliation
 
             DataGridView1.DataSource = mytable
 
+            For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
+                obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
+                obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
+            Next
             For TmpRow = 0 To DataGridView1.RowCount - 2
 
                 For TmpCol = 0 To DataGridView1.ColumnCount - 1
 
-                    For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
-                        obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
-                        obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
-
-                        obj_WorkSheet.Cells(TmpRow + 2, TmpCol + 1) = DataGridView1.Item(TmpCol, TmpRow).Value.ToString()
-                    Next
+                    obj_WorkSheet.Cells(TmpRow + 2, TmpCol + 1) = DataGridView1.Item(TmpCol, TmpRow).Value.ToString()
                 Next
             Next
 
@@ -251,16 +249,15 @@ Partial Public Class frmGSTReconciliation
 
             DataGridView1.DataSource = mytable
 
+            For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
+                obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
+                obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
+            Next
             For TmpRow = 0 To DataGridView1.RowCount - 2
 
                 For TmpCol = 0 To DataGridView1.ColumnCount - 1
 
-                    For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
-                        obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
-                        obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
-
-                        obj_WorkSheet.Cells(TmpRow + 2, TmpCol + 1) = DataGridView1.Item(TmpCol, TmpRow).Value.ToString()
-                    Next
+                    obj_WorkSheet.Cells(TmpRow + 2, TmpCol + 1) = DataGridView1.Item(TmpCol, TmpRow).Value.ToString()
                 Next
             Next
 
@@ -291,16 +288,15 @@ Partial Public Class frmGSTReconciliation
 
             DataGridView1.DataSource = mytable
 
+            For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
+                obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
+                obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
+            Next
             For TmpRow = 0 To DataGridView1.RowCount - 2
 
                 For TmpCol = 0 To DataGridView1.ColumnCount - 1
 
-                    For TmpColumn As Integer = 1 To DataGridView1.Columns.Count
-                        obj_WorkSheet.Cells(1, TmpColumn) = DataGridView1.Columns(TmpColumn - 1).HeaderText
-                        obj_WorkSheet.Cells(1, TmpColumn).Style = "NewStyle"
-
-                        obj_WorkSheet.Cells(TmpRow + 2, TmpCol + 1) = DataGridView1.Item(TmpCol, TmpRow).Value.ToString()
-                    Next
+                    obj_WorkSheet.Cells(TmpRow + 2, TmpCol + 1) = DataGridView1.Item(TmpCol, TmpRow).Value.ToString()
                 Next
             Next
 

@@ -62,13 +62,13 @@ Partial Public Class frmGSTReconciliation
 
             ' Data starts on sheet row 2 because headers take row 1. The last grid row is not
             ' exported; when the grid allows adding rows, that row is the empty new-row entry.
+            For k As Integer = 1 To DataGridView1.Columns.Count
+                xlWorkSheet.Cells(1, k) = DataGridView1.Columns(k - 1).HeaderText
+                xlWorkSheet.Cells(1, k).Style = "NewStyle"
+            Next
             For i = 0 To DataGridView1.RowCount - 2
                 For j As Integer = 0 To DataGridView1.ColumnCount - 1
-                    For k As Integer = 1 To DataGridView1.Columns.Count
-                        xlWorkSheet.Cells(1, k) = DataGridView1.Columns(k - 1).HeaderText
-                        xlWorkSheet.Cells(1, k).Style = "NewStyle"
-                        xlWorkSheet.Cells(i + 2, j + 1) = DataGridView1(j, i).Value.ToString()
-                    Next
+                    xlWorkSheet.Cells(i + 2, j + 1) = DataGridView1(j, i).Value.ToString()
                 Next
             Next
 

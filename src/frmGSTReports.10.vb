@@ -12,6 +12,8 @@ Partial Public Class frmGSTReports
     Inherits System.Windows.Forms.Form
 
     Private Sub GSTR2()
+        Dim oXl As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim oWb As Microsoft.Office.Interop.Excel.Workbook = Nothing
         Try
 
             ' A leading "M/S" in any case is dropped. The space after it stays, so "M/S X" becomes
@@ -34,8 +36,6 @@ Partial Public Class frmGSTReports
             FileNameGSTR2Sour = ExcelFileName
 
             Dim oMissing As Object = System.Reflection.Missing.Value
-            Dim oXl As Microsoft.Office.Interop.Excel.Application
-            Dim oWb As Microsoft.Office.Interop.Excel.Workbook
             Dim oSheet1 As Microsoft.Office.Interop.Excel.Worksheet
 
 
@@ -83,12 +83,12 @@ Partial Public Class frmGSTReports
             Dim i, j, colindex As Integer
             ' The loop stops one short of the grid's last row, so that row is never written. Data
             ' starts on sheet row 2, under the headings.
+            For colindex = 1 To DataGridView1.Columns.Count
+                oSheet1.Cells(1, colindex) = DataGridView1.Columns(colindex - 1).HeaderText
+                oSheet1.Cells(1, colindex).Style = "NewStyle"
+            Next
             For i = 0 To DataGridView1.RowCount - 2
                 For j = 0 To DataGridView1.ColumnCount - 1
-                    For colindex = 1 To DataGridView1.Columns.Count
-                        oSheet1.Cells(1, colindex) = DataGridView1.Columns(colindex - 1).HeaderText
-                        oSheet1.Cells(1, colindex).Style = "NewStyle"
-                    Next
                     oSheet1.Cells(i + 2, j + 1) = DataGridView1(j, i).Value.ToString()
                 Next
             Next
@@ -158,6 +158,16 @@ Partial Public Class frmGSTReports
 
         Catch ex As Exception
             MsgBox(Err.Description)
+            Try
+                If oWb IsNot Nothing Then oWb.Close(False)
+            Catch
+            End Try
+            Try
+                If oXl IsNot Nothing Then oXl.Quit()
+            Catch
+            End Try
+            If oWb IsNot Nothing Then releaseObject(oWb)
+            If oXl IsNot Nothing Then releaseObject(oXl)
         End Try
     End Sub
 

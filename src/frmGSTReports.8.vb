@@ -78,12 +78,12 @@ Partial Public Class frmGSTReports
             ' an alias change alters the sheet headings.
             DataGridView1.DataSource = mytable
             ' RowCount - 2 stops before the grid's last row, which is the empty new-row
-            ' placeholder when the grid allows adding rows. With no data rows the loop body never
-            ' runs, and the sheet gets no header row at all.
+            ' placeholder when the grid allows adding rows. FillSales_docs always writes one row,
+            ' so the loop body runs and the header row below is written.
             For r As Integer = 0 To DataGridView1.RowCount - 2
                 For c As Integer = 0 To DataGridView1.ColumnCount - 1
                     ' The header row is written inside the data loop. Every header cell is
-                    ' rewritten for each data cell, so headers only appear once a data row exists.
+                    ' rewritten for each data cell.
                     For i = 1 To DataGridView1.Columns.Count
                         xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
                         xlSht.Cells(1, i).Style = "NewStyle"
@@ -115,13 +115,13 @@ Partial Public Class frmGSTReports
                 ModFunction.strQuery = "Select  T1 as [HSN],T2 as[Description],T3 as [UQC],T4 as [Total Quantity],C1 as [Total Value],C2 as [Taxable Value],C3 as [Integrated Tax Amount],C4 as [Central Tax Amount],C5 as [State/UT Tax Amount],C6 as [Cess Amount] from tblReports order by T1,T3"
                 ModFunction.mytable = ModFunction.getSQLResultReports(strQuery, False)
                 DataGridView1.DataSource = mytable
+                For i = 1 To DataGridView1.Columns.Count
+                    xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
+                    xlSht.Cells(1, i).Style = "NewStyle"
+                Next
                 For r As Integer = 0 To DataGridView1.RowCount - 2
                     For c As Integer = 0 To DataGridView1.ColumnCount - 1
-                        For i = 1 To DataGridView1.Columns.Count
-                            xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
-                            xlSht.Cells(1, i).Style = "NewStyle"
-                            xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
-                        Next
+                        xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
                     Next
                 Next
 
@@ -146,13 +146,13 @@ Partial Public Class frmGSTReports
                 ModFunction.strQuery = "Select  T1 as [HSN],T2 as[Description],T3 as [UQC],T4 as [Total Quantity],C1 as [Total Value],T5 as [Rate],C2 as [Taxable Value],C3 as [Integrated Tax Amount],C4 as [Central Tax Amount],C5 as [State/UT Tax Amount],C6 as [Cess Amount] from tblReports order by T1,T3"
                 ModFunction.mytable = ModFunction.getSQLResultReports(strQuery, False)
                 DataGridView1.DataSource = mytable
+                For i = 1 To DataGridView1.Columns.Count
+                    xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
+                    xlSht.Cells(1, i).Style = "NewStyle"
+                Next
                 For r As Integer = 0 To DataGridView1.RowCount - 2
                     For c As Integer = 0 To DataGridView1.ColumnCount - 1
-                        For i = 1 To DataGridView1.Columns.Count
-                            xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
-                            xlSht.Cells(1, i).Style = "NewStyle"
-                            xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
-                        Next
+                        xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
                     Next
                 Next
 
@@ -199,13 +199,13 @@ Partial Public Class frmGSTReports
             ModFunction.strQuery = "Select  T1 as [UR Type],T2 as [Note/Refund Voucher Number],T3 as [Note/Refund Voucher date],T4 as [Document Type],T2 as [Invoice/Advance Receipt Number],T3 as [Invoice/Advance Receipt Date],T5 as [Reason for Issuing document],T6 as [Place of Supply],C1 as [Note/Refund Voucher Value],C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount],T7 as [Pre GST]  from tblReports order by D1,T2,SL"
             ModFunction.mytable = ModFunction.getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
+            For i = 1 To DataGridView1.Columns.Count
+                xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
+                xlSht.Cells(1, i).Style = "NewStyle"
+            Next
             For r As Integer = 0 To DataGridView1.RowCount - 2
                 For c As Integer = 0 To DataGridView1.ColumnCount - 1
-                    For i = 1 To DataGridView1.Columns.Count
-                        xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
-                        xlSht.Cells(1, i).Style = "NewStyle"
-                        xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
-                    Next
+                    xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
                 Next
             Next
 
@@ -235,13 +235,13 @@ Partial Public Class frmGSTReports
             ModFunction.strQuery = "Select  T1 as [GSTIN/UIN of Recipient],T5 as[Receiver Name],T2 as [Invoice/Advance Receipt Number],T3 as [Invoice/Advance Receipt Date],T2 as [Note/Refund Voucher Number],T3 as [Note/Refund Voucher date],T4 as [Document Type],T6 as [Place of Supply],C1 as [Note/Refund Voucher Value],C5 as [App% of Tax Rate],C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount],T7 as [Pre GST]  from tblReports order by D1,T2,SL"
             ModFunction.mytable = ModFunction.getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
+            For i = 1 To DataGridView1.Columns.Count
+                xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
+                xlSht.Cells(1, i).Style = "NewStyle"
+            Next
             For r As Integer = 0 To DataGridView1.RowCount - 2
                 For c As Integer = 0 To DataGridView1.ColumnCount - 1
-                    For i = 1 To DataGridView1.Columns.Count
-                        xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
-                        xlSht.Cells(1, i).Style = "NewStyle"
-                        xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
-                    Next
+                    xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
                 Next
             Next
 
@@ -272,13 +272,13 @@ Partial Public Class frmGSTReports
             ModFunction.strQuery = "Select  T1 as [Type],T2 as [Place of Supply],C1 as [Rate],C2 as [Taxable Value],C3 as [Cess Amount],T3 as [E-Commerce GSTIN]  from tblReports order by SL"
             ModFunction.mytable = ModFunction.getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
+            For i = 1 To DataGridView1.Columns.Count
+                xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
+                xlSht.Cells(1, i).Style = "NewStyle"
+            Next
             For r As Integer = 0 To DataGridView1.RowCount - 2
                 For c As Integer = 0 To DataGridView1.ColumnCount - 1
-                    For i = 1 To DataGridView1.Columns.Count
-                        xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
-                        xlSht.Cells(1, i).Style = "NewStyle"
-                        xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
-                    Next
+                    xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
                 Next
             Next
 
@@ -299,13 +299,13 @@ Partial Public Class frmGSTReports
             ModFunction.strQuery = "Select  T2 as [Invoice Number],T7 as [Invoice Date],C1 as [Invoice Value],T3 as [Place of Supply],C2 as [Rate],C3 as [Taxable Value], C4 as [Cess Amount],T6 as [E-Commerce GSTIN]  from tblReports order by T2,T7"
             ModFunction.mytable = ModFunction.getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
+            For i = 1 To DataGridView1.Columns.Count
+                xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
+                xlSht.Cells(1, i).Style = "NewStyle"
+            Next
             For r As Integer = 0 To DataGridView1.RowCount - 2
                 For c As Integer = 0 To DataGridView1.ColumnCount - 1
-                    For i = 1 To DataGridView1.Columns.Count
-                        xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
-                        xlSht.Cells(1, i).Style = "NewStyle"
-                        xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
-                    Next
+                    xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
                 Next
             Next
 
@@ -330,13 +330,13 @@ Partial Public Class frmGSTReports
             ModFunction.strQuery = "Select  T1 as [GTSIN/UIN of Recipant],T8 as [Receiver Name],T2 as [Invoice Number],T7 as [Invoice Date],C1 as [Invoice Value],T3 as [Place of Supply],T4 as [Reverse Charge], C5 as [App% of Tax Rate Type], T5 as [Invoice Type],T6 as [E-commerce GSTIN], C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount] from tblReports order by T2,C2"
             ModFunction.mytable = ModFunction.getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
+            For i = 1 To DataGridView1.Columns.Count
+                xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
+                xlSht.Cells(1, i).Style = "NewStyle"
+            Next
             For r As Integer = 0 To DataGridView1.RowCount - 2
                 For c As Integer = 0 To DataGridView1.ColumnCount - 1
-                    For i = 1 To DataGridView1.Columns.Count
-                        xlSht.Cells(1, i) = DataGridView1.Columns(i - 1).HeaderText
-                        xlSht.Cells(1, i).Style = "NewStyle"
-                        xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
-                    Next
+                    xlSht.Cells(r + 2, c + 1) = DataGridView1.Item(c, r).Value.ToString
                 Next
             Next
 

@@ -168,6 +168,22 @@ Public Class GSTTests
     End Sub
 
     <Fact>
+    Public Sub GSTR1Of2017GivesSectionsWithoutRowsTheirHeadings()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Dim f = Reports()
+        Tick(f, "chkOldGSTR1_2017")
+        Tick(f, "chkGSTR1")
+        Click(f, "cmdGo")
+
+        Assert.Equal("S001", Cells(Queued(), "b2b")(2, 3))
+        Dim cdnur = Cells(Queued(), "cdnur")
+        Assert.Equal("UR Type", cdnur(1, 1))
+        Assert.Equal("", cdnur(2, 1))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub GSTR2WorkbookHoldsThePurchasesOfThePeriod()
         Company()
         Purchase("1", "B-77", 2000)
