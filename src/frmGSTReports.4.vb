@@ -125,7 +125,7 @@ Partial Public Class frmGSTReports
                 InvNo = mytable2.Rows(i).Item(3).ToString
                 StateAndStateCode = mytable2.Rows(i).Item(4).ToString
                 TaxableValue = Format(CDec(Val(mytable2.Rows(i).Item(5).ToString) + Val(mytable2.Rows(i).Item(6).ToString)), "0.00")
-                Var4 = (mytable2.Rows(i).Item(6).ToString)
+                Var4 = (mytable2.Rows(i).Item(7).ToString)
                 Var6 = Val(Var6) + 1
                 Var5 = Var6
                 If FStateCode = StateAndStateCode Then

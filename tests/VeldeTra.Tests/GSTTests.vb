@@ -312,6 +312,22 @@ Public Class GSTTests
     End Sub
 
     <Fact>
+    Public Sub TypeTwoPurchaseReturnShowsTheSupplierInvoiceOfUnregisteredPurchases()
+        Company()
+        Purchase("1", "B-77", 400)
+        getSQLResult("Update tblPurchaseMaster set TIN='',AccountNo='P002',AccountName='MOHAN LAL'", False)
+        Dim f = Reports()
+        Tick(f, "chkUpdateGSTIN", False)
+        Find(Of ComboBox)(f, "cboType").Text = "Type - 2"
+        Tick(f, "chkGSTR2")
+        Click(f, "cmdGo")
+
+        Dim row = ReportRows().Cast(Of DataRow)().Single(Function(r) r("T1").ToString = "B2C Small")
+        Assert.Equal("B-77", row("T4"))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub InterStateSummaryOfGSTR3BLeavesTheFirmsOwnStateOut()
         Company()
         Sale("S001", "P002", "MOHAN LAL", "", "Uttar Pradesh", "09", 500, "b2cs")
