@@ -14,6 +14,7 @@ Partial Public Class frmGSTReports
     ''' the rows into the sheet.
     ''' </summary>
     Private Sub GSTR1_2017()
+        Dim xlApp As Excel.Application = Nothing
         Try
             ModFunction.Var1 = UCase(Mid(ModFunction.FirmName, 1, 3))
             If Var1 = "M/S" Then
@@ -22,7 +23,7 @@ Partial Public Class frmGSTReports
                 ModFunction.Var1 = FirmName
             End If
             ' Var1 at this point is what goes into the file name, as "FirmName - FirmCity".
-            ModFunction.Var1 = FirmName & " - " & FirmCity
+            ModFunction.Var1 = Var1 & " - " & FirmCity
             ' Hyphens stand in for colons in the time because Windows file names cannot hold a
             ' colon. The seconds and AM/PM keep two runs in the same minute from producing the
             ' same name.
@@ -36,7 +37,7 @@ Partial Public Class frmGSTReports
             ' Keeps the full path for code outside this method.
             FileNameGSTR1Sour = ExcelFileName
             Dim misValue As Object = System.Reflection.Missing.Value
-            Dim xlApp As New Excel.Application
+            xlApp = New Excel.Application
             'Open Excel and add the workbook
             Dim xlWB As Excel.Workbook = xlApp.Workbooks.Add(misValue)
             ' Relies on a new workbook starting with a sheet named Sheet1. Excel matches sheet
@@ -390,6 +391,7 @@ Partial Public Class frmGSTReports
             ' Releasing the COM references afterwards lets the process end.
             xlApp.Quit()
             releaseObject(xlApp)
+            xlApp = Nothing
             releaseObject(xlWB)
             releaseObject(xlSht)
             ' The file opens in the default program only when neither email option is ticked.
@@ -403,6 +405,11 @@ Partial Public Class frmGSTReports
             ' Err.Description carries the message of the exception caught here. Any failure,
             ' including in a FillSales_* step, ends the whole export at that point.
             MsgBox(Err.Description)
+            If xlApp IsNot Nothing Then
+                xlApp.DisplayAlerts = False
+                xlApp.Quit()
+                releaseObject(xlApp)
+            End If
         End Try
     End Sub
 
