@@ -13,7 +13,7 @@ Partial Public Class frmGSTReports
                 Var1 = FirmName
             End If
 
-            Var1 = FirmName & " - " & FirmCity
+            Var1 = Var1 & " - " & FirmCity
 
             Dim FileNameDisSour As String     'For Distributor
             FileNameDisSour = (AppPath & "\GST Reports\GSTR1_2022.xlsx")
@@ -62,7 +62,7 @@ Partial Public Class frmGSTReports
                 Var1 = FirmName
             End If
 
-            Var1 = FirmName & " - " & FirmCity
+            Var1 = Var1 & " - " & FirmCity
 
             Dim FileNameDisSour As String     'For Distributor
             FileNameDisSour = (AppPath & "\GST Reports\GSTR1_2025.xlsx")
@@ -104,6 +104,7 @@ Partial Public Class frmGSTReports
 
 
     Private Sub GSTR3B()
+        Dim oExcel As Excel.Application = Nothing
         Try
             Var1 = UCase(Mid(FirmName, 1, 3))
             If Var1 = "M/S" Then
@@ -112,7 +113,7 @@ Partial Public Class frmGSTReports
                 Var1 = FirmName
             End If
 
-            Var1 = FirmName & " - " & FirmCity
+            Var1 = Var1 & " - " & FirmCity
 
             Var2 = Format(Now, "dd-MMM-yy hh-mm-ss tt")
             Var2 = "(" & Format(CDate(dtpDate1.Text), "MMMM-yy") & ")  " & Var2
@@ -123,7 +124,7 @@ Partial Public Class frmGSTReports
 
             ' creating new Excel Application  
             Dim o As Object = System.Reflection.Missing.Value
-            Dim oExcel As New Excel.Application
+            oExcel = New Excel.Application
             Dim oSheets As Excel.Sheets
             Dim oBook As Excel.Workbook
             Dim oSheet As Excel.Worksheet
@@ -222,6 +223,7 @@ Partial Public Class frmGSTReports
             releaseObject(oExcel)
             releaseObject(oBook)
             releaseObject(oSheet)
+            oExcel = Nothing
 
             If chkCAEmail.Checked = False And chkSendToCompany.Checked = False Then
                 System.Diagnostics.Process.Start(ExcelFileName)
@@ -231,6 +233,11 @@ Partial Public Class frmGSTReports
 
         Catch ex As Exception
             MsgBox(Err.Description)
+            If oExcel IsNot Nothing Then
+                oExcel.DisplayAlerts = False
+                oExcel.Quit()
+                releaseObject(oExcel)
+            End If
         End Try
     End Sub
 

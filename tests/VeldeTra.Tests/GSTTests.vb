@@ -147,6 +147,19 @@ Public Class GSTTests
     End Sub
 
     <Fact>
+    Public Sub GSTR1OfAFirmNamedMSIsSavedWithoutTheSlash()
+        Company()
+        FirmName = "M/S RAVI TRADERS"
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Dim f = Reports()
+        Click(f, "cmdDownloadGSTR1_2022")
+
+        Assert.StartsWith(Path.Combine(AppPath, "GST Reports", "7- RAVI TRADERS - PATNA - GSTR-1 - "), Queued().Replace("\", "/"))
+        Assert.Equal("S001", Cells(Queued(), "b2b")(5, 3))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub GSTR1Of2025SplitsHSNIntoB2BAndB2CAndQueuesTheWorkbookForEmail()
         Company()
         Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
