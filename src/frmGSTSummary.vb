@@ -35,7 +35,7 @@ Public Class frmGSTSummary
         ' The name carries today's date, so exports on the same day use the same path.
         ExcelFileName = AppPath & "\Export\GSTReport-" & Var1 & ".xlsx"
         ExportToExcel(objDT)
-        Process.Start(ExcelFileName)
+        If ExcelFileName <> "" Then Process.Start(ExcelFileName)
     End Sub
     Public Sub ExportToExcel(ByRef objDT As DataTable)
         Dim sheetName As String = ""
@@ -95,6 +95,7 @@ Public Class frmGSTSummary
             objExcel = Nothing
         Catch ex As Exception
             MsgBox(ex.Message)
+            ExcelFileName = ""
         End Try
 
         'Kill hidden excel process
@@ -109,11 +110,12 @@ Public Class frmGSTSummary
     End Sub
     Private Sub cmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
         Try
-            ' FillSummary catches its own errors, so the panel is still shown after a failed
-            ' query, with whatever values were set before the failure.
+            ' FillSummary passes its errors on, so the panel is hidden after a failed query
+            ' rather than showing partly updated values.
             FillSummary()
             Panel1.Visible = True
         Catch ex As Exception
+            Panel1.Visible = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -173,7 +175,7 @@ Public Class frmGSTSummary
             txtNetCess.Text = Format(CDec(Val(Val(txtLCess.Text) - Val(txtICess.Text))), "0.00")
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
@@ -239,8 +241,8 @@ Public Class frmGSTSummary
         Else
             FillCombo(cboDetailsFrom, conSoft, "Select Name from tblGroupMaster where Groupp='Sales' and Status<>'Close' order by Name ", "Name", "")
             FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Debtors' and DeleteMode='N' and Status<>'Close' order by AccountName ", "AccountName", "")
-            cboDetailsFrom.Text = "Invoice"
         End If
+        cboDetailsFrom.Text = "Invoice"
     End Sub
 
     Private Sub rdoPurchase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoPurchase.Click
