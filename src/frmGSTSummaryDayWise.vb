@@ -37,7 +37,7 @@ Public Class frmGSTSummaryDayWise
             Val7 = DateDiff(DateInterval.Day, Val1, Val2)
             ' Starts one day early because the loop adds a day before each query, so the first
             ' pass lands on DtpDate1. Setting Value below the picker's MinDate throws, and the
-            ' Catch shows the message.
+            ' message shows through cmdGo_Click's Catch.
             dtp1New.Value = DateAdd(DateInterval.Day, -1, Val1)
             If cboDetailsFrom.Text = "All" Then
                 Where = ""
@@ -122,7 +122,7 @@ Public Class frmGSTSummaryDayWise
             Next
 
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
     Private Sub Total()
