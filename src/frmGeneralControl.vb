@@ -14,7 +14,7 @@ Public Class frmGeneralControl
     ''' </summary>
     Private Sub frmGeneralControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MinCode()
-        loadindividual("select * from tblGroupMaster where SL=" & txtId.Text & "")
+        If txtId.Text <> "" Then loadindividual("select * from tblGroupMaster where SL=" & txtId.Text & "")
         fillgrid()
         lblMsg.Text = ""
     End Sub
@@ -33,9 +33,11 @@ Public Class frmGeneralControl
         Try
             ' Changes only the row whose SL is in txtId; the grid is reloaded so the new status
             ' shows.
+            Dim keepId As String = txtId.Text
             strQuery = "update tblGroupMaster set Status='" & cboStatus.Text & "' where SL=" & txtId.Text & "  "
             getSQLResult(strQuery, False)
             fillgrid()
+            loadindividual("select * from tblGroupMaster where SL=" & keepId & "")
             lblMsg.Text = "Update Successfully."
         Catch ex As Exception
             MsgBox(ex.Message)
