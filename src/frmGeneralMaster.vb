@@ -481,6 +481,7 @@ Public Class frmGeneralMaster
     ''' </summary>
     Private Sub CmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         If GeneralUpdate = "True" Then
+            flagInsert = False
             flagUpdate = True
             cmdNew.Enabled = False
             cmdUpdate.Enabled = False
@@ -634,7 +635,7 @@ Public Class frmGeneralMaster
         ElseIf cboGroup.Text = "Hypothecation" Then
             lblName.Text = "Bank Name" : lblC1.Text = "Incentive" : lblC1.Visible = True : txtC1.Visible = True : lblC2.Visible = False : txtC2.Visible = False : cmdDeleteAllProduct.Visible = False
         ElseIf cboGroup.Text = "Insurance" Then
-            lblName.Text = "Company" : lblC1.Text = "Incentive" : lblC1.Visible = True : txtC1.Visible = True : lblC2.Visible = False : txtC2.Visible = False
+            lblName.Text = "Company" : lblC1.Text = "Incentive" : lblC1.Visible = True : txtC1.Visible = True : lblC2.Visible = False : txtC2.Visible = False : cmdDeleteAllProduct.Visible = False
         ElseIf cboGroup.Text = "Category" Then
             lblName.Text = "Name" : lblC1.Text = "25 Kg" : lblC2.Text = "50 Kg" : lblC1.Visible = True : txtC1.Visible = True : lblC2.Visible = True : txtC2.Visible = True : cmdDeleteAllProduct.Visible = False
         ElseIf cboGroup.Text = "Group" Then
