@@ -5,6 +5,7 @@ Imports System.Data
 Imports System.Data.OleDb
 Public Class Form2
     Dim strDestination As String
+    Dim existingExcel As Process() = {}
     Dim ValradorIdNew As String
     Dim UserNameNew As String
     Dim ValradorIdUpdate As String
@@ -174,6 +175,7 @@ Public Class Form2
             If strDestination <> "" And txtExcelSheetName.Text <> "" Then
 
 
+                existingExcel = Process.GetProcessesByName("EXCEL")
                 Dim appExcel As New Microsoft.Office.Interop.Excel.Application
                 Dim wbExcel As Microsoft.Office.Interop.Excel.Workbook = appExcel.Workbooks.Open(strDestination)
                 Dim wsExcel As Microsoft.Office.Interop.Excel.Worksheet = wbExcel.Worksheets(txtExcelSheetName.Text) 'Sheet1 Name
@@ -267,7 +269,7 @@ Public Class Form2
             End If
 
         Catch ex As Exception
-
+            KillExcelProcess()
             MsgBox(Err.Description)
         End Try
     End Sub
@@ -283,7 +285,7 @@ Public Class Form2
             MyProcessArray = Process.GetProcessesByName("EXCEL")
             Dim CurrentProcess As Process
             For Each CurrentProcess In MyProcessArray
-                CurrentProcess.Kill()
+                If Array.FindIndex(existingExcel, Function(x) x.Id = CurrentProcess.Id) < 0 Then CurrentProcess.Kill()
 
             Next CurrentProcess
         Catch ex As Exception

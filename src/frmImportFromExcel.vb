@@ -3,6 +3,7 @@ Imports Microsoft.Office.Interop
 Public Class frmImportFromExcel
     Dim strDestination As String
     Dim AdmNo As String
+    Dim existingExcel As Process() = {}
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         ' ExitAlert is compared as the text "True", not as a Boolean.
@@ -113,6 +114,7 @@ Public Class frmImportFromExcel
                 Dim oExcelWorksheet As Microsoft.Office.Interop.Excel.Worksheet
                 Dim oRange As Excel.Range
 
+                existingExcel = Process.GetProcessesByName("EXCEL")
                 oExcelApplication = New Microsoft.Office.Interop.Excel.Application
                 oExcelWorkbook = oExcelApplication.Workbooks.Open(strDestination)
                 oExcelWorksheet = oExcelWorkbook.Worksheets(txtExcelSheetName.Text)
@@ -214,19 +216,20 @@ Public Class frmImportFromExcel
                 MessageBox.Show("Pls. input correct attributes", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
+            KillExcelProcess()
             MsgBox(Err.Description, , )
         End Try
     End Sub
 
     ''' <summary>
-    ''' Ends every process named EXCEL, including ones the user opened separately. Failures are
-    ''' ignored.
+    ''' Ends the processes named EXCEL that were not running before the import started, so the
+    ''' ones the user opened separately stay. Failures are ignored.
     ''' </summary>
     Private Sub KillExcelProcess()
         Try
             Dim localByName() As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessesByName("EXCEL")
             For Each ProcessObj As System.Diagnostics.Process In localByName
-                ProcessObj.Kill()
+                If Array.FindIndex(existingExcel, Function(x) x.Id = ProcessObj.Id) < 0 Then ProcessObj.Kill()
             Next
         Catch ex As Exception
         End Try
