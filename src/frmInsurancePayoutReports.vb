@@ -35,9 +35,9 @@ Public Class frmInsurancePayoutReports
         If rdoGeneral.Checked = True Then
             FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='General' and DeleteMode='N' order by AccountName ", "AccountName", "")
         ElseIf rdoDebtor.Checked = True Then
-            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Debtor' and  DeleteMode='N' order by AccountName ", "AccountName", "")
+            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Debtors' and  DeleteMode='N' order by AccountName ", "AccountName", "")
         ElseIf rdoCreditor.Checked = True Then
-            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Creditor' and DeleteMode='N' order by AccountName ", "AccountName", "")
+            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Creditors' and DeleteMode='N' order by AccountName ", "AccountName", "")
         End If
         cboAcName.DroppedDown = True
     End Sub
@@ -456,13 +456,13 @@ Public Class frmInsurancePayoutReports
         End Try
     End Sub
     ''' <summary>
-    ''' Sums the PaidAmount column, which holds each row's balance after fillLedger2. CInt rounds
+    ''' Sums the CurrBalance column, which holds each row's balance after fillLedger2. CInt rounds
     ''' each row to a whole number first.
     ''' </summary>
     Private Sub TotalCalculation()
         Try
             Dim i, CurrBalance As Decimal
-            strQuery = "select PaidAmount from tblLedger  "
+            strQuery = "select CurrBalance from tblLedger  "
             mytable = getSQLResult(strQuery, False)
             For i = 0 To mytable.Rows.Count - 1
                 CurrBalance = CurrBalance + CInt(mytable.Rows(i)(0).ToString())
