@@ -97,6 +97,7 @@ Public Class frmLaborEntry
             End If
             fillgrid()
             cmdNew.Enabled = True
+            cmdGrid.Enabled = True
             cmdUpdate.Enabled = True
             cmdDelete.Enabled = True
             cmdExit.Enabled = True
@@ -410,6 +411,7 @@ Public Class frmLaborEntry
     End Sub
 
     Private Sub cmdOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOut.Click
+        flagInsert = False
         cmdNew.Enabled = True
         cmdUpdate.Enabled = True
         cmdDelete.Enabled = True
