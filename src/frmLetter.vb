@@ -72,7 +72,7 @@ Public Class frmLetter
                 cmdNew.Focus()
             End If
 
-            txtRefNo.ReadOnly = False
+            txtRefNo.ReadOnly = True
             txtTo.ReadOnly = True
             txtMatter.ReadOnly = True
         Catch ex As Exception
@@ -327,7 +327,7 @@ Public Class frmLetter
         End If
     End Sub
     Private Sub txtMatter_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMatter.KeyDown
-        If e.KeyCode = Keys.F11 Then
+        If e.KeyCode = Keys.F11 AndAlso cmdSave.Enabled Then
             ' F11 runs the same save as the Save button.
             CmdSave_Click(Me, e)
         End If
