@@ -54,7 +54,7 @@ Partial Public Class frmMarksExportImport
             ' The roll number is stored twice: N1 is the numeric copy used by "order by T3,T4,N1",
             ' and T25 is the text shown as [Roll No]. T5 to T24 are not written here, so the mark
             ' and remark columns export with whatever tblReports holds by default.
-            getSQLResultReports("Insert into tblReports (T1,T2,T3,T4,N1,T25) values('" & Replace(txtAdmNo.Text, "'", "''") & "','" & Replace(txtName.Text, "'", "''") & "','" & Replace(cboClass.Text, "'", "''") & "','" & Replace(cboSection.Text, "'", "''") & "'," & txtRollNo.Text & ",'" & Replace(txtRollNo.Text, "'", "''") & "')", False)
+            getSQLResultReports("Insert into tblReports (T1,T2,T3,T4,N1,T25) values('" & Replace(txtAdmNo.Text, "'", "''") & "','" & Replace(txtName.Text, "'", "''") & "','" & Replace(cboClass.Text, "'", "''") & "','" & Replace(cboSection.Text, "'", "''") & "'," & Val(txtRollNo.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",'" & Replace(txtRollNo.Text, "'", "''") & "')", False)
 
 
         Next
