@@ -43,7 +43,7 @@ Partial Public Class frmMarksExportImport
         If SubCode = "" Then MsgBox(cboSubject.Text & " is not available in the class " & cboClass.Text & ".")
 
 
-        If txtMarks.Text <> "AB" Or txtMarks.Text <> "A" Then
+        If txtMarks.Text <> "AB" And txtMarks.Text <> "A" Then
 
 
             If txtExcelSheetName.Text = "Periodic Test - 1" Or txtExcelSheetName.Text = "Periodic Test - 2" Then
@@ -82,7 +82,7 @@ Partial Public Class frmMarksExportImport
             End If
         End If
 
-        If txtMarks.TextLength > 5 Then txtMarks.Text = Format(CDec(txtMarks.Text), "0.00")
+        If txtMarks.TextLength > 5 AndAlso IsNumeric(txtMarks.Text) Then txtMarks.Text = Format(CDec(txtMarks.Text), "0.00")
         Where = ""
         If txtMarks.Text = "" Then
             MsgBox("Please enter Marks.")
