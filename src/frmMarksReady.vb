@@ -610,7 +610,7 @@ Public Class frmMarksReady
         Dim file_stream As System.IO.FileStream = _
             New System.IO.FileStream(Fname, IO.FileMode.Open)
         ReDim destinationimage(CInt(file.Length - 1))
-        Debug.WriteLine(file_stream.Read(destinationimage, 0, CInt(file.Length)))
+        file_stream.Read(destinationimage, 0, CInt(file.Length))
         file_stream.Close()
         Dim myAscii As New System.Text.ASCIIEncoding()
         strImage = myAscii.GetString(destinationimage)
