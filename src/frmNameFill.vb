@@ -10,6 +10,7 @@ Public Class frmNameFill
     Dim dbSqlCommand As OleDbCommand
     Dim flagInsert As Boolean = False
     Dim flagFastTrack As Boolean = True
+    Private fillFailed As Boolean = False
     Dim FullPaid As String
     Dim DuplicateValue As Decimal
     Dim AdmNo, GroupId, Result, PromotedTo As String
@@ -50,6 +51,7 @@ Public Class frmNameFill
     End Sub
     Private Sub fill()
         Dim Roll As String
+        fillFailed = False
         Try
             mytable5 = Nothing
             ' An empty section selects every section of the class.
@@ -71,6 +73,7 @@ Public Class frmNameFill
                 ' Roll is not escaped because it is written unquoted, as a number, into both
                 ' tables.
                 Roll = mytable5.Rows(x).Item(4).ToString
+                If Roll.Trim = "" Then Roll = "0"
                 '--------------------------------------
                 '------------------Marks1
                 '-------------------------------------------
@@ -104,6 +107,7 @@ Public Class frmNameFill
                 End If
             Next
         Catch ex As Exception
+            fillFailed = True
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -208,9 +212,9 @@ Public Class frmNameFill
             Next
             fill()
             lblMsg.Text = ""
-            ' fill() handles its own errors, so this message appears even when fill() stopped
-            ' early with an error box.
-            MsgBox("Success")
+            ' fill() handles its own errors, so this message appears only when fill() did not
+            ' stop early with an error box.
+            If Not fillFailed Then MsgBox("Success")
         End If
     End Sub
 
