@@ -626,7 +626,7 @@ Public Class frmBookCirculation
             Exit Sub
         End If
         Dim prefix As String = Mid(txtSearchIssueNo.Text, 1, 1)
-        If prefix = "I" Then
+        If prefix = "I" OrElse Not IsNumeric(txtSearchIssueNo.Text) Then
             If CountExists("select count(IssueNo) from tblBookCirculation where  IssueNo = ? and Received ='Y' ", txtSearchIssueNo.Text) Then
                 MsgBox("Sorry! This book have already received.")
                 txtSearchIssueNo.Focus()

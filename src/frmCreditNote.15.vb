@@ -235,35 +235,34 @@ Partial Public Class frmCreditNote
                 ' starts with the source letter is searched as typed.
                 var = Mid(txtSearch.Text, 1, 1)
                 If cboDetailsFrom.Text = "Invoice" Then
-                    If var <> "I" Then
+                    If var <> "I" AndAlso IsNumeric(txtSearch.Text) Then
                         ' A bare number is padded to five digits and given the source letter, so
-                        ' 42 with "Invoice" becomes I00042. Any other text without the letter
-                        ' makes CInt throw.
+                        ' 42 with "Invoice" becomes I00042. Other text is searched as typed.
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "I" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Retail Invoice" Then
-                    If var <> "R" Then
+                    If var <> "R" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "R" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Challan" Then
-                    If var <> "C" Then
+                    If var <> "C" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "C" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Net Sales" Then
-                    If var <> "N" Then
+                    If var <> "N" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "N" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Packing Slip" Then
-                    If var <> "P" Then
+                    If var <> "P" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "P" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
-                    If var <> "M" Then
+                    If var <> "M" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "M" & txtSearch.Text
                     End If

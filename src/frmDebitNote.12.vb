@@ -203,38 +203,38 @@ Partial Public Class frmDebitNote
             If txtSearch.Text <> "" Then
                 ' Upper-casing first lets a typed lower-case prefix pass the prefix check.
                 txtSearch.Text = UCase(txtSearch.Text)
-                ' When the text does not start with the prefix letter for the chosen source, it
-                ' must be numeric. It is padded to five digits and prefixed: "12" under Invoice
-                ' becomes "I00012".
+                ' A number that does not start with the prefix letter for the chosen source is
+                ' padded to five digits and prefixed: "12" under Invoice becomes "I00012". Other
+                ' text is searched as typed.
                 Dim x As String = Mid(txtSearch.Text, 1, 1)
                 If cboDetailsFrom.Text = "Invoice" Then
-                    If x <> "I" Then
+                    If x <> "I" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "I" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Retail Invoice" Then
-                    If x <> "R" Then
+                    If x <> "R" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "R" & txtSearch.Text
                     End If
 
                 ElseIf cboDetailsFrom.Text = "Challan" Then
-                    If x <> "C" Then
+                    If x <> "C" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "C" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Net Sales" Then
-                    If x <> "N" Then
+                    If x <> "N" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "N" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Packing Slip" Then
-                    If x <> "P" Then
+                    If x <> "P" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "P" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
-                    If x <> "M" Then
+                    If x <> "M" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = "M" & txtSearch.Text
                     End If

@@ -396,14 +396,14 @@ Partial Public Class frmFeeCollection
                 AdmissionStatus = "Old Admission"
             End If
 
-            ' An entry typed with the prefix is searched exactly as typed, after upper-casing. It
-            ' must already carry all seven digits, because no padding is applied on this branch.
-            If code = "E" Then
+            ' An entry typed with the prefix is searched exactly as typed, after upper-casing, and
+            ' so is text that is not a number. No padding is applied on this branch, so a prefixed
+            ' entry must already carry all seven digits.
+            If code = "E" OrElse Not IsNumeric(txtSearch.Text) Then
                 loadindividual("Select * from tblFeeCollection where EntryNo='" & Replace(txtSearch.Text, "'", "''") & "' and AdmissionStatus='" & AdmissionStatus & "'")
             Else
-                ' Input that does not start with "E" must be a whole number; CInt raises an
-                ' exception for anything else, such as "12A". Example: "45" becomes "0000045" and
-                ' then "E0000045".
+                ' A number that does not start with "E" is padded. Example: "45" becomes "0000045"
+                ' and then "E0000045".
                 txtSearch.Text = Format(CInt(txtSearch.Text), "0000000")
                 txtSearch.Text = "E" & txtSearch.Text
                 ' No quote doubling here, because the text was just rebuilt from "E" and digits

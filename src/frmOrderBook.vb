@@ -541,7 +541,7 @@ Public Class frmOrderBook
         End If
     End Sub
     Private Sub cboAccountName_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboAccountName.GotFocus
-        FillCombo(cboAccountName, conSoft, "Select AccountName from tblAccountMaster where Groupp ='Sundry Creditors' or Groupp ='Sundry Debtors' and  DeleteMode='N' and Status='Show'   order by AccountName", "AccountName", "")
+        FillCombo(cboAccountName, conSoft, "Select AccountName from tblAccountMaster where (Groupp ='Sundry Creditors' or Groupp ='Sundry Debtors') and  DeleteMode='N' and Status='Show'   order by AccountName", "AccountName", "")
         cboAccountName.DroppedDown = True
     End Sub
     ''' <summary>
@@ -972,14 +972,14 @@ Public Class frmOrderBook
     End Sub
     ''' <summary>
     ''' The search is upper-cased first. Bare digits get the prefix and padding, so "7" becomes
-    ''' "O-00007". Without the prefix, the text must be a number for CInt.
+    ''' "O-00007". Without the prefix, only numeric text is padded; other text is searched as typed.
     ''' </summary>
     Private Sub CmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
         If OrderBookSearch = "True" Then
             If txtSearch.Text <> "" Then
                 txtSearch.Text = UCase(txtSearch.Text)
                 var = Mid(txtSearch.Text, 1, 2)
-                If var <> "O-" Then
+                If var <> "O-" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "O-" & txtSearch.Text
                 End If
@@ -1193,6 +1193,7 @@ Public Class frmOrderBook
             Lastrec = txtInvNo.Text
             If Lastrec = "" Then
                 var = "O-00001"
+                txtInvNo.Text = var
             Else
                 Dim sr1 As String
                 Dim sr2 As String
@@ -1239,6 +1240,7 @@ Public Class frmOrderBook
             Lastrec = txtInvNo.Text
             If Lastrec = "" Then
                 var = "O-00001"
+                txtInvNo.Text = var
             Else
                 Dim sr1 As String
                 Dim sr2 As String

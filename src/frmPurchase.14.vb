@@ -16,48 +16,48 @@ Partial Public Class frmPurchase
 
             ' Digits without a prefix are padded to five places and prefixed, e.g. "42" with
             ' Invoice becomes "I00042". Text that already starts with the expected letter is kept
-            ' as typed, only uppercased. Without the prefix, the text must be numeric for CInt.
+            ' as typed, only uppercased, and so is other text that is not a number.
             txtSearch.Text = UCase(txtSearch.Text)
             ' First character of the search text, used to tell whether the document-type prefix is
             ' already present.
             var = Mid(txtSearch.Text, 1, 1)
             If cboDF.Text = "Invoice" Then
-                If var <> "I" Then
+                If var <> "I" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "I" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Purchase" Then
-                If var <> "P" Then
+                If var <> "P" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "P" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Challan" Then
-                If var <> "C" Then
+                If var <> "C" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "C" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Net Purchase" Then
-                If var <> "N" Then
+                If var <> "N" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "N" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Pack Slip" Then
-                If var <> "S" Then
+                If var <> "S" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "S" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Challan." Then
-                If var <> "H" Then
+                If var <> "H" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "H" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Purchase" Then
-                If var <> "P" Then
+                If var <> "P" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "P" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Invoice" Then
-                If var <> "I" Then
+                If var <> "I" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "I" & txtSearch.Text
                 End If

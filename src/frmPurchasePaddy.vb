@@ -707,17 +707,17 @@ Public Class frmPurchasePaddy
             txtSearch.Text = UCase(txtSearch.Text)
             Var1 = Mid(txtSearch.Text, 1, 1)
             If cboDF.Text = "Invoice" Then
-                If Var1 <> "I" Then
+                If Var1 <> "I" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "I" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Challan." Then
-                If Var1 <> "H" Then
+                If Var1 <> "H" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "H" & txtSearch.Text
                 End If
             ElseIf cboDF.Text = "Challan" Then
-                If Var1 <> "C" Then
+                If Var1 <> "C" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "C" & txtSearch.Text
                 End If

@@ -18,56 +18,56 @@ Partial Public Class frmSales1
                 var = Mid(txtSearch.Text, 1, Var2)
                 ' Each document type has its own letter after SalesPrefix. A number typed without
                 ' that prefix is padded to five digits and prefixed: with prefix "AB" and Tax
-                ' Invoice, "42" becomes "ABT00042". The bare text must then be a whole number for
-                ' CInt.
+                ' Invoice, "42" becomes "ABT00042". Text that is not a number is searched as
+                ' typed.
                 If cboDetailsFrom.Text = "Tax Invoice" Then
-                    If var <> SalesPrefix & "T" Then
+                    If var <> SalesPrefix & "T" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "T" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Retail Invoice" Then
-                    If var <> SalesPrefix & "R" Then
+                    If var <> SalesPrefix & "R" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "R" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Challan" Then
-                    If var <> SalesPrefix & "C" Then
+                    If var <> SalesPrefix & "C" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "C" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Net Sales" Then
-                    If var <> SalesPrefix & "N" Then
+                    If var <> SalesPrefix & "N" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "N" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Packing Slip" Then
-                    If var <> SalesPrefix & "P" Then
+                    If var <> SalesPrefix & "P" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "P" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
-                    If var <> SalesPrefix & "M" Then
+                    If var <> SalesPrefix & "M" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "M" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Sales" Then
-                    If var <> SalesPrefix & "S" Then
+                    If var <> SalesPrefix & "S" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "S" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Invoice" Then
-                    If var <> SalesPrefix & "I" Then
+                    If var <> SalesPrefix & "I" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "I" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Challan." Then
-                    If var <> SalesPrefix & "H" Then
+                    If var <> SalesPrefix & "H" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "H" & txtSearch.Text
                     End If
                 End If
                 ' Reached with txtSearch already in full prefixed form unless the type matched no
-                ' branch, in which case the text is searched as typed.
+                ' branch or the text is not a number, in which case it is searched as typed.
                 SearchInvNo()
             Else
                 MsgBox("Please enter Inv. No ")

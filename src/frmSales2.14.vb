@@ -404,50 +404,50 @@ Partial Public Class frmSales2
                 ' the type letter. For example, with prefix "AB", "ABT..." is taken as is.
                 var = Mid(txtSearch.Text, 1, var2)
                 If cboDetailsFrom.Text = "Tax Invoice" Then
-                    If var <> SalesPrefix & "T" Then
-                        ' Input without the prefix must be numeric for CInt; it is padded to five
-                        ' digits, so with prefix "AB", 42 becomes "ABT00042". Longer numbers keep
-                        ' all their digits.
+                    If var <> SalesPrefix & "T" AndAlso IsNumeric(txtSearch.Text) Then
+                        ' Numeric input without the prefix is padded to five digits, so with
+                        ' prefix "AB", 42 becomes "ABT00042". Longer numbers keep all their
+                        ' digits. Other text is searched as typed.
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "T" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Retail Invoice" Then
-                    If var <> SalesPrefix & "R" Then
+                    If var <> SalesPrefix & "R" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "R" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Challan" Then
-                    If var <> SalesPrefix & "C" Then
+                    If var <> SalesPrefix & "C" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "C" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Net Sales" Then
-                    If var <> SalesPrefix & "N" Then
+                    If var <> SalesPrefix & "N" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "N" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Packing Slip" Then
-                    If var <> SalesPrefix & "P" Then
+                    If var <> SalesPrefix & "P" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "P" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
-                    If var <> SalesPrefix & "M" Then
+                    If var <> SalesPrefix & "M" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "M" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Sales" Then
-                    If var <> SalesPrefix & "S" Then
+                    If var <> SalesPrefix & "S" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "S" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Invoice" Then
-                    If var <> SalesPrefix & "I" Then
+                    If var <> SalesPrefix & "I" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "I" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Challan." Then
-                    If var <> SalesPrefix & "H" Then
+                    If var <> SalesPrefix & "H" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "H" & txtSearch.Text
                     End If

@@ -13,50 +13,50 @@ Partial Public Class frmSales2Jewelry
                 StringPart2 = SalesPrefix.Length + 1
                 StringPart1 = Mid(txtSearch.Text, 1, StringPart2)
                 If cboDetailsFrom.Text = "Tax Invoice" Then
-                    If Not StringPart1 = SalesPrefix + "T" Then
-                        ' Text without the full prefix must be a whole number for CInt. It is
-                        ' padded to five digits, so "12" becomes "00012" and then prefix +
-                        ' "T00012". Numbers over 99999 keep all their digits.
+                    If Not StringPart1 = SalesPrefix + "T" AndAlso IsNumeric(txtSearch.Text) Then
+                        ' A whole number without the full prefix is padded to five digits, so
+                        ' "12" becomes "00012" and then prefix + "T00012". Numbers over 99999 keep
+                        ' all their digits. Other text is searched as typed.
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "T" + txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Retail Invoice" Then
-                    If Not StringPart1 = SalesPrefix + "R" Then
+                    If Not StringPart1 = SalesPrefix + "R" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "R" + txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Challan" Then
-                    If Not StringPart1 = SalesPrefix + "C" Then
+                    If Not StringPart1 = SalesPrefix + "C" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "C" + txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Net Sales" Then
-                    If Not StringPart1 = SalesPrefix + "N" Then
+                    If Not StringPart1 = SalesPrefix + "N" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "N" + txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Packing Slip" Then
-                    If Not StringPart1 = SalesPrefix + "P" Then
+                    If Not StringPart1 = SalesPrefix + "P" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "P" + txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
-                    If Not StringPart1 = SalesPrefix + "M" Then
+                    If Not StringPart1 = SalesPrefix + "M" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "M" + txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Sales" Then
-                    If Not StringPart1 = SalesPrefix + "S" Then
+                    If Not StringPart1 = SalesPrefix + "S" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "S" + txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Invoice" Then
-                    If Not StringPart1 = SalesPrefix + "I" Then
+                    If Not StringPart1 = SalesPrefix + "I" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "I" + txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Challan." Then
-                    If Not StringPart1 = SalesPrefix + "H" Then
+                    If Not StringPart1 = SalesPrefix + "H" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix + "H" + txtSearch.Text
                     End If

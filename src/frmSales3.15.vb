@@ -15,56 +15,56 @@ Partial Public Class frmSales3
                 var2 = SalesPrefix.Length + 1
                 Var = Mid(txtSearch.Text, 1, var2)
                 If cboDetailsFrom.Text = "Tax Invoice" Then
-                    If Var <> SalesPrefix & "T" Then
-                        ' Text that lacks the prefix must be a bare number, since CInt raises an
-                        ' exception on anything else; "12" becomes "00012" and then "ABT00012".
+                    If Var <> SalesPrefix & "T" AndAlso IsNumeric(txtSearch.Text) Then
+                        ' A bare number that lacks the prefix is padded; "12" becomes "00012" and
+                        ' then "ABT00012". Other text is searched as typed.
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "T" & txtSearch.Text
                     End If
 
                 ElseIf cboDetailsFrom.Text = "Retail Invoice" Then
-                    If Var <> SalesPrefix & "R" Then
+                    If Var <> SalesPrefix & "R" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "R" & txtSearch.Text
                     End If
 
                 ElseIf cboDetailsFrom.Text = "Challan" Then
-                    If Var <> SalesPrefix & "C" Then
+                    If Var <> SalesPrefix & "C" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "C" & txtSearch.Text
                     End If
 
                 ElseIf cboDetailsFrom.Text = "Net Sales" Then
-                    If Var <> SalesPrefix & "N" Then
+                    If Var <> SalesPrefix & "N" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "N" & txtSearch.Text
                     End If
 
                 ElseIf cboDetailsFrom.Text = "Packing Slip" Then
-                    If Var <> SalesPrefix & "P" Then
+                    If Var <> SalesPrefix & "P" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "P" & txtSearch.Text
                     End If
 
                 ElseIf cboDetailsFrom.Text = "Mix Sale" Then
-                    If Var <> SalesPrefix & "M" Then
+                    If Var <> SalesPrefix & "M" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "M" & txtSearch.Text
                     End If
 
                 ElseIf cboDetailsFrom.Text = "Sales" Then
-                    If Var <> SalesPrefix & "S" Then
+                    If Var <> SalesPrefix & "S" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "S" & txtSearch.Text
                     End If
 
                 ElseIf cboDetailsFrom.Text = "Invoice" Then
-                    If Var <> SalesPrefix & "I" Then
+                    If Var <> SalesPrefix & "I" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "I" & txtSearch.Text
                     End If
                 ElseIf cboDetailsFrom.Text = "Challan." Then
-                    If Var <> SalesPrefix & "H" Then
+                    If Var <> SalesPrefix & "H" AndAlso IsNumeric(txtSearch.Text) Then
                         txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                         txtSearch.Text = SalesPrefix & "H" & txtSearch.Text
                     End If

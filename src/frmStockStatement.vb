@@ -793,8 +793,9 @@ Public Class frmStockStatement
         If txtSearch.Text <> "" Then
             txtSearch.Text = UCase(txtSearch.Text)
             var = Mid(txtSearch.Text, 1, 2)
-            If var <> "S-" Then
-                ' Input without the "S-" prefix must be numeric for CInt; "42" becomes "S-00042".
+            If var <> "S-" AndAlso IsNumeric(txtSearch.Text) Then
+                ' A number without the "S-" prefix is padded: "42" becomes "S-00042". Other text is
+                ' searched as typed.
                 txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                 txtSearch.Text = "S-" + txtSearch.Text
             End If

@@ -173,6 +173,21 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseSearchForAnUnknownSupplierInvoiceNoFindsNoBill()
+        Company()
+        Bill()
+        CloseAll()
+        Dim f As New frmPurchase
+        f.Show()
+        SetText(f, "txtSearch", "RS-102")
+        Click(f, "cmdSearch")
+        Assert.Equal("RS-102", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal(0, CType(Find(Of DataGrid)(f, "gridDetails").DataSource, DataTable).Rows.Count)
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub PurchaseBillsAreSteppedThrough()
         Company()
         Bill("RS-101")
