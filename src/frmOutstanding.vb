@@ -9,7 +9,7 @@ Public Class frmOutstanding
     ''' AccountName, AcGroup and Address1, and the fill methods read them instead of taking
     ''' parameters.
     ''' </summary>
-    Dim Var As String, AcGroup As String, AcGroupId As String, ContactNo As String, AccountNo As String, AccountName As String, InvNo As String, Dated As String, DueDate As String, PaybleAmount As String, AreaSl As String, Days As String, Dr As String, Cr As String, RunBal As String, Bal As String, NetPaybleAmount As String, Amt As String, AdjAmt As String, DuesAdjust As String, Address1 As String, CurrBalance As Integer
+    Dim Var As String, AcGroup As String, AcGroupId As String, ContactNo As String, AccountNo As String, AccountName As String, InvNo As String, Dated As String, DueDate As String, PaybleAmount As String, AreaSl As String, Days As String, Dr As String, Cr As String, RunBal As String, Bal As String, NetPaybleAmount As String, Amt As String, AdjAmt As String, DuesAdjust As String, Address1 As String, CurrBalance As Decimal
     Dim m As Integer, n As Integer, i As Integer, j As Integer, rowcounter As Integer
     Dim PaidAmount As Decimal, TotalPaid As Decimal
     Dim reportdaStudent As OleDbDataAdapter
@@ -54,7 +54,7 @@ Public Class frmOutstanding
             ElseIf cboCategory.Text = "Sales Man Wise" Then
                 Where = Where & " and SalesMan='" & SqlText(cboName.Text) & "' "
 
-                getSQLResultReports("Update tblCompany set FH5='Station : " & SqlText(cboName.Text) & "'", False)
+                getSQLResultReports("Update tblCompany set FH5='Sales Man : " & SqlText(cboName.Text) & "'", False)
 
             End If
 
@@ -149,7 +149,8 @@ PB3:            For i = 0 To mytable.Rows.Count - 1
                     ' CDate throws on an empty or invalid date; the handler reports it and the
                     ' rest of this account's invoices are skipped.
                     dtpDate.Text = Format(CDate(mytable.Rows(i).Item(1).ToString), "dd-MMM-yyyy")
-                    DueDate = Format(CDate(mytable.Rows(i).Item(2).ToString), "dd-MMM-yyyy")
+                    DueDate = mytable.Rows(i).Item(2).ToString
+                    If DueDate <> "" Then DueDate = Format(CDate(DueDate), "dd-MMM-yyyy")
                     NetPaybleAmount = Format(CDec(mytable.Rows(i).Item(3).ToString), "0.00")
                     Var = mytable.Rows(i).Item(4).ToString & "-" & mytable.Rows(i).Item(5).ToString
 
@@ -284,7 +285,8 @@ SO3:            Next i
 PB2:            For i = 0 To mytable.Rows.Count - 1
                     InvNo = mytable.Rows(i).Item(0).ToString
                     dtpDate.Text = Format(CDate(mytable.Rows(i).Item(1).ToString), "dd-MMM-yyyy")
-                    DueDate = Format(CDate(mytable.Rows(i).Item(2).ToString), "dd-MMM-yyyy")
+                    DueDate = mytable.Rows(i).Item(2).ToString
+                    If DueDate <> "" Then DueDate = Format(CDate(DueDate), "dd-MMM-yyyy")
                     NetPaybleAmount = Format(CDec(mytable.Rows(i).Item(3).ToString), "0.00")
 
                     RunBal = Val(RunBal) - Val(NetPaybleAmount)

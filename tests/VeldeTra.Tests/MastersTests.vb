@@ -508,6 +508,22 @@ Public Class MastersTests
         CloseAll()
     End Sub
     <Fact>
+    Public Sub OutstandingKeepsThePaiseOfAPartlyPaidBill()
+        Company()
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,DueDate,Debit,Credit) values('D1','A0000001','S1','" & Day & "','" & Day & "','500.50','0')", False)
+        getSQLResult("Insert into tblCashBook(EntryNo,AcNo,Dated,Debit,Credit,Disc,Mode,ChequeReturn) values('1','A0000001','" & Day & "','0','200','0','Cash',False)", False)
+        FirmName = "TEST FIRM"
+        Dim f As New frmOutstanding
+        f.Show()
+        SetText(f, "cboCategory", "All")
+        Click(f, "cmdGo")
+        Dim rows = CType(Find(Of DataGrid)(f, "GridLegder").DataSource, DataTable).Rows
+        Assert.Equal(300.5D, CDec(rows(0)("Balance")))
+        Assert.Equal("300.50", TextOf(f, "LnkBalance"))
+        CloseAll()
+    End Sub
+    <Fact>
     Public Sub SalesRegisterListsTheBillsOfThePeriod()
         Company()
         getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,PayableAmount,InvMode,DetailsFrom) values('1','" & Day & "','RAM','250','CASH','Invoice')", False)
