@@ -62,7 +62,7 @@ Public Class frmPasswordReset
 
     Private Sub txtOldPassword_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtOldPassword.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If isidexistStart("select count(UserId) from tblUserMaster where  UserId = '" & Replace(UserId, "'", "''") & "'  and Password1='" & Replace(txtOldPassword.Text, "'", "''") & "'") Then
+            If isidexistStart("select count(UserId) from tblUserMaster where  UserId = '" & Replace(UserId, "'", "''") & "'  and " & IIf(SecurityAlert = "Yes", "Password2", "Password1") & "='" & Replace(txtOldPassword.Text, "'", "''") & "'") Then
                 txtPassword.Focus()
             Else
                 MsgBox("Old Password is wrong. Try again!")
