@@ -145,6 +145,7 @@ Public Class frmPrintBarCode
         ' With no product chosen, all stock rows are used, optionally narrowed by item number.
         If cboProductName.Text = "" Then
             Where = ""
+            Var5 = ""
             If cboBatchNo1.Text <> "" Then
                 Where = " where BatchNo1='" & Replace(cboBatchNo1.Text, "'", "''") & "'"
             End If
@@ -173,8 +174,8 @@ Public Class frmPrintBarCode
             Var2 = mytable.Rows(k).Item(1).ToString
             Var3 = txtRate.Text
             Var6 = mytable.Rows(k).Item(4).ToString
-            ' An empty or non-numeric MRP makes CDec throw here, which ends the whole run.
-            Var7 = Format(CDec(mytable.Rows(k).Item(5).ToString), "0.00")
+            ' An empty or non-numeric MRP is printed as 0.00.
+            Var7 = Format(CDec(Val(mytable.Rows(k).Item(5).ToString)), "0.00")
             Var8 = mytable.Rows(k).Item(6).ToString
             ' A blank quantity falls back to the stock quantity CQty, so a row with CQty 3 queues
             ' three labels; a typed quantity is applied to every matching row instead.
@@ -213,7 +214,7 @@ Public Class frmPrintBarCode
                         ' The array is sized to exactly the file length; an empty file gives a
                         ' zero-length array.
                         ReDim Data(CInt(FInfo.Length - 1))
-                        Debug.WriteLine(FStream.Read(Data, 0, CInt(FInfo.Length)))
+                        FStream.Read(Data, 0, CInt(FInfo.Length))
                         FStream.Close()
                         Data1 = New ASCIIEncoding
                         str = Data1.GetString(Data)
