@@ -280,9 +280,11 @@ Partial Public Class frmProduct
     End Sub
     Private Sub dtpEXP_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtpEXP.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' Unlike the chain from txtBatchNo2, this one has no branch for txtSalesRateA.
+            ' This follows the same chain as txtBatchNo2, starting after the expiry date.
             If txtMRP.Visible = True And ProdStopMRP = "True" Then
                 txtMRP.Focus()
+            ElseIf txtSalesRateA.Visible = True And ProdStopSRateA = "True" Then
+                txtSalesRateA.Focus()
             ElseIf txtSalesRateB.Visible = True And ProdStopSRateB = "True" Then
                 txtSalesRateB.Focus()
             ElseIf txtSalesRateC.Visible = True And ProdStopSRateC = "True" Then
