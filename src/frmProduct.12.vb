@@ -15,6 +15,7 @@ Partial Public Class frmProduct
     ''' so those labels and the strings here must stay identical.
     ''' </summary>
     Private Sub cmdStockUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStockUpdate.Click
+        Dim SavedBatchId As String = BatchId
 
         If cboSelect.Text = "Stock Update" Then
             ' Clears FullSale on every batch of this product before recalculating. The
@@ -97,6 +98,8 @@ Partial Public Class frmProduct
             cboSelect.Focus()
             Exit Sub
         End If
+        ' The loops above reuse BatchId, so the batch shown on screen is put back.
+        BatchId = SavedBatchId
         ' Shown after any recognised action. The results of the getSQLResult calls are not
         ' checked.
         MsgBox("Update successfully.")

@@ -115,6 +115,32 @@ Public Class MastersTests
     End Sub
 
     <Fact>
+    Public Sub ShownBatchIsRenamedAfterAStockUpdate()
+        Company()
+        ProductGrid = "True"
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode,Status) values('P0000001','SOAP','N','Show')", False)
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode,Status) values('P0000002','AAA','N','Show')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,OpeningQty,DeleteMode) values('B0000001','P0000001','SOAP','1','5','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,OpeningQty,DeleteMode) values('B0000002','P0000001','SOAP','2','5','N')", False)
+        Dim f As New frmProduct
+        f.Show()
+        Click(f, "cmdGrid")
+        Find(Of DataGrid)(f, "gridView").CurrentRowIndex = 1
+        Click(f, "cmdClose")
+        Find(Of DataGrid)(f, "gridBatch").CurrentRowIndex = 1
+        Find(Of DataGrid)(f, "gridBatch").CurrentRowIndex = 0
+        Assert.Equal("1", Find(Of TextBox)(f, "txtBatchNo1").Text)
+        SetText(f, "cboSelect", "Stock Update")
+        Click(f, "cmdStockUpdate")
+        SetText(f, "cboSelect", "Batch Update")
+        SetText(f, "txtBatchNo1", "1A")
+        Click(f, "cmdStockUpdate")
+        Assert.Equal("1A", Scalar("Select BatchNo1 from tblStockMaster where BatchId='B0000001'"))
+        Assert.Equal("2", Scalar("Select BatchNo1 from tblStockMaster where BatchId='B0000002'"))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub AccountControlSettingsAreSaved()
         Company()
         Dim f As New frmAccountControl
