@@ -89,6 +89,7 @@ Partial Public Class frmProduct
     ''' </summary>
     Private Sub LockAllBatch()
         Dim Var2 As String
+        Dim SavedBatchId As String = BatchId
         lblMsg.Text = ""
         ' Single quotes are doubled so the id stays inside the SQL string literal.
         mytable2 = getSQLResult("Select BatchId,OpeningQty from tblStockMaster where ProductId='" & txtId.Text.Replace("'", "''") & "'", False)
@@ -103,14 +104,16 @@ Partial Public Class frmProduct
             If Val(CurrQty) > 0 Then
                 Var1 = Val(Var2) - Val(CurrQty)
             ElseIf Val(CurrQty) < 0 Then
-                Var1 = Val(CurrQty) - Val(Var2)
+                Var1 = Val(Var2) - Val(CurrQty)
             Else
-                Var1 = Val(CurrQty)
+                Var1 = Val(Var2)
             End If
 
             getSQLResult("Update tblStockMaster set OpeningQty='" & Var1 & "',FullSale='Y'  where BatchId='" & BatchId.Replace("'", "''") & "'", False)
 
         Next
+        ' The loop above reuses BatchId, so the batch shown on screen is put back.
+        BatchId = SavedBatchId
         ' A 'Close' status removes the product from all three exports, because each one filters on
         ' Status<>'Close'.
         getSQLResult("Update tblProductMaster set Status='Close' where ProductId='" & txtId.Text.Replace("'", "''") & "'", False)
@@ -277,7 +280,7 @@ Partial Public Class frmProduct
         nonNumberEntered = False
 
         ' Allowed keys are the top-row digits, the keypad digits, Backspace, and both period keys.
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
