@@ -175,6 +175,7 @@ Partial Public Class frmProduct
         cboCategory.Text = ""
         txtGST.Text = ""
         txtCess.Text = ""
+        txtCess2.Text = ""
         cboHSNCode.Text = ""
         txtCommodity.Text = ""
 
@@ -337,6 +338,11 @@ Partial Public Class frmProduct
             If txtCBPack.Text = "" Or txtCBPack.Text = "0" Then
                 txtCBPack.Text = "1"
             End If
+            If txtMinimumMarzine.Text <> "" And Not IsNumeric(txtMinimumMarzine.Text) Then
+                MsgBox("Invalid Minimum Margin")
+                txtMinimumMarzine.Focus()
+                Exit Sub
+            End If
             If txtMinimumMarzine.Text = "" Then
                 txtMinimumMarzine.Text = "0.00"
             Else : txtMinimumMarzine.Text = Format(CDec(txtMinimumMarzine.Text), "0.00")
@@ -426,6 +432,16 @@ Partial Public Class frmProduct
             Next i
             ' Once the % checks have passed, CDec formats the GST and cess values, and an empty
             ' box becomes "0.00".
+            If txtGST.Text <> "" And Not IsNumeric(txtGST.Text) Then
+                MsgBox("Invalid GST %")
+                txtGST.Focus()
+                Exit Sub
+            End If
+            If txtCess.Text <> "" And Not IsNumeric(txtCess.Text) Then
+                MsgBox("Invalid Cess %")
+                txtCess.Focus()
+                Exit Sub
+            End If
             If txtGST.Text <> "" Then
                 txtGST.Text = Format(CDec(txtGST.Text), "0.00")
             Else : txtGST.Text = "0.00"
