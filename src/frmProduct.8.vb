@@ -11,7 +11,7 @@ Partial Public Class frmProduct
    Private Sub txtSalesRateB_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSalesRateB.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -93,7 +93,7 @@ Partial Public Class frmProduct
    Private Sub txtSalesRateC_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSalesRateC.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -177,7 +177,7 @@ Partial Public Class frmProduct
    Private Sub txtPurchaseRate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPurchaseRate.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -248,7 +248,7 @@ Partial Public Class frmProduct
    Private Sub txtScheme1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtScheme1.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -280,7 +280,7 @@ Partial Public Class frmProduct
    Private Sub txtScheme2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtScheme2.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -296,7 +296,7 @@ Partial Public Class frmProduct
       End If
 
       If e.KeyCode = Keys.Enter Then
-         txtOpeningQty.Focus()
+         txtSalesDisc.Focus()
       End If
 
       If e.KeyCode = Keys.Up Then
@@ -308,7 +308,7 @@ Partial Public Class frmProduct
    Private Sub txtSalesDisc_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSalesDisc.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -339,7 +339,7 @@ Partial Public Class frmProduct
    Private Sub txtSalesScheme1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSalesScheme1.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -367,7 +367,7 @@ Partial Public Class frmProduct
    Private Sub txtSalesScheme2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSalesScheme2.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -395,7 +395,7 @@ Partial Public Class frmProduct
    Private Sub txtCst_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCst.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -455,7 +455,7 @@ Partial Public Class frmProduct
    Private Sub txtExice_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtExice.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
@@ -463,8 +463,9 @@ Partial Public Class frmProduct
          Else
             Select Case e.KeyCode
                Case Keys.Back
-               ' Only the keypad decimal key passes here. The main-keyboard period sets the flag.
+               ' Both the keypad decimal key and the main-keyboard period pass here.
                Case Keys.Decimal
+               Case Keys.OemPeriod
                Case Else
                   'Block 
                   nonNumberEntered = True
@@ -515,7 +516,7 @@ Partial Public Class frmProduct
    Private Sub txtSurcharge_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtSurcharge.KeyDown
 
       nonNumberEntered = False
-      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 Then
+      If e.KeyCode >= Keys.D0 And e.KeyCode <= Keys.D9 And Not e.Shift Then
          'Numbers
       Else
          If e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9 Then
