@@ -58,6 +58,9 @@ Partial Public Class frmProduct
         If e.KeyCode = Keys.Enter Then
             Exit Sub
         End If
+        If e.KeyCode = Keys.ShiftKey Then
+            Exit Sub
+        End If
         MsgBox("Only enter Y/N")
 
     End Sub
@@ -81,7 +84,7 @@ Partial Public Class frmProduct
 
         ' Opening quantity accepts digits from either keypad, a decimal point from either key,
         ' Backspace, and a minus sign from either key, so negative opening stock can be typed.
-        If Not (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) Then
+        If Not (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse e.Shift Then
             If Not (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
@@ -296,7 +299,7 @@ Partial Public Class frmProduct
 
             ' The scheme ratio applies only when both scheme boxes hold text. If either is empty,
             ' the purchase rate is carried through unchanged.
-            If txtScheme1.Text <> "" And txtScheme2.Text <> "" Then
+            If txtScheme1.Text <> "" And txtScheme2.Text <> "" And Val(txtScheme1.Text) + Val(txtScheme2.Text) <> 0 Then
                 txtNetRate.Text = Val(txtPurchaseRate.Text * Val(txtScheme1.Text)) / Val(txtScheme1.Text + Val(txtScheme2.Text))
             Else
                 txtNetRate.Text = txtPurchaseRate.Text
@@ -504,7 +507,7 @@ Partial Public Class frmProduct
 
         ' This pack field takes whole numbers only, because no decimal or minus key is let
         ' through.
-        If Not (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) Then
+        If Not (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse e.Shift Then
             If Not (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True
@@ -583,7 +586,7 @@ Partial Public Class frmProduct
 
         ' Only the numeric-keypad decimal is accepted. The main-keyboard period is rejected in
         ' this field.
-        If Not (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) Then
+        If Not (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse e.Shift Then
             If Not (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
