@@ -68,9 +68,11 @@ Public Class frmProductWiseSalesSummary
     Private Sub Total()
         Try
             Dim safeName As String = PName.Replace("'", "''")
+            Dim d1 As String = DtpDate1.Value.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
+            Dim d2 As String = dtpDate2.Value.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
             ' Union All keeps identical rows from the three detail tables; Union would merge them
             ' and undercount. Both dates are inclusive.
-            strQuery = "select Amount,Qty from tblSalesDetails where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # and ProductName='" & safeName & "' Union All select Amount,Qty from tblSalesDetails2 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # and ProductName='" & safeName & "'  Union All select Amount,Qty from tblSalesDetails3 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # and ProductName='" & safeName & "' "
+            strQuery = "select Amount,Qty from tblSalesDetails where Dated >= # " & d1 & " #  and Dated <= # " & d2 & " # and ProductName='" & safeName & "' Union All select Amount,Qty from tblSalesDetails2 where Dated >= # " & d1 & " #  and Dated <= # " & d2 & " # and ProductName='" & safeName & "'  Union All select Amount,Qty from tblSalesDetails3 where Dated >= # " & d1 & " #  and Dated <= # " & d2 & " # and ProductName='" & safeName & "' "
             mytable = getSQLResult(strQuery, False)
             ' Amount and SoldQty are shared fields, so they are reset for each product before
             ' summing.
