@@ -53,10 +53,15 @@ Public Class frmProfitAndLoss
     End Sub
 
     ''' <summary>
-    ''' Resets the six amounts that Fill may leave untouched, so a group that now has zero balances
+    ''' Resets the amounts that Fill may leave untouched, so a group that now has zero balances
     ''' does not show an earlier figure.
     ''' </summary>
     Private Sub VisibleOk()
+        txtDirectExpenseAmount.Text = "0.00"
+        lblGrossLossAmount.Text = "0.00"
+        lblGrossProfitAmount.Text = "0.00"
+        lblNetLossAmount.Text = "0.00"
+        lblNetProfitAmount.Text = "0.00"
         lblOpeningStockAmount.Text = "0.00"
         lblPurchaseAccountAmount.Text = "0.00"
         lblSalesAccountAmount.Text = "0.00"
@@ -103,7 +108,7 @@ Public Class frmProfitAndLoss
                     ElseIf Var1 = "Indirect Income" Then
                         lblIndirectIncome.Visible = True
                         lblIndirectIncomeAmount.Visible = True
-                        lblIndirectIncomeAmount.Text = Format(CDec(Val(Var2)), "0.00")
+                        lblIndirectIncomeAmount.Text = Format(CDec(Val(Var3)), "0.00")
                     End If
                 End If
             Next
