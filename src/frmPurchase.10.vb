@@ -61,11 +61,13 @@ Partial Public Class frmPurchase
             ' Example: rate 50 at 10 percent gives 5.00 off, so the rate becomes 45.00.
             Rate = Format(CDec(Val(txtRate.Text) * Val(txtSchemeDisc.Text) / 100), "0.00")
             Rate = Format(CDec(Val(txtRate.Text) - Val(Rate)), "0.00")
+        Else
+            Rate = Val(txtRate.Text)
         End If
         Rate = Format(CDec(Val(Rate)), "0.00")
 
         'Amount
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             ' Bonus offers scale the rate by paid/(paid+bonus), e.g. rate 10 on 10+2 gives 8.33
             ' per unit before multiplying by quantity.
             Var1 = Val(Rate) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))
@@ -199,7 +201,7 @@ Partial Public Class frmPurchase
             'Surcharge
             If Val(txtSurcharge.Text) <> "0" Then
                 SurchargeOn = Val(txtAmount.Text)
-                SurchargeValue = Val(txtQty.Text) * Val(txtSurcharge.Text) / 100
+                SurchargeValue = Val(SurchargeOn) * Val(txtSurcharge.Text) / 100
                 VatMark3 = "S*"
             End If
         End If
@@ -219,6 +221,7 @@ Partial Public Class frmPurchase
         Else
             NetRateWithoutGST = "0"
             NetRate = "0"
+            NetAmount = "0"
             FlatRate = "0"
         End If
         Profit = "0"

@@ -140,6 +140,16 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub VatPurchaseLineIsAmountedAtItsRate()
+        Company()
+        GST = "False" : SchemeDisc = ""
+        Bill()
+        Assert.Equal(100D, CDec(Scalar("Select Amount from tblPurchaseDetails where ProductId='P0000001'")))
+        Assert.Equal(100D, CDec(Scalar("Select Amount from tblPurchaseDetails where ProductId='P0000002'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub PurchaseDuesFollowTheBillAndGoWhenItIsPaidInCash()
         Company()
         Dim f = Bill()
