@@ -144,7 +144,7 @@ Partial Public Class frmPurchase
         End If
         PurRate = Format(CDec(Val(PurRate)), "0.0000")
 
-        If Not txtBonus1.Text = "" And Not txtBonus2.Text = "" Then
+        If Not txtBonus1.Text = "" And Not txtBonus2.Text = "" And Not Val(txtBonus1.Text) + Val(txtBonus2.Text) = 0 Then
             ' Buy-X-get-Y pricing spreads the rate over X+Y units. Rate 110 with bonus 10 and 1
             ' gives 110*10/11 = 100 per unit. The string-plus-number addition here is numeric
             ' under late binding.
@@ -166,7 +166,7 @@ Partial Public Class frmPurchase
         ' For Net Purchase the discount is folded straight into the amount. No special discount is
         ' recorded, and tax applies to the reduced amount.
         If cboDF.Text = "Net Purchase" Then
-            If Not Val(txtDisc.Text) = "0" Then
+            If Not Val(txtDisc.Text) = "0" And ModFunction.MRPDisc = "False" Then
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
             End If
         Else
@@ -291,6 +291,7 @@ Partial Public Class frmPurchase
         Else
             NetRateWithoutGST = "0"
             NetRate = "0"
+            NetAmount = "0"
             FlatRate = "0"
         End If
         txtFlatRate.Text = FlatRate
