@@ -256,7 +256,7 @@ Partial Public Class frmPurchase
         ' name.
         FillCombo(cboAccountName2, conSoft, "Select AccountName from tblAccountMaster where (GroupId ='G00003') order by AccountName", "AccountName", "")
         FlagcomboAccount = True
-        cboAccountName.DroppedDown = True
+        cboAccountName2.DroppedDown = True
     End Sub
     Private Sub cboAccountName2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboAccountName2.KeyDown
         If e.KeyCode = Keys.Enter Then dtpTransferDate.Focus()
