@@ -121,9 +121,13 @@ Partial Public Class frmPurchase
         If e.KeyCode = Keys.Enter Then
             If txtCst.Text <> "" Then
                 ' Empty text is left empty instead of becoming 0.00. Anything else goes through
-                ' CDec, which parses with the current culture and throws on text it cannot read.
+                ' CDec, which parses with the current culture; text it cannot read stays as typed.
                 ' For example, "7" becomes "7.00" and "3.456" becomes "3.46".
-                txtCst.Text = Format(CDec(txtCst.Text), "0.00")
+                Try
+                    txtCst.Text = Format(CDec(txtCst.Text), "0.00")
+                Catch ex As InvalidCastException
+                Catch ex As OverflowException
+                End Try
             End If
             If txtExice.Visible = True And PurchaseStopExice = "True" Then
                 txtExice.Focus()
@@ -178,7 +182,11 @@ Partial Public Class frmPurchase
             If txtExice.Text <> "" Then
                 ' Same rule as CST: only non-empty text is rounded to two decimals, and only when
                 ' leaving with Enter.
-                txtExice.Text = Format(CDec(txtExice.Text), "0.00")
+                Try
+                    txtExice.Text = Format(CDec(txtExice.Text), "0.00")
+                Catch ex As InvalidCastException
+                Catch ex As OverflowException
+                End Try
             End If
             If txtSurcharge.Visible = True And PurchaseStopSurcharge = "True" Then
                 txtSurcharge.Focus()
@@ -230,7 +238,11 @@ Partial Public Class frmPurchase
         If e.KeyCode = Keys.Enter Then
             If txtSurcharge.Text <> "" Then
                 ' Same two-decimal rule as CST and excise.
-                txtSurcharge.Text = Format(CDec(txtSurcharge.Text), "0.00")
+                Try
+                    txtSurcharge.Text = Format(CDec(txtSurcharge.Text), "0.00")
+                Catch ex As InvalidCastException
+                Catch ex As OverflowException
+                End Try
             End If
             ' Surcharge is the last tax stop, so Enter always goes on to the sale rates, whatever
             ' the settings are.
