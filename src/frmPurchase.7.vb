@@ -267,12 +267,12 @@ Partial Public Class frmPurchase
             txtSDisc.Text = Format(CDec(txtSDisc.Text), "0.00")
         End If
 
-        ' Any non-empty text in txtFree, including "0", sets Plus to "+". This check runs before
+        ' Any non-empty, non-zero text in txtFree sets Plus to "+". This check runs before
         ' txtFree is defaulted to "0" below, so an empty field does not set Plus. When the field
-        ' is empty, Plus keeps whatever value it already had.
-        If (txtFree.Text <> "") Then
+        ' is empty or zero, Plus is cleared.
+        If (txtFree.Text <> "" AndAlso Val(txtFree.Text) <> 0) Then
             Plus = "+"
-        ElseIf (txtFree.Text = "0.00") Then
+        Else
             Plus = ""
         End If
 
