@@ -131,7 +131,7 @@ ChkName:
         If CompanyNature = ("Stone Chips") Then
 
             Var1 = Format(CDec(txtQty.Text), "0.00")
-            Var2 = Val(txtCases.Text)
+            Var2 = txtCases.Text
             If Var2 = "" Then Var2 = "4.5"
             V1 = Format(CDec((Val(Var1) * Val(txtA4.Text) * Val(Var2))), "0.00")
         End If
