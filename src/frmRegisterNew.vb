@@ -99,17 +99,17 @@ Public Class frmRegisterNew
             ' The payable total is summed per table and then added up, because the grid spans
             ' three tables. Sum over no rows returns one Null row, which Val reads as 0. For
             ' example, 1200.50 + 0 + 300 gives "1500.50".
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else
                 lblPayable.Text = "0.00"
             End If
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster2 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(lblPayable.Text) + Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             End If
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster3 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster3 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(lblPayable.Text) + Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             End If
@@ -131,7 +131,7 @@ Public Class frmRegisterNew
             gridPurchase.ReadOnly = True
             gridPurchase.Visible = True
             gridPurchase.BringToFront()
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblPurchaseMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblPurchaseMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else
@@ -152,7 +152,7 @@ Public Class frmRegisterNew
             gridPurchase.ReadOnly = True
             gridPurchase.Visible = True
             gridPurchase.BringToFront()
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblCreditNoteMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblCreditNoteMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else
@@ -172,7 +172,7 @@ Public Class frmRegisterNew
             gridPurchase.ReadOnly = True
             gridPurchase.Visible = True
             gridPurchase.BringToFront()
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblDebitNoteMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblDebitNoteMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else

@@ -70,7 +70,7 @@ Public Class frmRegisterNewStoneChips
             gridSales.BringToFront()
             ' Sum with no matching rows still returns one row holding null. Its ToString is empty
             ' and Val of that is 0, so the label shows 0.00.
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else
@@ -79,12 +79,12 @@ Public Class frmRegisterNewStoneChips
 
             ' The running total is read back from the label text and added to. For example,
             ' 1200.50 on the label plus a sum of 300 gives "1500.50".
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster2 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(lblPayable.Text) + Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             End If
 
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster3 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster3 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(lblPayable.Text) + Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             End If
@@ -108,7 +108,7 @@ Public Class frmRegisterNewStoneChips
             gridPurchase.Visible = True
             gridPurchase.BringToFront()
 
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblPurchaseMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblPurchaseMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else

@@ -83,7 +83,7 @@ Public Class frmRegisterRiceMeal
             ' The total is summed apart from the listing, one table at a time, and then added up.
             ' Keep its date and Where filter the same as the listing so the label matches the
             ' grid.
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 ' SUM over no rows gives one row holding Null. ToString then gives "", and Val
                 ' turns that into 0, so the label reads 0.00.
@@ -91,7 +91,7 @@ Public Class frmRegisterRiceMeal
             Else
                 lblPayable.Text = "0.00"
             End If
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster2 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # " & Where, False)
             If mytable.Rows.Count > 0 Then
                 ' Adds the second table's sum to the first one's formatted text. For example,
                 ' 1200.5 and 300 give "1500.50".
@@ -115,7 +115,7 @@ Public Class frmRegisterRiceMeal
             SetGridColWidth(mytable, gridPurchase, New Integer() {100, 100, 200, 100, 100, 100}, "Rohan")
             gridPurchase.ReadOnly = True
             gridPurchase.Visible = True : gridPurchase.BringToFront()
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblPurchaseMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblPurchaseMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else
@@ -134,7 +134,7 @@ Public Class frmRegisterRiceMeal
             SetGridColWidth(mytable, gridPurchase, New Integer() {100, 100, 200, 100, 100, 100}, "Rohan")
             gridPurchase.ReadOnly = True
             gridPurchase.Visible = True : gridPurchase.BringToFront()
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblCreditNoteMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblCreditNoteMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else
@@ -153,7 +153,7 @@ Public Class frmRegisterRiceMeal
             SetGridColWidth(mytable, gridPurchase, New Integer() {100, 100, 200, 100, 100, 100}, "Rohan")
             gridPurchase.ReadOnly = True
             gridPurchase.Visible = True : gridPurchase.BringToFront()
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblDebitNoteMaster where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblDebitNoteMaster where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else
@@ -205,6 +205,10 @@ Public Class frmRegisterRiceMeal
             PrintBroker()
         ElseIf rdoPayment.Checked = True Then
             PrintPayment()
+        ElseIf rdoCreditNote.Checked = True Then
+            PrintCreditNote()
+        ElseIf rdoDebitNote.Checked = True Then
+            PrintDebitNote()
         End If
     End Sub
     ''' <summary>
@@ -511,17 +515,17 @@ Public Class frmRegisterRiceMeal
     ''' </summary>
     Private Sub rdoCreditNote_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdoCreditNote.CheckedChanged
         If SecurityAlert = "Yes" Then
-            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Debtor' and DeleteMode='N' and Status<>'Close' and Status<>'Hide' order by AccountName ", "AccountName", "")
+            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Debtors' and DeleteMode='N' and Status<>'Close' and Status<>'Hide' order by AccountName ", "AccountName", "")
         Else
-            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Debtor' and DeleteMode='N' and Status<>'Close' order by AccountName ", "AccountName", "")
+            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Debtors' and DeleteMode='N' and Status<>'Close' order by AccountName ", "AccountName", "")
         End If
         cboAcName.Text = ""
     End Sub
     Private Sub rdoDebitNote_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rdoDebitNote.CheckedChanged
         If SecurityAlert = "Yes" Then
-            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Creditor' and DeleteMode='N' and Status<>'Close' and Status<>'Hide' order by AccountName ", "AccountName", "")
+            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Creditors' and DeleteMode='N' and Status<>'Close' and Status<>'Hide' order by AccountName ", "AccountName", "")
         Else
-            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Creditor' and DeleteMode='N' and Status<>'Close' order by AccountName ", "AccountName", "")
+            FillCombo(cboAcName, conSoft, "select AccountName from tblAccountMaster  where Groupp='Sundry Creditors' and DeleteMode='N' and Status<>'Close' order by AccountName ", "AccountName", "")
         End If
         cboAcName.Text = ""
     End Sub
@@ -551,6 +555,7 @@ Public Class frmRegisterRiceMeal
         ' Items cannot be changed while the combo is data-bound, so DataSource is cleared before
         ' the fixed status choices are added.
         cboDetailsFrom.DataSource = Nothing
+        cboDetailsFrom.Items.Clear()
         cboDetailsFrom.Items.Add("All") : cboDetailsFrom.Items.Add("Paid") : cboDetailsFrom.Items.Add("Unpaid")
     End Sub
 End Class

@@ -272,8 +272,8 @@ Public Class frmVatReports
     Private Sub TotalBillWiseSales()
         Try
 
-            ' These queries use the picker Value, while the grid queries use the picker Text.
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster where  Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # " & Where, False)
+            ' These queries use the picker Text, as the grid queries do.
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster where  Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # " & Where, False)
             ' An aggregate without GROUP BY always returns one row, with a null sum when nothing
             ' matches. Val of that empty text gives 0, shown as "0.00".
             If mytable.Rows.Count > 0 Then
@@ -284,7 +284,7 @@ Public Class frmVatReports
 
             ' lblPayable holds the running total between the two queries, so the tblSalesMaster
             ' total must be written to it first. Example: 1200.00 plus 300.5 gives "1500.50".
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster2 where Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " #  " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblSalesMaster2 where Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " #  " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(lblPayable.Text) + Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             End If
@@ -323,7 +323,7 @@ Public Class frmVatReports
     End Sub
     Private Sub TotalBillWisePurchase()
         Try
-            mytable = getSQLResult("select Sum(PayableAmount) from  tblPurchaseMaster where  Dated >= # " & DtpDate1.Value & " #  and Dated <= # " & dtpDate2.Value & " # " & Where, False)
+            mytable = getSQLResult("select Sum(PayableAmount) from  tblPurchaseMaster where  Dated >= # " & DtpDate1.Text & " #  and Dated <= # " & dtpDate2.Text & " # " & Where, False)
             If mytable.Rows.Count > 0 Then
                 lblPayable.Text = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
             Else
