@@ -53,15 +53,37 @@ Public Class frmResetInvNoCashBookNo
     End Function
 
     ''' <summary>
+    ''' Writes a date as year-month-day text that reads the same under any regional setting.
+    ''' </summary>
+    Private Function DateLiteral(ByVal value As Object) As String
+        If TypeOf value Is Date Then
+            Return CDate(value).ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
+        End If
+        Return value.ToString
+    End Function
+
+    ''' <summary>
     ''' Renumbers the chosen invoices in date order. The first row gets the typed start number and
     ''' each later row gets the previous new number plus one. The old number, date and account name
-    ''' pick out the rows, so master, details and dues change together.
+    ''' pick out the rows, so master, details and dues change together. Each row first takes a
+    ''' temporary number, so a new number never meets an old one that is still to be changed.
     ''' </summary>
     Private Sub Reconciliation()
         mytable = getSQLResult("Select InvNo,Dated,AccountName from tblSalesMaster where DetailsFrom='" & SqlText(cboDetailsFrom.Text) & "'   and  InvNo >='" & SqlText(txtInvNoStart.Text) & "' and InvNo <= '" & SqlText(txtInvNoEnd.Text) & "' order by Dated,InvNo ", False)
         For i = 0 To mytable.Rows.Count - 1
             Var5 = mytable.Rows(i)(0).ToString
-            Var7 = mytable.Rows(i)(1).ToString
+            Var7 = DateLiteral(mytable.Rows(i)(1))
+            Var8 = mytable.Rows(i)(2).ToString
+            Var6 = "~" & i
+
+            getSQLResult("Update tblSalesMaster set InvNo='" + SqlText(Var6) + "' where InvNo='" + SqlText(Var5) + "' and Dated=#" + Var7 + "# and AccountName='" + SqlText(Var8) + "'", False)
+            getSQLResult("Update tblSalesDetails set InvNo='" + SqlText(Var6) + "' where InvNo='" + SqlText(Var5) + "' and Dated=#" + Var7 + "# and AccountName='" + SqlText(Var8) + "'", False)
+            getSQLResult("Update tblDuesMaster set InvNo='" + SqlText(Var6) + "' where InvNo='" + SqlText(Var5) + "'  and FYear='" & FYear & "' and DF='Sales'  and Dated=#" + Var7 + "# and AccountName='" + SqlText(Var8) + "'", False)
+        Next
+
+        For i = 0 To mytable.Rows.Count - 1
+            Var5 = "~" & i
+            Var7 = DateLiteral(mytable.Rows(i)(1))
             Var8 = mytable.Rows(i)(2).ToString
 
             If i = 0 Then
@@ -127,7 +149,16 @@ Public Class frmResetInvNoCashBookNo
         mytable = getSQLResult("Select EntryNo,Dated,AcName from tblCashBook order by Dated,EntryNo ", False)
         For i = 0 To mytable.Rows.Count - 1
             Var5 = mytable.Rows(i)(0).ToString
-            Var7 = mytable.Rows(i)(1).ToString
+            Var7 = DateLiteral(mytable.Rows(i)(1))
+            Var8 = mytable.Rows(i)(2).ToString
+            Var6 = "~" & i
+
+            getSQLResult("Update tblCashBook set EntryNo='" + SqlText(Var6) + "' where EntryNo='" + SqlText(Var5) + "' and Dated=#" + Var7 + "# and AcName='" + SqlText(Var8) + "'", False)
+        Next
+
+        For i = 0 To mytable.Rows.Count - 1
+            Var5 = "~" & i
+            Var7 = DateLiteral(mytable.Rows(i)(1))
             Var8 = mytable.Rows(i)(2).ToString
 
             If i = 0 Then

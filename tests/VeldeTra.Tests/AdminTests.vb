@@ -440,6 +440,26 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub ResetGivesTwoInvoicesOfOneDayAndAccountTwoNumbers()
+        Dim m = Menu()
+        SalesPrefix = ""
+        ' The earlier day's invoice takes I00005, so the next one's new number is the old number of the one after it.
+        For Each x In {New With {.No = "I00007", .Day = "01-May-2026"}, New With {.No = "I00005", .Day = "02-May-2026"}, New With {.No = "I00006", .Day = "02-May-2026"}}
+            getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,DetailsFrom,DeleteMode) values('" & x.No & "',#" & x.Day & "#,'SHYAM','Invoice','N')", False)
+        Next
+        m.Close()
+        Dim r = DefaultInstance(Of frmResetInvNoCashBookNo)()
+        r.Show()
+        Find(Of ComboBox)(r, "cboDetailsFrom").Text = "Invoice"
+        SetText(r, "txtInvNoStart", "I00005")
+        SetText(r, "txtInvNoEnd", "I00007")
+        Inputs.Enqueue("admin")
+        Click(r, "cmdGo")
+        Assert.Equal({"I00005", "I00006", "I00007"}, getSQLResult("Select InvNo from tblSalesMaster order by InvNo", False).Rows.Cast(Of DataRow).Select(Function(x) x(0).ToString).ToArray())
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub ControlRoomSettingShowsWhatTheScreensShow()
         Dim m = Menu()
         CompanyNature = "FMCG Retail"
