@@ -4,6 +4,7 @@ Imports System.Drawing.Printing
 
 Partial Public Class frmRetailSale
     Inherits System.Windows.Forms.Form
+    Private retailSavePassedChecks As Boolean
     Private Sub fillgrid()
         Try
             If ChkParty.Checked = True Then
@@ -209,6 +210,7 @@ Partial Public Class frmRetailSale
     End Sub
     Private Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         txtformat()
+        retailSavePassedChecks = False
         If cboAccountName.Text = "" Then
             MsgBox("Please select Account Name")
             cboAccountName.Focus()
@@ -231,8 +233,10 @@ Partial Public Class frmRetailSale
                 txtQty2.Focus()
                 Exit Sub
             End If
+            retailSavePassedChecks = True
             Save()
         Else
+            retailSavePassedChecks = True
             Save()
         End If
     End Sub
@@ -242,7 +246,7 @@ Partial Public Class frmRetailSale
             SMSAuthetication()
             If SMSURL <> "" Then
                 Balance()
-                SMSMessage = "&F1=" & cboAccountName.Text & "" + "&F2=" & txtQty1.Text & "" + "&F3=" & txtReturnQty1.Text & "" + "&F4=" & txtPayment.Text & "" + "&F5=" & BalanceJar & "" + "&F6=" & BalanceAmt
+                SMSMessage = "&F1=" & Uri.EscapeDataString(cboAccountName.Text) & "" + "&F2=" & Uri.EscapeDataString(txtQty1.Text) & "" + "&F3=" & Uri.EscapeDataString(txtReturnQty1.Text) & "" + "&F4=" & Uri.EscapeDataString(txtPayment.Text) & "" + "&F5=" & Uri.EscapeDataString(BalanceJar) & "" + "&F6=" & Uri.EscapeDataString(BalanceAmt)
                 SendSMS()
                 ' The entry is flagged as sent after SendSMS returns. When SMSAuthetication leaves
                 ' SMSURL empty, nothing is sent and the flag is left alone.
@@ -404,7 +408,7 @@ Partial Public Class frmRetailSale
             If MDIForm2.chkFastTrack.Checked = True Then
                 ' In fast-track mode Enter on payment saves and then starts a new entry at once.
                 CmdSave_Click(Me, e)
-                CmdNew_Click(Me, e)
+                If retailSavePassedChecks Then CmdNew_Click(Me, e)
             Else
                 txtRemarks.Focus()
             End If
