@@ -11,6 +11,11 @@ Partial Public Class frmRetailSale
             Else
                 ' Input not starting with R must be numeric and is padded to R plus seven digits,
                 ' e.g. "42" becomes "R0000042".
+                If Not IsNumeric(txtSearch.Text) Then
+                    MsgBox("Please enter Entry No ")
+                    txtSearch.Focus()
+                    Exit Sub
+                End If
                 txtSearch.Text = "R" & Format(CDec(txtSearch.Text), "0000000")
                 Call loadindividual("Select * from tblRetailSale where EntryNo='" + Replace(txtSearch.Text, "'", "''") + "'")
             End If
@@ -54,7 +59,7 @@ Partial Public Class frmRetailSale
             ' debtor.
             cboAccountName.Text = mytable2.Rows(i).Item(1).ToString
             SalesMan = mytable2.Rows(i).Item(2).ToString
-            ' Only the first product checked for each customer keeps the payment in Var2; every
+            ' Only the first product row written for each customer keeps the payment in Var2; every
             ' later product row stores "0.00".
             flagPayment = True
             ' Only customers with sales not yet transferred are reported.
@@ -66,9 +71,11 @@ Partial Public Class frmRetailSale
                     If flagPayment = False Then Var2 = "0.00"
                     ' Rows are written only for products with a nonzero sold quantity; return-only
                     ' products get no row.
-                    If Val(Qty) <> "0" Then getSQLResultReports("Insert into tblReports(T1,T2,T3,C1,C2,C3) values('" & Replace(cboAccountName.Text, "'", "''") & "','" & Replace(Var1, "'", "''") & "','" & Replace(SalesMan, "'", "''") & "','" & Replace(Qty, "'", "''") & "','" & Replace(ReturnQty, "'", "''") & "','" & Replace(CStr(Var2), "'", "''") & "')", False)
-                    ' Cleared after the first product whether or not a row was inserted for it.
-                    flagPayment = False
+                    If Val(Qty) <> "0" Then
+                        getSQLResultReports("Insert into tblReports(T1,T2,T3,C1,C2,C3) values('" & Replace(cboAccountName.Text, "'", "''") & "','" & Replace(Var1, "'", "''") & "','" & Replace(SalesMan, "'", "''") & "','" & Replace(Qty, "'", "''") & "','" & Replace(ReturnQty, "'", "''") & "','" & Replace(CStr(Var2), "'", "''") & "')", False)
+                        ' Cleared once the first row for this customer has been written.
+                        flagPayment = False
+                    End If
                 Next
             End If
         Next
