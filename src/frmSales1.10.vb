@@ -18,7 +18,7 @@ Partial Public Class frmSales1
         VatMark = "" : VatOn = "0" : VatValue = "0" : VatOn1 = "0" : VatValue1 = "0" : VatOn2 = "0" : VatValue2 = "0"
         VatOn3 = "0" : VatValue3 = "0" : VatOn4 = "0" : VatValue4 = "0" : VatOn5 = "0" : VatValue5 = "0"
         NetRate = "0.00" : Dim CgstOn As String = "" : Dim SgstOn As String = "" : Dim ECessOn As String = "" : DiscMark = ""
-        CessOn = "0" : CessValue = "0" : Cess2On = "0" : Cess2Value = "0"
+        CessOn = "0" : CessValue = "0" : Cess2On = "0" : Cess2Value = "0" : Disc = "0"
         ActRate = "0"
         If CompanyNature = "Footwear Retail" And GSTAuto125 = "True" Then
             If Val(cboVat.Text) = 0 Then

@@ -22,6 +22,7 @@ Partial Public Class frmSales2
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        Disc = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"

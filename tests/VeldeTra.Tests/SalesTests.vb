@@ -172,6 +172,35 @@ Public Class SalesTests
         CloseAll()
     End Sub
     <Fact>
+    Public Sub SalesLineAfterALineWithADiscountPercentIsTaxedOnItsWholeAmount()
+        Company()
+        Dim f = NewInvoice()
+        SetText(f, "txtDiscPercent", "10")
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Equal(135D, CDec(Scalar("Select ExiceOn from tblSalesDetails where ProductName='PARACETAMOL'")))
+        Click(f, "cmdAdd")
+        SetText(f, "txtDiscPercent", "")
+        Line(f, "COUGH SYRUP", "B1", "50", "4")
+        Assert.Equal(200D, CDec(Scalar("Select ExiceOn from tblSalesDetails where ProductName='COUGH SYRUP'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+    <Fact>
+    Public Sub SalesInvoiceWhoseOnlyLineIsCancelledIsDeletedWithItsDues()
+        Company()
+        Dim f = NewInvoice()
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where DF='Sales' and InvNo='I00001'")))
+        Click(f, "cmdUpdate")
+        Raise(f, "gridDetails_Click")
+        Click(f, "cmdCancel")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+    <Fact>
     Public Sub EducationalVersionStopsNewInvoicesAtOneHundred()
         Company()
         Mode = "Educational"
