@@ -41,7 +41,7 @@ Partial Public Class frmSales1
                 txtLSRate.Text = ""
                 txtLSQty.Text = ""
                 txtLSFree.Text = ""
-                txtDisc.Text = ""
+                txtLSDisc.Text = ""
                 txtLSRpl.Text = ""
                 txtLSBonus1.Text = ""
                 txtLSBonus2.Text = ""
