@@ -64,16 +64,21 @@ Partial Public Class frmSales1
     Private Sub PrintDOC()
 
         Dim Word_doc As Microsoft.Office.Interop.Word.Document
-        Dim Word_App As New Microsoft.Office.Interop.Word.Application
-        Word_doc = New Microsoft.Office.Interop.Word.Document
+        Dim Word_App As Microsoft.Office.Interop.Word.Application
+        Word_doc = Nothing
 
         Word_App = CreateObject("Word.Application")
-        With Word_App
-            With .Documents
-                Word_doc = .Open(WordFile)
+        Try
+            With Word_App
+                With .Documents
+                    Word_doc = .Open(WordFile)
+                End With
+                Word_doc.PrintOut(False)
             End With
-            Word_doc.PrintOut()
-        End With
+        Finally
+            If Word_doc IsNot Nothing Then Word_doc.Close(False)
+            Word_App.Quit(False)
+        End Try
 
     End Sub
 End Class

@@ -424,13 +424,19 @@ Partial Public Class frmSales3
 
     End Sub
     Private Sub PrintDOC()
-        ' Word is started through COM and the document is sent to Word's printer.
-        Dim wordApp As Word.Application = New Word.ApplicationClass
-        Dim wordDoc As Word.Document = New Word.DocumentClass
+        ' Word is started through COM and the document is sent to Word's printer; then the
+        ' document is closed and Word quits.
+        Dim wordApp As Word.Application
+        Dim wordDoc As Word.Document = Nothing
         wordApp = CreateObject("Word.Application")
-        wordDoc = wordApp.Documents.Open(WordFile)
-        With wordDoc
-            .PrintOut()
-        End With
+        Try
+            wordDoc = wordApp.Documents.Open(WordFile)
+            With wordDoc
+                .PrintOut(False)
+            End With
+        Finally
+            If wordDoc IsNot Nothing Then wordDoc.Close(False)
+            wordApp.Quit(False)
+        End Try
     End Sub
 End Class
