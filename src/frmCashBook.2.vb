@@ -121,13 +121,13 @@ Partial Public Class frmCashBook
                 If SMSTypeNo = "1" Then
                     AccountNo = AcNo
                     CurrentBalance()
-                    SMSMessage = "&F1=" & cboAccountName.Text & "&F2=" & Var2
+                    SMSMessage = "&F1=" & Uri.EscapeDataString(cboAccountName.Text) & "&F2=" & Uri.EscapeDataString(Var2)
                     SendSMS()
                     getSQLResult("Update tblCashBook set SMS='Y' where EntryNo='" & SqlText(txtEntryNo.Text) & "'", False)
                 Else
                     AccountNo = AcNo
                     CurrentBalance()
-                    SMSMessage = "&F1=" & cboAccountName.Text & "&F2=" & Var2 & "&F3=" & dtpDated.Text & "&F4=" & CBalance & DrCr & ""
+                    SMSMessage = "&F1=" & Uri.EscapeDataString(cboAccountName.Text) & "&F2=" & Uri.EscapeDataString(Var2) & "&F3=" & Uri.EscapeDataString(dtpDated.Text) & "&F4=" & Uri.EscapeDataString(CBalance & DrCr) & ""
                     SendSMS()
                     getSQLResult("Update tblCashBook set SMS='Y' where EntryNo='" & SqlText(txtEntryNo.Text) & "'", False)
                 End If

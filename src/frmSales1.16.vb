@@ -204,11 +204,11 @@ Partial Public Class frmSales1
 
                 If SMSTypeNo = "1" Then
                     Var2 = txtPayableAmount.Text & ". Current Bal " & txtCurrentBalance.Text
-                    SMSMessage = "&F1=" & Var1 & "&F2=" & Var2
+                    SMSMessage = "&F1=" & Uri.EscapeDataString(Var1) & "&F2=" & Uri.EscapeDataString(Var2)
                     SendSMS()
                     getSQLResult("Update tblSalesMaster set SMS='Y' where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'", False)
                 Else
-                    SMSMessage = "&F1=" & Var1 & "&F2=" & txtPayableAmount.Text & "&F3=" & txtInvNo.Text & "&F4=" & dtpDated.Text & ""
+                    SMSMessage = "&F1=" & Uri.EscapeDataString(Var1) & "&F2=" & Uri.EscapeDataString(txtPayableAmount.Text) & "&F3=" & Uri.EscapeDataString(txtInvNo.Text) & "&F4=" & Uri.EscapeDataString(dtpDated.Text) & ""
                     SendSMS()
                     getSQLResult("Update tblSalesMaster set SMS='Y' where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'", False)
                 End If

@@ -154,13 +154,13 @@ Partial Public Class frmSales2
             If SMSURL <> "" Then
                 If SMSTypeNo = "1" Then
                     var2 = txtPayableAmount.Text & ". Current Bal " & txtCurrentBalance.Text
-                    SMSMessage = "&F1=" & Var1 & "&F2=" & var2
+                    SMSMessage = "&F1=" & Uri.EscapeDataString(Var1) & "&F2=" & Uri.EscapeDataString(var2)
                     Call SendSMS()
                     ' The invoice is flagged as texted only after SendSMS returns, so a failure
                     ' inside SendSMS leaves the flag unset.
                     Call getSQLResult("Update tblSalesMaster2 set SMS='Y' where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'", False)
                 Else
-                    SMSMessage = "&F1=" & Var1 & "&F2=" & txtPayableAmount.Text & "&F3=" & txtInvNo.Text & "&F4=" & dtpDated.Text & ""
+                    SMSMessage = "&F1=" & Uri.EscapeDataString(Var1) & "&F2=" & Uri.EscapeDataString(txtPayableAmount.Text) & "&F3=" & Uri.EscapeDataString(txtInvNo.Text) & "&F4=" & Uri.EscapeDataString(dtpDated.Text) & ""
                     Call SendSMS()
                     Call getSQLResult("Update tblSalesMaster2 set SMS='Y' where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'", False)
                 End If

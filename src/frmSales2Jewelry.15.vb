@@ -127,11 +127,11 @@ Partial Public Class frmSales2Jewelry
             If SMSURL <> "" Then
                 If SMSTypeNo = "1" Then
                     var2 = txtPayableAmount.Text & ". Current Bal " & txtCurrentBalance.Text
-                    SMSMessage = "&F1=" & Var1 & "&F2=" & var2
+                    SMSMessage = "&F1=" & Uri.EscapeDataString(Var1) & "&F2=" & Uri.EscapeDataString(var2)
                     SendSMS()
                     getSQLResult("Update tblSalesMaster2 set SMS='Y' where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'")
                 Else
-                    SMSMessage = "&F1=" & Var1 & "&F2=" & txtPayableAmount.Text & "&F3=" & txtInvNo.Text & "&F4=" & dtpDated.Text & ""
+                    SMSMessage = "&F1=" & Uri.EscapeDataString(Var1) & "&F2=" & Uri.EscapeDataString(txtPayableAmount.Text) & "&F3=" & Uri.EscapeDataString(txtInvNo.Text) & "&F4=" & Uri.EscapeDataString(dtpDated.Text) & ""
                     SendSMS()
                     getSQLResult("Update tblSalesMaster2 set SMS='Y' where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'")
                 End If
