@@ -110,7 +110,7 @@ Partial Public Class frmSales1
         ' NumToWord and TaxCalculation see the reduced item list.
         DeleteProduct()
         fillgrid()
-        If mytable.Rows.Count < 0 Then
+        If mytable.Rows.Count = 0 Then
             Delete()
             DeleteDues()
             ' Jumping to AAA skips the recalculation and Submit but still releases the stock and

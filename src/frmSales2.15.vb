@@ -17,7 +17,7 @@ Partial Public Class frmSales2
             ' below count only the remaining lines.
             DeleteProduct()
             fillgrid()
-            If mytable.Rows.Count < 0 Then
+            If mytable.Rows.Count = 0 Then
                 Delete()
                 DeleteDues()
             Else

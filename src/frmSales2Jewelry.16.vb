@@ -106,7 +106,7 @@ Partial Public Class frmSales2Jewelry
         ' The line is deleted before fillgrid, so the refreshed grid no longer holds it.
         DeleteProduct()
         fillgrid()
-        If mytable.Rows.Count < 0 Then
+        If mytable.Rows.Count = 0 Then
             Delete()
             DeleteDues()
         Else

@@ -117,7 +117,7 @@ Partial Public Class frmSales3
         ' include it.
         DeleteProduct()
         fillgrid()
-        If mytable.Rows.Count < 0 Then
+        If mytable.Rows.Count = 0 Then
             Delete()
             DeleteDues()
         Else

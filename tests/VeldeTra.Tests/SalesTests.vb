@@ -311,6 +311,22 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub Sales2InvoiceWhoseOnlyLineIsCancelledIsDeletedWithItsDues()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where DF='Sales'")))
+        Click(f, "cmdUpdate")
+        Raise(f, "gridDetails_Click")
+        Click(f, "cmdCancel")
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails2")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesMaster2")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub Sales3InvoiceIsSavedToItsOwnTablesReopenedAndDeleted()
         Company()
         Dim f = NewInvoiceOn(DefaultInstance(Of frmSales3)())
