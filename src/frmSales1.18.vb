@@ -33,7 +33,12 @@ Partial Public Class frmSales1
             If txtMrp.Text <> "" Then
                 ' Normalises the price to two decimals, e.g. "12.5" becomes "12.50" and "7"
                 ' becomes "7.00". An empty box is left empty.
-                txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
+                If IsNumeric(txtMrp.Text) Then
+                    txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
+                Else
+                    txtMrp.SelectAll()
+                    Exit Sub
+                End If
             End If
             ' Focus goes to the first field in this order that is visible and whose stop setting
             ' is exactly the string "True". The order here differs from the one in txtQty_KeyDown.
