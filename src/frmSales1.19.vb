@@ -239,6 +239,10 @@ Partial Public Class frmSales1
         End Select
         If e.KeyCode = Keys.Enter Then
             If Not txtRate.Text = "" Then
+                If Not IsNumeric(txtRate.Text) Then
+                    txtRate.SelectAll()
+                    Exit Sub
+                End If
 
                 ' Decimal places come from SalesRateDecimal: "4" or "3", and any other value gives
                 ' two. For example, 12.5 becomes 12.50.
