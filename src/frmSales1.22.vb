@@ -265,7 +265,7 @@ Partial Class frmSales1
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -346,7 +346,7 @@ Partial Class frmSales1
                 mytable = getSQLResult("Select count (InvNo) from tblSalesMaster where DetailsFrom='" & Replace(cboDetailsFrom.Text, "'", "''") & "'", False)
                 i = Val(mytable.Rows(0).Item(0).ToString)
             Else
-                i = Var10
+                i = Val(Var10)
             End If
             ' The last invoice was already updated above, so this loop updates i more by stepping
             ' back one at a time. Entering 3 updates four invoices in all: the last plus three
