@@ -237,9 +237,9 @@ Partial Public Class frmSales1
                 End If
             Else
                 If CompanyNature = "Medicine Retail" Then
-                    ' Medicine retail divides, for example 5 / 10 = 0.50. CbPack must be nonzero
-                    ' here, or CDec of the infinite quotient throws.
-                    txtQty.Text = Format(CDec(Val(txtCB.Text) / Val(CbPack)), "0.00")
+                    ' Medicine retail divides, for example 5 / 10 = 0.50. An empty or zero CbPack
+                    ' leaves the quantity as it is.
+                    If Val(CbPack) <> 0 Then txtQty.Text = Format(CDec(Val(txtCB.Text) / Val(CbPack)), "0.00")
                 ElseIf CompanyNature <> "Textile Wholesale / Distributor" Then
                     ' Other trades multiply, for example pack 12 x 3 = 36.
                     txtQty.Text = Val(CbPack) * Val(txtCB.Text)

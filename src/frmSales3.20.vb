@@ -312,8 +312,8 @@ Partial Public Class frmSales3
                 End If
             ElseIf CompanyNature = "Medicine Retail" Then
                 ' Medicine retail divides CB by the pack size. For example, 25 over 10 gives 2.50.
-                ' A pack size of 0 makes the result infinite, and CDec throws.
-                txtQty.Text = Format(CDec((Val(txtCB.Text) / Val(CbPack))), "0.00")
+                ' An empty or zero pack size leaves the quantity as it is.
+                If Val(CbPack) <> 0 Then txtQty.Text = Format(CDec((Val(txtCB.Text) / Val(CbPack))), "0.00")
             Else
                 If CompanyNature <> "Textile Wholesale / Distributor" Then
                     txtQty.Text = (Val(CbPack) * Val(txtCB.Text))
