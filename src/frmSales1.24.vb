@@ -235,9 +235,12 @@ Partial Public Class frmSales1
     Private Sub txtCst_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtCst.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Empty text stays empty rather than becoming "0.00", and CDec is not called on it.
-            ' Text that is not a number makes CDec raise an InvalidCastException before focus
-            ' moves.
+            ' Text that is not a number is selected for correction and focus stays in the box.
             If txtCst.Text <> "" Then
+                If Not IsNumeric(txtCst.Text) Then
+                    txtCst.SelectAll()
+                    Exit Sub
+                End If
                 ' Normalises to two decimals before leaving, for example "5" becomes "5.00" and
                 ' "3.456" becomes "3.46".
                 txtCst.Text = Format(CDec(txtCst.Text), "0.00")
@@ -323,6 +326,10 @@ Partial Public Class frmSales1
     Private Sub txtExice_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtExice.KeyDown
         If e.KeyCode = Keys.Enter Then
             If txtExice.Text <> "" Then
+                If Not IsNumeric(txtExice.Text) Then
+                    txtExice.SelectAll()
+                    Exit Sub
+                End If
                 txtExice.Text = Format(CDec(txtExice.Text), "0.00")
             End If
             If txtSurcharge.Visible = True And SalesStopSurcharge = "True" Then
@@ -404,6 +411,10 @@ Partial Public Class frmSales1
     Private Sub txtSurcharge_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtSurcharge.KeyDown
         If e.KeyCode = Keys.Enter Then
             If txtSurcharge.Text <> "" Then
+                If Not IsNumeric(txtSurcharge.Text) Then
+                    txtSurcharge.SelectAll()
+                    Exit Sub
+                End If
                 txtSurcharge.Text = Format(CDec(txtSurcharge.Text), "0.00")
             End If
             cmdOk_Click(Me, e)
