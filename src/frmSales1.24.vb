@@ -119,7 +119,7 @@ Partial Public Class frmSales1
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
                 Exit Sub
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
                 Exit Sub
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
@@ -201,7 +201,7 @@ Partial Public Class frmSales1
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
                 Exit Sub
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
                 Exit Sub
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
@@ -288,7 +288,7 @@ Partial Public Class frmSales1
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
                 Exit Sub
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
                 Exit Sub
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
@@ -374,7 +374,7 @@ Partial Public Class frmSales1
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
                 Exit Sub
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
                 Exit Sub
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
@@ -458,7 +458,7 @@ Partial Public Class frmSales1
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
                 Exit Sub
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
                 Exit Sub
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then

@@ -151,7 +151,7 @@ Partial Public Class frmSales1
         ElseIf e.KeyCode = Keys.Up Then
             ' Up from C1 goes back into the discount and bonus fields, checked in reverse entry
             ' order from the scheme discount down to Free.
-            If txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            If txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -209,7 +209,7 @@ Partial Public Class frmSales1
             ' Up from C2 returns to C1 before falling back into the discount fields.
             If txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -267,7 +267,7 @@ Partial Public Class frmSales1
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -326,7 +326,7 @@ Partial Public Class frmSales1
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()

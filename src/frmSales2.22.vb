@@ -129,9 +129,7 @@ Partial Public Class frmSales2
                 Call cmdOk_Click(Me, e)
             End If
         ElseIf e.KeyCode = Keys.Up Then
-            ' Here txtSchemeDisc is gated by SalesStopDisc, the same setting as txtDisc, so one
-            ' setting controls both stops on the way up.
-            If txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            If txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -190,7 +188,7 @@ Partial Public Class frmSales2
         ElseIf e.KeyCode = Keys.Up Then
             If txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -248,7 +246,7 @@ Partial Public Class frmSales2
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -305,7 +303,7 @@ Partial Public Class frmSales2
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()

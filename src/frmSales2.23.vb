@@ -64,7 +64,7 @@ Partial Public Class frmSales2
 
                 txtC1.Focus()
                 '-----------------------------------------------
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
 
                 txtSchemeDisc.Focus()
                 '-----------------------------------------------

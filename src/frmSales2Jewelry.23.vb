@@ -221,7 +221,7 @@ Partial Public Class frmSales2Jewelry
             ' Up goes back through the scheme discount, then the step discounts from txtDisc3 down
             ' to txtDisc1, then bonus, discount and free. The step discounts share
             ' SalesStopStepDisc, so one flag turns all three on or off.
-            If txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            If txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -280,7 +280,7 @@ Partial Public Class frmSales2Jewelry
             ' also needs its place in the other.
             If txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -337,7 +337,7 @@ Partial Public Class frmSales2Jewelry
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
