@@ -75,6 +75,36 @@ Partial Module ModFunction
         End If
 
     End Sub
+    ''' <summary>
+    ''' After an export fails: closes the workbook unsaved, quits Excel and releases them, so no hidden
+    ''' Excel process stays behind holding the file. Each step goes on if the one before it failed.
+    ''' </summary>
+    Public Sub CloseExcelAfterError(ByRef excel As Microsoft.Office.Interop.Excel.Application, ByRef workbook As Microsoft.Office.Interop.Excel.Workbook, ByRef sheet As Microsoft.Office.Interop.Excel.Worksheet)
+        Try
+            If workbook IsNot Nothing Then workbook.Close(False)
+        Catch
+        End Try
+        Try
+            If excel IsNot Nothing Then excel.Quit()
+        Catch
+        End Try
+        Try
+            If sheet IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(sheet)
+            If workbook IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
+            If excel IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excel)
+        Catch
+        End Try
+        sheet = Nothing
+        workbook = Nothing
+        excel = Nothing
+    End Sub
+    ''' <summary>
+    ''' Handles a report window's FormClosed: lets go of the report it showed.
+    ''' </summary>
+    Public Sub ReportForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CType(sender, frmReport).CRV1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        If rpt IsNot Nothing Then rpt.Close() : rpt.Dispose()
+    End Sub
     Public Sub UpdateVersionOnServer()
         If MBId = ".8QSH6Q1.CN7016611JG1TB." Or MBId = "BSN12345678901234567" Then Exit Sub
         If My.Computer.Network.IsAvailable = False Then Exit Sub

@@ -568,7 +568,7 @@ Partial Public Class frmCreditNote
             For Each rpt As IDisposable In New IDisposable() {CryGSCN_101, CryGSCN_102, CryGCCN_101, CryGCCN_102}
                 If rpt IsNot frmR.CRV1.ReportSource Then rpt.Dispose()
             Next
-            AddHandler frmR.FormClosed, AddressOf ReportFormClosed
+            AddHandler frmR.FormClosed, AddressOf ReportForm_FormClosed
 
             frmR.CRV1.RefreshReport()
             frmR.Show()
@@ -578,11 +578,6 @@ Partial Public Class frmCreditNote
         Catch ePrint As Exception
             MsgBox(ePrint.Message)
         End Try
-    End Sub
-
-    Private Sub ReportFormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
-        Dim rpt As IDisposable = TryCast(CType(sender, frmReport).CRV1.ReportSource, IDisposable)
-        If rpt IsNot Nothing Then rpt.Dispose()
     End Sub
 
     ''' <summary>

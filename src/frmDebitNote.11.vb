@@ -440,13 +440,6 @@ Partial Public Class frmDebitNote
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub ReportForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
-        Dim rpt As ReportDocument = TryCast(CType(sender, frmReport).CRV1.ReportSource, ReportDocument)
-        If rpt IsNot Nothing Then
-            rpt.Close()
-            rpt.Dispose()
-        End If
-    End Sub
     Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         ' Editing needs a loaded note number. Navigation and New/Delete are disabled so the record
         ' cannot change while it is being edited.

@@ -237,11 +237,6 @@ Partial Public Class frmFeeCollection
 
     End Sub
 
-    Private Sub ReportForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
-        Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument = TryCast(CType(sender, frmReport).CRV1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
-        If rpt IsNot Nothing Then rpt.Close() : rpt.Dispose()
-    End Sub
-
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
 
         Pages = "Fee Collection"

@@ -149,7 +149,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -207,7 +207,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     Private Sub ExcelSheetexemp()
@@ -251,7 +251,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -308,7 +308,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -365,7 +365,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -415,7 +415,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -467,7 +467,7 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -525,27 +525,8 @@ Public Class frmGSTR1_2022
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
-    End Sub
-    Private Sub CloseExcelAfterError()
-        Try
-            If workbook IsNot Nothing Then workbook.Close(False)
-        Catch
-        End Try
-        Try
-            If excel IsNot Nothing Then excel.Quit()
-        Catch
-        End Try
-        Try
-            If sheet IsNot Nothing Then Runtime.InteropServices.Marshal.ReleaseComObject(sheet)
-            If workbook IsNot Nothing Then Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
-            If excel IsNot Nothing Then Runtime.InteropServices.Marshal.ReleaseComObject(excel)
-        Catch
-        End Try
-        sheet = Nothing
-        workbook = Nothing
-        excel = Nothing
     End Sub
     ''' <summary>
     ''' Builds one tblReports row per invoice and rate for sales where TIN is not empty. It reads

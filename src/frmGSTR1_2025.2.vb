@@ -71,19 +71,10 @@ Partial Public Class frmGSTR1_2025
             ' On any error, the message is shown and the method returns without saving. The
             ' workbook is closed and Excel is quit and released.
             MsgBox(Err.Description)
-            If workbook IsNot Nothing Then
-                workbook.Close(False)
-                runtime.InteropServices.Marshal.ReleaseComObject(workbook)
-                workbook = Nothing
-            End If
+            CloseExcelAfterError(excel, workbook, sheet)
             If books IsNot Nothing Then
                 runtime.InteropServices.Marshal.ReleaseComObject(books)
                 books = Nothing
-            End If
-            If excel IsNot Nothing Then
-                excel.Quit()
-                runtime.InteropServices.Marshal.ReleaseComObject(excel)
-                excel = Nothing
             End If
         End Try
     End Sub
@@ -141,7 +132,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -196,7 +187,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -243,7 +234,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -302,7 +293,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     ''' <summary>
@@ -361,7 +352,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch ex As Exception
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
 End Class

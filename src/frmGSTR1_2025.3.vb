@@ -66,7 +66,7 @@ Partial Public Class frmGSTR1_2025
         Catch
             ' Any failure shows the error text and ends this export.
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     Private Sub ExcelSheetb2cl()
@@ -132,7 +132,7 @@ Partial Public Class frmGSTR1_2025
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     Private Sub ExcelSheetb2b()
@@ -202,29 +202,10 @@ Partial Public Class frmGSTR1_2025
 
         Catch
             MsgBox(Err.Description)
-            CloseExcelAfterError()
+            CloseExcelAfterError(excel, workbook, sheet)
         End Try
     End Sub
     Private b2bFillFailed As Boolean
-    Private Sub CloseExcelAfterError()
-        Try
-            If workbook IsNot Nothing Then workbook.Close(False)
-        Catch
-        End Try
-        Try
-            If excel IsNot Nothing Then excel.Quit()
-        Catch
-        End Try
-        Try
-            If sheet IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(sheet)
-            If workbook IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(workbook)
-            If excel IsNot Nothing Then System.Runtime.InteropServices.Marshal.ReleaseComObject(excel)
-        Catch
-        End Try
-        sheet = Nothing
-        workbook = Nothing
-        excel = Nothing
-    End Sub
     Private Sub FillSales_b2b()
         b2bFillFailed = False
         Try

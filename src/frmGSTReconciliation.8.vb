@@ -151,14 +151,7 @@ Partial Public Class frmGSTReconciliation
             Process.Start(ExcelFileName)
         Catch ex As Exception
             MsgBox(Err.Description)
-            If xlWorkBook IsNot Nothing Then
-                xlWorkBook.Close(False)
-                releaseObject(xlWorkBook)
-            End If
-            If xlApp IsNot Nothing Then
-                xlApp.Quit()
-                releaseObject(xlApp)
-            End If
+            CloseExcelAfterError(xlApp, xlWorkBook, Nothing)
         End Try
     End Sub
 #End Region
