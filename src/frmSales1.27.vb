@@ -200,9 +200,9 @@ Partial Public Class frmSales1
                     Var2 = Val(Var2) + Val(txtSize2.Text)
                     txtC1.Text = txtC1.Text & Var1 & txtSize1.Text & "*" & txtSize2.Text
                     txtCB.Text = Val(txtCB.Text) + Val(txtSize1.Text)
-                    ' The multiplication converts both texts before Val sees them, so both size
-                    ' fields must hold numeric text at this point.
-                    txtQty.Text = Val(txtQty.Text) + Val(txtSize1.Text * txtSize2.Text)
+                    ' Each size is read through Val before the multiplication, so empty or
+                    ' non-numeric text counts as zero.
+                    txtQty.Text = Val(txtQty.Text) + Val(txtSize1.Text) * Val(txtSize2.Text)
                     txtSize2.Text = ""
                     txtSize2.Focus()
                     Exit Sub

@@ -244,6 +244,19 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub TextileSizeEnteredWithoutAFirstSizeAddsNothingToTheQty()
+        Company()
+        CompanyNature = "Textile Wholesale / Distributor"
+        Dim f = NewInvoice()
+        SetText(f, "txtSize1", "2") : SetText(f, "txtSize2", "3")
+        Press(f, "txtSize2_KeyDown", Keys.Enter)
+        SetText(f, "txtSize1", "") : SetText(f, "txtSize2", "4")
+        Press(f, "txtSize2_KeyDown", Keys.Enter)
+        Assert.Equal(6D, CDec(Val(GetText(f, "txtQty"))))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub CreditSaleBeyondTheCreditLimitIsRefused()
         Company()
         getSQLResult("Update tblAccountMaster set CreditLimit='1000' where AccountNo='A0000002'", False)
