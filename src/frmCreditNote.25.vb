@@ -93,7 +93,7 @@ Partial Public Class frmCreditNote
         If e.KeyCode = Keys.Enter Then
             Panel1.Visible = False
             lblComposition.Visible = False
-            cboCompany.Visible = False
+            cboComposition.Visible = False
             cboProductName.Focus()
         End If
     End Sub
