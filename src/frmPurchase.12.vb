@@ -70,6 +70,8 @@ Partial Public Class frmPurchase
             If txtFree.Text = "" Then
                 txtFree.Text = "0"
                 Plus = ""
+            ElseIf Val(txtFree.Text) = 0 Then
+                Plus = ""
             Else
                 Plus = "+"
             End If

@@ -59,10 +59,10 @@ Partial Public Class frmSales1
         ' This check runs before txtFree is defaulted to "0" below, so a blank free quantity
         ' leaves Plus at its previous value. Moving that default above this check would set "+"
         ' for every row.
-        If txtFree.Text <> "" Then
-            Plus = "+"
-        ElseIf txtFree.Text = "0.00" Then
+        If IsNumeric(txtFree.Text) AndAlso CDec(txtFree.Text) = 0 Then
             Plus = ""
+        ElseIf txtFree.Text <> "" Then
+            Plus = "+"
         End If
 
         ' Rpl and Free get "0" rather than "0.00", and they are not reformatted when filled, so

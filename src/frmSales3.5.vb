@@ -167,10 +167,10 @@ Partial Public Class frmSales3
         End If
         ' Plus is decided before txtFree gets its empty default below, so an empty Free field
         ' leaves Plus unchanged. Any non-empty text, "0.00" included, sets "+".
-        If txtFree.Text <> "" Then
-            Plus = "+"
-        ElseIf txtFree.Text = "0.00" Then
+        If IsNumeric(txtFree.Text) AndAlso CDec(txtFree.Text) = 0 Then
             Plus = ""
+        ElseIf txtFree.Text <> "" Then
+            Plus = "+"
         End If
         ' Rpl and Free get "0" rather than "0.00", and non-empty values here keep the text as
         ' typed.
