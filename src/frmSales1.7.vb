@@ -229,7 +229,7 @@ Partial Public Class frmSales1
             rowcounter = iRowNo
             ' ProductId must already hold the selected product, because the batch is found by
             ' product and by the batch number in column 0.
-            strQuery = "select * from tblStockMaster where ProductID='" & Replace(ProductId, "'", "''") & "'  and BatchNo1  ='" & gridBatch.Item(iRowNo, 0) & "' "
+            strQuery = "select * from tblStockMaster where ProductID='" & Replace(ProductId, "'", "''") & "'  and BatchNo1  ='" & Replace(gridBatch.Item(iRowNo, 0).ToString, "'", "''") & "' "
             loadindividualBatch(strQuery)
             [Where] = ""
             CurrentQtyBatchWiseNew()
