@@ -164,10 +164,10 @@ Partial Public Class frmSales1
             ' example, Qty 10 against stock 4 gives qa 6, and Qty becomes 4.
             If Val(CurrQty) < Val(txtQty.Text) Then
                 If NegativeSales = "False" Then
-                    Dim qa As Integer
+                    Dim qa As Decimal
                     qa = Val(txtQty.Text) - Val(txtCurrentQty.Text)
                     MsgBox("Negative Sales not allowed.")
-                    txtQty.Text = Val(txtQty.Text) - qa
+                    txtQty.Text = CDec(Val(txtQty.Text)) - qa
                     txtQty.Focus()
                     Exit Sub
                 End If
@@ -187,10 +187,10 @@ Partial Public Class frmSales1
             UpdateQty = Val(CurrQty) + Val(SaveQty)
             If UpdateQty < Val(txtQty.Text) Then
                 If NegativeSales = "False" Then
-                    Dim qa As Integer
+                    Dim qa As Decimal
                     qa = Val(txtQty.Text) - UpdateQty
                     MsgBox("Negative Sales not allowed.")
-                    txtQty.Text = Val(txtQty.Text) - qa
+                    txtQty.Text = CDec(Val(txtQty.Text)) - qa
                     txtQty.Focus()
                     Exit Sub
                 End If

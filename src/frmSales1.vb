@@ -46,7 +46,7 @@ Partial Public Class frmSales1
     Dim DuplicateQty As Integer
     Dim Sl As Integer
     Dim rowcounter As Integer
-    Dim UpdateQty As Integer
+    Dim UpdateQty As Decimal
     ''' <summary>
     ''' Class-level String fields start as Nothing, not "". Concatenation and = "" comparisons treat
     ''' Nothing as empty. Calling a member such as Trim, Length or Substring on one before it is

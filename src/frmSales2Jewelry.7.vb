@@ -79,12 +79,12 @@ Partial Public Class frmSales2Jewelry
             ' is not.
             If Val(CurrQty) < Val(txtQty.Text) Then
                 If NegativeSales = "False" Then
-                    Dim NewQty As Integer
+                    Dim NewQty As Decimal
                     NewQty = Val(txtQty.Text) - Val(txtCurrentQty.Text)
                     MsgBox("Negative Sales not allowed.")
                     ' This resets the quantity to what is in stock. For example, asking for 10
                     ' with 4 in stock gives NewQty 6, so the box goes back to 4.
-                    txtQty.Text = Val(txtQty.Text) - NewQty : txtQty.Focus()
+                    txtQty.Text = CDec(Val(txtQty.Text)) - NewQty : txtQty.Focus()
                     Exit Sub
                 ElseIf NegativeSalesAlert = "True" Then
                     'Check Negative Sale
@@ -100,10 +100,10 @@ Partial Public Class frmSales2Jewelry
             UpdateQty = Val(CurrQty) + Val(SaveQty)
             If UpdateQty < Val(txtQty.Text) Then
                 If NegativeSales = "False" Then
-                    Dim NewQty As Integer
+                    Dim NewQty As Decimal
                     NewQty = Val(txtQty.Text) - UpdateQty
                     MsgBox("Negative Sales not allowed.")
-                    txtQty.Text = Val(txtQty.Text) - NewQty : txtQty.Focus()
+                    txtQty.Text = CDec(Val(txtQty.Text)) - NewQty : txtQty.Focus()
                     Exit Sub
                 ElseIf NegativeSalesAlert = "True" Then
                     'Check Negative Sale

@@ -125,7 +125,7 @@ Imports System.Drawing.Printing
     Dim VatMark, DiscMark, SizeMark As String
     Dim MinMarzine As String
     Dim CreditBillQty As String
-    Dim UpdateQty As Integer
+    Dim UpdateQty As Decimal
     Dim DuesInvNo As String
     Dim BatchMark As String
     Dim TinNo, var, var2 As String

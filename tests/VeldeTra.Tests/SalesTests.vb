@@ -244,6 +244,17 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub FractionalSaleBeyondTheStockIsCutToTheStockWhenNegativeSalesAreOff()
+        Company()
+        NegativeSales = "False"
+        Dim f = NewInvoice()
+        Line(f, "PARACETAMOL", "A1", "15", "101.5")
+        Assert.Equal({"Negative Sales not allowed."}, Seen.ToArray())
+        Assert.Equal(100D, CDec(Val(GetText(f, "txtQty"))))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub TextileSizeEnteredWithoutAFirstSizeAddsNothingToTheQty()
         Company()
         CompanyNature = "Textile Wholesale / Distributor"
