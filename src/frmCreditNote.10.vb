@@ -86,7 +86,7 @@ Partial Public Class frmCreditNote
         'if schemedisc as netsales >> deduct
 
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Not Val(txtDisc.Text) = "0" Then
+            If Not Val(txtDisc.Text) = "0" And MRPDisc = "False" Then
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
             End If
 

@@ -143,7 +143,7 @@ Partial Public Class frmCreditNote
         If cboDetailsFrom.Text = "Net Sales" Then
             ' For net sales the discount is taken straight off the amount and no special discount
             ' is recorded.
-            If Val(txtDisc.Text) <> 0 Then txtAmount.Text = Val(txtAmount.Text) - Val(CDbl(txtAmount.Text) * Val(txtDisc.Text) / 100)
+            If Val(txtDisc.Text) <> 0 And MRPDisc = "False" Then txtAmount.Text = Val(txtAmount.Text) - Val(CDbl(txtAmount.Text) * Val(txtDisc.Text) / 100)
         Else
             If Val(txtDisc.Text) <> 0 Then
                 If MRPDisc = "False" Then
@@ -234,7 +234,7 @@ Partial Public Class frmCreditNote
             NetAmount = Format(CDec(Val(Val(txtAmount.Text) + Val(VatValue)) - Val(SplDiscValue)), "0.00")
             FlatRate = Format(CDec(Val(Val(NetAmount) / Val(TotalScheme))), "0.00")
         Else
-            NetRate = "0" : FlatRate = "0"
+            NetAmount = "0" : FlatRate = "0"
         End If
 
         ' Single quotes are doubled so the batch id stays inside the SQL literal.

@@ -153,7 +153,7 @@ Partial Public Class frmDebitNote
         ' Net Sales applies the discount straight to the amount, so no special discount value is
         ' recorded.
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Val(txtDisc.Text) <> "0" Then
+            If Val(txtDisc.Text) <> "0" And MRPDisc = "False" Then
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
             End If
             'No Need to Calculate Simple Discount Simple Discount is ReadyMade
@@ -272,7 +272,7 @@ Partial Public Class frmDebitNote
             FlatRate = Format(CDec(Val(Val(NetAmount) / Val(RQty))), "0.00")
 
         Else
-            NetRate = "0"
+            NetAmount = "0"
             FlatRate = "0"
         End If
 

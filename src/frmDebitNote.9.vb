@@ -81,7 +81,7 @@ Partial Public Class frmDebitNote
         ' For Net Sales, txtDisc comes straight off the amount. Otherwise the amount stays gross
         ' and the discount is kept apart in SplDiscOn/SplDiscValue.
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Val(txtDisc.Text) <> "0" Then
+            If Val(txtDisc.Text) <> "0" And MRPDisc = "False" Then
                 txtAmount.Text = CStr(Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100))
             End If
         Else

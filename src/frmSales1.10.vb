@@ -156,7 +156,7 @@ Partial Public Class frmSales1
         txtAmount.Text = Format(CDec(txtAmount.Text), "0.00")
 
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Val(txtDisc.Text) <> 0 Then
+            If Val(txtDisc.Text) <> 0 And MRPDisc = "False" Then
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
             End If
         Else
@@ -261,7 +261,7 @@ Partial Public Class frmSales1
             ' units gives 105.00.
             FlatRate = Format(Val(Val(NetAmount) / Val(TotalQty)), "0.00")
         Else
-            NetRate = "0"
+            NetAmount = "0"
             FlatRate = "0"
         End If
         ' The batch's stored net rate replaces the default whenever a stock row exists. It stays

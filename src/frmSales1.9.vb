@@ -89,10 +89,11 @@ Partial Public Class frmSales1
 
         Me.txtAmount.Text = Format(CDec(Me.txtAmount.Text), "0.00")
 
-        ' For Net Sales, txtDisc comes straight off txtAmount. Otherwise the amount stays gross,
+        ' For Net Sales, txtDisc comes straight off txtAmount unless it was already applied to the
+        ' rate from MRP. Otherwise the amount stays gross,
         ' the discount goes into SplDiscValue, and that is subtracted when NetAmount is formed.
         If Me.cboDetailsFrom.Text = "Net Sales" Then
-            If Val(Me.txtDisc.Text) <> "0" Then
+            If Val(Me.txtDisc.Text) <> "0" And MRPDisc = "False" Then
                 Me.txtAmount.Text = Val(Me.txtAmount.Text) - Val(CDbl(Me.txtAmount.Text) * Val(Me.txtDisc.Text) / 100)
             End If
         Else
@@ -246,7 +247,7 @@ Partial Public Class frmSales1
             NetAmount = Format(CDec(Val(Val(Me.txtAmount.Text) + Val(VatValue) + Val(CstValue) + Val(ExiceValue) + Val(SurchargeValue)) - Val(SplDiscValue)), "0.00")
             FlatRate = Format(CDec(Val(Val(NetAmount) / Val(CommonQty))), "0.00")
         Else
-            NetRate = "0"
+            NetAmount = "0"
             FlatRate = "0"
         End If
 

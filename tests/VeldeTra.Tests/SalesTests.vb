@@ -186,6 +186,26 @@ Public Class SalesTests
         CloseAll()
     End Sub
     <Fact>
+    Public Sub NetSaleWithDiscountOnMrpTakesItOnceAndALineOfNoQtyHasNoNetAmount()
+        Company()
+        GST = "False" : SDF = "Net Sales"
+        Dim mrpDiscWas = MRPDisc : MRPDisc = "True"
+        getSQLResult("Update tblGroupMaster set Status='Show' where Groupp='Sales' and Name='Net Sales'", False)
+        Try
+            Dim f = NewInvoice()
+            SetText(f, "txtDisc", "10")
+            Line(f, "PARACETAMOL", "A1", "15", "10")
+            Assert.Equal(180D, CDec(Scalar("Select Amount from tblSalesDetails where InvNo='N00001' and ProductName='PARACETAMOL'")))
+            Click(f, "cmdAdd")
+            Line(f, "COUGH SYRUP", "B1", "50", "0")
+            Assert.Equal(0D, CDec(Scalar("Select NetAmount from tblSalesDetails where ProductName='COUGH SYRUP'")))
+            Assert.Empty(Seen)
+        Finally
+            MRPDisc = mrpDiscWas
+            CloseAll()
+        End Try
+    End Sub
+    <Fact>
     Public Sub SalesInvoiceWhoseOnlyLineIsCancelledIsDeletedWithItsDues()
         Company()
         Dim f = NewInvoice()
