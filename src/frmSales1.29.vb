@@ -279,7 +279,7 @@ Partial Public Class frmSales1
                 End If
                 Marzine = row("Marzine").ToString()
                 If Not Val(GenricMarzine) = "0" And cboVat.Text = "STF" Then
-                    txtRate.Text = Val(NetRate) + Val(NetRate * Val(GenricMarzine) / 100)
+                    txtRate.Text = Val(NetRate) + Val(Val(NetRate) * Val(GenricMarzine) / 100)
                 End If
                 If cboDetailsFrom.Text = "Net Sales" Then
                     txtCst.Text = "0.00"

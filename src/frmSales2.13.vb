@@ -117,7 +117,7 @@ Partial Public Class frmSales2
                 ' With a generic margin on the account and tax code "STF", the rate becomes
                 ' NetRate plus that percent. NetRate 100 and margin 12 give 112. loadNetRate must
                 ' run first.
-                If Val(GenricMarzine) <> "0" And cboVat.Text = "STF" Then txtRate.Text = Val(NetRate) + Val(NetRate * Val(GenricMarzine) / 100) 'Tue 07/05/13 'Fri 28/01/12
+                If Val(GenricMarzine) <> "0" And cboVat.Text = "STF" Then txtRate.Text = Val(NetRate) + Val(Val(NetRate) * Val(GenricMarzine) / 100) 'Tue 07/05/13 'Fri 28/01/12
 
                 ' Net Sales carries no CST, surcharge or excise.
                 If cboDetailsFrom.Text = "Net Sales" Then ' Fri 24/08/12
