@@ -40,7 +40,7 @@ Partial Public Class frmSales2
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -110,7 +110,7 @@ Partial Public Class frmSales2
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -174,7 +174,7 @@ Partial Public Class frmSales2
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -235,7 +235,7 @@ Partial Public Class frmSales2
                 txtC2.Focus()
             ElseIf txtC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
                 txtC1.Focus()
-            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+            ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
             ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
                 txtDisc3.Focus()
@@ -278,14 +278,30 @@ Partial Public Class frmSales2
                 txtQty.Focus()
             ElseIf txtFree.Visible = True And ModFunction.SalesStopFree = "True" Then
                 txtFree.Focus()
+            ElseIf txtDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
+                txtDisc.Focus()
             ElseIf txtBonus1.Visible = True And ModFunction.SalesStopBonus = "True" Then
                 txtBonus1.Focus()
             ElseIf txtBonus2.Visible = True And ModFunction.SalesStopBonus = "True" Then
                 txtBonus2.Focus()
+            ElseIf txtDisc1.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
+                txtDisc1.Focus()
+            ElseIf txtDisc2.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
+                txtDisc2.Focus()
+            ElseIf txtDisc3.Visible = True And ModFunction.SalesStopStepDisc = "True" Then
+                txtDisc3.Focus()
             ElseIf txtSchemeDisc.Visible = True And ModFunction.SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
-            ElseIf txtDisc.Visible = True And ModFunction.SalesStopDisc = "True" Then
-                txtDisc.Focus()
+            ElseIf txtC1.Visible = True And ModFunction.SalesStopC1 = "True" Then
+                txtC1.Focus()
+            ElseIf txtC2.Visible = True And ModFunction.SalesStopC2 = "True" Then
+                txtC2.Focus()
+            ElseIf txtC3.Visible = True And ModFunction.SalesStopC3 = "True" Then
+                txtC3.Focus()
+            ElseIf txtC4.Visible = True And ModFunction.SalesStopC4 = "True" Then
+                txtC4.Focus()
+            ElseIf txtC5.Visible = True And ModFunction.SalesStopC5 = "True" Then
+                txtC5.Focus()
             ElseIf cboBatchNo1.Visible = True And ModFunction.SalesStopBatchNo1 = "True" Then
                 cboBatchNo1.Focus()
             ElseIf cboBatchNo2.Visible = True And ModFunction.SalesStopBatchNo2 = "True" Then
