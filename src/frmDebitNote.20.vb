@@ -35,8 +35,24 @@ Partial Public Class frmDebitNote
                 txtBonus1.Focus()
             ElseIf txtBonus2.Visible = True And SalesStopBonus = "True" Then
                 txtBonus2.Focus()
+            ElseIf txtDisc1.Visible = True And SalesStopStepDisc = "True" Then
+                txtDisc1.Focus()
+            ElseIf txtDisc2.Visible = True And SalesStopStepDisc = "True" Then
+                txtDisc2.Focus()
+            ElseIf txtDisc3.Visible = True And SalesStopStepDisc = "True" Then
+                txtDisc3.Focus()
             ElseIf txtSchemeDisc.Visible = True And SalesStopSchemeDisc = "True" Then
                 txtSchemeDisc.Focus()
+            ElseIf cboC1.Visible = True And SalesStopC1 = "True" Then
+                cboC1.Focus()
+            ElseIf txtC2.Visible = True And SalesStopC2 = "True" Then
+                txtC2.Focus()
+            ElseIf txtC3.Visible = True And SalesStopC3 = "True" Then
+                txtC3.Focus()
+            ElseIf txtC4.Visible = True And SalesStopC4 = "True" Then
+                txtC4.Focus()
+            ElseIf txtC5.Visible = True And SalesStopC5 = "True" Then
+                txtC5.Focus()
             ElseIf cboBatchNo1.Visible = True And SalesStopBatchNo1 = "True" Then
                 cboBatchNo1.Focus()
             ElseIf cboBatchNo2.Visible = True And SalesStopBatchNo2 = "True" Then
