@@ -131,10 +131,6 @@ Partial Public Class frmCreditNote
                 txtQty.Text = "1"
                 txtQty.Focus()
             End If
-        Else
-            ' Clearing the box also raises this message, because TextChanged fires on an empty
-            ' value.
-            MsgBox("Invalid")
         End If
     End Sub
     Private Sub cboC1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboC1.GotFocus

@@ -684,8 +684,6 @@ Partial Public Class frmDebitNote
                 txtQty.Text = "1"
                 txtQty.Focus()
             End If
-        Else
-            MsgBox("Invalid")
         End If
     End Sub
 

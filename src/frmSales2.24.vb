@@ -162,7 +162,7 @@ Partial Public Class frmSales2
         If e.KeyCode = Keys.Enter Then
             Panel1.Visible = False
             lblComposition.Visible = False
-            cboCompany.Visible = False
+            cboComposition.Visible = False
             cboProductName.Focus()
         End If
     End Sub
@@ -181,7 +181,7 @@ Partial Public Class frmSales2
                 ' Rows(0) exists here because the count above was non-zero.
                 ProductId = mytable.Rows(0)(0).ToString
                 loadindividualProductId("select * from tblProductMaster where ProductId='" & Replace(ProductId, "'", "''") & "' ")
-                loadindividualBatch("select * from tblProductMaster where BatchId='" & Replace(BatchId, "'", "''") & "' ")
+                loadindividualBatch("select * from tblStockMaster where BatchId='" & Replace(BatchId, "'", "''") & "' ")
                 ' The stock figure is read from CurrQty after this call.
                 Call CurrentQtyBatchWiseNew()
                 txtCurrentQty.Text = CurrQty
@@ -201,8 +201,6 @@ Partial Public Class frmSales2
                 txtQty.Text = "1"
                 txtQty.Focus()
             End If
-        Else
-            MsgBox("Invalid")
         End If
     End Sub
     Private Sub cboLess_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboLess.GotFocus

@@ -47,9 +47,6 @@ Partial Public Class frmSales2Jewelry
                 txtQty.Text = "1"
                 txtQty.Focus()
             End If
-        Else
-            ' Clearing the box also raises TextChanged, so this message appears on deletion too.
-            MsgBox("Invalid")
         End If
     End Sub
 #End Region

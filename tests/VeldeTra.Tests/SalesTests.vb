@@ -355,6 +355,19 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub Sales2LineTypedByItsBatchCodeIsSavedAtTheBatchRate()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+        SetText(f, "txtCode", "00002")
+        Assert.Equal("B1", GetText(f, "cboBatchNo1"))
+        SetText(f, "txtQty", "4")
+        Click(f, "cmdOk")
+        Assert.Equal(200D, CDec(Scalar("Select Amount from tblSalesDetails2 where BatchId='B0000002'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub Sales2InvoiceWhoseOnlyLineIsCancelledIsDeletedWithItsDues()
         Company()
         Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
