@@ -151,12 +151,12 @@ Partial Public Class frmSales2
         Else
             txtPayableAmount.Text = "0.00"
         End If
-        ' Plus is decided on the raw txtFree text, before the default below fills it in. Moving
-        ' this check after that default would always set "+".
-        If txtFree.Text <> "" Then
-            Plus = "+"
-        ElseIf txtFree.Text = "0.00" Then
+        ' Plus is decided on the raw txtFree text, before the default below fills it in. An
+        ' empty or zero amount clears it.
+        If txtFree.Text = "" OrElse Val(txtFree.Text) = 0 Then
             Plus = ""
+        Else
+            Plus = "+"
         End If
         ' txtRpl, txtFree and txtCB default to "0" without decimals.
         If txtRpl.Text = "" Then
