@@ -154,8 +154,8 @@ Partial Public Class frmCreditNote
         CGST1 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST1 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
         ' The tax for one rate is IGST plus CGST plus SGST. For example, 0 + 45.00 + 45.00 gives
-        ' 90.
-        GSTTotal1 = Val(IGST1) + Val(CGST1) + Val(SGST1)
+        ' 90.00.
+        GSTTotal1 = Format(Val(IGST1) + Val(CGST1) + Val(SGST1), "0.00")
 
         'Tax 5.00 %
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblCreditNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='5.00' ", False)
@@ -163,7 +163,7 @@ Partial Public Class frmCreditNote
         IGST2 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST2 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST2 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal2 = Val(IGST2) + Val(CGST2) + Val(SGST2)
+        GSTTotal2 = Format(Val(IGST2) + Val(CGST2) + Val(SGST2), "0.00")
 
         'Tax 12.00%
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblCreditNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='12.00' ", False)
@@ -171,7 +171,7 @@ Partial Public Class frmCreditNote
         IGST3 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST3 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST3 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal3 = Val(IGST3) + Val(CGST3) + Val(SGST3)
+        GSTTotal3 = Format(Val(IGST3) + Val(CGST3) + Val(SGST3), "0.00")
 
         'Tax 18.00%
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblCreditNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'   and VAT='18.00' ", False)
@@ -179,7 +179,7 @@ Partial Public Class frmCreditNote
         IGST4 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST4 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST4 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal4 = Val(IGST4) + Val(CGST4) + Val(SGST4)
+        GSTTotal4 = Format(Val(IGST4) + Val(CGST4) + Val(SGST4), "0.00")
 
         'Tax 28.00%
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblCreditNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='28.00' ", False)
@@ -187,16 +187,16 @@ Partial Public Class frmCreditNote
         IGST5 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST5 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST5 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal5 = Val(IGST5) + Val(CGST5) + Val(SGST5)
+        GSTTotal5 = Format(Val(IGST5) + Val(CGST5) + Val(SGST5), "0.00")
 
         'Total IGST
-        IGSTTotal = Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5)
+        IGSTTotal = Format(Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5), "0.00")
 
         'Total CGST
-        CGSTTotal = Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5)
+        CGSTTotal = Format(Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5), "0.00")
 
         'Total SGST
-        SGSTTotal = Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5)
+        SGSTTotal = Format(Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5), "0.00")
 
     End Sub
 

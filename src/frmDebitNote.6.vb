@@ -137,7 +137,7 @@ Partial Public Class frmDebitNote
         IGST1 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST1 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST1 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal1 = Val(IGST1) + Val(CGST1) + Val(SGST1)
+        GSTTotal1 = Format(Val(IGST1) + Val(CGST1) + Val(SGST1), "0.00")
         '5
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblDebitNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='5.00' ", False)
         GST2 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
@@ -145,7 +145,7 @@ Partial Public Class frmDebitNote
         CGST2 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST2 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
 
-        GSTTotal2 = Val(IGST2) + Val(CGST2) + Val(SGST2)
+        GSTTotal2 = Format(Val(IGST2) + Val(CGST2) + Val(SGST2), "0.00")
         '12 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblDebitNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='12.00' ", False)
         GST3 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
@@ -153,14 +153,14 @@ Partial Public Class frmDebitNote
         CGST3 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST3 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
 
-        GSTTotal3 = Val(IGST3) + Val(CGST3) + Val(SGST3)
+        GSTTotal3 = Format(Val(IGST3) + Val(CGST3) + Val(SGST3), "0.00")
         '18
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblDebitNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'   and VAT='18.00' ", False)
         GST4 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         IGST4 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST4 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST4 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal4 = Val(IGST4) + Val(CGST4) + Val(SGST4)
+        GSTTotal4 = Format(Val(IGST4) + Val(CGST4) + Val(SGST4), "0.00")
         '28
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblDebitNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='28.00' ", False)
         GST5 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
@@ -168,11 +168,11 @@ Partial Public Class frmDebitNote
         CGST5 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST5 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
 
-        GSTTotal5 = Val(IGST5) + Val(CGST5) + Val(SGST5)
+        GSTTotal5 = Format(Val(IGST5) + Val(CGST5) + Val(SGST5), "0.00")
 
-        IGSTTotal = Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5)
-        CGSTTotal = Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5)
-        SGSTTotal = Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5)
+        IGSTTotal = Format(Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5), "0.00")
+        CGSTTotal = Format(Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5), "0.00")
+        SGSTTotal = Format(Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5), "0.00")
     End Sub
 #Region "LOAD GRID CLICK"
     Private Sub GridClick()

@@ -169,7 +169,7 @@ Partial Public Class frmSales1
         IGST1 = "0.00"
         CGST1 = "0.00"
         SGST1 = "0.00"
-        GSTTotal1 = Val(IGST1) + Val(CGST1) + Val(SGST1)
+        GSTTotal1 = VB.Format(Val(IGST1) + Val(CGST1) + Val(SGST1), "0.00")
 
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='5.00' ", False)
@@ -177,33 +177,33 @@ Partial Public Class frmSales1
         IGST2 = VB.Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST2 = VB.Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST2 = VB.Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal2 = Val(IGST2) + Val(CGST2) + Val(SGST2)
+        GSTTotal2 = VB.Format(Val(IGST2) + Val(CGST2) + Val(SGST2), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='12.00' ", False)
         GST3 = VB.Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         IGST3 = VB.Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST3 = VB.Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST3 = VB.Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal3 = Val(IGST3) + Val(CGST3) + Val(SGST3)
+        GSTTotal3 = VB.Format(Val(IGST3) + Val(CGST3) + Val(SGST3), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='18.00' ", False)
         GST4 = VB.Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         IGST4 = VB.Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST4 = VB.Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST4 = VB.Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal4 = Val(IGST4) + Val(CGST4) + Val(SGST4)
+        GSTTotal4 = VB.Format(Val(IGST4) + Val(CGST4) + Val(SGST4), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='28.00' ", False)
         GST5 = VB.Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         IGST5 = VB.Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST5 = VB.Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST5 = VB.Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal5 = Val(IGST5) + Val(CGST5) + Val(SGST5)
+        GSTTotal5 = VB.Format(Val(IGST5) + Val(CGST5) + Val(SGST5), "0.00")
 
         ' These totals cover groups 1 to 5 only.
-        IGSTTotal = Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5)
-        CGSTTotal = Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5)
-        SGSTTotal = Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5)
+        IGSTTotal = VB.Format(Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5), "0.00")
+        CGSTTotal = VB.Format(Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5), "0.00")
+        SGSTTotal = VB.Format(Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5), "0.00")
 
     End Sub
 

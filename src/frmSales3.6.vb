@@ -159,40 +159,40 @@ Partial Public Class frmSales3
         CGST1 = Format(CDec(Val(mytable.Rows(0)(2).ToString)), "0.00")
         SGST1 = Format(CDec(Val(mytable.Rows(0)(3).ToString)), "0.00")
         ' The slab's total tax is IGST plus CGST plus SGST.
-        GSTTotal1 = Val(IGST1) + Val(CGST1) + Val(SGST1)
+        GSTTotal1 = Format(Val(IGST1) + Val(CGST1) + Val(SGST1), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails3 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='5.00' ", False)
         GST2 = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
         IGST2 = Format(CDec(Val(mytable.Rows(0)(1).ToString)), "0.00")
         CGST2 = Format(CDec(Val(mytable.Rows(0)(2).ToString)), "0.00")
         SGST2 = Format(CDec(Val(mytable.Rows(0)(3).ToString)), "0.00")
-        GSTTotal2 = Val(IGST2) + Val(CGST2) + Val(SGST2)
+        GSTTotal2 = Format(Val(IGST2) + Val(CGST2) + Val(SGST2), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails3 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='12.00' ", False)
         GST3 = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
         IGST3 = Format(CDec(Val(mytable.Rows(0)(1).ToString)), "0.00")
         CGST3 = Format(CDec(Val(mytable.Rows(0)(2).ToString)), "0.00")
         SGST3 = Format(CDec(Val(mytable.Rows(0)(3).ToString)), "0.00")
-        GSTTotal3 = Val(IGST3) + Val(CGST3) + Val(SGST3)
+        GSTTotal3 = Format(Val(IGST3) + Val(CGST3) + Val(SGST3), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails3 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='18.00' ", False)
         GST4 = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
         IGST4 = Format(CDec(Val(mytable.Rows(0)(1).ToString)), "0.00")
         CGST4 = Format(CDec(Val(mytable.Rows(0)(2).ToString)), "0.00")
         SGST4 = Format(CDec(Val(mytable.Rows(0)(3).ToString)), "0.00")
-        GSTTotal4 = Val(IGST4) + Val(CGST4) + Val(SGST4)
+        GSTTotal4 = Format(Val(IGST4) + Val(CGST4) + Val(SGST4), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails3 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='28.00' ", False)
         GST5 = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
         IGST5 = Format(CDec(Val(mytable.Rows(0)(1).ToString)), "0.00")
         CGST5 = Format(CDec(Val(mytable.Rows(0)(2).ToString)), "0.00")
         SGST5 = Format(CDec(Val(mytable.Rows(0)(3).ToString)), "0.00")
-        GSTTotal5 = Val(IGST5) + Val(CGST5) + Val(SGST5)
+        GSTTotal5 = Format(Val(IGST5) + Val(CGST5) + Val(SGST5), "0.00")
 
         ' These totals cover only the five slabs queried above.
-        IGSTTotal = Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5)
-        CGSTTotal = Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5)
-        SGSTTotal = Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5)
+        IGSTTotal = Format(Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5), "0.00")
+        CGSTTotal = Format(Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5), "0.00")
+        SGSTTotal = Format(Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5), "0.00")
     End Sub
 
     Private Sub GridClick()
