@@ -108,7 +108,7 @@ Partial Public Class frmSales2
             ' and qty 10, x is 6 and the qty becomes 4.
             If Val(CurrQty) < Val(txtQty.Text) Then
                 If NegativeSales = "False" Then
-                    Dim x As Integer
+                    Dim x As Double
                     x = Val(txtQty.Text) - Val(txtCurrentQty.Text)
                     MsgBox("Negative Sales not allowed.")
                     txtQty.Text = Val(txtQty.Text) - x
@@ -129,7 +129,7 @@ Partial Public Class frmSales2
             UpdateQty = Val(CurrQty) + Val(SaveQty)
             If UpdateQty < Val(txtQty.Text) Then
                 If NegativeSales = "False" Then
-                    Dim x As Integer
+                    Dim x As Double
                     x = Val(txtQty.Text) - UpdateQty
                     MsgBox("Negative Sales not allowed.")
                     txtQty.Text = Val(txtQty.Text) - x

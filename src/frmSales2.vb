@@ -70,7 +70,7 @@ Partial Public Class frmSales2
 	Dim DuplicateQty As Integer
 	Dim Sl As Integer
 	Dim rowcounter As Integer
-	Dim UpdateQty As Integer
+	Dim UpdateQty As Double
 	''' <summary>
 	''' Most amounts, rates and percentages below are held as String. With Option Strict Off, +
 	''' between two Strings joins them instead of adding them: "10" + "5" gives "105", while
