@@ -158,7 +158,7 @@ Partial Public Class frmSales2
         ' For "Net Sales", the discount comes straight off the amount and is not recorded as a
         ' special discount.
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Val(txtDisc.Text) <> "0" Then
+            If Val(txtDisc.Text) <> "0" And MRPDisc <> "True" Then
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
             End If
         Else

@@ -73,7 +73,7 @@ Partial Public Class frmSales2
         ' Net Sales takes the discount straight off the amount. Every other type keeps the amount
         ' gross and carries the discount in SplDiscValue.
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Val(txtDisc.Text) <> "0" Then
+            If Val(txtDisc.Text) <> "0" And MRPDisc <> "True" Then
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
             End If
         Else

@@ -156,7 +156,7 @@ Partial Public Class frmSales2Jewelry
         If cboDetailsFrom.Text = "Net Sales" Then
             ' For Net Sales the discount comes straight off the amount and is not carried in
             ' SplDiscValue or Disc.
-            If Val(txtDisc.Text) <> ("0") Then txtAmount.Text = Val(txtAmount.Text) - Val(CDbl(txtAmount.Text) * Val(txtDisc.Text) / 100)
+            If Val(txtDisc.Text) <> ("0") And MRPDisc <> "True" Then txtAmount.Text = Val(txtAmount.Text) - Val(CDbl(txtAmount.Text) * Val(txtDisc.Text) / 100)
         Else
             If Val(txtDisc.Text) <> ("0") Then
                 ' With MRPDisc on, this discount is already in the rate, so it is not recorded

@@ -77,7 +77,7 @@ Partial Public Class frmSales2Jewelry
         ' For Net Sales, txtDisc comes straight off the line amount and no special discount is
         ' recorded.
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Val(txtDisc.Text) <> "0" Then txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
+            If Val(txtDisc.Text) <> "0" And MRPDisc <> "True" Then txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
         Else
             If Val(txtDisc.Text) <> "0" Then
                 ' When the rate was already cut from MRP by txtDisc above, no special discount is

@@ -107,7 +107,7 @@ Partial Public Class frmSales3
         'DETAIL FROM NET SALES
 
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Val(txtDisc.Text) <> "0" Then
+            If Val(txtDisc.Text) <> "0" And ModFunction.MRPDisc <> "True" Then
                 ' Under Net Sales the discount comes straight off the amount, so no special
                 ' discount is recorded for it.
                 txtAmount.Text = Val(txtAmount.Text) - Val(CDbl(txtAmount.Text) * Val(txtDisc.Text) / 100)

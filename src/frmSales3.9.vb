@@ -203,7 +203,7 @@ Partial Public Class frmSales3
         End If
         txtAmount.Text = Format(CDec(txtAmount.Text), "0.00")
         If cboDetailsFrom.Text = "Net Sales" Then
-            If Val(txtDisc.Text) <> "0" Then
+            If Val(txtDisc.Text) <> "0" And MRPDisc <> "True" Then
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtAmount.Text * Val(txtDisc.Text) / 100)
             End If
         Else

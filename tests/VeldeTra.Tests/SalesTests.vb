@@ -354,6 +354,24 @@ Public Class SalesTests
         CloseAll()
     End Sub
 
+    <Theory, InlineData("True"), InlineData("False")>
+    Public Sub Sales2NetSalesLineWithAnMrpDiscountIsDiscountedOnce(gstOn As String)
+        Company()
+        getSQLResult("Update tblGroupMaster set Status='Show' where Name='Net Sales'", False)
+        SDF = "Net Sales" : MRPDisc = "True" : GST = gstOn
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+        Raise(f, "cboProductName_GotFocus")
+        SetText(f, "cboProductName", "PARACETAMOL")
+        Raise(f, "cboProductName_SelectedIndexChanged")
+        SetText(f, "cboBatchNo1", "A1")
+        SetText(f, "txtMrp", "20") : SetText(f, "txtRate", "15") : SetText(f, "txtDisc", "10") : SetText(f, "txtQty", "10")
+        Click(f, "cmdOk")
+        MRPDisc = "False"
+        Assert.Equal(180D, CDec(Scalar("Select Amount from tblSalesDetails2")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
     <Fact>
     Public Sub Sales2LineTypedByItsBatchCodeIsSavedAtTheBatchRate()
         Company()
