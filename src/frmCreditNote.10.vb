@@ -28,6 +28,8 @@ Partial Public Class frmCreditNote
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
+        Disc = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"
@@ -72,7 +74,7 @@ Partial Public Class frmCreditNote
 
         'if bonus exist
 
-        If Not txtBonus1.Text = "" And Not txtBonus2.Text = "" Then
+        If Not txtBonus1.Text = "" And Not txtBonus2.Text = "" And Not Val(txtBonus1.Text) + Val(txtBonus2.Text) = 0 Then
             Var1 = (Val(MrpRate) * Val(txtBonus1.Text)) / Val(txtBonus1.Text + Val(txtBonus2.Text))
             txtAmount.Text = Val(Var1) * Val(txtQty.Text)
         ElseIf Not Val(txtBonus1.Text) = "0" And Not Val(txtBonus2.Text) = "0" Then

@@ -22,6 +22,7 @@ Partial Public Class frmCreditNote
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"
@@ -129,7 +130,7 @@ Partial Public Class frmCreditNote
 
         ' The first branch runs whenever both boxes hold text. The rate is scaled by
         ' bonus1/(bonus1+bonus2), e.g. 120 at 10+2 gives 100.
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             Var1 = Val(SchemeRate) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))
             txtAmount.Text = Val(Var1) * Val(txtQty.Text)
         ElseIf Val(txtBonus1.Text) <> 0 And Val(txtBonus2.Text) <> 0 Then

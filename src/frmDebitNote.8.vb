@@ -30,6 +30,7 @@ Partial Public Class frmDebitNote
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"
@@ -137,7 +138,7 @@ Partial Public Class frmDebitNote
         Var8 = Format(CDec(Val(Var8)), "0.00")
 
         'After Bonus Qty Calculation 
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             ' Bonus is spread over the paid and bonus units together. With a rate of 120 on a "10
             ' + 2" deal, the rate becomes 120 * 10 / 12 = 100 per unit.
             Var1 = Val(Var8) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))

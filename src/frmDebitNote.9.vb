@@ -25,6 +25,8 @@ Partial Public Class frmDebitNote
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
+        Disc = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"
@@ -65,7 +67,7 @@ Partial Public Class frmDebitNote
         ' PR is rounded to two places before it is multiplied by quantity.
         PR = Format(CDec(Val(PR)), "0.00")
 
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             Var1 = CStr(Val(PR) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text)))
             txtAmount.Text = CStr(Val(Var1) * Val(txtQty.Text))
         ElseIf Val(txtBonus1.Text) <> "0" And Val(txtBonus2.Text) <> "0" Then

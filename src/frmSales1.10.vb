@@ -18,7 +18,7 @@ Partial Public Class frmSales1
         VatMark = "" : VatOn = "0" : VatValue = "0" : VatOn1 = "0" : VatValue1 = "0" : VatOn2 = "0" : VatValue2 = "0"
         VatOn3 = "0" : VatValue3 = "0" : VatOn4 = "0" : VatValue4 = "0" : VatOn5 = "0" : VatValue5 = "0"
         NetRate = "0.00" : Dim CgstOn As String = "" : Dim SgstOn As String = "" : Dim ECessOn As String = "" : DiscMark = ""
-        CessOn = "0" : CessValue = "0" : Cess2On = "0" : Cess2Value = "0" : Disc = "0"
+        CessOn = "0" : CessValue = "0" : Cess2On = "0" : Cess2Value = "0" : Disc = "0" : DiscValue = "0"
         ActRate = "0"
         If CompanyNature = "Footwear Retail" And GSTAuto125 = "True" Then
             If Val(cboVat.Text) = 0 Then
@@ -142,7 +142,7 @@ Partial Public Class frmSales1
             ActRate = Format(Val(txtRate.Text), "0.00")
         End If
         ActRate = Format(Val(ActRate), "0.0000")
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             ' The price is spread across paid plus bonus units, e.g. rate 120 with bonus 10 and 2
             ' gives 120 * 10 / 12 = 100 per unit.
             Var1 = Val(ActRate) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))

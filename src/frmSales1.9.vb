@@ -30,6 +30,8 @@ Partial Public Class frmSales1
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
+        Disc = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"
@@ -77,7 +79,7 @@ Partial Public Class frmSales1
         Scheme = Format(CDec(Val(Scheme)), "0.00")
 
         '************* Calculate Actual Rate (BONUS CALCULATE) (09.04.2005)
-        If Me.txtBonus1.Text <> "" And Me.txtBonus2.Text <> "" Then
+        If Me.txtBonus1.Text <> "" And Me.txtBonus2.Text <> "" And Val(Me.txtBonus1.Text) + Val(Me.txtBonus2.Text) <> 0 Then
             Var1 = Val(Scheme) * Val(Me.txtBonus1.Text) / Val(Me.txtBonus1.Text + Val(Me.txtBonus2.Text))
             Me.txtAmount.Text = Val(Var1) * Val(Me.txtQty.Text)
         ElseIf Val(Me.txtBonus1.Text) <> "0" And Val(Me.txtBonus2.Text) <> "0" Then

@@ -22,6 +22,7 @@ Partial Public Class frmSales2
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
         Disc = "0"
         VatMark = ""
         VatOn = "0"
@@ -142,7 +143,7 @@ Partial Public Class frmSales2
         Total = Format(CDec(Val(Total)), "0.0000")
         ' A bonus scheme spreads the price of the paid units over paid plus bonus units. For
         ' example, rate 12 on 10+2 gives 10.00 per unit.
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             Var1 = Val(Total) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))
             txtAmount.Text = Val(Var1) * Val(txtQty.Text)
         ElseIf Val(txtBonus1.Text) <> "0" And Val(txtBonus2.Text) <> "0" Then

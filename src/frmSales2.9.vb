@@ -23,6 +23,8 @@ Partial Public Class frmSales2
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
+        Disc = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"
@@ -59,7 +61,7 @@ Partial Public Class frmSales2
         Rate = Format(CDec(Val(Rate)), "0.00")
         ' The rate is spread as bonus1 paid units over bonus1 + bonus2 supplied units. For
         ' example, a rate of 12 with a 10+2 bonus charges 10 each.
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             Var1 = Val(Rate) * Val(txtBonus1.Text) / Val(CStr(txtBonus1.Text) + Val(txtBonus2.Text))
             txtAmount.Text = Val(Var1) * Val(txtQty.Text)
         ElseIf Val(txtBonus1.Text) <> "0" And Val(txtBonus2.Text) <> "0" Then

@@ -36,6 +36,7 @@ Partial Public Class frmSales2Jewelry
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
         Disc = "0"
         VatMark = ""
         VatOn = "0"

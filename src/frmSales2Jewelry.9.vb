@@ -24,6 +24,8 @@ Partial Public Class frmSales2Jewelry
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
+        Disc = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"

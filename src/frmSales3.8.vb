@@ -37,6 +37,7 @@ Partial Public Class frmSales3
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
         VatMark = ""
         VatOn = "0"
         VatValue = "0"

@@ -49,6 +49,7 @@ Partial Public Class frmSales3
         ExiceValue = "0"
         SplDiscOn = "0"
         SplDiscValue = "0"
+        DiscValue = "0"
         Disc = "0"
         VatMark = ""
         VatOn = "0"
@@ -190,7 +191,7 @@ Partial Public Class frmSales3
             NewScheme = Format(Val(txtRate.Text), "0.00")
         End If
         NewScheme = Format(Val(NewScheme), "0.0000")
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             ' Bonus spreads the rate over paid plus bonus units, e.g. 10+2 at 120 gives 120*10/12
             ' = 100 per unit.
             Var1 = Val(NewScheme) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))

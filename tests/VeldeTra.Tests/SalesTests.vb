@@ -372,6 +372,26 @@ Public Class SalesTests
         CloseAll()
     End Sub
 
+    <Theory, InlineData("True"), InlineData("False")>
+    Public Sub Sales2LineWithADiscountAndANilBonusKeepsItsAmountAndNoStaleDiscountBase(gstOn As String)
+        Company()
+        GST = gstOn
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Click(f, "cmdAdd")
+        Raise(f, "cboProductName_GotFocus")
+        SetText(f, "cboProductName", "COUGH SYRUP")
+        Raise(f, "cboProductName_SelectedIndexChanged")
+        SetText(f, "cboBatchNo1", "B1")
+        SetText(f, "txtMrp", "60") : SetText(f, "txtRate", "50") : SetText(f, "txtQty", "4")
+        SetText(f, "txtDisc", "10") : SetText(f, "txtBonus1", "0") : SetText(f, "txtBonus2", "0")
+        Click(f, "cmdOk")
+        Assert.Equal(200D, CDec(Scalar("Select Amount from tblSalesDetails2 where ProductName='COUGH SYRUP'")))
+        Assert.Equal(0D, CDec(Scalar("Select DiscValue from tblSalesDetails2 where ProductName='COUGH SYRUP'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
     <Fact>
     Public Sub Sales2LineTypedByItsBatchCodeIsSavedAtTheBatchRate()
         Company()
