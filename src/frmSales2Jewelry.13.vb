@@ -120,7 +120,7 @@ Partial Public Class frmSales2Jewelry
                 ' gives 220. A blank margin has Val 0 and skips this step. NetRate must already be
                 ' loaded by loadNetRate.
                 If Val(GenricMarzine) <> "0" And cboVat.Text = "STF" Then
-                    txtRate.Text = Val(NetRate) + Val(NetRate * Val(GenricMarzine) / 100)
+                    txtRate.Text = Val(NetRate) + Val(NetRate) * Val(GenricMarzine) / 100
                 End If
                 ' Net Sales invoices carry no CST, surcharge or excise.
                 If cboDetailsFrom.Text = "Net Sales" Then
