@@ -230,7 +230,7 @@ Partial Public Class frmSales2Jewelry
 
     Private Sub LastBalance()
         mytable = getSQLResult("Select max(InvNo) from tblSalesMaster2 where AccountNo= '" & Replace(txtAccountNo.Text, "'", "''") & "' and A5='" & Replace(cboGroupp.Text, "'", "''") & "'  ")
-        If mytable.Rows.Count > 0 Then
+        If mytable.Rows.Count > 0 AndAlso mytable.Rows(0).Item(0).ToString <> "" Then
             Var1 = mytable.Rows(0).Item(0).ToString
             If Var1 <> "" Then
                 mytable = getSQLResult("Select Dated,PayableAmount,CSTOnAmt from tblSalesMaster2 where InvNo='" & Replace(Var1, "'", "''") & "'")
