@@ -160,6 +160,9 @@ Partial Public Class frmSales1
             da1.Fill(ds1)
 
             txtInvNo.Text = IIf(IsDBNull(cmd1.ExecuteScalar), "", cmd1.ExecuteScalar)
+            da1.Dispose()
+            ds1.Dispose()
+            cmd1.Dispose()
 
             ' loadindividualSubmit builds its query from txtInvNo.Text, so it must run after
             ' txtInvNo is assigned above.

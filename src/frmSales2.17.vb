@@ -37,6 +37,9 @@ Partial Public Class frmSales2
             ' The master query and the grid load both read txtInvNo, so it must hold the found
             ' invoice number before they run.
             txtInvNo.Text = IIf(IsDBNull(cmd1.ExecuteScalar), "", cmd1.ExecuteScalar)
+            adp1.Dispose()
+            ds1.Dispose()
+            cmd1.Dispose()
 
             fillgrid()
 

@@ -23,6 +23,9 @@ Partial Public Class frmSales3
             daNewCommNo1 = New OleDb.OleDbDataAdapter(cmdNewCommNo1)
             daNewCommNo1.Fill(dsNewCommNo1)
             txtInvNo.Text = IIf(IsDBNull(cmdNewCommNo1.ExecuteScalar), "", cmdNewCommNo1.ExecuteScalar)
+            daNewCommNo1.Dispose()
+            dsNewCommNo1.Dispose()
+            cmdNewCommNo1.Dispose()
 
             Call fillgrid()
             ' Single quotes are doubled so an invoice number containing an apostrophe stays inside
