@@ -141,7 +141,12 @@ Partial Public Class frmSales2
         If e.KeyCode = Keys.Enter Then
             If txtRate.Text <> "" Then
                 ' Enter normalises the rate to two places, so "12.5" becomes "12.50". CDec throws
-                ' if the text is not numeric.
+                ' if the text is not numeric, so a malformed rate such as "12.5.5" is selected and
+                ' focus stays on it.
+                If Not IsNumeric(txtRate.Text) Then
+                    txtRate.SelectAll()
+                    Exit Sub
+                End If
                 txtRate.Text = Format(CDec(txtRate.Text), "0.00")
             End If
 

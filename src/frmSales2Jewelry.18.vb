@@ -24,7 +24,12 @@ Partial Public Class frmSales2Jewelry
         If e.KeyCode = Keys.Enter Then
             If txtRate.Text <> "" Then
                 ' CDec needs text that parses as a number. The empty check keeps Enter on a blank
-                ' rate from failing. For example, "12.5" becomes "12.50".
+                ' rate from failing. A malformed rate such as "12.5.5" is selected and focus stays
+                ' on it, so it never reaches the line. For example, "12.5" becomes "12.50".
+                If Not IsNumeric(txtRate.Text) Then
+                    txtRate.SelectAll()
+                    Exit Sub
+                End If
                 txtRate.Text = Format(CDec(txtRate.Text), "0.00")
             End If
             ' In the textile case a Meter item gets a size of 1. Focus moves to the second size

@@ -116,8 +116,12 @@ Partial Public Class frmSales3
         If e.KeyCode = Keys.Enter Then
             If Me.txtRate.Text <> "" Then
 
-                ' Any SalesRateDecimal value other than "4" or "3" formats to two places. Text
-                ' that is not a number makes CDec throw.
+                ' Any SalesRateDecimal value other than "4" or "3" formats to two places. A
+                ' malformed rate such as "12.5.5" is selected and focus stays on it.
+                If Not IsNumeric(Me.txtRate.Text) Then
+                    Me.txtRate.SelectAll()
+                    Exit Sub
+                End If
                 If SalesRateDecimal = "4" Then
                     Me.txtRate.Text = Format(CDec(Me.txtRate.Text), "0.0000")
                 ElseIf SalesRateDecimal = "3" Then

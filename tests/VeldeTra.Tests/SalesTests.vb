@@ -895,6 +895,28 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub JewelleryRateWithTwoDecimalPointsStaysForCorrectionOnEnter()
+        Company()
+        CompanyNature = "Jewelry Wholesale / Distributor"
+        GeneralEntry("Group", "Medicine")
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2Jewelry)())
+        SetText(f, "cboGroupp", "Medicine")
+        Raise(f, "cboProductName_GotFocus")
+        SetText(f, "cboProductName", "PARACETAMOL")
+        Raise(f, "cboProductName_SelectedIndexChanged")
+        SetText(f, "cboBatchNo1", "A1")
+        SetText(f, "txtMrp", "20")
+        SetText(f, "txtQty", "10")
+        SetText(f, "txtRate", "15.5.5")
+        Press(f, "txtRate_KeyDown1", Keys.Enter)
+        Assert.Equal("15.5.5", GetText(f, "txtRate"))
+        Assert.Equal(6, Find(Of TextBox)(f, "txtRate").SelectionLength)
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails2")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub DataTransferMovesTwoInvoicesWithTheirLinesAndTotalsIntoSales3()
         Company()
         Invoice()
