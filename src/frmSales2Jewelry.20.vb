@@ -324,12 +324,12 @@ Partial Public Class frmSales2Jewelry
             ' A cancelled or blank prompt returns an empty string, which Val reads as 0. The
             ' addition then becomes 0.000, while the label still records the time.
             Var1 = InputBox("Please enter Rate", "")
-            ' Gold multiplies the value in txtSurOn by the rate as entered, and other groups
+            ' Gold divides the product of txtSurOn and the rate by 10, and other groups
             ' divide that product by 1000. With 25 in txtSurOn and a rate of 60, gold gives
-            ' 1500.000 and any other group gives 1.500.
+            ' 150.000 and any other group gives 1.500.
             If Groupp = "Gold" Then
                 var2 = txtSurOn.Text
-                txtAddAmount.Text = Format(CDec(Val(Val(txtSurOn.Text) * Val(Var1))), "0.000")
+                txtAddAmount.Text = Format(CDec(Val(Val(txtSurOn.Text) * Val(Var1)) / 10), "0.000")
                 txtCstAmount.Text = txtSurOn.Text
                 ' The label keeps the rate exactly as typed, with the current time, so the rate
                 ' used stays visible beside the amount.

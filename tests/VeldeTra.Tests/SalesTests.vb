@@ -917,6 +917,29 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub JewelleryGoldAdditionIsChargedAtItsRatePerTenGrams()
+        Company()
+        CompanyNature = "Jewelry Wholesale / Distributor"
+        GeneralEntry("Group", "Gold")
+        getSQLResult("Update tblProductMaster set Groupp='Gold'", False)
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2Jewelry)())
+        SetText(f, "cboGroupp", "Gold")
+        SetText(f, "cboGodown", " New")
+        ' Qty 10 at the purity that the product's CBPack (10) puts in Bonus1: a fine weight of 1.000.
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Dim inv = GetText(f, "txtInvNo")
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster2 where InvNo='" & inv & "'"))
+        ' The gold rate applies while a gold line is open, as when the invoice is edited.
+        Click(f, "cmdUpdate")
+        Raise(f, "gridDetails_Click")
+        Inputs.Enqueue("60000")
+        Press(f, "txtAddAmount_KeyDown", Keys.Enter)
+        Assert.Equal(6000D, CDec(Scalar("Select AddAmt from tblSalesMaster2 where InvNo='" & inv & "'")))
+        Assert.Equal(payable + 6000D, CDec(Scalar("Select PayableAmount from tblSalesMaster2 where InvNo='" & inv & "'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub DataTransferMovesTwoInvoicesWithTheirLinesAndTotalsIntoSales3()
         Company()
         Invoice()
