@@ -21,7 +21,7 @@ Partial Public Class frmSales2Jewelry
                 ' Row 0 is read only after the count check above found this batch.
                 ProductId = mytable.Rows(0).Item(0).ToString
                 loadindividualProductId("select * from tblProductMaster where ProductId='" & Replace(ProductId, "'", "''") & "' ")
-                loadindividualBatch("select * from tblProductMaster where BatchId='" & Replace(BatchId, "'", "''") & "' ")
+                loadindividualBatch("select * from tblStockMaster where BatchId='" & Replace(BatchId, "'", "''") & "' ")
 
                 CurrentQtyBatchWiseNew()
                 txtCurrentQty.Text = CurrQty
