@@ -45,7 +45,9 @@ Partial Public Class frmSales2Jewelry
         If txtAddAmount.Text <> "" Then txtAddAmount.Text = Format(CDec(txtAddAmount.Text), "0.00") Else txtAddAmount.Text = "0.00"
         If txtPayableAmount.Text <> "" Then txtPayableAmount.Text = Format(CDec(txtPayableAmount.Text), "0.00") Else txtPayableAmount.Text = "0.00"
 
-        If txtFree.Text <> "" Then Plus = "+" Else If txtFree.Text = "0.00" Then Plus = ""
+        If txtFree.Text <> "" Then
+            If Val(txtFree.Text) <> 0 Then Plus = "+" Else Plus = ""
+        End If
 
         ' Plus is decided above, before these blank defaults are applied. A blank txtFree
         ' therefore leaves Plus as it was on this call.
