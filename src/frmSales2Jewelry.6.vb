@@ -31,30 +31,30 @@ Partial Public Class frmSales2Jewelry
         IGST1 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST1 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST1 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        ' The total is a Double stored into a String, so it loses the two-decimal format. For
-        ' example, CGST "4.50" plus SGST "4.50" with IGST "0.00" is stored as "9".
-        GSTTotal1 = Val(IGST1) + Val(CGST1) + Val(SGST1)
+        ' The total keeps the two-decimal format of the other fields. For example, CGST "4.50"
+        ' plus SGST "4.50" with IGST "0.00" is stored as "9.00".
+        GSTTotal1 = Format(CDec(Val(IGST1) + Val(CGST1) + Val(SGST1)), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails2 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='" & "5.00" & "' ", False)
         GST2 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         IGST2 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST2 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST2 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal2 = Val(IGST2) + Val(CGST2) + Val(SGST2)
+        GSTTotal2 = Format(CDec(Val(IGST2) + Val(CGST2) + Val(SGST2)), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails2 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='" & "12.00" & "' ", False)
         GST3 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         IGST3 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST3 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST3 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal3 = Val(IGST3) + Val(CGST3) + Val(SGST3)
+        GSTTotal3 = Format(CDec(Val(IGST3) + Val(CGST3) + Val(SGST3)), "0.00")
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails2 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='" & "18.00" & "' ", False)
         GST4 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         IGST4 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST4 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST4 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal4 = Val(IGST4) + Val(CGST4) + Val(SGST4)
+        GSTTotal4 = Format(CDec(Val(IGST4) + Val(CGST4) + Val(SGST4)), "0.00")
 
 
         mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails2 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='" & "28.00" & "' ", False)
@@ -62,13 +62,13 @@ Partial Public Class frmSales2Jewelry
         IGST5 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST5 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")
         SGST5 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
-        GSTTotal5 = Val(IGST5) + Val(CGST5) + Val(SGST5)
+        GSTTotal5 = Format(CDec(Val(IGST5) + Val(CGST5) + Val(SGST5)), "0.00")
 
         ' These sums cover only the five rates queried above. Lines at any other VAT value are in
         ' none of these totals.
-        IGSTTotal = Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5)
-        CGSTTotal = Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5)
-        SGSTTotal = Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5)
+        IGSTTotal = Format(CDec(Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5)), "0.00")
+        CGSTTotal = Format(CDec(Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5)), "0.00")
+        SGSTTotal = Format(CDec(Val(SGST1) + Val(SGST2) + Val(SGST3) + Val(SGST4) + Val(SGST5)), "0.00")
 
     End Sub
 
