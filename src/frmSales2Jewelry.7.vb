@@ -155,10 +155,10 @@ Partial Public Class frmSales2Jewelry
             ' A limit of 0 turns the credit limit check off completely.
             CreditLimit = Format(CreditLimit, "0")
             If CreditLimit <> "0" Then
-                Dim CurrBalance As Integer
-                CurrBalance = Val(CurrBalance) + Val(txtAmount.Text)
-                CurrBalance = Format(CurrBalance, "0")
-                If CreditLimit < CurrBalance Then
+                Dim NewBalance As Integer
+                NewBalance = Val(CurrBalance) + Val(txtAmount.Text)
+                NewBalance = Format(NewBalance, "0")
+                If CreditLimit < NewBalance Then
                     MsgBox("This Customer is going in out of Credit Limit") : Exit Sub
                 End If
             End If

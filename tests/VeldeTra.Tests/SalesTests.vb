@@ -299,6 +299,20 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub JewelleryCreditSaleToACustomerOverTheLimitIsRefused()
+        Company()
+        CompanyNature = "Jewelry Wholesale / Distributor"
+        GeneralEntry("Group", "Medicine")
+        getSQLResult("Update tblAccountMaster set CreditLimit='1000',ODr='1500' where AccountNo='A0000002'", False)
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2Jewelry)())
+        SetText(f, "cboGroupp", "Medicine")
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Equal({"This Customer is going in out of Credit Limit"}, Seen.ToArray())
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails2")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub CreditSaleIsLockedWhileABillIsOverdue()
         Company()
         getSQLResult("Update tblAccountMaster set LockingDays='30' where AccountNo='A0000002'", False)
