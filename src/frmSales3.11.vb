@@ -275,7 +275,7 @@ Partial Public Class frmSales3
                     ' For STF the rate is NetRate plus GenricMarzine percent: NetRate 80 and 25
                     ' give 80 + 20 = 100. This replaces any rate picked above. NetRate is whatever
                     ' loadNetRate last loaded, and an empty NetRate makes the rate 0.
-                    txtRate.Text = Val(NetRate) + Val(NetRate * Val(GenricMarzine) / 100)
+                    txtRate.Text = Val(NetRate) + Val(Val(NetRate) * Val(GenricMarzine) / 100)
                 End If
                 ' Net Sales clears CST, surcharge and excise. Other invoice types keep the values
                 ' already in the boxes.
