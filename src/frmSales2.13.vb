@@ -406,10 +406,10 @@ Partial Public Class frmSales2
                 CreditAllow = datarow("CreditAllow").ToString
                 CashDisc = datarow("CashDisc").ToString
                 CreditDisc = datarow("CreditDisc").ToString
-                CreditLimit = datarow("CreditLimit") ' Thu 12/07/12
+                CreditLimit = Val(datarow("CreditLimit").ToString) ' Thu 12/07/12
                 CreditDays = datarow("CreditDays").ToString
-                LockingDays = datarow("Lockingdays") ' Thu 17/04/14
-                BillsForLocking = datarow("BillsForLocking") ' Thu 27/10/16
+                LockingDays = Val(datarow("Lockingdays").ToString) ' Thu 17/04/14
+                BillsForLocking = Val(datarow("BillsForLocking").ToString) ' Thu 27/10/16
                 txtTransport.Text = datarow("Transport").ToString
                 GenricMarzine = datarow("Marzine").ToString ' Tue 09/09/08 'Tue 27/09/2011
                 LastRate = datarow("LastRate").ToString ' 17/10/2010

@@ -177,13 +177,12 @@ Partial Public Class frmSales3
                 CreditAllow = dr10("CreditAllow").ToString()
                 CashDisc = dr10("CashDisc").ToString()
                 CreditDisc = dr10("CreditDisc").ToString()
-                ' CreditLimit, LockingDays and BillsForLocking are Integers assigned straight from
-                ' the row. A null here throws, and the fields after it, including the due date,
-                ' keep their previous values.
-                CreditLimit = dr10("CreditLimit")
+                ' CreditLimit, LockingDays and BillsForLocking are Integers read from the row.
+                ' An empty or null value in the database is taken as 0.
+                CreditLimit = Val(dr10("CreditLimit").ToString())
                 CreditDays = dr10("CreditDays").ToString
-                LockingDays = dr10("Lockingdays")
-                BillsForLocking = dr10("BillsForLocking")
+                LockingDays = Val(dr10("Lockingdays").ToString())
+                BillsForLocking = Val(dr10("BillsForLocking").ToString())
                 Me.txtTransport.Text = dr10("Transport").ToString()
                 GenricMarzine = dr10("Marzine").ToString()
                 LastRate = dr10("LastRate").ToString()

@@ -471,6 +471,17 @@ Public Class SalesTests
     End Function
 
     <Fact>
+    Public Sub Sales3AccountWithEmptyCreditFieldsLoadsWholeAndIsTaxedInterstate()
+        Company()
+        getSQLResult("Update tblAccountMaster set CreditLimit=Null,LockingDays='',BillingType='Interstate' where AccountNo='A0000002'", False)
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales3)())
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Empty(Seen)
+        Assert.Equal(12D, CDec(Scalar("Select Cst from tblSalesDetails3")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub SalesSettingsShowTheStoredOnesAndTheSavedOnesReachTheSalesScreen()
         Company()
         SalesControlRoom = "True"
