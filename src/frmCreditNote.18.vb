@@ -198,7 +198,7 @@ Partial Public Class frmCreditNote
             If Not ((e.KeyCode >= 96 And e.KeyCode <= 105)) Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If

@@ -12,7 +12,7 @@ Partial Public Class frmDebitNote
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If
@@ -139,10 +139,10 @@ Partial Public Class frmDebitNote
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             ' Both minus keys are accepted here, unlike in the MRP field, so a
                             ' quantity can be entered as negative.
-                            If e.KeyCode <> Keys.OemMinus Then
+                            If e.KeyCode <> Keys.OemMinus OrElse e.Shift Then
                                 If e.KeyCode <> Keys.Subtract Then
                                     nonNumberEntered = True
                                 End If

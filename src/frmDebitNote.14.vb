@@ -167,7 +167,7 @@ Partial Public Class frmDebitNote
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If

@@ -181,7 +181,7 @@ Partial Public Class frmDebitNote
                     ' and the main-keyboard period. A value like 2.5 can be typed without raising
                     ' nonNumberEntered.
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If

@@ -304,7 +304,7 @@ Partial Public Class frmPurchase
 
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If
@@ -407,7 +407,7 @@ Partial Public Class frmPurchase
 
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If
@@ -455,7 +455,7 @@ Partial Public Class frmPurchase
 
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If
@@ -506,7 +506,7 @@ Partial Public Class frmPurchase
 
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If

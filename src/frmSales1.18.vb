@@ -21,7 +21,7 @@ Partial Public Class frmSales1
                 If Not e.KeyCode = Keys.Back Then
 
                     If Not e.KeyCode = Keys.Decimal Then
-                        If Not e.KeyCode = Keys.OemPeriod Then
+                        If Not e.KeyCode = Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If
@@ -183,10 +183,10 @@ Partial Public Class frmSales1
             If Not (e.KeyCode >= Keys.NumPad0 And e.KeyCode <= Keys.NumPad9) Then
                 If Not e.KeyCode = Keys.Back Then
                     If Not e.KeyCode = Keys.Decimal Then
-                        If Not e.KeyCode = Keys.OemPeriod Then
+                        If Not e.KeyCode = Keys.OemPeriod OrElse e.Shift Then
                             ' Quantity also accepts both minus keys, so a negative quantity can be
                             ' typed. MRP does not accept them.
-                            If Not e.KeyCode = Keys.OemMinus Then
+                            If Not e.KeyCode = Keys.OemMinus OrElse e.Shift Then
                                 If Not e.KeyCode = Keys.Subtract Then
                                     nonNumberEntered = True
                                 End If

@@ -322,7 +322,7 @@ Partial Public Class frmSales1
                     ' Decimal and OemPeriod are allowed only here, so a fractional discount such
                     ' as 2.5 can be typed. The other fields accept whole numbers only.
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If

@@ -242,7 +242,7 @@ Partial Public Class frmSales2
         ElseIf e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9 Then
         ElseIf e.KeyCode <> Keys.Back Then
             If e.KeyCode <> Keys.Decimal Then
-                If e.KeyCode <> Keys.OemPeriod Then
+                If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                     nonNumberEntered = True
                 End If
             End If

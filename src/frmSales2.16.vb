@@ -11,8 +11,8 @@ Partial Public Class frmSales2
             If e.KeyCode < Keys.NumPad0 Or e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
-                            If e.KeyCode <> Keys.OemMinus Then
+                        If e.KeyCode <> Keys.OemPeriod Or e.Shift Then
+                            If e.KeyCode <> Keys.OemMinus Or e.Shift Then
                                 If e.KeyCode <> Keys.Subtract Then
                                     nonNumberEntered = True
                                 End If

@@ -14,8 +14,8 @@ Partial Public Class frmSales2Jewelry
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
-                            If e.KeyCode <> Keys.OemMinus Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
+                            If e.KeyCode <> Keys.OemMinus OrElse e.Shift Then
                                 If e.KeyCode <> Keys.Subtract Then
                                     nonNumberEntered = True
                                 End If

@@ -14,7 +14,7 @@ Partial Public Class frmSales2Jewelry
         ' below.
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back Then
             If e.KeyCode <> Keys.Decimal Then
-                If e.KeyCode <> Keys.OemPeriod Then
+                If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                     nonNumberEntered = True
                 End If
             End If
@@ -280,7 +280,7 @@ Partial Public Class frmSales2Jewelry
         nonNumberEntered = False
         If (e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift) AndAlso (e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back Then
             If e.KeyCode <> Keys.Decimal Then
-                If e.KeyCode <> Keys.OemPeriod Then
+                If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                     nonNumberEntered = True
                 End If
             End If

@@ -14,13 +14,14 @@ Partial Public Class frmSales3
         nonNumberEntered = False
 
         ' Allowed keys are top-row digits (48-57), keypad digits (96-105), Backspace, decimal
-        ' point, period and both minus keys. Every other key, Enter included, sets the flag.
+        ' point, period and both minus keys. Every other key, Enter included, sets the flag, and so
+        ' does Shift with a top-row digit, the period or the main minus key (they type symbols).
         If e.KeyCode < 48 OrElse e.KeyCode > 57 OrElse e.Shift Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> Keys.Back Then
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
-                            If e.KeyCode <> Keys.OemMinus Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
+                            If e.KeyCode <> Keys.OemMinus OrElse e.Shift Then
                                 If e.KeyCode <> Keys.Subtract Then
                                     nonNumberEntered = True
                                 End If

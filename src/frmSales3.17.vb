@@ -106,7 +106,7 @@ Partial Public Class frmSales3
                     ' In this field a decimal point counts as a number key, unlike in Free and
                     ' Rpl.
                     If e.KeyCode <> Keys.Decimal Then
-                        If e.KeyCode <> Keys.OemPeriod Then
+                        If e.KeyCode <> Keys.OemPeriod OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If

@@ -219,7 +219,7 @@ Partial Public Class frmSales3
                     ' Unlike the bonus fields, the discount also accepts the keypad decimal point
                     ' and the period key, so fractional values can be typed.
                     If Not (e.KeyCode = Keys.Decimal) Then
-                        If Not (e.KeyCode = Keys.OemPeriod) Then
+                        If Not (e.KeyCode = Keys.OemPeriod) OrElse e.Shift Then
                             nonNumberEntered = True
                         End If
                     End If
