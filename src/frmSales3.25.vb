@@ -147,7 +147,7 @@ Partial Public Class frmSales3
         If e.KeyCode = 13 Then
             Panel1.Visible = False
             lblComposition.Visible = False
-            cboCompany.Visible = False
+            cboComposition.Visible = False
             cboProductName.Focus()
         End If
     End Sub
