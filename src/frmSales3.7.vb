@@ -106,7 +106,7 @@ Partial Public Class frmSales3
                 If NegativeSales = "False" Then
                     ' This cuts the quantity down to the available stock. With 10 asked and 4 in
                     ' stock, Diff is 6 and the box becomes 4.
-                    Dim Diff As Integer = Val(txtQty.Text) - Val(txtCurrentQty.Text)
+                    Dim Diff As Double = Val(txtQty.Text) - Val(txtCurrentQty.Text)
                     MsgBox("Negative Sales not allowed.")
                     txtQty.Text = Val(txtQty.Text) - Diff
                     txtQty.Focus()
@@ -127,7 +127,7 @@ Partial Public Class frmSales3
             UpdateQty = Val(CurrQty) + Val(SaveQty)
             If UpdateQty < Val(txtQty.Text) Then
                 If NegativeSales = "False" Then
-                    Dim Diff As Integer = Val(txtQty.Text) - UpdateQty
+                    Dim Diff As Double = Val(txtQty.Text) - UpdateQty
                     MsgBox("Negative Sales not allowed.")
                     txtQty.Text = Val(txtQty.Text) - Diff
                     txtQty.Focus()

@@ -167,10 +167,10 @@ Partial Public Class frmSales3
     Private FlatRate As String
     Private NetAmount As String
     ''' <summary>
-    ''' An Integer quantity drops fractions by the rounding rule above. A quantity of 0.5 stored
-    ''' here becomes 0.
+    ''' The stock free for a modified line. It is a Double, so a fractional stock such as 0.5 is
+    ''' not rounded.
     ''' </summary>
-    Private UpdateQty As Integer
+    Private UpdateQty As Double
     Private GodownId As String
     Private DiscValue As String
     Private Disc As String

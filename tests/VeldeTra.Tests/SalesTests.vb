@@ -264,6 +264,26 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub Sales3FractionalSaleBeyondTheStockIsCutToTheStockOnEntryAndOnModify()
+        Company()
+        NegativeSales = "False"
+        getSQLResult("Update tblStockMaster set OpeningQty='100.5',CQty='100.5' where BatchId='B0000001'", False)
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales3)())
+        Line(f, "PARACETAMOL", "A1", "15", "101")
+        Assert.Equal(100.5D, CDec(Val(GetText(f, "txtQty"))))
+        SetText(f, "txtQty", "10")
+        Click(f, "cmdOk")
+        Click(f, "cmdUpdate")
+        Raise(f, "gridDetails_Click")
+        SetText(f, "txtQty", "95")
+        Click(f, "cmdOk")
+        Assert.Equal(90.5D, CDec(Val(GetText(f, "txtQty"))))
+        Assert.Equal({"Negative Sales not allowed.", "Negative Sales not allowed."}, Seen.ToArray())
+        Assert.Equal(10D, CDec(Scalar("Select Qty from tblSalesDetails3")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub FractionalSaleBeyondTheStockIsCutToTheStockWhenNegativeSalesAreOff()
         Company()
         NegativeSales = "False"
