@@ -178,7 +178,12 @@ Public Class frmDownload
         Else ' Directory does not exists 
             MkDir(Input)
         End If
-        My.Computer.Network.DownloadFile(RemoteFile, LocalFile, Nothing, Nothing, True, 5000, True)
+        Try
+            My.Computer.Network.DownloadFile(RemoteFile, LocalFile, Nothing, Nothing, True, 5000, True)
+        Catch
+            MsgBox(Err.Description)
+            Exit Sub
+        End Try
         inputZip = Input + "\Update.zip"
         outputFolder = Input
         UnZip()

@@ -278,6 +278,25 @@ Public Class NetworkTests
     End Sub
 
     <Fact>
+    Public Sub ASoftwareTheSiteLacksIsToldAndTheNextStillComes()
+        FreshCompany()
+        Dim site = Path.Combine(BinDir, "DownloadSite")
+        Directory.CreateDirectory(Path.Combine(site, "Download"))
+        File.Delete(Path.Combine(site, "Download", "AnyDesk.exe"))
+        File.WriteAllText(Path.Combine(site, "Download", "TeamViewer.exe"), "viewer")
+        File.Delete(Path.Combine(BinDir, "Files", "Softwares", "TeamViewer.exe"))
+        Serve(80, "-m", "http.server", "80", "--bind", "127.0.0.1", "--directory", """" & site & """")
+
+        Dim s As New frmSoftwareDownload
+        s.Show()
+        Find(Of CheckBox)(s, "chkAnyDesk").Checked = True
+        Find(Of CheckBox)(s, "chkTeamViewer").Checked = True
+        Click(s, "cmdGo")
+        Assert.Single(Seen)
+        Assert.Equal("viewer", File.ReadAllText(Path.Combine(BinDir, "Files", "Softwares", "TeamViewer.exe")))
+    End Sub
+
+    <Fact>
     Public Sub RestoreAfterTheBackupIsEmailedBringsTheEarlierDataBack()
         Dim m = Menu()
         Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
