@@ -19,9 +19,9 @@ Public Class frmStoneChips
         End If
     End Sub
     Private Sub cboTruckNo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTruckNo.SelectedIndexChanged
-        ' Matches on Name alone, without Groupp, and takes the first row. Both values are cleared
+        ' Matches on Name, C1 and Groupp as the list does, and takes the first row. Both values are cleared
         ' when nothing matches, so an earlier pick is not copied out on Enter.
-        mytable = getSQLResult("Select C2 from tblGeneralMaster where Name='" & Replace(cboTruckNo.Text, "'", "''") & "'", False)
+        mytable = getSQLResult("Select C2 from tblGeneralMaster where Name='" & Replace(cboTruckNo.Text, "'", "''") & "' and C1='" & Replace(Var2, "'", "''") & "' and Groupp='Truck No'", False)
         If mytable.Rows.Count > 0 Then
             Var3 = cboTruckNo.Text
             Var4 = mytable.Rows(0).Item(0).ToString
@@ -59,8 +59,8 @@ Public Class frmStoneChips
         End If
     End Sub
     Private Sub cboDestination_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDestination.SelectedIndexChanged
-        ' Same lookup as for the truck, but C1 is read into Var6.
-        mytable = getSQLResult("Select C1 from tblGeneralMaster where Name='" & Replace(cboDestination.Text, "'", "''") & "'", False)
+        ' Matches on Name and Groupp as the list does, and C1 is read into Var6.
+        mytable = getSQLResult("Select C1 from tblGeneralMaster where Name='" & Replace(cboDestination.Text, "'", "''") & "' and Groupp='Destination'", False)
         If mytable.Rows.Count > 0 Then
             Var5 = cboDestination.Text
             Var6 = mytable.Rows(0).Item(0).ToString

@@ -811,6 +811,32 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub StoneChipsTakesTheListedTruckAndDestinationNotANamesake()
+        Company()
+        CompanyNature = "Stone Chips"
+        ' Namesakes of another truck series and of another group, as a rename in the master leaves them.
+        GeneralEntry("Truck No", "BR09 GA 1234", "BR09", "SURESH")
+        GeneralEntry("Station", "GAYA JN", "999")
+        GeneralEntry("Truck No", "BR01 GA 1234", "BR01", "RAMESH")
+        GeneralEntry("Destination", "GAYA", "120")
+        getSQLResult("Update tblGeneralMaster set Name='BR01 GA 1234' where Name='BR09 GA 1234'", False)
+        getSQLResult("Update tblGeneralMaster set Name='GAYA' where Name='GAYA JN'", False)
+        Dim f = NewInvoice()
+        SetText(f, "txtA1", "BR01")
+        WhenOpen(Of frmStoneChips)(Sub(d)
+                                       Raise(d, "cboTruckNo_GotFocus")
+                                       Pick(Find(Of ComboBox)(d, "cboTruckNo"), 0)
+                                       Raise(d, "cboDestination_GotFocus")
+                                       Pick(Find(Of ComboBox)(d, "cboDestination"), 0)
+                                       Press(d, "cboDestination_KeyDown", Keys.Enter)
+                                   End Sub)
+        Press(f, "txtA1_KeyDown", Keys.Enter)
+        Assert.Equal("RAMESH", GetText(f, "txtA2"))
+        Assert.Equal("120", GetText(f, "txtA5"))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub StoneChipsRegisterListsThePeriodsInvoicesAndOpensTheChosenOne()
         Company()
         Dim inv = Invoice()
