@@ -394,11 +394,12 @@ Partial Module ModFunction
     End Sub
     Public Sub SendSMSToMobile()
         URL = My.Settings.SMSGateway & "/blank/sms/user/urlsms.php?username=" & SMSUserName & "&pass=" & SMSPassword & "&senderid=" & SMSHeader & "&dest_mobileno=" & SMSMobileNo & "&message=" & SMSMessage & "&dltentityid=" & SMSEntitityId & "&tmid=" & SMSTeleMarketerId & "&dltheaderid=" & SMSHeaderId & "&dlttempid=" & SMSTempId & "&response=Y"
-        Dim client As New System.Net.WebClient
-        Dim stream As System.IO.Stream = client.OpenRead(URL)
-        Dim sread As New System.IO.StreamReader(stream)
-        Dim sreadall As String = sread.ReadToEnd
-        stream.Close()
-        sread.Close()
+        Using client As New System.Net.WebClient
+            Dim stream As System.IO.Stream = client.OpenRead(URL)
+            Dim sread As New System.IO.StreamReader(stream)
+            Dim sreadall As String = sread.ReadToEnd
+            stream.Close()
+            sread.Close()
+        End Using
     End Sub
 End Module

@@ -85,7 +85,7 @@ Public Class frmUpdateNow
     End Sub
 
     Dim i As Integer
-    Private Sub PasteFiles()
+    Private Function PasteFiles() As Boolean
         On Error Resume Next
 
         Dim Temp_File_Location As String = Application.StartupPath & "\Download\"
@@ -121,8 +121,9 @@ Public Class frmUpdateNow
         Else
             MessageBox.Show("Update Successfully.")
         End If
+        Return Not copyFailed
 
-    End Sub
+    End Function
 
     Private Sub UpdateAutomatic()
         Try
@@ -138,14 +139,16 @@ Public Class frmUpdateNow
             Me.Cursor = Cursors.WaitCursor
             Application.DoEvents()
 
-            Dim MyWebClient As New System.Net.WebClient
-            MyWebClient.DownloadFile(Me.txtRemoteFile.Text, Me.txtLocalFile.Text)
+            Using MyWebClient As New System.Net.WebClient
+                MyWebClient.DownloadFile(Me.txtRemoteFile.Text, Me.txtLocalFile.Text)
+            End Using
 
             inputZip = strPath + "\PATH.zip"
             outputFolder = strPath
 
             Call UnZip()
-            Call PasteFiles()
+            ' A failed copy does not restart the program partly updated.
+            If Not PasteFiles() Then Exit Try
 
 
             Dim pr As New Process()
