@@ -331,10 +331,10 @@ Partial Public Class frmUserRights
             Else
             End If
         Catch ex As Exception
-            ' Inside a Catch, Err.Description carries the same text as ex.Message. The message box
-            ' is the only report of the failure, and the method returns with the menus partly
-            ' updated.
+            ' Inside a Catch, Err.Description carries the same text as ex.Message. The error is
+            ' shown and then rethrown, so the caller knows the menus are only partly updated.
             MsgBox(Err.Description)
+            Throw
         End Try
     End Sub
 End Class

@@ -279,9 +279,10 @@ Partial Public Class frmUserRights
         Catch ex As Exception
             ' On any failure the form is left part-filled: items assigned before the failing
             ' column already hold the new user's values, and the rest keep whatever they showed
-            ' before. The error is shown but not rethrown, so the caller carries on as if the load
-            ' worked.
+            ' before. The error is shown and then rethrown, so the caller knows the load did not
+            ' complete.
             MsgBox(Err.Description)
+            Throw
 
         End Try
     End Sub
