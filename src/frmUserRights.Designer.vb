@@ -1952,6 +1952,7 @@ Partial Class frmUserRights
         'mnuInterest
         '
         Me.mnuInterest.Checked = True
+        Me.mnuInterest.CheckOnClick = True
         Me.mnuInterest.CheckState = System.Windows.Forms.CheckState.Checked
         Me.mnuInterest.Name = "mnuInterest"
         Me.mnuInterest.Size = New System.Drawing.Size(160, 22)
@@ -2005,6 +2006,7 @@ Partial Class frmUserRights
         'mnuSMSPanel
         '
         Me.mnuSMSPanel.Checked = True
+        Me.mnuSMSPanel.CheckOnClick = True
         Me.mnuSMSPanel.CheckState = System.Windows.Forms.CheckState.Checked
         Me.mnuSMSPanel.Name = "mnuSMSPanel"
         Me.mnuSMSPanel.Size = New System.Drawing.Size(193, 22)

@@ -121,6 +121,25 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub InterestAndSmsPanelRightsAreTickedByAClick()
+        Dim m = Menu()
+        m.mnuUserMaster.PerformClick()
+        Dim u = Open(Of frmUser)()
+        Click(u, "cmdNew")
+        SetText(u, "txtUserName", "Ravi")
+        SetText(u, "txtPassword1", "ravi1")
+        Click(u, "cmdSave")
+        Click(u, "cmdRights")
+        Dim r = Open(Of frmUserRights)()
+        r.mnuInterest.PerformClick()
+        r.mnuSMSPanel.PerformClick()
+        Click(r, "cmdSave")
+        Dim row = getSQLResultStart("Select Interest,SMSPanel from tblUserRights where UserId='U0000002'", False).Rows(0)
+        Assert.Equal({"True", "True"}, {row(0).ToString, row(1).ToString})
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub TheFirstUserCanNotBeDeletedAndANameIsKeptOnce()
         Dim m = Menu()
         m.mnuUserMaster.PerformClick()
