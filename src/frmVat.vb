@@ -92,7 +92,8 @@ Public Class frmVat
                 getSQLResult(strQuery, False)
             Next
         Catch ex As Exception
-            MsgBox(ex.Message)
+            ' cmdGo_Click shows the error once and skips the print.
+            Throw
         End Try
     End Sub
     Private Sub fillVatPur()
@@ -134,7 +135,8 @@ Public Class frmVat
                 getSQLResult(strQuery, False)
             Next
         Catch ex As Exception
-            MsgBox(ex.Message)
+            ' cmdGo_Click shows the error once and skips the print.
+            Throw
         End Try
     End Sub
 

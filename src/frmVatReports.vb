@@ -121,7 +121,8 @@ Public Class frmVatReports
                 End If
             Next
         Catch ex As Exception
-            MsgBox(ex.Message)
+            ' cmdGo_Click shows the error once and skips the grid and total.
+            Throw
         End Try
     End Sub
     Private Sub FillPartyWisePurchase()
@@ -145,7 +146,8 @@ Public Class frmVatReports
                 End If
             Next
         Catch ex As Exception
-            MsgBox(ex.Message)
+            ' cmdGo_Click shows the error once and skips the grid and total.
+            Throw
         End Try
     End Sub
     Private Sub FillgridPartyWise()
