@@ -142,7 +142,7 @@ Partial Public Class frmSales2Jewelry
             NetRateVar = Format(CDec(Val(txtRate.Text) - Val(Var1)), "0.00")
         End If
         NetRateVar = Format(CDec(Val(NetRateVar)), "0.0000")
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             ' Bonus spreads the rate over paid plus bonus units: rate 120 with bonus 10 and 2
             ' gives 120 × 10 / 12 = 100 per unit.
             Var1 = Val(NetRateVar) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))

@@ -64,7 +64,7 @@ Partial Public Class frmSales2Jewelry
         End If
 
         TempAmount = Format(CDec(Val(TempAmount)), "0.00")
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             ' Bonus spreads the discounted rate over paid plus bonus units: rate 100 with bonus
             ' 10+2 gives 100 * 10 / 12 = 83.33 per unit, then times the paid quantity.
             Var1 = Val(TempAmount) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))

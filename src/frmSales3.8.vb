@@ -90,7 +90,7 @@ Partial Public Class frmSales3
         'Upto 2 decimal places
         DiscRate = Format(CDec(Val(DiscRate)), "0.00")
 
-        If txtBonus1.Text <> "" And txtBonus2.Text <> "" Then
+        If txtBonus1.Text <> "" And txtBonus2.Text <> "" And Val(txtBonus1.Text) + Val(txtBonus2.Text) <> 0 Then
             ' The + adds numerically, not as text. The rate is spread over bonus1+bonus2 units, so
             ' only bonus1 of them are charged: rate 120 with 10+2 gives 100.00 per unit.
             ModFunction.Var1 = Val(DiscRate) * Val(txtBonus1.Text) / Val(txtBonus1.Text + Val(txtBonus2.Text))

@@ -966,6 +966,27 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub JewelleryScreenLineWithBothBonusesZeroIsChargedAtItsRate()
+        Company()
+        GeneralEntry("Group", "Medicine")
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2Jewelry)())
+        SetText(f, "cboGroupp", "Medicine")
+        Raise(f, "cboProductName_GotFocus")
+        SetText(f, "cboProductName", "PARACETAMOL")
+        Raise(f, "cboProductName_SelectedIndexChanged")
+        SetText(f, "cboBatchNo1", "A1")
+        SetText(f, "txtMrp", "20")
+        SetText(f, "txtRate", "15")
+        SetText(f, "txtQty", "10")
+        SetText(f, "txtBonus1", "0")
+        SetText(f, "txtBonus2", "0")
+        Click(f, "cmdOk")
+        Assert.Equal(150D, CDec(Scalar("Select Amount from tblSalesDetails2")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub JewelleryRateWithTwoDecimalPointsStaysForCorrectionOnEnter()
         Company()
         CompanyNature = "Jewelry Wholesale / Distributor"
