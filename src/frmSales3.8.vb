@@ -271,6 +271,7 @@ Partial Public Class frmSales3
             FlatRate = Format(CDec(Val(Val(NetAmount) / Val(TotalQty))), "0.00")
         Else
             NetRate = "0"
+            NetAmount = "0"
             FlatRate = "0"
         End If
         ' If the batch is not found, NetRate stays at its reset value and profit becomes the whole

@@ -309,6 +309,7 @@ Partial Public Class frmSales3
             FlatRate = Format(Val(Val(NetAmount) / Val(NetQty)), "0.00")
         Else
             NetRate = "0"
+            NetAmount = "0"
             FlatRate = "0"
         End If
         Dim cmdNetRate As New OleDb.OleDbCommand("Select NetRate from tblStockMaster where BatchId=? ", conSoft)
