@@ -245,6 +245,7 @@ Partial Public Class frmSales2Jewelry
         End Select
         If e.KeyCode = 13 Then
             ' Enter rewrites the price with two decimals, so "12.5" becomes "12.50".
+            If Not txtMrp.Text = "" And Not IsNumeric(txtMrp.Text) Then txtMrp.SelectAll() : Exit Sub
             If Not txtMrp.Text = "" Then txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
             If txtRate.Visible And SalesStopRate = "True" Then txtRate.Focus() : Exit Sub
             If txtCB.Visible And SalesStopCB = "True" Then txtCB.Focus() : Exit Sub

@@ -356,9 +356,13 @@ Partial Public Class frmSales3
         End If
         If e.KeyCode = Keys.Enter Then
             If txtMrp.Text <> "" Then
-                ' The value must parse as Decimal, or CDec raises an exception; "12.5" becomes
-                ' "12.50".
-                txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
+                ' "12.5" becomes "12.50"; text that is not a number stays selected in the box.
+                If IsNumeric(txtMrp.Text) Then
+                    txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
+                Else
+                    txtMrp.SelectAll()
+                    Exit Sub
+                End If
             End If
             If txtRate.Visible = True And SalesStopRate = "True" Then
                 txtRate.Focus()

@@ -485,6 +485,17 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub Sales3MrpWithTwoPointsStaysInItsBoxOnEnter()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales3)())
+        SetText(f, "txtMrp", "12..5")
+        Press(f, "txtMrp_KeyDown", Keys.Enter)
+        Assert.Equal("12..5", GetText(f, "txtMrp"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
     ''' <summary>One settings value from the settings database (conSoft1).</summary>
     Private Shared Function Setting(table As String, row As String, column As String) As String
         Return getSQLResult1("Select [" & column & "] from " & table & " where Desc='" & row & "'", False).Rows(0)(0).ToString
