@@ -65,7 +65,7 @@ Partial Public Class frmSales3
                 mytable = getSQLResult("Select count (InvNo) from tblSalesMaster3 where DetailsFrom='" & Replace(cboDetailsFrom.Text, "'", "''") & "'", False)
                 i = Val(mytable.Rows(0).Item(0).ToString)
             Else
-                i = Var10
+                i = Val(Var10)
             End If
 
             For j = 0 To i - 1

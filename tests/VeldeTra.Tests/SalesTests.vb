@@ -487,6 +487,16 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub Sales3UpdateOfAllInvoicesTakesACountThatIsNotANumberAsNone()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales3)())
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Answers.Enqueue("No") : Inputs.Enqueue("all")
+        Click(f, "cmdUpdateAc")
+        Assert.Equal("Update successfully.", Seen.Last())
+        CloseAll()
+    End Sub
+    <Fact>
     Public Sub Sales3MrpWithTwoPointsStaysInItsBoxOnEnter()
         Company()
         Dim f = NewInvoiceOn(DefaultInstance(Of frmSales3)())
