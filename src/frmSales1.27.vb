@@ -190,9 +190,9 @@ Partial Public Class frmSales1
                     txtSize2.Focus()
                     Exit Sub
                 ElseIf txtSize1.Text <> "1" Then
-                    ' The separator is left out while txtCB is empty, so the first entry of an
+                    ' The separator is left out while txtC1 is empty, so the first entry of an
                     ' item has no leading "+".
-                    If txtCB.Text <> "" Then
+                    If txtC1.Text <> "" Then
                         Var1 = "+"
                     Else
                         Var1 = ""

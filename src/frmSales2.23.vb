@@ -264,8 +264,8 @@ Partial Public Class frmSales2
                     Exit Sub
 
                 ElseIf txtSize1.Text <> "1" Then
-                    ' In this branch the separator depends on whether txtCB already holds a count.
-                    If txtCB.Text <> "" Then
+                    ' The separator depends on C1 being non-empty, as in the branch above.
+                    If txtC1.Text <> "" Then
                         Var1 = "+"
                     Else
                         Var1 = ""

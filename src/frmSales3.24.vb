@@ -166,8 +166,8 @@ Partial Public Class frmSales3
                     ' away after every entry.
                     Exit Sub
                 ElseIf txtSize1.Text <> "1" Then
-                    ' The separator depends on CB being non-empty, not on C1.
-                    If txtCB.Text <> "" Then
+                    ' The separator depends on C1 being non-empty, as in the branch above.
+                    If txtC1.Text <> "" Then
                         Var1 = "+"
                     Else
                         Var1 = ""
