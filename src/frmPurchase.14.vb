@@ -356,6 +356,10 @@ Partial Public Class frmPurchase
         ' "12.50" and "3.456" becomes "3.46".
         If e.KeyCode = Keys.Enter Then
             If txtMrp.Text <> "" Then
+                If Not IsNumeric(txtMrp.Text) Then
+                    txtMrp.SelectAll()
+                    Exit Sub
+                End If
                 txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
             Else
                 txtMrp.Text = "0.00"

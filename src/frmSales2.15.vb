@@ -249,8 +249,14 @@ Partial Public Class frmSales2
         End If
         If e.KeyCode = Keys.Enter Then
             If txtMrp.Text <> "" Then
-                ' Enter rewrites the price with two decimals, so 12.5 becomes 12.50.
-                txtMrp.Text = Format(CDec(txtMrp.Text), "0.00")
+                ' Enter rewrites the price with two decimals, so 12.5 becomes 12.50. A price that
+                ' is not a number, such as 12.5.5, keeps the focus here.
+                Dim mrp As Decimal
+                If Not Decimal.TryParse(txtMrp.Text, mrp) Then
+                    txtMrp.SelectAll()
+                    Exit Sub
+                End If
+                txtMrp.Text = Format(mrp, "0.00")
             End If
             If txtRate.Visible = True And SalesStopRate = "True" Then
                 txtRate.Focus()
