@@ -85,9 +85,8 @@ Partial Public Class frmCreditNote
                 If txtDiscPercent.Text <> "" Then
                     ' For example, DiscOn 2500 and percent 4 give 100, shown as 100.00.
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    ' CDec needs percent text that parses as a number, even though Val above reads
-                    ' unparsable text as 0.
-                    txtDiscPercent.Text = Format$(CDec(txtDiscPercent.Text), "0.00")
+                    ' The percent goes through Val as above, so unparsable text is read as 0.
+                    txtDiscPercent.Text = Format$(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format$(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     ' An empty percent resets both fields to "0" without two decimals.
@@ -120,7 +119,7 @@ Partial Public Class frmCreditNote
                 flagSubmit = False
                 If txtDiscPercent.Text <> "" Then
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format$(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format$(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format$(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"

@@ -97,7 +97,7 @@ Partial Public Class frmDebitNote
                     ' Discount amount is DiscOn × percent / 100, for example 2000 × 5 / 100 =
                     ' 100.00. An empty percent sets both the percent and the amount to "0".
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
@@ -124,7 +124,7 @@ Partial Public Class frmDebitNote
                 flagSubmit = False
                 If txtDiscPercent.Text <> "" Then
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"

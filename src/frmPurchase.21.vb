@@ -392,7 +392,7 @@ Partial Public Class frmPurchase
                     ' is 2500 * 4 / 100 = 100, shown as "100.00", and the percent becomes "4.00".
                     ' Val reads only a leading number, so a non-numeric base counts as 0.
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     ' An empty percent resets both the percent and the amount to "0" rather than
@@ -431,7 +431,7 @@ Partial Public Class frmPurchase
                 flagSubmit = False
                 If txtDiscPercent.Text <> "" Then
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
@@ -477,7 +477,7 @@ Partial Public Class frmPurchase
                 flagSubmit = False
                 If txtDiscPercent.Text <> "" Then
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"

@@ -92,7 +92,7 @@ Partial Public Class frmSales1
                     ' The discount amount is the percent of txtDiscOn. For example, 2500 at 4
                     ' percent gives 100.00.
                     txtDiscAmount.Text = (Val(txtDiscOn.Text) * (Val(txtDiscPercent.Text)) / 100)
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
@@ -140,7 +140,7 @@ Partial Public Class frmSales1
                 flagSubmit = False
                 If txtDiscPercent.Text <> "" Then
                     txtDiscAmount.Text = (Val(txtDiscOn.Text) * (Val(txtDiscPercent.Text)) / 100)
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"

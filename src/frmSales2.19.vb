@@ -328,7 +328,7 @@ Partial Public Class frmSales2
                     ' Discount amount is DiscOn times percent over 100. For example, 2500 at 5
                     ' percent gives 125.00.
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
@@ -454,7 +454,7 @@ Partial Public Class frmSales2
                 ' so it reflects the current DiscOn.
                 If Not txtDiscPercent.Text = "" Then
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"

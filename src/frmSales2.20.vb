@@ -18,7 +18,7 @@ Partial Public Class frmSales2
                     txtDiscAmount.Text = Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100
                     ' The percent is formatted only after the amount has been worked out from it,
                     ' so formatting cannot change the result.
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     ' With no percent, both boxes are set to "0", so the tax step always finds

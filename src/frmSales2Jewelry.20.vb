@@ -167,7 +167,7 @@ Partial Public Class frmSales2Jewelry
                     ' The discount amount is DiscOn times the percent over 100, so DiscOn 2000 at
                     ' 5 percent gives 100.00. Both values are then shown with two decimals.
                     txtDiscAmount.Text = (Val(txtDiscOn.Text) * Val(txtDiscPercent.Text)) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
@@ -284,7 +284,7 @@ Partial Public Class frmSales2Jewelry
                 flagSubmit = False
                 If txtDiscPercent.Text <> "" Then
                     txtDiscAmount.Text = (Val(txtDiscOn.Text) * Val(txtDiscPercent.Text)) / 100
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
@@ -315,7 +315,7 @@ Partial Public Class frmSales2Jewelry
             flagSubmit = False
             If txtDiscPercent.Text <> "" Then
                 txtDiscAmount.Text = (Val(txtDiscOn.Text) * Val(txtDiscPercent.Text)) / 100
-                txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                 txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
             Else
                 txtDiscPercent.Text = "0"

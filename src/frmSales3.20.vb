@@ -15,7 +15,7 @@ Partial Public Class frmSales3
                     ' 2000 at 5 gives 100, shown as 100.00. Val reads non-numeric text as 0.
                     txtDiscAmount.Text = (Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100)
 
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
@@ -183,7 +183,7 @@ Partial Public Class frmSales3
                 If Not txtDiscPercent.Text = "" Then
                     txtDiscAmount.Text = (Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100)
 
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"
@@ -223,7 +223,7 @@ Partial Public Class frmSales3
                 If Not txtDiscPercent.Text = "" Then
                     txtDiscAmount.Text = (Val(txtDiscOn.Text) * Val(txtDiscPercent.Text) / 100)
 
-                    txtDiscPercent.Text = Format(CDec(txtDiscPercent.Text), "0.00")
+                    txtDiscPercent.Text = Format(CDec(Val(txtDiscPercent.Text)), "0.00")
                     txtDiscAmount.Text = Format(CDec(txtDiscAmount.Text), "0.00")
                 Else
                     txtDiscPercent.Text = "0"

@@ -388,6 +388,25 @@ Public Class SalesTests
         CloseAll()
     End Sub
 
+    <Fact>
+    Public Sub Sales2DiscountPercentTypedWithASignIsTakenAsItsNumber()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        SetText(f, "txtDiscPercent", "5%")
+        Press(f, "txtDiscPercent_KeyDown", Keys.Enter)
+        Dim inv = GetText(f, "txtInvNo")
+        Assert.Equal(5D, CDec(Scalar("Select CustomerDisc from tblSalesMaster2 where InvNo='" & inv & "'")))
+        Assert.Equal(7.5D, CDec(Scalar("Select DiscAmt from tblSalesMaster2 where InvNo='" & inv & "'")))
+        ' A price typed with two points stays in its box on Enter.
+        Click(f, "cmdAdd")
+        SetText(f, "txtMrp", "20..5")
+        Press(f, "txtMrp_KeyDown", Keys.Enter)
+        Assert.Equal("20..5", GetText(f, "txtMrp"))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
     <Theory, InlineData("True"), InlineData("False")>
     Public Sub Sales2NetSalesLineWithAnMrpDiscountIsDiscountedOnce(gstOn As String)
         Company()
