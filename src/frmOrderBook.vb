@@ -270,6 +270,7 @@ Public Class frmOrderBook
         PayAmount = Val(txtPaybleAmount.Text)
         NumToWord()
         Submit()
+        flagSubmit = False
         ClearControlsSave()
         cmdNew.Enabled = True
         cmdUpdate.Enabled = True

@@ -136,7 +136,7 @@ Public Class frmStockStatement
                 Total = Total + CDec(mytable.Rows(indx).Item("Amount").ToString)
             Next
             txtTotal.Text = Total
-            txtTotal.Text = Format(CInt(txtTotal.Text), "0.00")
+            txtTotal.Text = Format(CDec(txtTotal.Text), "0.00")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -224,6 +224,7 @@ Public Class frmStockStatement
         NumToWord()
 
         Submit()
+        flagSubmit = False
         ClearControlsSave()
         cmdNew.Enabled = True
         cmdUpdate.Enabled = True
@@ -837,8 +838,9 @@ Public Class frmStockStatement
             ' With a line removed, the item count, words and total are rebuilt. The master row is
             ' then rewritten with those values.
             CountItem()
-            NumToWord()
             TaxCalculation()
+            PayAmount = Val(txtTotal.Text)
+            NumToWord()
             Submit()
             txtFormat()
         End If
@@ -985,6 +987,7 @@ Public Class frmStockStatement
             LastNo = txtInvNo.Text
             If LastNo = "" Then
                 var = "S-00001"
+                txtInvNo.Text = var
             Else
                 Dim AccountAlpha As String
                 AccountAlpha = Mid(LastNo, 1, 2)
@@ -1027,6 +1030,7 @@ Public Class frmStockStatement
             LastAccountNo = txtInvNo.Text
             If LastAccountNo = "" Then
                 var = "S-00001"
+                txtInvNo.Text = var
             Else
                 Dim AccountAlpha As String
                 AccountAlpha = Mid(LastAccountNo, 1, 2)

@@ -724,6 +724,35 @@ Public Class MastersTests
         CloseAll()
     End Sub
     <Fact>
+    Public Sub StockStatementKeepsOneHeaderWithPaiseAndTheWordsOfWhatIsLeft()
+        Company()
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode) values('P0000001','SOAP','N')", False)
+        Dim f As New frmStockStatement
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "txtBankName", "STATE BANK")
+        SetText(f, "cboProductName", "SOAP")
+        SetText(f, "txtQty", "2")
+        SetText(f, "txtRate", "12.30")
+        Click(f, "cmdOk")
+        ' The next line is saved with Enter in Qty, as the Ok button is off after the first.
+        SetText(f, "cboProductName", "SOAP")
+        SetText(f, "txtQty", "3")
+        SetText(f, "txtRate", "100.25")
+        f.GetType().GetMethod("txtQty_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, New KeyEventArgs(Keys.Enter)})
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblStockStatMaster")))
+        Assert.Equal(325.35D, CDec(Scalar("Select Total from tblStockStatMaster where InvNo='S-00001'")))
+        Click(f, "cmdUpdate")
+        Find(Of DataGrid)(f, "gridDetails").CurrentRowIndex = 1
+        Click(f, "cmdCancel")
+        Dim r = getSQLResult("Select Items,Total,InWords from tblStockStatMaster where InvNo='S-00001'", False).Rows(0)
+        Assert.Equal("1", r("Items").ToString)
+        Assert.Equal(24.6D, CDec(r("Total")))
+        Assert.Equal(" Twenty Five Rupees Only.", r("InWords").ToString)
+        Assert.Equal({"Do you want to delete the record ?"}, Seen)
+        CloseAll()
+    End Sub
+    <Fact>
     Public Sub GeneralControlHidesAGroup()
         Company()
         Dim f As New frmGeneralControl
