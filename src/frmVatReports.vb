@@ -154,7 +154,7 @@ Public Class frmVatReports
         Dim GridWidth() As Integer
         Try
 
-            strQuery = "Select  T1 as [PartyName],T2 as [TIN/Address], C1 as[Vat5%],C2 as [Vat14%],C3 as [BillAmt] from tblReports order by T1"
+            strQuery = "Select  T1 as [PartyName],T2 as [TIN/Address], C1 as[Vat14%],C2 as [Vat5%],C3 as [BillAmt] from tblReports order by T1"
             mytable = getSQLResultReports(strQuery, False)
             gridPartyWise.DataSource = mytable
 
@@ -247,7 +247,7 @@ Public Class frmVatReports
 
             ' UNION ALL keeps every bill from both tables, including identical rows. Column names
             ' come from the first SELECT, and ORDER BY applies to the combined result.
-            strQuery = "select InvNo,Dated ,AccountName,Address,InvMode,PayableAmount as [Payable],VatOnAmt1 as [5%VAT],VatAmt1 as [VAT],VatOnAmt2 as [14%VAT],VatAmt2 as [VAT_] from tblSalesMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " #  " & Where & "  UNION ALL select InvNo,Dated ,AccountName,Address,InvMode,PayableAmount as [Payable],VatOnAmt1 as [5%VAT],VatAmt1 as [VAT],VatOnAmt2 as [14%VAT],VatAmt2 as [VAT_] from tblSalesMaster2 where  Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # " & Where & "  order by Dated "
+            strQuery = "select InvNo,Dated ,AccountName,Address,InvMode,PayableAmount as [Payable],VatOnAmt1 as [14%VAT],VatAmt1 as [VAT],VatOnAmt2 as [5%VAT],VatAmt2 as [VAT_] from tblSalesMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " #  " & Where & "  UNION ALL select InvNo,Dated ,AccountName,Address,InvMode,PayableAmount as [Payable],VatOnAmt1 as [14%VAT],VatAmt1 as [VAT],VatOnAmt2 as [5%VAT],VatAmt2 as [VAT_] from tblSalesMaster2 where  Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # " & Where & "  order by Dated "
             mytable = getSQLResult(strQuery, False)
             gridBillWise.DataSource = mytable
 
