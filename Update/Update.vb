@@ -1,5 +1,5 @@
-' Update.exe: opens frmUpdateNow of VeldeTra.exe, the program in the same folder, as its main window
-' (the updater's main form, as the first commit's application settings named it).
+' Update.exe, the updater: opens frmUpdateNow of VeldeTra.exe, the program in the same folder, as its
+' main window.
 Imports System.Windows.Forms
 
 Module Update

@@ -2,9 +2,9 @@
 ' the program so that it takes the place of System.Data.dll's classes of the same names. Each
 ' Access file (.Accdb/.mdb) named by a connection string's Data Source is an SQLite file at the
 ' same path, opened through Mono.Data.Sqlite; the program's own file handling (company creation
-' from the templates, backups, restore) copies it as before. Jet SQL is turned into SQLite SQL by
-' JetSql.vb, and values come back with the types Jet gives (JetValues.vb). Jet's error texts
-' that the program tests are raised as OleDbException.
+' from the templates, backups, restore) copies it as it would an Access file. Jet SQL is turned
+' into SQLite SQL by JetSql.vb, and values come back with the types Jet gives (JetValues.vb).
+' Jet's error texts that the program tests are raised as OleDbException.
 Imports System.ComponentModel
 Imports System.Data.Common
 Imports System.IO
