@@ -209,7 +209,7 @@ Namespace Global.System.Data.OleDb
                 For i As Integer = 0 To t.Columns.Count - 1
                     Dim c As JetColumn = t.Columns(i)
                     If wantColumn IsNot Nothing AndAlso Not c.Name.Equals(wantColumn, StringComparison.OrdinalIgnoreCase) Then Continue For
-                    dt.Rows.Add(DBNull.Value, DBNull.Value, t.Name, c.Name, CLng(i + 1), CInt(OleDbTypeOf(c.Kind)), True)
+                    dt.Rows.Add(DBNull.Value, DBNull.Value, t.Name, c.Name, CLng(i + 1), OleDbTypeOf(c.Kind), True)
                 Next
             Next
             Return dt
