@@ -222,8 +222,8 @@ Namespace Global.System.Data.OleDb
 
         Private Shared Function OleDbTypeOf(ByVal k As JetKind) As Integer
             Select Case k
-                Case JetKind.DateTime : Return 7
-                Case JetKind.YesNo : Return 11
+                Case JetKind.DateTime : Return OleDbType.Date
+                Case JetKind.YesNo : Return OleDbType.Boolean
                 Case JetKind.Long : Return 3
                 Case JetKind.Double : Return 5
                 Case JetKind.Currency : Return 6

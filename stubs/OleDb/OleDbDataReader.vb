@@ -39,10 +39,10 @@ Namespace Global.System.Data.OleDb
                 Dim t As Object = StorageOf.Invoke(_reader, New Object() {i})
                 If AffinityField Is Nothing Then AffinityField = t.GetType().GetField("Affinity", BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
                 Select Case CInt(AffinityField.GetValue(t))
-                    Case 1 : Return _reader.GetInt64(i)
-                    Case 2 : Return _reader.GetDouble(i)
-                    Case 3 : Return _reader.GetString(i)
-                    Case 4
+                    Case TypeAffinity.Int64 : Return _reader.GetInt64(i)
+                    Case TypeAffinity.Double : Return _reader.GetDouble(i)
+                    Case TypeAffinity.Text : Return _reader.GetString(i)
+                    Case TypeAffinity.Blob
                         Dim len As Long = _reader.GetBytes(i, 0, Nothing, 0, 0)
                         Dim b(CInt(len) - 1) As Byte
                         If len > 0 Then _reader.GetBytes(i, 0, b, 0, CInt(len))
