@@ -103,8 +103,7 @@ Namespace Global.System.Data.OleDb
 
         Private Function TryNumber(ByVal v As Object, ByRef n As Double) As Boolean
             If TypeOf v Is String Then
-                Dim s As String = CStr(v).Trim()
-                Return Double.TryParse(s, NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.InvariantCulture, n)
+                Return Double.TryParse(CStr(v).Trim(), NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.InvariantCulture, n)
             End If
             If TypeOf v Is Boolean Then n = If(CBool(v), -1, 0) : Return True
             If TypeOf v Is DateTime Then n = CDate(v).ToOADate() : Return True

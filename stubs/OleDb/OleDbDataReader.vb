@@ -26,8 +26,7 @@ Namespace Global.System.Data.OleDb
             Dim n As Integer = reader.FieldCount
             ReDim _kinds(n - 1)
             For i As Integer = 0 To n - 1
-                Dim decl As String = reader.GetDataTypeName(i)
-                _kinds(i) = KindOf(decl)
+                _kinds(i) = KindOf(reader.GetDataTypeName(i))
                 If _kinds(i) = JetKind.None AndAlso hints IsNot Nothing AndAlso i < hints.Length Then _kinds(i) = hints(i)
             Next
         End Sub

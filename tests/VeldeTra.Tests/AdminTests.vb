@@ -691,7 +691,7 @@ Public Class AdminTests
         Dim gateway As New Net.HttpListener
         gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
         gateway.Start()
-        Dim serve = Threading.Tasks.Task.Run(
+        Threading.Tasks.Task.Run(
             Sub()
                 Try
                     While True

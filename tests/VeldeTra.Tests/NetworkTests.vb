@@ -145,7 +145,7 @@ Public Class NetworkTests
         Dim gateway As New Net.HttpListener
         gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
         gateway.Start()
-        Dim answer = Threading.Tasks.Task.Run(
+        Threading.Tasks.Task.Run(
             Sub()
                 Try
                     While True

@@ -879,7 +879,7 @@ Public Class SalesTests
     <Fact>
     Public Sub StoneChipsRegisterListsThePeriodsInvoicesAndOpensTheChosenOne()
         Company()
-        Dim inv = Invoice()
+        Invoice()
         Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='I00001'"))
         CloseAll()
         Dim r = DefaultInstance(Of frmRegisterNewStoneChips)()
