@@ -3338,7 +3338,7 @@ INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (74,'State C
 INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (75,'Station','General','Show');
 INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (76,'Truck No','General','Show');
 INSERT INTO [tblGroupMaster] ([SL],[Name],[Groupp],[Status]) VALUES (77,'Unit','General','Show');
--- The states with their GST codes, as the program's StateCode routine (ModFunction.3.vb) names them.
+-- The states with their GST codes, as the program's StateCode routine (ModFunction.StateCodeNumToWord.vb) names them.
 INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000001','Andaman And Nicobar Island','State Code','35');
 INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000002','Andhra Pradesh (New)','State Code','37');
 INSERT INTO [tblGeneralMaster] ([Id],[Name],[Groupp],[C1]) VALUES ('G0000003','Andhra Pradesh (Old)','State Code','28');
