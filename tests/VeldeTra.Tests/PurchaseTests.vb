@@ -362,8 +362,8 @@ Public Class PurchaseTests
         Click(f, "cmdSave")
     End Sub
 
-    ''' <summary>The notes: their book, a batch of stock and the bills they are set against.</summary>
-    Private Shared Sub Notes(book As String)
+    ''' <summary>What both notes need: the Invoice series, the rights, a batch of stock and the bills they are set against.</summary>
+    Private Shared Sub Notes()
         Company()
         SDF = "Invoice" : StockMaintenance = "True"
         CreditNoteNew = "True" : CreditNoteDelete = "True" : CreditNotePrint = "True" : CreditNoteAdjust = "True"
@@ -397,7 +397,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub CreditNoteIsSavedAdjustedPrintedAndDeleted()
-        Notes("Credit Note")
+        Notes()
         Dim f As New frmCreditNote
         Note(f, "SHYAM STORES")
         Assert.Equal("I00001", Find(Of TextBox)(f, "txtInvNo").Text)
@@ -419,7 +419,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub CreditNoteGoesWhenItsOnlyLineIsCancelled()
-        Notes("Credit Note")
+        Notes()
         Dim f As New frmCreditNote
         Note(f, "SHYAM STORES")
         Click(f, "cmdCancel")
@@ -432,7 +432,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub CreditNoteChargesExciseAsAPercentOfTheAmount()
-        Notes("Credit Note")
+        Notes()
         GST = "False" : SchemeDisc = "Rupees on Qty"
         getSQLResult("Update tblStockMaster set Exice='10' where BatchId='B0000001'", False)
         Dim f As New frmCreditNote
@@ -443,7 +443,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub DebitNoteIsSavedAdjustedPrintedAndDeleted()
-        Notes("Debit Note")
+        Notes()
         Dim f As New frmDebitNote
         Note(f, "RAM SUPPLIERS")
         Assert.Equal("I00001", Find(Of TextBox)(f, "txtInvNo").Text)
@@ -465,7 +465,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub DebitNoteGoesWhenItsOnlyLineIsCancelled()
-        Notes("Debit Note")
+        Notes()
         Dim f As New frmDebitNote
         Note(f, "RAM SUPPLIERS")
         Click(f, "cmdCancel")
@@ -478,7 +478,7 @@ Public Class PurchaseTests
 
     <Fact>
     Public Sub DebitNoteIsNotAdjustedAgainstAnotherSuppliersBill()
-        Notes("Debit Note")
+        Notes()
         getSQLResult("Insert into tblPurchaseMaster(PurNo,DF,Dated,AccountNo,AccountName) values('P00002','Purchase','" & Day & "','A0000009','OTHER SUPPLIER')", False)
         Dim f As New frmDebitNote
         Note(f, "RAM SUPPLIERS")
