@@ -1,9 +1,8 @@
 Partial Class frmFeeCollection
     Inherits System.Windows.Forms.Form
 
-    ' InitializeComponent of frmFeeCollection: no piece of the first commit held its layout code, so this
-    ' plain layout creates each control that the pieces declare and places it; the handlers join through
-    ' their Handles clauses.
+    ' InitializeComponent of frmFeeCollection: creates each control the form declares and places it;
+    ' the handlers join through their Handles clauses.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.gridView = New System.Windows.Forms.DataGrid
