@@ -66,7 +66,7 @@ Partial Public Class frmCashBook
         End If
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicControlRoom.Click
+    Private Sub PicControlRoom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicControlRoom.Click
         If CashBookControlRoom = "True" Then
 
         Else
