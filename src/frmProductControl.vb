@@ -28,7 +28,7 @@ Partial Public Class frmProductControl
 
     End Sub
 
-    Private Sub frmAccountControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmProductControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The table holds one settings row per Desc value: 'Show', 'Stop' and 'Text'. Each loader
         ' reads only the first row returned for its key.
         LoadShow("Select * from tblProductControl where Desc='Show'")
