@@ -1,12 +1,12 @@
 Imports System.Data.OleDb
 
+''' <summary>
+''' The leads of this CRM are the rows of tblCall, as frmCall keeps them, and their follow-ups
+''' the rows of tblCallFollowUp; the lead's Id is frmCall's: ValradorId, the date (ddMMyy) and
+''' the day's serial.
+''' </summary>
 Partial Class frmCRM
 
-    ''' <summary>
-    ''' The leads of this CRM are the rows of tblCall, as frmCall keeps them, and their follow-ups
-    ''' the rows of tblCallFollowUp; the lead's Id is frmCall's: ValradorId, the date (ddMMyy) and
-    ''' the day's serial.
-    ''' </summary>
     Private Sub ExecuteWithParameters(ByVal sql As String, ByVal ParamArray values() As Object)
         If conSoft.State = ConnectionState.Closed Then conSoft.Open()
         Dim cmd As New OleDbCommand(sql, conSoft)
