@@ -2,8 +2,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Ticket Create: the firm sends a support ticket to the vendor's server (tblTicketCreate), where
-''' frmReward lists it as Pending; the firm's own tickets are listed with their status and solution,
-''' and a solved ticket can be closed from here.
+''' frmReward lists it as Pending; the firm's own tickets are listed with their status and solution.
 ''' </summary>
 Public Class frmTicketCreate
     Dim mytable As DataTable
