@@ -32,14 +32,12 @@ Partial Class frmEmailMaster
         'lblTitle
         '
         Me.lblTitle.AutoSize = True
-        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTitle.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitle.ForeColor = System.Drawing.Color.Maroon
         Me.lblTitle.Location = New System.Drawing.Point(20, 15)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.TabIndex = 0
         Me.lblTitle.Text = "Email Master"
-        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTitle.ForeColor = System.Drawing.Color.Maroon
         '
         'Label1
         '
@@ -120,12 +118,11 @@ Partial Class frmEmailMaster
         '
         Me.lblMsg.AutoSize = True
         Me.lblMsg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblMsg.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblMsg.ForeColor = System.Drawing.Color.Red
         Me.lblMsg.Location = New System.Drawing.Point(20, 205)
         Me.lblMsg.Name = "lblMsg"
         Me.lblMsg.TabIndex = 9
         Me.lblMsg.Text = ""
-        Me.lblMsg.ForeColor = System.Drawing.Color.Red
         '
         'frmEmailMaster
         '

@@ -41,14 +41,12 @@ Partial Class frmPrintingMaster
         'lblTitle
         '
         Me.lblTitle.AutoSize = True
-        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTitle.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitle.ForeColor = System.Drawing.Color.Maroon
         Me.lblTitle.Location = New System.Drawing.Point(20, 15)
         Me.lblTitle.Name = "lblTitle"
         Me.lblTitle.TabIndex = 0
         Me.lblTitle.Text = "Printing Master"
-        Me.lblTitle.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblTitle.ForeColor = System.Drawing.Color.Maroon
         '
         'Label1
         '
@@ -194,12 +192,11 @@ Partial Class frmPrintingMaster
         '
         Me.lblMsg.AutoSize = True
         Me.lblMsg.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblMsg.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.lblMsg.ForeColor = System.Drawing.Color.Red
         Me.lblMsg.Location = New System.Drawing.Point(320, 295)
         Me.lblMsg.Name = "lblMsg"
         Me.lblMsg.TabIndex = 16
         Me.lblMsg.Text = ""
-        Me.lblMsg.ForeColor = System.Drawing.Color.Red
         '
         'gridView
         '
