@@ -68,9 +68,7 @@ Partial Public Class frmSales2Jewelry
             Dim RCS1 As New CryGS_101CS1
             Dim R101Z As New CryGS_101Z
             Dim R102 As New CryGS_102
-            ' The variable is named R104A but holds the 102A layout. PrintNo "102A" selects it
-            ' below.
-            Dim R104A As New CryGS_102A
+            Dim R102A As New CryGS_102A
             Dim R102R1 As New CryGS_102R1
             Dim R103 As New CryGS_103
             Dim R103A As New CryGS_103A
@@ -182,9 +180,8 @@ Partial Public Class frmSales2Jewelry
                     R102R1.Database.Tables(0).SetDataSource(myDataSet)
                     frmRpt.CRV1.ReportSource = R102R1
                 ElseIf PrintNo = "102A" Then
-                    ' "102A" maps to R104A.
-                    R104A.Database.Tables(0).SetDataSource(myDataSet)
-                    frmRpt.CRV1.ReportSource = R104A
+                    R102A.Database.Tables(0).SetDataSource(myDataSet)
+                    frmRpt.CRV1.ReportSource = R102A
                 ElseIf PrintNo = "102" Then
                     R102.Database.Tables(0).SetDataSource(myDataSet)
                     frmRpt.CRV1.ReportSource = R102
