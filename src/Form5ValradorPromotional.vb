@@ -13,7 +13,7 @@ Public Class Form5ValradorPromotional
     Dim Branch As String
     Dim BranchCode As String
 
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form5ValradorPromotional_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblMsg.Text = ""
         txtQuery.Focus()
     End Sub

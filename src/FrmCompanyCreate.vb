@@ -382,7 +382,7 @@ Public Class frmCompanyCreate
     ''' Opens every field for entry and sets all CompanyStop flags to True. Enter navigation
     ''' therefore visits every visible field until LoadStop changes the flags.
     ''' </summary>
-    Private Sub frmCompany_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCompanyCreate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblPhoto.Text = ""
         CompanyStopPrefix = True
         CompanyStopProprietor = True
@@ -1133,7 +1133,7 @@ Public Class frmCompanyCreate
     Private Sub PicRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicRefresh.Click
         ' Running the load handler again unlocks every field, resets the flags and overwrites both
         ' year boxes with the defaults.
-        frmCompany_Load(Me, e)
+        frmCompanyCreate_Load(Me, e)
     End Sub
 
     ''' <summary>

@@ -1,6 +1,6 @@
 Public Class frmAcWiseSalesSummary1
     Dim xx, yy As String
-    Private Sub frmAcWiseSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAcWiseSalesSummary1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dtpFrom.Value = MDIForm2.dtpFYear1.Value
         dtpTo.Value = MDIForm2.dtpToday.Text
         FillCombo(cboCategory, conSoft, "select Name from tblGroupMaster where Groupp='Account' and Status='Show' order by SL", "Name", "")

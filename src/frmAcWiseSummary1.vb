@@ -1,6 +1,6 @@
 Public Class frmAcWiseSummary1
 
-    Private Sub frmAcWiseSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAcWiseSummary1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DtpDate1.Value = MDIForm2.dtpToday.Text
         FillCombo(cboCategory, conSoft, "select Name from tblGroupMaster where Groupp='Account' and Status='Show' order by SL", "Name", "")
         cboCategory.Text = "Sundry Debtors"

@@ -23,7 +23,7 @@ Public Class frmBookCirculation
     ''' <summary>
     ''' MaxCode followed by loadindividual shows the most recent issue when the form opens.
     ''' </summary>
-    Private Sub frmBookIssue_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBookCirculation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MaxCode()
         loadindividual("select * from tblBookCirculation where IssueNo=? ", txtIssueNo.Text)
         cmdSave.Enabled = False

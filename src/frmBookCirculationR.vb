@@ -46,7 +46,7 @@ Public Class frmBookCirculationR
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub frmCirculationReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBookCirculationR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Items.Text = ""
         rdoPending.Checked = True
         ' The default range is today only.

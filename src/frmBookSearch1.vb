@@ -12,7 +12,7 @@ Public Class frmBookSearch1
     Private nonNumberEntered As Boolean = False
 
 
-    Private Sub frmBookSearch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBookSearch1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MsgBox("Ok")
         Items.Text = ""
     End Sub

@@ -16,7 +16,7 @@ Public Class frmCRM
     Dim GroupId As String
     Dim mytable3 As DataTable
 
-    Private Sub frmGeneralMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCRM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The designer sets this text to "lblMsg", so it is cleared before the form is first
         ' shown.
         lblMsg.Text = ""

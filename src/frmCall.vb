@@ -35,7 +35,7 @@ Public Class frmCall
     ''' Load ensures tblControl holds an ValradorId and a user name, asking once and storing them. It
     ''' then shows the row with the highest Id, with all fields locked.
     ''' </summary>
-    Private Sub frmGeneralMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCall_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ReadOnlyPanel1(True)
         EnabledTruePanel1(False)

@@ -17,7 +17,7 @@ Public Class frmCallFollowUp
     Dim Id As String
     Dim GroupId As String
     Dim mytable3 As DataTable
-    Private Sub frmGeneralMaster_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCallFollowUp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ReadOnlyPanel1(True)
         EnabledTruePanel1(False)

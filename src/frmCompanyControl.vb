@@ -15,7 +15,7 @@ Public Class frmCompanyControl
         End If
     End Sub
 
-    Private Sub frmAccountControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCompanyControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' tblCompanyControl keeps one row per setting kind, keyed by Desc as Show, Stop or Text,
         ' with one column per company field. Each loader reads only the first matching row. If
         ' none matches, the controls keep their designer values.

@@ -8,7 +8,7 @@ Public Class frmCompanyWiseReports
         Return Replace(value, "'", "''")
     End Function
 
-    Private Sub FrmCompanyWiseSales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCompanyWiseReports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblItems.Text = ""
         lblQty.Text = ""
         lblFree.Text = ""

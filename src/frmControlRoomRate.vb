@@ -12,7 +12,7 @@ Public Class frmControlRoomRate
     Dim flagInsert As Boolean = False
     Dim nonNumberEntered As Boolean = False
 
-    Private Sub FrmParameter_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmControlRoomRate_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         loadControl("Select * from tblControl")
         ' The designer gives lblMsg the placeholder text "lblMsg", so it is cleared here.
         lblMsg.Text = ""

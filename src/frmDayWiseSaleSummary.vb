@@ -100,7 +100,7 @@ Public Class frmDayWiseSaleSummary
         cboDetailsFrom.DroppedDown = True
     End Sub
 
-    Private Sub frmDayWiseSales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmDayWiseSaleSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' With SecurityAlert set, groups marked Hide or No are also left out.
         If SecurityAlert = "Yes" Then
             FillCombo(cboDetailsFrom, conSoft, "Select Name from tblGroupMaster where Groupp='Sales' and Status<>'Close' and Status<>'Hide' and Status<>'No' order by Name ", "Name", "")

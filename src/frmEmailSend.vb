@@ -3,7 +3,7 @@ Public Class frmEmailSend
     Dim Email As New MailMessage
     Dim FlagEmail As Boolean = False
 
-    Private Sub EmailSend_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEmailSend_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtTo.Text = LCase(txtTo.Text)
         mytable = getSQLResult("Select * from tblEmailMaster", False)
         ' Only the first row is used; with none, the designer demo values stay.

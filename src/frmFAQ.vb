@@ -1,6 +1,6 @@
 Public Class frmFAQ
 
-    Private Sub FAQ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFAQ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This clears the designer text "lblMsg" so no placeholder shows at start.
         lblMsg.Text = ""
         Clear()

@@ -17,7 +17,7 @@ Partial Public Class frmFeeCollection
     ''' show only from the label texts LoadHead writes. The receipt query reads txtEntryNo.Text as
     ''' it stands after MaxCode has run, so keep that query after MaxCode.
     ''' </summary>
-    Private Sub frmFeeBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFeeCollection_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadHead("SELECT * FROM tblFeeHead")
         Visible()
         WriteAllow()

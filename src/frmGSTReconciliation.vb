@@ -186,7 +186,7 @@ Partial Public Class frmGSTReconciliation
     Dim VATValue, Category, GST, PurNo, VatOn As String
     Dim FlagGSTIN As Boolean = False
 
-    Private Sub frmGSTReports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGSTReconciliation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' When SecurityAlert is "Yes", books whose status is Hide or No are also left out of the
         ' list.
         If SecurityAlert = "Yes" Then

@@ -9,7 +9,7 @@ Public Class frmGSTSummary
     Dim GSTIN, InvNo, Dated, StateCode, StateAndStateCode, Value, HSNCode, TaxableValue, IGSTRate As String
     Dim IGSTOn, IGSTAmt, CGSTRate, CGSTOn, CGSTAmt, SGSTRate, SGSTOn, SGSTAmt, CessOn As String
     Dim CessAmt, VATValue, Category, GST, PurNo As String
-    Private Sub frmGSTReports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGSTSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If SecurityAlert = "Yes" Then
             ' When SecurityAlert is "Yes", groups and accounts with status Hide are also left out
             ' of the lists.

@@ -140,7 +140,7 @@ Public Class frmGSTSummaryDayWise
         cboDetailsFrom.DroppedDown = True
     End Sub
 
-    Private Sub frmDayWiseSales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGSTSummaryDayWise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' When SecurityAlert is "Yes", series with status Hide or No are also left out.
         If SecurityAlert = "Yes" Then
             FillCombo(cboDetailsFrom, conSoft, "Select Name from tblGroupMaster where Groupp='Sales' and Status<>'Close' and Status<>'Hide' and Status<>'No' order by Name ", "Name", "")

@@ -48,7 +48,7 @@ Public Class frmGSTSummaryRateWise
         Return Replace(s, "'", "''")
     End Function
 
-    Private Sub frmGSTReports_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGSTSummaryRateWise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If SecurityAlert = "Yes" Then
             ' When SecurityAlert is "Yes", groups with status Hide or No are left out as well as
             ' Close ones. The same lists are rebuilt when the user picks Sales or Purchase.

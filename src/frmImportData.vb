@@ -1380,7 +1380,7 @@ Public Class frmImportData
 
     End Sub
 
-    Private Sub frmDeleteAllData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImportData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblMsg.Text = ""
         ChkSales.Checked = True
         ChkPurchase.Checked = True

@@ -235,7 +235,7 @@ Public Class frmImportFromExcel
         End Try
     End Sub
 
-    Private Sub frmImportData_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmImportFromExcel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblMsg.Text = ""
     End Sub
 

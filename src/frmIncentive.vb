@@ -176,7 +176,7 @@ Public Class frmIncentive
 
     End Sub
 
-    Private Sub frmLedger_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmIncentive_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The default period is a single day: today.
         dtpDate1.Value = Today
         dtpDate2.Value = Today

@@ -569,7 +569,7 @@ Public Class frmInsurancePayoutReports
         End Try
     End Sub
 
-    Private Sub frmLedger_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInsurancePayoutReports_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Creditor is the default group, which decides both the account list and which side bank
         ' amounts go to in Opening.
         rdoCreditor.Checked = True

@@ -149,7 +149,7 @@ Public Class frmLetter
             Me.Dispose()
         End If
     End Sub
-    Private Sub frmCompany_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLetter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblMsg.Text = ""
 
         txtRefNo.ReadOnly = True

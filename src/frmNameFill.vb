@@ -38,7 +38,7 @@ Public Class frmNameFill
     Private Function SqlText(ByVal value As String) As String
         Return Replace(value, "'", "''")
     End Function
-    Private Sub frmMarksReady_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNameFill_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblMsg.Text = ""
         FillCombo(cboClass, conSoft, "select Class from tblClass " & " order by Id", "Class", "")
         cboClass.Focus()

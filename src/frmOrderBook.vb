@@ -86,7 +86,7 @@ Public Class frmOrderBook
     ''' MoveLast must run first, because fillgrid and loadindividualSubmit both key on txtInvNo.
     ''' With no orders, txtInvNo is empty and the screen is cleared.
     ''' </summary>
-    Private Sub frmStockStatement_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmOrderBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         MoveLast()
         OnlyRead(True)
         fillgrid()

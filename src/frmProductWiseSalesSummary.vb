@@ -94,7 +94,7 @@ Public Class frmProductWiseSalesSummary
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub frmDailySaleProfit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmProductWiseSalesSummary_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblPayble.Text = ""
         lblProfit.Text = ""
         DtpDate1.Value = Today

@@ -3,7 +3,7 @@ Public Class frmRegisterNewStoneChips
     Private reportdaStudent As OleDbDataAdapter
 
 
-    Private Sub frmRegisterNew_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRegisterNewStoneChips_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' Accounts with Status 'Close' are always left out. Those marked 'Hide' are left out only

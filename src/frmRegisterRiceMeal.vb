@@ -15,7 +15,7 @@ Public Class frmRegisterRiceMeal
     ''' Loads the choices for the default Sales option. The same lists are reloaded in
     ''' rdoSales_Click, so keep the two in step.
     ''' </summary>
-    Private Sub frmRegister_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmRegisterRiceMeal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' With SecurityAlert "Yes", rows marked Hide are left out as well as Close ones; otherwise
         ' only Close rows are excluded.

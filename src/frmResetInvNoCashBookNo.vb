@@ -115,7 +115,7 @@ Public Class frmResetInvNoCashBookNo
         Var6 = Var2 + Var1
     End Sub
 
-    Private Sub frmDeleteAllData_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmResetInvNoCashBookNo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' When SecurityAlert is "Yes", groups with status Hide are also left out.
         If SecurityAlert = "Yes" Then
             FillCombo(cboDetailsFrom, conSoft, "Select Name from tblGroupMaster where Groupp='Sales' and Status<>'Close' and Status<>'Hide' and Status<>'No' order by Name ", "Name", "")

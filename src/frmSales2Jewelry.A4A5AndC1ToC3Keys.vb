@@ -191,7 +191,7 @@ Partial Public Class frmSales2Jewelry
     ''' that Load performs happens again.
     ''' </summary>
     Private Sub PicRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicRefresh.Click
-        FrmSales2_Load(Me, e)
+        frmSales2Jewelry_Load(Me, e)
     End Sub
 
 #End Region

@@ -12,7 +12,7 @@ Partial Public Class frmSales2Jewelry
     ''' Every setup step runs inside one Try, so the first failure shows its message and skips all
     ''' later steps, including the date limits and the last-invoice display.
     ''' </summary>
-    Private Sub FrmSales2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSales2Jewelry_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
             ' With SecurityAlert set to "Yes", groups whose Status is 'Hide' are also left out of

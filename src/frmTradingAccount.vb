@@ -74,7 +74,7 @@ Public Class frmTradingAccount
     Dim Total4 As String
     Dim NetProfit As String
     Dim NetLoss As String
-    Private Sub frmTradingAc_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTradingAccount_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
     End Sub

@@ -4,7 +4,7 @@ Public Class frmUpdateNow
     Dim RemoteVerson As String
     Dim LocalVerson As String
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmUpdateNow_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call StartingConnection()
 
         mytable = getSQLResultStart("Select SoftCode,YearCode,DBLocation from tblUser", False)

@@ -293,7 +293,7 @@ Public Class frmVat
         End Try
     End Sub
 
-    Private Sub frmLedger_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmVat_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Today must fall between the pickers' MinDate and MaxDate, or setting Value throws.
         DtpDate1.Value = Today()
         dtpDate2.Value = Today()
