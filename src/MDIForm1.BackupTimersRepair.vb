@@ -516,7 +516,7 @@ Partial Public Class MDIForm1
         End If
     End Sub
 
-    Private Sub MDIForm_MenuStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MenuStart
+    Private Sub MDIForm1_MenuStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MenuStart
         ' Opening a menu restarts the status-bar cycle at the date and Lime colour.
         kount = 0
     End Sub

@@ -6,7 +6,7 @@ Imports System.Management
 Partial Public Class MDIForm1
     Inherits System.Windows.Forms.Form
 
-    Private Sub MDIForm_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub MDIForm1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Try
             MsgBox("MDI First")
             ' An empty registration number marks the title with a trial suffix. The registration

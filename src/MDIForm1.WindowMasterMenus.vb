@@ -74,23 +74,23 @@ Partial Public Class MDIForm1
         frmCompany.Show()
     End Sub
 
-    Private Sub MDIForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub MDIForm1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         ' Mouse clicks and input language changes reset kount, while key events reset Kount1. Each
         ' counter is cleared only by its own kind of input.
         kount = 0
     End Sub
 
-    Private Sub MDIForm_InputLanguageChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.InputLanguageChangedEventArgs) Handles Me.InputLanguageChanged
+    Private Sub MDIForm1_InputLanguageChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.InputLanguageChangedEventArgs) Handles Me.InputLanguageChanged
         kount = 0
     End Sub
 
-    Private Sub MDIForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MDIForm1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyDown and KeyPress both clear Kount1, so a single keystroke resets it twice. This is
         ' harmless because the value is only set to zero.
         Kount1 = 0
     End Sub
 
-    Private Sub MDIForm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub MDIForm1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Kount1 = 0
     End Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class MDIForm2
     Inherits System.Windows.Forms.Form
 
-    Private Sub MDIForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MDIForm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim rightsLoaded As Boolean = False
         Try
 

@@ -361,7 +361,7 @@ Partial Public Class MDIForm2
 
     End Sub
 
-    Private Sub MDIForm_MenuStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MenuStart
+    Private Sub MDIForm2_MenuStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MenuStart
         ' Opening a menu restarts the colour cycle from the first colour.
         kount = 0
     End Sub

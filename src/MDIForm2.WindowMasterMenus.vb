@@ -73,21 +73,21 @@ Partial Public Class MDIForm2
         My.Forms.frmCompany.Show()
     End Sub
 
-    Private Sub MDIForm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub MDIForm2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         ' A mouse click or an input-language change resets kount, while the key events below reset
         ' Kount1 instead.
         kount = 0
     End Sub
 
-    Private Sub MDIForm_InputLanguageChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.InputLanguageChangedEventArgs) Handles Me.InputLanguageChanged
+    Private Sub MDIForm2_InputLanguageChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.InputLanguageChangedEventArgs) Handles Me.InputLanguageChanged
         kount = 0
     End Sub
 
-    Private Sub MDIForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MDIForm2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Kount1 = 0
     End Sub
 
-    Private Sub MDIForm_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub MDIForm2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Kount1 = 0
     End Sub
 

@@ -61,7 +61,7 @@ Public Class AdminTests
         ' The menus open their screens as MDI children, so the main menu's window is shown; its Load,
         ' which checks the licence of a registered install, is left out here.
         Dim load = GetType(Form).GetEvent("Load")
-        load.RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "MDIForm_Load"))
+        load.RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "MDIForm2_Load"))
         m.Show()
         FYear = "2627" : FYear2 = "2627" : RNo2 = "" : FirmName = "STAR TRADERS"
         UserName = "Admin" : Password = "admin" : HighSecurityPassword = "" : SecurityAlert = "No"

@@ -85,7 +85,7 @@ Public Class MenuTests
         CType(m.Controls.Find("dtpFYear2", True)(0), Object).Value = New Date(2027, 3, 31)
         CType(m.Controls.Find("dtpToday", True)(0), Object).Value = New Date(2026, 12, 15)
         ' The main menu's Load checks the licence of a registered install; it is left out here.
-        GetType(Form).GetEvent("Load").RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "MDIForm_Load"))
+        GetType(Form).GetEvent("Load").RemoveEventHandler(m, [Delegate].CreateDelegate(GetType(EventHandler), m, "MDIForm2_Load"))
         m.Show()
         ' The rights the Load would load for the signed-in first user (earlier tests may have changed them).
         GetType(MDIForm2).GetMethod("loadUserRights", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {"Select * from tblUserRights where UserId='U0000001'"})

@@ -76,7 +76,7 @@ Public Class NetworkTests
     Private Shared Function Menu() As MDIForm2
         FreshCompany()
         Dim m = DefaultInstance(Of MDIForm2)()
-        RemoveHandler m.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), m, "MDIForm_Load"), EventHandler)
+        RemoveHandler m.Load, CType([Delegate].CreateDelegate(GetType(EventHandler), m, "MDIForm2_Load"), EventHandler)
         m.Show()
         FYear = "2627" : RNo = "7" : FirmName = "STAR TRADERS" : FirmCity = "PATNA"
         UserName = "Admin" : Password = "admin" : ExitAlert = "False" : BackupOnline = ""
