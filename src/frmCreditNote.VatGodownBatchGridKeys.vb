@@ -261,7 +261,7 @@ Partial Public Class frmCreditNote
             txtCases.Focus()
         End If
     End Sub
-    Private Sub frmSales_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub frmCreditNote_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
     End Sub
     Private Sub txtPermitNo_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPermitNo.KeyDown

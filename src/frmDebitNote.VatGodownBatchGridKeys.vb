@@ -286,7 +286,7 @@ Partial Public Class frmDebitNote
         If e.KeyCode = Keys.Up Then txtCases.Focus()
     End Sub
 
-    Private Sub frmSales_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub frmDebitNote_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
     End Sub
 
