@@ -1,4 +1,0 @@
-Partial Class frmCashBook
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,5 +1,0 @@
-Partial Public Class frmCreditNote
-    Inherits System.Windows.Forms.Form
-#Region " Windows Form Designer generated code "
-#End Region
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmUserRights
-    Inherits System.Windows.Forms.Form
-
-End Class
