@@ -237,7 +237,7 @@ Partial Module ModFunction
     ''' <summary>
     ''' The query must return one number, such as a COUNT. Any value above zero counts as existing.
     ''' </summary>
-    Public Function isidexist(ByVal strquery As String) As Boolean
+    Public Function isidexist(ByVal strquery As String, ByVal ParamArray values() As Object) As Boolean
         Dim strValue As String
         Dim cmd As OleDbCommand
 
@@ -245,6 +245,9 @@ Partial Module ModFunction
         ' theirs instead.
         If conSoft.State = ConnectionState.Closed Then conSoft.Open()
         cmd = New OleDbCommand(strquery, conSoft)
+        For Each value As Object In values
+            cmd.Parameters.AddWithValue("?", If(CStr(value), ""))
+        Next
         strValue = cmd.ExecuteScalar()
         cmd.Dispose()
 

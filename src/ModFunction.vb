@@ -762,6 +762,18 @@ Partial Module ModFunction
         End Try
     End Function
 
+    ''' <summary>
+    ''' Runs cmdSqlText as getSQLResult does, with each value bound as text, in order, to its ? mark.
+    ''' </summary>
+    Public Function getSQLResult(ByVal cmdSqlText As String, ByVal initFlag As Boolean, ByVal ParamArray values() As Object) As System.Data.DataTable
+        sqlCmd.Parameters.Clear()
+        For Each value As Object In values
+            sqlCmd.Parameters.AddWithValue("?", If(CStr(value), ""))
+        Next
+        getSQLResult = getSQLResult(cmdSqlText, initFlag)
+        sqlCmd.Parameters.Clear()
+    End Function
+
     Public Function getSQLResultWithSQL(ByVal cmdSqlText As String, Optional ByVal initFlag As Boolean = False) As System.Data.DataTable
         Try
             Dim dt As New DataTable
