@@ -9,7 +9,7 @@ Public Class FormAddMobileNo
 
     Private Sub cmdGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdGo.Click
         'chk password validity
-        If txtPassword.Text <> "9999999999" Then
+        If txtPassword.Text <> My.Settings.MobileNoPassword Then
             MsgBox("Invalid Password")
             txtPassword.Focus()
             Exit Sub

@@ -34,7 +34,7 @@ Partial Public Class MDIForm
         ' Cancelling the box returns an empty string, which never matches, so nothing opens.
         Var1 = InputBox("Please enter Password")
 
-        If Var1 = "121" Then
+        If Var1 = My.Settings.AdminServerUpdateCode Then
             ' Shown modally and with no MdiParent, because a modal dialog cannot be an MDI child.
             LatestUpdateInServer.ShowDialog()
         End If

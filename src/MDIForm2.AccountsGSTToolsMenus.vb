@@ -469,15 +469,15 @@ Partial Public Class MDIForm2
     ''' </summary>
     Private Sub mnuAdmin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAdmin.Click
         Var1 = InputBox("Please enter Password")
-        If Var1 = "121" Then
+        If Var1 = My.Settings.AdminServerUpdateCode Then
             ' These two forms open modally and block the main window until they are closed.
             LatestUpdateInServer.ShowDialog()
-        ElseIf Var1 = "122" Then
+        ElseIf Var1 = My.Settings.AdminMobileNoCode Then
             FormAddMobileNo.ShowDialog()
-        ElseIf Var1 = "121121" Then
+        ElseIf Var1 = My.Settings.AdminPromotionalCode Then
             Form5ValradorPromotional.MdiParent = Me
             Form5ValradorPromotional.Show()
-        ElseIf Var1 = "112233" Then
+        ElseIf Var1 = My.Settings.AdminCallCode Then
             frmCall.MdiParent = Me
             frmCall.Show()
         End If

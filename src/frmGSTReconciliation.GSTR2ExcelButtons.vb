@@ -195,7 +195,7 @@ Partial Public Class frmGSTReconciliation
         ' Cancelling the box returns an empty string, which fails the comparison, so no update
         ' runs.
         Ans = InputBox("PLease enter password")
-        If Ans <> "1122334455" Then
+        If Ans <> My.Settings.GSTINUpdatePassword Then
             MsgBox("Invalid Password")
             Exit Sub
         End If

@@ -146,6 +146,78 @@ Namespace My
                 Return CType(Me("SMSGateway"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("121")>  _
+        Public ReadOnly Property AdminServerUpdateCode() As String
+            Get
+                Return CType(Me("AdminServerUpdateCode"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("122")>  _
+        Public ReadOnly Property AdminMobileNoCode() As String
+            Get
+                Return CType(Me("AdminMobileNoCode"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("121121")>  _
+        Public ReadOnly Property AdminPromotionalCode() As String
+            Get
+                Return CType(Me("AdminPromotionalCode"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("112233")>  _
+        Public ReadOnly Property AdminCallCode() As String
+            Get
+                Return CType(Me("AdminCallCode"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("9999999999")>  _
+        Public ReadOnly Property MobileNoPassword() As String
+            Get
+                Return CType(Me("MobileNoPassword"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1122334455")>  _
+        Public ReadOnly Property GSTINUpdatePassword() As String
+            Get
+                Return CType(Me("GSTINUpdatePassword"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("FTP_USER")>  _
+        Public ReadOnly Property BackupFtpUser() As String
+            Get
+                Return CType(Me("BackupFtpUser"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("FTP_PASSWORD")>  _
+        Public ReadOnly Property BackupFtpPassword() As String
+            Get
+                Return CType(Me("BackupFtpPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
