@@ -34,7 +34,7 @@ Public Class frmBackupOnline
                 BackupName = BackupOnline + "//" + BackupName
             End If
 
-            My.Computer.Network.UploadFile(FirstBackupLocation, "ftp://www.backup-host.example//httpdocs//Backup//" & BackupName & ".Accdb", "FTP_USER", "FTP_PASSWORD", True, 500)
+            My.Computer.Network.UploadFile(FirstBackupLocation, "ftp://www.backup-host.example//httpdocs//Backup//" & BackupName & ".Accdb", My.Settings.BackupFtpUser, My.Settings.BackupFtpPassword, True, 500)
             SMSMessage = "Backup " + YearCode + Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Sent By " + FirmName + ", " + FirmCity + Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Contoso Systems"
             SMSTempId = "SMS_TEMPLATE_ID"
             SMSMobileNo = "9000000000"
@@ -43,7 +43,7 @@ Public Class frmBackupOnline
                 If BackupOnline <> "" Then
                     BackupName = BackupOnline + "//" + SoftCode + " " + YearCode
                 End If
-                My.Computer.Network.UploadFile(FirstBackupLocation, "ftp://www.backup-host.example//httpdocs//Backup//" & BackupName & ".Accdb", "FTP_USER", "FTP_PASSWORD", True, 500)
+                My.Computer.Network.UploadFile(FirstBackupLocation, "ftp://www.backup-host.example//httpdocs//Backup//" & BackupName & ".Accdb", My.Settings.BackupFtpUser, My.Settings.BackupFtpPassword, True, 500)
                 SMSMessage = "Backup " + YearCode + Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Sent By " + FirmName + ", " + FirmCity + Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Contoso Systems"
                 SMSTempId = "SMS_TEMPLATE_ID"
                 SMSMobileNo = AdminMobileNo
