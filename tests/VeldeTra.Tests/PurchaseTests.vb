@@ -464,6 +464,17 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub DebitNoteToASupplierWithAnApostropheIsSaved()
+        Notes()
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr,CreditLimit,CreditDays,LockingDays,BillsForLocking) values('A0000003','D''SOUZA TRADERS','Sundry Creditors','N','Show','Main Road','Patna','Local','Bihar','Yes','0','0','0','30','0','0')", False)
+        Dim f As New frmDebitNote
+        Note(f, "D'SOUZA TRADERS")
+        Assert.Equal("D'SOUZA TRADERS", CStr(Scalar("Select AccountName from tblDebitNoteDetails where InvNo='I00001' and BatchId='B0000001'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub DebitNoteGoesWhenItsOnlyLineIsCancelled()
         Notes()
         Dim f As New frmDebitNote
