@@ -1006,6 +1006,25 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub JewelleryInvoiceForAnAccountWithAnApostropheIsSavedWithItsDues()
+        Company()
+        CompanyNature = "Jewelry Wholesale / Distributor"
+        GeneralEntry("Group", "Medicine")
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,CreditLimit,LockingDays,BillsForLocking,CreditDays,ODr,OCr) values('A0000003','D''SOUZA JEWELLERS','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0','0','0','0','0')", False)
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2Jewelry)())
+        Raise(f, "cboAccountName_GotFocus")
+        SetText(f, "cboAccountName", "D'SOUZA JEWELLERS")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        SetText(f, "cboGroupp", "Medicine")
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Assert.Equal("D'SOUZA JEWELLERS", CStr(Scalar("Select AccountName from tblSalesDetails2 where AccountNo='A0000003'")))
+        Assert.Equal("D'SOUZA JEWELLERS", CStr(Scalar("Select AccountName from tblSalesMaster2 where AccountNo='A0000003'")))
+        Assert.Equal("D'SOUZA JEWELLERS", CStr(Scalar("Select AccountName from tblDuesMaster where AccountNo='A0000003'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub JewelleryScreenLineWithBothBonusesZeroIsChargedAtItsRate()
         Company()
         GeneralEntry("Group", "Medicine")
