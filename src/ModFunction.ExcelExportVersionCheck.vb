@@ -143,7 +143,7 @@ Partial Module ModFunction
         End Using
     End Sub
     Private Sub Downloader()
-        RemoteFile = "http://erp-updates.example/Update/Update.zip"
+        RemoteFile = "https://erp-updates.example/Update/Update.zip"
         Dim str As String = Application.StartupPath() & "\Download"
         If str.EndsWith("\") = False Then
             str = str + "\"

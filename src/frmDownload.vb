@@ -149,7 +149,7 @@ Public Class frmDownload
     End Sub
     Private Sub GSTR1_2022()
         Try
-            Var1 = "http://downloads.example/Download/GSTR1_2022.xlsx"
+            Var1 = "https://downloads.example/Download/GSTR1_2022.xlsx"
             Var2 = AppStartupPath + "\GST Reports\GSTR1_2022.xlsx"
             My.Computer.Network.DownloadFile(Var1, Var2, Nothing, Nothing, True, 5000, True)
             lblMsg.Text = "Success"
@@ -159,7 +159,7 @@ Public Class frmDownload
     End Sub
     Private Sub GSTR1_2025()
         Try
-            Var1 = "http://downloads.example/Download/GSTR1_2025.xlsx"
+            Var1 = "https://downloads.example/Download/GSTR1_2025.xlsx"
             Var2 = AppStartupPath + "\GST Reports\GSTR1_2025.xlsx"
             My.Computer.Network.DownloadFile(Var1, Var2, Nothing, Nothing, True, 5000, True)
             lblMsg.Text = "Success"
@@ -168,7 +168,7 @@ Public Class frmDownload
         End Try
     End Sub
     Private Sub Downloader()
-        RemoteFile = "http://downloads.example/Update/Update.zip"
+        RemoteFile = "https://downloads.example/Update/Update.zip"
         Dim mf As String = Application.StartupPath + "\Download"
         If Not mf.EndsWith("\") Then mf = mf + "\"
         LocalFile = mf + "Update.zip"

@@ -20,7 +20,7 @@ Partial Public Class frmGSTReports
             If System.IO.File.Exists(FileNameDisSour) Then
             Else
                 If My.Computer.Network.IsAvailable Then
-                    Var3 = "http://downloads.example/Download/GSTR1_2022.xlsx"
+                    Var3 = "https://downloads.example/Download/GSTR1_2022.xlsx"
                     Var4 = AppStartupPath & "\GST Reports\GSTR1_2022.xlsx"
                     My.Computer.Network.DownloadFile(Var3, Var4, Nothing, Nothing, True, 5000, True)
                 Else
@@ -69,7 +69,7 @@ Partial Public Class frmGSTReports
             If System.IO.File.Exists(FileNameDisSour) Then
             Else
                 If My.Computer.Network.IsAvailable Then
-                    Var3 = "http://downloads.example/Download/GSTR1_2025.xlsx"
+                    Var3 = "https://downloads.example/Download/GSTR1_2025.xlsx"
                     Var4 = AppStartupPath & "\GST Reports\GSTR1_2025.xlsx"
                     My.Computer.Network.DownloadFile(Var3, Var4, Nothing, Nothing, True, 5000, True)
                 Else

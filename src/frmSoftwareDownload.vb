@@ -91,77 +91,77 @@ Public Class frmSoftwareDownload
 #Region "NetFramework"
     Private Sub NetFramework()
         FileName = "NetFrameWork2.0-32-bit.exe"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub AccessDatabaseEnginer()
         FileName = "AccessDatabaseEngine64-bit.exe"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub AnyDesk()
         FileName = "AnyDesk.exe"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub CrystalReports200532bit()
         FileName = "CrystalReport200532-bit.msi"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub CrystalReports200564bit()
         FileName = "CrystalReport200564-bit.msi"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub GSTR1OfflineTool2025()
         FileName = "GSTR1OfflineTool2025.rar"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub TeamViewer()
         FileName = "TeamViewer.exe"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub UltraViewer()
         FileName = "UltraViewer.exe"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub WindowsInstaller()
         FileName = "WindowsInstaller3.1.exe"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub WinRAR32bit()
         FileName = "WinRAR32-bit.exe"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()
     End Sub
     Private Sub WinRAR64bit()
         FileName = "WinRAR64-bit.exe"
-        RemoteFile = "http://software-portal.example/Download/" & FileName
+        RemoteFile = "https://software-portal.example/Download/" & FileName
         DownloadFile = Application.StartupPath + "\Download\" & FileName
         LocalFile = Application.StartupPath + "\Files/Softwares\" & FileName
         DownloadAndCopy()

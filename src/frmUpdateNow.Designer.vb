@@ -52,7 +52,7 @@ Partial Class frmUpdateNow
         Me.txtRemoteFile.Name = "txtRemoteFile"
         Me.txtRemoteFile.Size = New System.Drawing.Size(375, 20)
         Me.txtRemoteFile.TabIndex = 1
-        Me.txtRemoteFile.Text = "http://updates.example/Update/client/Soft.zip"
+        Me.txtRemoteFile.Text = "https://updates.example/Update/client/Soft.zip"
         Me.txtRemoteFile.Visible = False
         '
         'txtLocalFile

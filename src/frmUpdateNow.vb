@@ -23,8 +23,8 @@ Public Class frmUpdateNow
         mytable = getSQLResult("Select DownloadCode from tblControl", False)
         Prefix = mytable.Rows(0).Item(0).ToString
 
-        txtRemoteFile.Text = "http://updates.example/Update" & "/" & Prefix & "/" & "PATH.zip"
-        RemoteVerson = "http://updates.example/Update" & "/" & Prefix & "/" & "Version.txt"
+        txtRemoteFile.Text = "https://updates.example/Update" & "/" & Prefix & "/" & "PATH.zip"
+        RemoteVerson = "https://updates.example/Update" & "/" & Prefix & "/" & "Version.txt"
 
         Dim strPath As String
         strPath = Application.StartupPath & "\Download"
