@@ -1,5 +1,6 @@
-# The media host (media.example) over HTTPS: Debian python3's http.server, serving a folder on
-# 127.0.0.1 through TLS with a certificate and key that openssl made here (see README.md).
+# The media host (media.example) and the update and download hosts over HTTPS: Debian python3's
+# http.server, serving a folder on 127.0.0.1 through TLS with a certificate and key that openssl made
+# here (see README.md).
 # python3 MediaHost.py CERT KEY DIR [port]   (port 443 by default)
 import functools, http.server, ssl, sys
 

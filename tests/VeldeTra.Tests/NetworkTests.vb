@@ -1,8 +1,8 @@
 ' The network jobs: the backup e-mailed to the company, the reports e-mailed from frmEmailSend, the
-' online backup, a GST-return template and the audio prompts downloaded, each through its screen's own
-' code against a Debian server started on this machine for the test (aiosmtpd on port 25, pyftpdlib on
-' port 21, python's http.server on port 80, and over HTTPS on 443) at the host the program names, which
-' /etc/hosts points here.
+' online backup, a GST-return template, the audio prompts, the update and the software downloaded, each
+' through its screen's own code against a Debian server started on this machine for the test (aiosmtpd on
+' port 25, pyftpdlib on port 21, python's http.server over HTTPS on 443) at the host the program names,
+' which /etc/hosts points here.
 Imports System.IO
 Imports System.Reflection
 Imports System.Net.Sockets
@@ -71,6 +71,19 @@ Public Class NetworkTests
         Next
         Return Printed.ToString()
     End Function
+
+    ''' <summary>Serves the folder over HTTPS on 443 (MediaHost.py) as the media host and the update and download hosts, with a
+    ''' certificate for those names made here once and trusted by Mono for the user the tests run as; its subject is its own,
+    ''' as cert-sync drops an earlier certificate of the same subject.</summary>
+    Private Sub ServeTls(site As String)
+        Dim certs = Directory.CreateDirectory(Path.Combine(BinDir, "HostsCert")).FullName
+        Using p = Process.Start(New ProcessStartInfo("/bin/sh", "-c ""[ -f cert.pem ] || openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=media.example/O=" & Guid.NewGuid().ToString("N") &
+                                                     " -addext subjectAltName=DNS:media.example,DNS:updates.example,DNS:downloads.example,DNS:erp-updates.example,DNS:software-portal.example" &
+                                                     " -keyout key.pem -out cert.pem 2>/dev/null; cert-sync --user cert.pem >/dev/null""") With {.UseShellExecute = False, .WorkingDirectory = certs})
+            p.WaitForExit()
+        End Using
+        Serve(443, """" & Path.Combine(BinDir, "MediaHost.py") & """", """" & certs & "/cert.pem""", """" & certs & "/key.pem""", """" & site & """")
+    End Sub
 
     ''' <summary>The main menu, as the login leaves it, on a fresh company; its Load (the licence check) left out.</summary>
     Private Shared Function Menu() As MDIForm2
@@ -184,7 +197,7 @@ Public Class NetworkTests
         Directory.CreateDirectory(Path.Combine(site, "Download"))
         File.Copy(local, Path.Combine(site, "Download", "GSTR1_2022.xlsx"), True)
         File.Delete(local)
-        Serve(80, "-m", "http.server", "80", "--bind", "127.0.0.1", "--directory", """" & site & """")
+        ServeTls(site)
 
         Dim f As New frmDownload
         f.Show()
@@ -198,13 +211,6 @@ Public Class NetworkTests
     <Fact>
     Public Sub AudioPromptsAreDownloadedFromTheMediaHost()
         LoggedIn()
-        ' The media host's certificate, made here once and trusted by Mono for the user the tests run as;
-        ' its subject is its own, as cert-sync drops an earlier certificate of the same subject.
-        Dim certs = Directory.CreateDirectory(Path.Combine(BinDir, "MediaCert")).FullName
-        Using p = Process.Start(New ProcessStartInfo("/bin/sh", "-c ""[ -f cert.pem ] || openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=media.example/O=" & Guid.NewGuid().ToString("N") &
-                                                     " -addext subjectAltName=DNS:media.example -keyout key.pem -out cert.pem 2>/dev/null; cert-sync --user cert.pem >/dev/null""") With {.UseShellExecute = False, .WorkingDirectory = certs})
-            p.WaitForExit()
-        End Using
         ' The site serves each prompt that Audio Files asks for (one it lacks is skipped, and the others still come).
         Dim names = ("AccountGroupS AccountMaster AccountNameS AccountNameT AddressT BatchEscape BatchNoT BillingOnS CashCreditModeS CBPackT CompanyNameS CreditAmountT " &
             "DataDelete DataSave DataUpdate DateT DebitAmountT DiscT DLNoT DueDateT EmailIdT FreeQtyT GeneralMaster GroupS GSTNoT GSTT HSNCodeS InvoiceNoT LotNoT MobileNoT " &
@@ -216,7 +222,7 @@ Public Class NetworkTests
             File.WriteAllText(Path.Combine(site, "Audio", "Business", n & ".mp3"), "prompt " & n)
             File.Delete(Path.Combine(local, n & ".mp3"))
         Next
-        Serve(443, """" & Path.Combine(BinDir, "MediaHost.py") & """", """" & certs & "/cert.pem""", """" & certs & "/key.pem""", """" & site & """")
+        ServeTls(site)
 
         Dim f As New frmDownload
         f.Show()
@@ -244,7 +250,7 @@ Public Class NetworkTests
         t.Start()
         ' What Software Update starts: Update.exe beside VeldeTra.exe.
         Assembly.LoadFrom(Path.Combine(BinDir, "Update.exe")).EntryPoint.Invoke(Nothing, Nothing)
-        Assert.Equal("http://updates.example/Update//PATH.zip", remote)
+        Assert.Equal("https://updates.example/Update//PATH.zip", remote)
     End Sub
 
     <Fact>
@@ -262,7 +268,7 @@ Public Class NetworkTests
                 w.Write("updated")
             End Using
         End Using
-        Serve(80, "-m", "http.server", "80", "--bind", "127.0.0.1", "--directory", """" & site & """")
+        ServeTls(site)
 
         Dim f As New frmDownload
         f.Show()
@@ -285,7 +291,7 @@ Public Class NetworkTests
         File.Delete(Path.Combine(site, "Download", "AnyDesk.exe"))
         File.WriteAllText(Path.Combine(site, "Download", "TeamViewer.exe"), "viewer")
         File.Delete(Path.Combine(BinDir, "Files", "Softwares", "TeamViewer.exe"))
-        Serve(80, "-m", "http.server", "80", "--bind", "127.0.0.1", "--directory", """" & site & """")
+        ServeTls(site)
 
         Dim s As New frmSoftwareDownload
         s.Show()
