@@ -117,93 +117,55 @@ Partial Public Class frmRetailSale
                             "ProductId3, ProductName3, BatchId3, BatchNo3, Qty3, ReturnQty3, " & _
                             "ProductId4, ProductName4, BatchId4, BatchNo4, Qty4, ReturnQty4, " & _
                             "ProductId5, ProductName5, BatchId5, BatchNo5, Qty5, ReturnQty5,Payment,Remarks,Transfer,SMS) " & _
-                            "values( '" & txtEntryNo.Text & _
-                            "','" & dtpDated.Text & _
-                            "','" & AccountNo & _
-                            "','" & cboAccountName.Text & _
-                            "','" & lblAddress.Text & _
-                            "','" & cboSalesMan.Text & _
-                            "','" & ProductId1 & _
-                            "','" & cboProduct1.Text & _
-                            "','" & BatchId1 & _
-                            "','" & cboBatch1.Text & _
-                            "','" & txtQty1.Text & _
-                            "','" & txtReturnQty1.Text & _
-                            "','" & ProductId2 & _
-                            "','" & cboProduct2.Text & _
-                            "','" & BatchId2 & _
-                            "','" & cboBatch2.Text & _
-                            "','" & txtQty2.Text & _
-                            "','" & txtReturnQty2.Text & _
-                            "','" & ProductId3 & _
-                            "','" & cboProduct3.Text & _
-                            "','" & BatchId3 & _
-                            "','" & cboBatch3.Text & _
-                            "','" & txtQty3.Text & _
-                            "','" & txtReturnQty3.Text & _
-                            "','" & ProductId4 & _
-                            "','" & cboProduct4.Text & _
-                            "','" & BatchId4 & _
-                            "','" & cboBatch4.Text & _
-                            "','" & txtQty4.Text & _
-                            "','" & txtReturnQty4.Text & _
-                            "','" & ProductId5 & _
-                            "','" & cboProduct5.Text & _
-                            "','" & BatchId5 & _
-                            "','" & cboBatch5.Text & _
-                            "','" & txtQty5.Text & _
-                            "','" & txtReturnQty5.Text & _
-                            "','" & txtPayment.Text & _
-                             "','" & txtRemarks.Text & _
-                            "','N','N')"
+                            "values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'N','N')"
 
-                getSQLResult(strQuery, False)
+                getSQLResult(strQuery, False, txtEntryNo.Text, dtpDated.Text, AccountNo, cboAccountName.Text, lblAddress.Text, cboSalesMan.Text, ProductId1, cboProduct1.Text, BatchId1, cboBatch1.Text, txtQty1.Text, txtReturnQty1.Text, ProductId2, cboProduct2.Text, BatchId2, cboBatch2.Text, txtQty2.Text, txtReturnQty2.Text, ProductId3, cboProduct3.Text, BatchId3, cboBatch3.Text, txtQty3.Text, txtReturnQty3.Text, ProductId4, cboProduct4.Text, BatchId4, cboBatch4.Text, txtQty4.Text, txtReturnQty4.Text, ProductId5, cboProduct5.Text, BatchId5, cboBatch5.Text, txtQty5.Text, txtReturnQty5.Text, txtPayment.Text, txtRemarks.Text)
 
                 If SMSFacility = "True" Then
                     SMS()
                 End If
             ElseIf flagInsert = False Then
-                strQuery = "update tblRetailSale set Dated='" & dtpDated.Text & _
-                            "',AccountNo='" & AccountNo & _
-                            "',AccountName='" & cboAccountName.Text & _
-                             "',Address='" & lblAddress.Text & _
-                            "',SalesMan='" & cboSalesMan.Text & _
-                            "',ProductId1='" & ProductId1 & _
-                            "',ProductName1='" & cboProduct1.Text & _
-                            "',BatchId1='" & BatchId1 & _
-                            "',BatchNo1='" & cboBatch1.Text & _
-                            "',Qty1='" & txtQty1.Text & _
-                            "',ReturnQty1='" & txtReturnQty1.Text & _
-                            "',ProductId2='" & ProductId2 & _
-                            "',ProductName2='" & cboProduct2.Text & _
-                            "',BatchId2='" & BatchId2 & _
-                            "',BatchNo2='" & cboBatch2.Text & _
-                            "',Qty2='" & txtQty2.Text & _
-                            "',ReturnQty2='" & txtReturnQty2.Text & _
-                            "',ProductId3='" & ProductId3 & _
-                            "',ProductName3='" & cboProduct3.Text & _
-                            "',BatchId3='" & BatchId3 & _
-                            "',BatchNo3='" & cboBatch3.Text & _
-                            "',Qty3='" & txtQty3.Text & _
-                            "',ReturnQty3='" & txtReturnQty3.Text & _
-                            "',ProductId4='" & ProductId4 & _
-                            "',ProductName4='" & cboProduct4.Text & _
-                            "',BatchId4='" & BatchId4 & _
-                            "',BatchNo4='" & cboBatch4.Text & _
-                            "',Qty4='" & txtQty4.Text & _
-                            "',ReturnQty4='" & txtReturnQty4.Text & _
-                            "',ProductId5='" & ProductId5 & _
-                            "',ProductName5='" & cboProduct5.Text & _
-                            "',BatchId5='" & BatchId5 & _
-                            "',BatchNo5='" & cboBatch5.Text & _
-                            "',Qty5='" & txtQty5.Text & _
-                            "',ReturnQty5='" & txtReturnQty5.Text & _
-                            "',Payment='" & txtPayment.Text & _
-                            "',Remarks='" & txtRemarks.Text & _
-                            "' where EntryNo='" & txtEntryNo.Text & _
-                            "'  "
+                strQuery = "update tblRetailSale set Dated=?" & _
+                            ",AccountNo=?" & _
+                            ",AccountName=?" & _
+                             ",Address=?" & _
+                            ",SalesMan=?" & _
+                            ",ProductId1=?" & _
+                            ",ProductName1=?" & _
+                            ",BatchId1=?" & _
+                            ",BatchNo1=?" & _
+                            ",Qty1=?" & _
+                            ",ReturnQty1=?" & _
+                            ",ProductId2=?" & _
+                            ",ProductName2=?" & _
+                            ",BatchId2=?" & _
+                            ",BatchNo2=?" & _
+                            ",Qty2=?" & _
+                            ",ReturnQty2=?" & _
+                            ",ProductId3=?" & _
+                            ",ProductName3=?" & _
+                            ",BatchId3=?" & _
+                            ",BatchNo3=?" & _
+                            ",Qty3=?" & _
+                            ",ReturnQty3=?" & _
+                            ",ProductId4=?" & _
+                            ",ProductName4=?" & _
+                            ",BatchId4=?" & _
+                            ",BatchNo4=?" & _
+                            ",Qty4=?" & _
+                            ",ReturnQty4=?" & _
+                            ",ProductId5=?" & _
+                            ",ProductName5=?" & _
+                            ",BatchId5=?" & _
+                            ",BatchNo5=?" & _
+                            ",Qty5=?" & _
+                            ",ReturnQty5=?" & _
+                            ",Payment=?" & _
+                            ",Remarks=?" & _
+                            " where EntryNo=?" & _
+                            "  "
 
-                getSQLResult(strQuery, False)
+                getSQLResult(strQuery, False, dtpDated.Text, AccountNo, cboAccountName.Text, lblAddress.Text, cboSalesMan.Text, ProductId1, cboProduct1.Text, BatchId1, cboBatch1.Text, txtQty1.Text, txtReturnQty1.Text, ProductId2, cboProduct2.Text, BatchId2, cboBatch2.Text, txtQty2.Text, txtReturnQty2.Text, ProductId3, cboProduct3.Text, BatchId3, cboBatch3.Text, txtQty3.Text, txtReturnQty3.Text, ProductId4, cboProduct4.Text, BatchId4, cboBatch4.Text, txtQty4.Text, txtReturnQty4.Text, ProductId5, cboProduct5.Text, BatchId5, cboBatch5.Text, txtQty5.Text, txtReturnQty5.Text, txtPayment.Text, txtRemarks.Text, txtEntryNo.Text)
             End If
 
 
