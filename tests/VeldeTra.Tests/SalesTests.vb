@@ -590,8 +590,8 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
-    ''' <summary>A retail-sale entry of 10 jars out and 4 back, paid 200, saved on the Retail Sale screen.</summary>
-    Private Shared Function RetailEntry() As frmRetailSale
+    ''' <summary>A retail-sale entry of 10 jars out and 4 back, paid 200, with the given remarks, saved on the Retail Sale screen.</summary>
+    Private Shared Function RetailEntry(Optional remarks As String = "") As frmRetailSale
         Dim f = DefaultInstance(Of frmRetailSale)()
         f.Show()
         Click(f, "cmdNew")
@@ -603,6 +603,7 @@ Public Class SalesTests
         SetText(f, "txtQty1", "10")
         SetText(f, "txtReturnQty1", "4")
         SetText(f, "txtPayment", "200")
+        SetText(f, "txtRemarks", remarks)
         Click(f, "cmdSave")
         Return f
     End Function
@@ -622,6 +623,20 @@ Public Class SalesTests
         Assert.Equal(0, CInt(Scalar("Select count(*) from tblRetailSale")))
         Assert.Equal("Delete successfully.", GetText(f, "lblMsg"))
         Assert.Equal({"Do you want to delete the record ?"}, Seen.ToArray())
+        CloseAll()
+    End Sub
+
+    <Fact>
+    Public Sub RetailSaleRemarksWithAnApostropheAreSavedAndUpdated()
+        Company()
+        Dim f = RetailEntry("D'Souza")
+        Assert.Equal("D'Souza", CStr(Scalar("Select Remarks from tblRetailSale where EntryNo='R0000001'")))
+        Click(f, "cmdUpdate")
+        SetText(f, "txtRemarks", "D'Souza's jars")
+        Click(f, "cmdSave")
+        Assert.Equal("Update Successfully.", GetText(f, "lblMsg"))
+        Assert.Equal("D'Souza's jars", CStr(Scalar("Select Remarks from tblRetailSale where EntryNo='R0000001'")))
+        Assert.Empty(Seen)
         CloseAll()
     End Sub
 
