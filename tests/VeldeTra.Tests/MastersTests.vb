@@ -514,6 +514,23 @@ Public Class MastersTests
     End Sub
 
     <Fact>
+    Public Sub AccountWithAnApostropheInItsAddressIsSavedFromTheAccountMaster()
+        Company()
+        AccountNew = "True" : FStateCode = "10"
+        Dim f As New frmAccountMaster
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "cboGroup", "Sundry Debtors")
+        SetText(f, "txtAcName", "SOUZA TRADERS")
+        SetText(f, "txtAddress1", "D'Souza Road")
+        SetText(f, "cboState", "Bihar")
+        Click(f, "cmdSave")
+        Assert.Empty(Seen)
+        Assert.Equal("D'Souza Road", getSQLResult("Select Address1 from tblAccountMaster where AccountName='SOUZA TRADERS'", False).Rows(0)(0).ToString)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub OutstandingSpreadsReceiptsOverTheOldestBills()
         Company()
         Account("A0000001", "RAM TRADERS", "Sundry Debtors")
