@@ -418,6 +418,18 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub CreditNoteForAnAccountWithAnApostropheIsSaved()
+        Notes()
+        getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,DeleteMode,Status,Address1,City,BillingType,State,CreditAllow,ODr,OCr,CreditLimit,CreditDays,LockingDays,BillsForLocking) values('A0000003','D''SOUZA STORES','Sundry Debtors','N','Show','Station Road','Patna','Local','Bihar','Yes','0','0','0','30','0','0')", False)
+        Dim f As New frmCreditNote
+        Note(f, "D'SOUZA STORES")
+        Assert.Equal("D'SOUZA STORES", CStr(Scalar("Select AccountName from tblCreditNoteMaster where InvNo='I00001'")))
+        Assert.Equal("D'SOUZA STORES", CStr(Scalar("Select AccountName from tblCreditNoteDetails where InvNo='I00001'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub CreditNoteGoesWhenItsOnlyLineIsCancelled()
         Notes()
         Dim f As New frmCreditNote
