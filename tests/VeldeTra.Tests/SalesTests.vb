@@ -389,6 +389,22 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub Sales2InvoiceWithAnApostropheInItsRemarksIsSavedAndReadBack()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+        SetText(f, "txtRemarks", "D'Souza to collect")
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Click(f, "cmdAdd")
+        Line(f, "COUGH SYRUP", "B1", "50", "4")
+        Dim inv = GetText(f, "txtInvNo")
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblSalesDetails2 where InvNo='" & inv & "'")))
+        Assert.Equal("D'Souza to collect", CStr(Scalar("Select Remarks from tblSalesMaster2 where InvNo='" & inv & "'")))
+        Assert.Equal("D'Souza to collect", CStr(Scalar("Select Remarks from tblDuesMaster where DF='Sales' and InvNo='" & inv & "'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub Sales2DiscountPercentTypedWithASignIsTakenAsItsNumber()
         Company()
         Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
