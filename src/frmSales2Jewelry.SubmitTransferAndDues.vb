@@ -60,10 +60,10 @@ Partial Public Class frmSales2Jewelry
             NewInvNo = AutoCodeInvNo()
             'Updating tblDues
 
-            strQuery = "Update  tblDuesMaster set InvoiceNo='" & NewInvNo & "'  where  InvoiceNo='" & txtSearch.Text & "'  and Dated=#" & DtpDate.Text & "# and DetailsFrom='Sales'"
-            getSQLResult(strQuery, False)
-            strQuery = "update tblSalesMaster2 set DetailsFrom='" & DetailsFromSales & "',InvNo='" & NewInvNo & "' where InvNo='" & txtSearch.Text & "'  "
-            getSQLResult(strQuery, False)
+            strQuery = "Update  tblDuesMaster set InvoiceNo=?  where  InvoiceNo=?  and Dated=#" & DtpDate.Text & "# and DetailsFrom='Sales'"
+            getSQLResult(strQuery, False, NewInvNo, txtSearch.Text)
+            strQuery = "update tblSalesMaster2 set DetailsFrom=?,InvNo=? where InvNo=?  "
+            getSQLResult(strQuery, False, DetailsFromSales, NewInvNo, txtSearch.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -73,8 +73,8 @@ Partial Public Class frmSales2Jewelry
         Try
 
             NewInvNo = AutoCodeInvNo()
-            strQuery = "update tblSalesDetails2 set DetailsFrom='" & DetailsFromSales & "',InvNo='" & NewInvNo & "' where InvNo='" & txtSearch.Text & "'  "
-            getSQLResult(strQuery, False)
+            strQuery = "update tblSalesDetails2 set DetailsFrom=?,InvNo=? where InvNo=?  "
+            getSQLResult(strQuery, False, DetailsFromSales, NewInvNo, txtSearch.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
