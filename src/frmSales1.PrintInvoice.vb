@@ -874,15 +874,16 @@ SkipAll:
         objReport.CRV1.RefreshReport()
 
         ' Show is modeless and returns at once, so in preview mode execution carries on to the
-        ' print call while the preview stays open.
+        ' print call while the preview stays open. Without preview the report is printed before
+        ' the unseen viewer is closed and disposed.
         If PrintPrev = True Then
             objReport.Show()
+            objReport.CRV1.PrintReport()
         Else
+            objReport.CRV1.PrintReport()
             objReport.Close()
             objReport.Dispose()
         End If
-
-        objReport.CRV1.PrintReport()
 
         Catch ex As Exception
             ' The exception is not rethrown, so the caller cannot tell that printing failed. A
