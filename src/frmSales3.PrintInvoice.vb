@@ -694,14 +694,15 @@ Partial Public Class frmSales3
             ' Rendering starts only here, after exactly one branch has set the report source.
             frmR1.CRV1.RefreshReport()
             ' PrintPrev chooses between showing the viewer as a preview and closing it.
-            ' PrintReport runs after either path.
+            ' PrintReport runs in either path, before the viewer is closed and disposed.
             If PrintPrev = True Then
                 frmR1.Show()
+                frmR1.CRV1.PrintReport()
             Else
+                frmR1.CRV1.PrintReport()
                 frmR1.Close()
                 frmR1.Dispose()
             End If
-            frmR1.CRV1.PrintReport()
 
         Catch er As Exception
             ' A failure in loading, flagging or binding lands here and is shown only as a message.
