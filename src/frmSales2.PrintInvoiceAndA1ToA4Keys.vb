@@ -327,11 +327,12 @@ Partial Public Class frmSales2
             frmRpt.CRV1.RefreshReport()
             If PrintPrev = True Then
                 frmRpt.Show()
+                frmRpt.CRV1.PrintReport()
             Else
+                frmRpt.CRV1.PrintReport()
                 frmRpt.Close()
                 frmRpt.Dispose()
             End If
-            frmRpt.CRV1.PrintReport()
 
         Catch ex As Exception
             MsgBox(ex.Message)
