@@ -2,9 +2,10 @@ Partial Public Class MDIForm1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Reads every pending row of tblSalesDetails and then tblSalesMaster, and empties both tables
-    ''' only after both reads finish. An exception at any step jumps to the Catch, so the Delete
-    ''' statements never run and the pending rows are kept.
+    ''' Reads every pending row of tblSalesDetails and then tblSalesMaster, copies them into
+    ''' tblSalesDetails3 and tblSalesMaster3, and empties both tables only after that. An exception
+    ''' at any step jumps to the Catch, so the Delete statements never run and the pending rows are
+    ''' kept.
     ''' </summary>
     Private Sub SalesDataTransfer()
         Try
@@ -169,6 +170,21 @@ Partial Public Class MDIForm1
                 VatOnAmt1 = mytable.Rows(Drow)(56).ToString
                 VatAmt1 = mytable.Rows(Drow)(57).ToString
             Next
+            ' The pending rows are copied into tblSalesDetails3 and tblSalesMaster3, column for
+            ' column, before the working tables are emptied.
+            Dim Columns As String = "DetailsFrom,InvNo,Dated,AccountNo,AccountName,Sl,Groupp,Company,Composition,Unit," & _
+                        "City,Station,SalesMan,ProductCode,ProductId,ProductName,BatchId,BatchNo1,BatchNo2,Exp,Mrp,Rate,Qty,Free,Plus,Rpl," & _
+                        "RackNo,Size1,Size2,CbPack,CB,Highlight,Bonus1,Bonus2,SchemeDisc,Amount,Godown,Cst,CstOn,Cstvalue," & _
+                        "Surcharge,SurchargeOn,SurchargeValue,Exice,ExiceOn,ExiceValue,Vat,VatOn,VatValue,DiscValue,SplDisc,SplDiscOn,SplDiscValue," & _
+                        "BatchToPrint,NetRate,NetAmount,Profit,VatOn1,VatValue1,VatOn2,VatValue2,VatOn3,VatValue3,VatOn4,VatValue4,VatOn5,VatValue5," & _
+                        "VatMark,PackMark,BatchMark,SchemePlus,C1,C2,C3,C4,C5,Disc1,Disc2,Disc3,DiscMark,SizeMark,Category,HSNCode,Commodity,Cess,CessOn,CessOnValue,SchemeValue,GSTIN,StateCode," & _
+                        "Packing,Cess2,Cess2On,Cess2Value"
+            getSQLResult("insert into tblSalesDetails3(" & Columns & ") select " & Columns & " from tblSalesDetails order by Id ", False)
+            Columns = "UIdNew,UNameNew,UNameUpdate,UNameDelete,DetailsFrom,Series,InvNo,InvNo2,Dated,DueDate,InvMode,PermitNo,LrNo,LrDate,Transport,Cases,Billingon,CreditAllow,CreditLimit,LockingDays ,Station,SalesMan,A1,A2,A3,A4,A5,AccountNo,AccountName,Address,City,Items,Remarks,Total,CstOnAmt,CstAmt,SurchargeOnAmt,SurchargeAmt,ExiceOnAmt,ExiceAmt,VatOnAmt,VatAmt,CustomerDisc,DiscOnAmt,DiscAmt,SplDiscOnAmt,SplDiscAmt,LessAny,LessAmt,AddAny,AddAmt,RoundOff,ProfitAmount,PayableAmount," & _
+                    "InWords,VatOnAmt1,VatAmt1,VatOnAmt2,VatAmt2,VatOnAmt3,VatAmt3,VatOnAmt4,VatAmt4,VatOnAmt5,VatAmt5,Type,CurrBal,DL,Tin,Time1,VATDescription,InvCategory,InvType,InvStatus,DealerType,State,StateCode,CessOnAmt,CessAmt,SchemeAmt,ReturnType," & _
+                    "TotalCB,TotalQty, Cess2OnAmt,Cess2Amt,GST1,GST2,GST3,GST4,GST5,GST6,IGST1,IGST2,IGST3,IGST4,IGST5,IGST6,IGSTTotal,CGST1,CGST2,CGST3,CGST4,CGST5,CGST6,CGSTTotal,SGST1,SGST2,SGST3,SGST4,SGST5,SGST6,SGSTTotal,GSTTotal1,GSTTotal2,GSTTotal3,GSTTotal4," & _
+                    "GSTTotal5,GSTTotal6,GSTTotal,Branch,TCS,RSA, Registration, Loyalti, Exchange, Shield, Taflon, Remodling, PaidAccessories, FreeAccessories, DONo,DODate,DOStatus, Hypothecation,FinanceAmount, DOAmount, DOPercentage, DOCommission, DOPayout, PolicyNo, PolicyDate, ValidOn,Insurance, Premium, OD, InsuranceCommission ,V1,V2,V3,V4,V5,V6,V7,V8,V9,V10"
+            getSQLResult("insert into tblSalesMaster3(" & Columns & ") select " & Columns & " from tblSalesMaster order by SLNO ", False)
             ' Details are deleted before the master rows. If the second Delete fails, the details
             ' are already gone and the master rows remain.
             getSQLResult("Delete from tblSalesDetails", False)

@@ -836,4 +836,19 @@ Public Class AdminTests
         Assert.Equal("Balance : 98", TextOf(p, "lblBalance"))
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub OlderMenuDataTransferKeepsTheSalesInSales3()
+        Dim m = Menu()
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,DetailsFrom,Total,SLNO,DeleteMode) values('T00001',#05-May-2026#,'SHYAM','Tax Invoice','150',1,'N')", False)
+        getSQLResult("Insert into tblSalesDetails(InvNo,Sl,Dated,AccountName,DetailsFrom,ProductName,Qty,Rate,Amount,DeleteMode) values('T00001',1,#05-May-2026#,'SHYAM','Tax Invoice','PARACETAMOL','10','15','150','N')", False)
+        Dim old As New MDIForm1
+        Run(old, "SalesDataTransfer")
+        Assert.Contains("Transfer successfully.", Seen)
+        Assert.Equal(0, getSQLResult("Select * from tblSalesMaster", False).Rows.Count)
+        Assert.Equal(0, getSQLResult("Select * from tblSalesDetails", False).Rows.Count)
+        Assert.Equal(150D, CDec(Scalar("Select Total from tblSalesMaster3 where InvNo='T00001'")))
+        Assert.Equal("PARACETAMOL", Scalar("Select ProductName from tblSalesDetails3 where InvNo='T00001'").ToString)
+        old.Dispose()
+    End Sub
 End Class
