@@ -867,10 +867,9 @@ Partial Public Class frmFeeCollection
 
     Private Sub txtServiceCharge_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtServiceCharge.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' The update matches on EntryNo alone, so every row with that entry number is changed
-            ' whatever its admission type. The value is written as a quoted string, with quotes
-            ' doubled.
-            getSQLResult("Update tblFeeCollection set ServiceCharge='" & Replace(txtServiceCharge.Text, "'", "''") & "' where EntryNo='" & Replace(txtEntryNo.Text, "'", "''") & "'", False)
+            ' New and old admissions number their receipts apart, so the receipt is matched on its
+            ' EntryNo and its admission type.
+            getSQLResult("Update tblFeeCollection set ServiceCharge=? where EntryNo=? and AdmissionStatus=?", False, txtServiceCharge.Text, txtEntryNo.Text, AdmissionStatus)
             ' After saving, the form moves to the next receipt and returns focus to this box.
             ' Service charges can then be keyed in receipt after receipt with Enter.
             cmdNext_Click(Me, e)

@@ -622,4 +622,24 @@ Public Class SchoolTests
         Assert.Equal("Asha Kumari|Ram Prasad|I|B|7|PATNA", String.Join("|", row.ItemArray))
         m.Close()
     End Sub
+
+    ''' <summary>New and old admissions number their receipts apart: a service charge keyed on one receipt stays off the other type's receipt of the same number.</summary>
+    <Fact>
+    Public Sub ServiceChargeIsKeptOnTheReceiptOfItsOwnAdmissionType()
+        Dim m = OpenSchoolMenu()
+        getSQLResult("Insert into tblFeeCollection(EntryNo,AdmNo,Name,Class1,AdmissionStatus,ServiceCharge) values('E0000001','A0000001','ASHA KUMARI','I','New Admission','0')", False)
+        getSQLResult("Insert into tblFeeCollection(EntryNo,AdmNo,Name,Class1,AdmissionStatus,ServiceCharge) values('E0000001','A0000002','VIJAY KUMAR','I','Old Admission','0')", False)
+        Menu(m, "mnuFeeCollection")
+        Dim f = Child(Of frmFeeCollection)(m)
+        Press(f, "cmdGrid")
+        Dim grid = Find(Of DataGrid)(f, "gridView")
+        Dim rows = CType(grid.DataSource, DataTable).Rows
+        grid.CurrentRowIndex = Enumerable.Range(0, rows.Count).First(Function(r) rows(r)("Name").ToString = "ASHA KUMARI")
+        Run(f, "gridView_Click", grid, EventArgs.Empty)
+        Find(Of TextBox)(f, "txtServiceCharge").Text = "25"
+        Enter(f, "txtServiceCharge_KeyDown", "txtServiceCharge")
+        Assert.Equal(25, CDbl(Scalar("Select ServiceCharge from tblFeeCollection where AdmissionStatus='New Admission'")))
+        Assert.Equal(0, CDbl(Scalar("Select ServiceCharge from tblFeeCollection where AdmissionStatus='Old Admission'")))
+        m.Close()
+    End Sub
 End Class
