@@ -268,13 +268,13 @@ Partial Public Class frmProduct
                 txtPurchaseRate.Focus()
             ElseIf txtOpeningQty.Visible And ProdStopOpQty = "True" Then
                 txtOpeningQty.Focus()
-            ElseIf txtCst.Visible And ProdStopGroup = "True" Then
+            ElseIf txtCst.Visible And ProdStopCST = "True" Then
                 txtCst.Focus()
-            ElseIf txtExice.Visible And ProdStopComposition = "True" Then
+            ElseIf txtExice.Visible And ProdStopExice = "True" Then
                 txtExice.Focus()
-            ElseIf txtSurcharge.Visible And ProdStopUnit = "True" Then
+            ElseIf txtSurcharge.Visible And ProdStopSurcharge = "True" Then
                 txtSurcharge.Focus()
-            ElseIf cboGodown.Visible And ProdStopPacking = "True" Then
+            ElseIf cboGodown.Visible And ProdStopGodown = "True" Then
                 cboGodown.Focus()
             Else
                 Call cmdOk_Click(Me, e)

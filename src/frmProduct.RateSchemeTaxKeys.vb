@@ -414,13 +414,13 @@ Partial Public Class frmProduct
 
       If e.KeyCode = Keys.Enter Then
 
-         ' Going forward, txtExice is gated by ProdStopComposition, txtSurcharge by ProdStopUnit
-         ' and the godown list by ProdStopPacking.
-         If txtExice.Visible = True And ProdStopComposition = "True" Then
+         ' Going forward, txtExice is gated by ProdStopExice, txtSurcharge by ProdStopSurcharge
+         ' and the godown list by ProdStopGodown.
+         If txtExice.Visible = True And ProdStopExice = "True" Then
             txtExice.Focus()
-         ElseIf txtSurcharge.Visible = True And ProdStopUnit = "True" Then
+         ElseIf txtSurcharge.Visible = True And ProdStopSurcharge = "True" Then
             txtSurcharge.Focus()
-         ElseIf cboGodown.Visible = True And ProdStopPacking = "True" Then
+         ElseIf cboGodown.Visible = True And ProdStopGodown = "True" Then
             cboGodown.Focus()
          Else
             cmdOk_Click(Me, e)
@@ -476,9 +476,9 @@ Partial Public Class frmProduct
       If e.KeyCode = Keys.Enter Then
 
 
-         If txtSurcharge.Visible = True And ProdStopUnit = "True" Then
+         If txtSurcharge.Visible = True And ProdStopSurcharge = "True" Then
             txtSurcharge.Focus()
-         ElseIf cboGodown.Visible = True And ProdStopPacking = "True" Then
+         ElseIf cboGodown.Visible = True And ProdStopGodown = "True" Then
             cboGodown.Focus()
          Else
             cmdOk_Click(Me, e)
@@ -487,8 +487,8 @@ Partial Public Class frmProduct
 
       If e.KeyCode = Keys.Up Then
 
-         ' Going back, txtCst is gated by ProdStopGroup.
-         If txtCst.Visible = True And ProdStopGroup = "True" Then
+         ' Going back, txtCst is gated by ProdStopCST.
+         If txtCst.Visible = True And ProdStopCST = "True" Then
             txtCst.Focus()
          ElseIf txtOpeningQty.Visible = True And ProdStopOpQty = "True" Then
             txtOpeningQty.Focus()
@@ -534,7 +534,7 @@ Partial Public Class frmProduct
       End If
 
       If e.KeyCode = Keys.Enter Then
-         If cboGodown.Visible = True And ProdStopPacking = "True" Then
+         If cboGodown.Visible = True And ProdStopGodown = "True" Then
             cboGodown.Focus()
          Else
             cmdOk_Click(Me, e)
@@ -543,9 +543,9 @@ Partial Public Class frmProduct
 
       If e.KeyCode = Keys.Up Then
 
-         If txtExice.Visible = True And ProdStopComposition = "True" Then
+         If txtExice.Visible = True And ProdStopExice = "True" Then
             txtExice.Focus()
-         ElseIf txtCst.Visible = True And ProdStopGroup = "True" Then
+         ElseIf txtCst.Visible = True And ProdStopCST = "True" Then
             txtCst.Focus()
          ElseIf txtOpeningQty.Visible = True And ProdStopOpQty = "True" Then
             txtOpeningQty.Focus()

@@ -899,4 +899,34 @@ Public Class MastersTests
         Assert.Equal(TextOf(f, "lblDr"), TextOf(f, "lblCr"))
         CloseAll()
     End Sub
+
+    ''' <summary>A batch's tax fields and godown stop under their own flags: with only the godown's stop set, Enter on the expiry date or on Cst goes to the godown, not straight to saving the batch.</summary>
+    <Fact>
+    Public Sub BatchEntryStopsAtTheGodownUnderItsOwnFlag()
+        Company()
+        ProductNew = "True" : ProductBatchNew = "True" : AutoBatch = "False"
+        Dim f As New frmProduct
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "txtName", "SOAP")
+        SetText(f, "txtGST", "12")
+        Find(Of ComboBox)(f, "cboSalesVAT").Visible = False
+        Find(Of ComboBox)(f, "cboPurchaseVAT").Visible = False
+        Click(f, "cmdSave")
+        Click(f, "cmdAdd")
+        SetText(f, "txtBatchNo1", "A1")
+        SetText(f, "txtOpeningQty", "5")
+        For Each flag In {"ProdStopMRP", "ProdStopSRateA", "ProdStopSRateB", "ProdStopSRateC", "ProdStopPurchaseRate", "ProdStopOpQty", "ProdStopOpeningDate2", "ProdStopGroup", "ProdStopComposition", "ProdStopUnit", "ProdStopPacking", "ProdStopCST", "ProdStopExice", "ProdStopSurcharge"}
+            GetType(frmProduct).Assembly.GetType("VeldeTra.ModFunction").GetField(flag).SetValue(Nothing, "False")
+        Next
+        ProdStopGodown = "True"
+        For Each c In {"txtCst", "cboGodown"}
+            Find(Of Control)(f, c).Visible = True
+        Next
+        For Each keys In {"dtpEXP_KeyDown", "txtCst_KeyDown"}
+            f.GetType().GetMethod(keys, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {f, New KeyEventArgs(Windows.Forms.Keys.Enter)})
+        Next
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblStockMaster")))
+        CloseAll()
+    End Sub
 End Class
