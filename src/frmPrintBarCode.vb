@@ -172,7 +172,13 @@ Public Class frmPrintBarCode
         For k = 0 To mytable.Rows.Count - 1
             BatchId = mytable.Rows(k).Item(0).ToString
             Var2 = mytable.Rows(k).Item(1).ToString
-            Var3 = txtRate.Text
+            ' The rate box belongs to one product and item number; rows of any other choice carry
+            ' their own Sales Rate A, formatted as the item number's lookup formats it.
+            If cboProductName.Text = "" Or cboBatchNo1.Text = "" Then
+                Var3 = Format(CDec(Val(mytable.Rows(k).Item(2).ToString)), "0.00")
+            Else
+                Var3 = txtRate.Text
+            End If
             Var6 = mytable.Rows(k).Item(4).ToString
             ' An empty or non-numeric MRP is printed as 0.00.
             Var7 = Format(CDec(Val(mytable.Rows(k).Item(5).ToString)), "0.00")

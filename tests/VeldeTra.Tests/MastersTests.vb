@@ -929,4 +929,25 @@ Public Class MastersTests
         Assert.Equal(0, CInt(Scalar("Select count(*) from tblStockMaster")))
         CloseAll()
     End Sub
+
+    ''' <summary>Generate All with no product chosen labels each stock row with its own sales rate.</summary>
+    <Fact>
+    Public Sub BarCodeLabelsOfAllStockCarryEachBatchsOwnRate()
+        Company()
+        getSQLResult("Insert into tblProductMaster(ProductId,ProductName,DeleteMode,Status) values('P0000001','SOAP','N','Show')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,MRP,SRateA,OpeningQty,CQty,DeleteMode) values('B0000001','P0000001','SOAP','A1','20','15','1','1','N')", False)
+        getSQLResult("Insert into tblStockMaster(BatchId,ProductId,ProductName,BatchNo1,MRP,SRateA,OpeningQty,CQty,DeleteMode) values('B0000002','P0000001','SOAP','B1','60','50','1','1','N')", False)
+        Dim dir = IO.Path.Combine(BinDir, "Files", "BarCode")
+        IO.Directory.CreateDirectory(dir)
+        For Each png In {"00001.png", "00002.png"}
+            IO.File.WriteAllBytes(IO.Path.Combine(dir, png), New Byte() {137, 80, 78, 71})
+        Next
+        Dim f = DefaultInstance(Of frmPrintBarCode)()
+        f.Show()
+        SetText(f, "txtQty", "1")
+        Click(f, "cmdGenerateAll")
+        Dim labels = getSQLResultReports("Select T4,C1 from tblReports order by T4", False).Rows
+        Assert.Equal("B0000001 15|B0000002 50", String.Join("|", labels.Cast(Of DataRow)().Select(Function(r) r(0).ToString & " " & Val(r(1).ToString))))
+        CloseAll()
+    End Sub
 End Class
