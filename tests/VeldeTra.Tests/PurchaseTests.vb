@@ -571,4 +571,22 @@ Public Class PurchaseTests
     Private Shared Function Scalar1(sql As String) As Object
         Return getSQLResult1(sql, False).Rows(0)(0)
     End Function
+
+    <Fact>
+    Public Sub CreditNoteLineScannedByItsBatchCodeTakesTheBatch()
+        Notes()
+        Dim f As New frmCreditNote
+        f.Show()
+        Click(f, "cmdNew")
+        Focus(f, "cboAccountName")
+        SetText(f, "cboAccountName", "SHYAM STORES")
+        Raise(f, "cboAccountName_SelectedIndexChanged")
+        SetText(f, "cboMode", "CREDIT")
+        SetText(f, "txtCode", "00001")
+        Assert.Equal("A1", f.Controls.Find("cboBatchNo1", True)(0).Text)
+        Assert.Equal(50, Val(f.Controls.Find("txtCurrentQty", True)(0).Text))
+        Click(f, "cmdOk")
+        Assert.Equal(15D, CDec(Scalar("Select Amount from tblCreditNoteDetails where InvNo='I00001' and BatchId='B0000001' and BatchNo1='A1'")))
+        CloseAll()
+    End Sub
 End Class
