@@ -209,6 +209,9 @@ Partial Public Class frmSales1
 
         txtFormat()
 
+        ' The rate routines back tax out of a tax-inclusive rate in txtRate. A refused line gets the
+        ' entered rate back, so Ok pressed again backs the tax out once, not twice.
+        Dim EnteredRate As String = txtRate.Text
         If GST = "True" Then
             ActualRateGST()
         Else
@@ -219,6 +222,7 @@ Partial Public Class frmSales1
         If GoInLoss = "False" Then
             If Val(NetPurRate) > Val(FlatRate) Then
                 MsgBox("Sale is go in loss! not Allowed.")
+                txtRate.Text = EnteredRate
                 Exit Sub
             End If
         End If
@@ -228,6 +232,7 @@ Partial Public Class frmSales1
                 answer = MessageBox.Show("Sale Go in Loss! Do you want to save ?", "Valrador", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.No Then
                     txtRate.Focus()
+                    txtRate.Text = EnteredRate
                     Exit Sub
                 End If
             End If
@@ -244,6 +249,7 @@ Partial Public Class frmSales1
                 total = Format(total, "0")
                 If CreditLimit < total Then
                     MsgBox("This Customer is going in out of Credit Limit")
+                    txtRate.Text = EnteredRate
                     Exit Sub
                 End If
             End If

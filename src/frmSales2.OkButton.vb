@@ -149,6 +149,9 @@ Partial Public Class frmSales2
         loadSalesDate("Select Dated from tblSalesMaster2 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'")
         ' The rate routines run before the loss checks, which compare NetPurRate with FlatRate.
         txtFormat()
+        ' The rate routines back tax out of a tax-inclusive rate in txtRate. A refused line gets the
+        ' entered rate back, so Ok pressed again backs the tax out once, not twice.
+        Dim EnteredRate As String = txtRate.Text
         If GST = "True" Then
             ActualRateGST()
         Else
@@ -159,6 +162,7 @@ Partial Public Class frmSales2
         If GoInLoss = "False" Then
             If Val(NetPurRate) > Val(FlatRate) Then
                 MsgBox("Sale is go in loss! not Allowed.")
+                txtRate.Text = EnteredRate
                 Exit Sub
             End If
         End If
@@ -168,6 +172,7 @@ Partial Public Class frmSales2
                 result = MessageBox.Show("Sale Go in Loss! Do you want to save ?", "Valrador", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If result = DialogResult.No Then
                     txtRate.Focus()
+                    txtRate.Text = EnteredRate
                     Exit Sub
                 End If
             End If
@@ -185,6 +190,7 @@ Partial Public Class frmSales2
                 x = Format(x, "0")
                 If CreditLimit < x Then
                     MsgBox("This Customer is going in out of Credit Limit")
+                    txtRate.Text = EnteredRate
                     Exit Sub
                 End If
             End If

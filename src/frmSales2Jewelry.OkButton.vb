@@ -122,6 +122,9 @@ Partial Public Class frmSales2Jewelry
         'Call Function for properly formatting the txt boxes.
         txtFormat()
 
+        ' The rate routines back tax out of a tax-inclusive rate in txtRate. A refused line gets the
+        ' entered rate back, so Ok pressed again backs the tax out once, not twice.
+        Dim EnteredRate As String = txtRate.Text
         ' These rate routines run before the loss check below, which compares NetPurRate with
         ' FlatRate. Moving them after that check would compare stale values.
         If GST = "True" Then
@@ -140,13 +143,13 @@ Partial Public Class frmSales2Jewelry
             ' A sale counts as a loss only when the purchase rate is strictly higher. Equal rates
             ' pass, and an empty value counts as 0 through Val.
             If Val(NetPurRate) > Val(FlatRate) Then
-                MsgBox("Sale is go in loss! not Allowed.") : Exit Sub
+                MsgBox("Sale is go in loss! not Allowed.") : txtRate.Text = EnteredRate : Exit Sub
             End If
         ElseIf GoInLossAlert = "True" Then
             If Val(NetPurRate) > Val(FlatRate) Then
                 Dim MyResponse As DialogResult = MessageBox.Show("Sale Go in Loss! Do you want to save ?", "Valrador", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If MyResponse = DialogResult.No Then
-                    txtRate.Focus() : Exit Sub
+                    txtRate.Focus() : txtRate.Text = EnteredRate : Exit Sub
                 End If
             End If
         End If
@@ -159,7 +162,7 @@ Partial Public Class frmSales2Jewelry
                 NewBalance = Val(CurrBalance) + Val(txtAmount.Text)
                 NewBalance = Format(NewBalance, "0")
                 If CreditLimit < NewBalance Then
-                    MsgBox("This Customer is going in out of Credit Limit") : Exit Sub
+                    MsgBox("This Customer is going in out of Credit Limit") : txtRate.Text = EnteredRate : Exit Sub
                 End If
             End If
         End If

@@ -145,6 +145,9 @@ Partial Public Class frmSales3
         End If
         loadSalesDate("Select Dated from tblSalesMaster3 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'")
         txtFormat()
+        ' The rate routines back tax out of a tax-inclusive rate in txtRate. A refused line gets the
+        ' entered rate back, so Ok pressed again backs the tax out once, not twice.
+        Dim EnteredRate As String = txtRate.Text
         If GST = "True" Then
             ActualRateGST()
         Else
@@ -157,6 +160,7 @@ Partial Public Class frmSales3
             ' above.
             If Val(NetPurRate) > Val(FlatRate) Then
                 MsgBox("Sale is go in loss! not Allowed.")
+                txtRate.Text = EnteredRate
                 Exit Sub
             End If
         End If
@@ -166,6 +170,7 @@ Partial Public Class frmSales3
                 msgText = MessageBox.Show("Sale Go in Loss! Do you want to save ?", "Valrador", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If msgText = DialogResult.No Then
                     txtRate.Focus()
+                    txtRate.Text = EnteredRate
                     Exit Sub
                 End If
             End If
@@ -181,6 +186,7 @@ Partial Public Class frmSales3
                 CreditBalanced = Format(CreditBalanced, "0")
                 If CreditLimit < CreditBalanced Then
                     MsgBox("This Customer is going in out of Credit Limit")
+                    txtRate.Text = EnteredRate
                     Exit Sub
                 End If
             End If
