@@ -41,9 +41,10 @@ Partial Public Class frmSales2
         GSTTotal = "0.00"
 
         ' Rates are matched as exact text, so a line whose VAT is stored as, say, '5' rather than
-        ' '5.00' falls into no bucket. The columns carry GST data: VATOn is the taxable value,
-        ' CSTValue the IGST, ExiceValue the CGST and SurchargeValue the SGST.
-        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails2 where InvNo='" & txtInvNo.Text.Replace("'", "''") & "'  and VAT='0.00' ", False)
+        ' '5.00' falls into no bucket. The first bucket takes '0.00' and '3.00' together. The columns
+        ' carry GST data: VATOn is the taxable value, CSTValue the IGST, ExiceValue the CGST and
+        ' SurchargeValue the SGST.
+        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails2 where InvNo='" & txtInvNo.Text.Replace("'", "''") & "'  and (VAT='0.00' or VAT='3.00') ", False)
         ' A Sum over no matching rows returns NULL, whose text is empty; Val of that is 0, so an
         ' empty bucket reads "0.00" instead of failing.
         GST1 = Format(CDec(Val(mytable.Rows.Item(0).Item(0).ToString)), "0.00")

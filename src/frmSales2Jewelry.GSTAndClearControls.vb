@@ -22,9 +22,9 @@ Partial Public Class frmSales2Jewelry
         GSTTotal1 = "0.00" : GSTTotal2 = "0.00" : GSTTotal3 = "0.00" : GSTTotal4 = "0.00" : GSTTotal5 = "0.00" : GSTTotal6 = "0.00"
         GSTTotal = "0.00"
 
-        ' VAT is compared as text, so only lines whose VAT is stored exactly as "0.00" fall in
-        ' this group. A line stored as "0" or "5" would be left out of every group.
-        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails2 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='" & "0.00" & "' ", False)
+        ' This group takes the '0.00' and '3.00' rates together. VAT is compared as text, so a line
+        ' stored as "0" or "5" would be left out of every group.
+        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails2 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and (VAT='" & "0.00" & "' or VAT='3.00') ", False)
         ' When no line matches, Sum gives NULL. ToString and Val turn that into 0, so the field
         ' becomes "0.00" instead of raising an error.
         GST1 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
@@ -64,7 +64,7 @@ Partial Public Class frmSales2Jewelry
         SGST5 = Format(CDec(Val(mytable.Rows(0).Item(3).ToString)), "0.00")
         GSTTotal5 = Format(CDec(Val(IGST5) + Val(CGST5) + Val(SGST5)), "0.00")
 
-        ' These sums cover only the five rates queried above. Lines at any other VAT value are in
+        ' These sums cover only the six rates queried above. Lines at any other VAT value are in
         ' none of these totals.
         IGSTTotal = Format(CDec(Val(IGST1) + Val(IGST2) + Val(IGST3) + Val(IGST4) + Val(IGST5)), "0.00")
         CGSTTotal = Format(CDec(Val(CGST1) + Val(CGST2) + Val(CGST3) + Val(CGST4) + Val(CGST5)), "0.00")
