@@ -1150,4 +1150,48 @@ Public Class SalesTests
         Assert.Equal(2 * payable, CDec(Scalar("Select Sum(Debit) from tblDuesMaster where DF='Sales'")))
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub TaxInclusiveRateRefusedAtTheLossPromptIsBackedOutOnceWhenOkIsPressedAgain()
+        Company()
+        Dim was = GSTInclusive : GSTInclusive = "True" : GoInLossAlert = "True"
+        Try
+            ' 9 at 12% is 8.04 before tax, below the batch's cost of 10: No, then Yes on the second Ok.
+            Answers.Enqueue("No") : Answers.Enqueue("Yes")
+            Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+            Raise(f, "cboProductName_GotFocus")
+            SetText(f, "cboProductName", "PARACETAMOL")
+            Raise(f, "cboProductName_SelectedIndexChanged")
+            Press(f, "cboProductName_KeyDown", Keys.Enter)
+            Raise(f, "gridBatch_Click")
+            SetText(f, "txtRate", "9")
+            SetText(f, "txtQty", "10")
+            Click(f, "cmdOk")
+            Assert.Equal(0, CInt(Scalar("Select count(*) from tblSalesDetails2")))
+            Click(f, "cmdOk")
+            Assert.Equal({"Sale Go in Loss! Do you want to save ?", "Sale Go in Loss! Do you want to save ?"}, Seen.ToArray())
+            Assert.Equal(8.04D, CDec(Scalar("Select Rate from tblSalesDetails2")))
+        Finally
+            GSTInclusive = was
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Sales2LineAtThreePercentGstIsInTheInvoiceGstTotalsOnBothSales2Screens()
+        For Each jewellery In {False, True}
+            Company()
+            GeneralEntry("Group", "Medicine")
+            getSQLResult("Update tblProductMaster set GST='3' where ProductId='P0000001'", False)
+            Dim f = NewInvoiceOn(If(jewellery, CType(DefaultInstance(Of frmSales2Jewelry)(), Form), DefaultInstance(Of frmSales2)()))
+            If jewellery Then SetText(f, "cboGroupp", "Medicine")
+            Line(f, "PARACETAMOL", "A1", "15", "10")
+            ' 150 at 3% within the state: 2.25 central and 2.25 state tax.
+            Assert.Equal("3.00", CStr(Scalar("Select VAT from tblSalesDetails2")))
+            Assert.Equal(2.25D, CDec(Scalar("Select CGSTTotal from tblSalesMaster2")))
+            Assert.Equal(2.25D, CDec(Scalar("Select SGSTTotal from tblSalesMaster2")))
+            Assert.Empty(Seen)
+            CloseAll()
+        Next
+    End Sub
 End Class
