@@ -42,14 +42,16 @@ Partial Public Class frmSales3
         End Try
     End Sub
     ''' <summary>
-    ''' Next number for the type in cboDetailsFrom, also written to txtInvNo. max(InvNo) compares
-    ''' text, so the five zero-padded digits keep numeric order.
+    ''' Next number for the type in cboDetailsFrom, also written to txtInvNo. Both sales master
+    ''' tables are searched, so a number is never reused across them. max(InvNo) compares text, so
+    ''' the five zero-padded digits keep numeric order.
     ''' </summary>
     Private Function AutoCodeInvNo() As String
         mytable = GetTableWithValues("Select max(InvNo) from tblSalesMaster3 where DetailsFrom= ?  ", cboDetailsFrom.Text)
         AutoCodeInvNo = mytable.Rows(0).Item(0).ToString
         Dim id As String
         Dim check As String
+        id = GetTableWithValues("Select max(InvNo) from tblSalesMaster where DetailsFrom= ?  ", cboDetailsFrom.Text).Rows(0).Item(0).ToString
         If id > AutoCodeInvNo Then AutoCodeInvNo = id
 
         ' No rows gives DBNull, which ToString turns into "", so the type's first number is used.
@@ -99,6 +101,7 @@ Partial Public Class frmSales3
         AutoCodeInvNo2 = mytable.Rows(0).Item(0).ToString
         Dim id As String
         Dim check As String
+        id = GetTableWithValues("Select max(InvNo) from tblSalesMaster where DetailsFrom= ?  ", cboDetailsFrom2.Text).Rows(0).Item(0).ToString
         If id > AutoCodeInvNo2 Then AutoCodeInvNo2 = id
         If AutoCodeInvNo2 = "" Then
             If cboDetailsFrom2.Text = "Tax Invoice" Then
