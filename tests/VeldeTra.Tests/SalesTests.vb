@@ -1194,4 +1194,19 @@ Public Class SalesTests
             CloseAll()
         Next
     End Sub
+
+    <Fact>
+    Public Sub Sales3InvoiceAfterASalesInvoiceTakesTheNextNumberAndLeavesItsDues()
+        Company()
+        Invoice()
+        Dim payable = CDec(Scalar("Select PayableAmount from tblSalesMaster where InvNo='I00001'"))
+        CloseAll()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales3)())
+        Line(f, "COUGH SYRUP", "B1", "50", "4")
+        Assert.Equal("I00002", GetText(f, "txtInvNo"))
+        Assert.Equal(payable, CDec(Scalar("Select Debit from tblDuesMaster where DF='Sales' and InvNo='I00001'")))
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblDuesMaster where DF='Sales'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
