@@ -28,6 +28,7 @@ Public Class frmBackupEmail
             Dim SMTP_Send As New SmtpClient
             Dim Credential As New Net.NetworkCredential(txtFrom.Text, txtPassword.Text)
             SMTP_Send.Host = txtHost.Text
+            SMTP_Send.EnableSsl = True
             SMTP_Send.UseDefaultCredentials = False
             SMTP_Send.Credentials = Credential
             Using Message As New MailMessage()

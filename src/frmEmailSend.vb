@@ -33,6 +33,7 @@ Public Class frmEmailSend
             Dim smtp As New System.Net.Mail.SmtpClient
             Dim objNet As New System.Net.NetworkCredential(txtURL.Text, txtPassword.Text)
             smtp.Host = txtHost.Text
+            smtp.EnableSsl = True
             smtp.UseDefaultCredentials = False
             smtp.Credentials = objNet
 

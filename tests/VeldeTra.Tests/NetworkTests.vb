@@ -104,7 +104,7 @@ Public Class NetworkTests
     <Fact>
     Public Sub BackupIsEmailedToTheCompany()
         Dim m = Menu()
-        Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
+        ServeMail()
         m.mnuBackupEmailToCompany.PerformClick()
         Dim f = DefaultInstance(Of frmBackupEmail)()
         Click(f, "cmdSend")
@@ -119,7 +119,7 @@ Public Class NetworkTests
     <Fact>
     Public Sub QueuedReportIsEmailed()
         Dim m = Menu()
-        Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
+        ServeMail()
         ' A workbook queued as the GST reports queue theirs.
         Dim book = Path.Combine(BinDir, "GSTR-1.xlsx")
         File.WriteAllText(book, "report")
@@ -138,7 +138,7 @@ Public Class NetworkTests
     <Fact>
     Public Sub EachRecipientOfAReportIsAddressedOnce()
         Dim m = Menu()
-        Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
+        ServeMail()
         Dim f = DefaultInstance(Of frmEmailSend)()
         f.Show()
         SetText(f, "txtTo", "ca@example.test,firm@example.test")
@@ -305,7 +305,7 @@ Public Class NetworkTests
     <Fact>
     Public Sub RestoreAfterTheBackupIsEmailedBringsTheEarlierDataBack()
         Dim m = Menu()
-        Serve(25, "-m aiosmtpd -n -l 127.0.0.1:25")
+        ServeMail()
         getSQLResult("Insert into tblLetter(RefNo,To1,DeleteMode) values('L1','Before','N')", False)
         m.mnuBackup.PerformClick()
         m.mnuBackupEmailToCompany.PerformClick()
@@ -337,5 +337,33 @@ Public Class NetworkTests
         Click(r, "cmdRestore")
         Assert.Equal("Restore successfully.", r.Controls.Find("lblMsg", True)(0).Text)
         Assert.Equal({"Before"}, getSQLResult("Select To1 from tblLetter", False).Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString))
+    End Sub
+
+    ''' <summary>The mail hosts on port 25 (MailHost.py) with STARTTLS, which they require before the login and the message, and a certificate
+    ''' for both names made here once and trusted by Mono, its subject its own as for ServeTls.</summary>
+    Private Sub ServeMail()
+        Dim certs = Directory.CreateDirectory(Path.Combine(BinDir, "MailCert")).FullName
+        Using p = Process.Start(New ProcessStartInfo("/bin/sh", "-c ""[ -f cert.pem ] || openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=webmail.backupdesk.example/O=" & Guid.NewGuid().ToString("N") &
+                                                     " -addext subjectAltName=DNS:webmail.backupdesk.example,DNS:webmail.mailhost.example" &
+                                                     " -keyout key.pem -out cert.pem 2>/dev/null; cert-sync --user cert.pem >/dev/null""") With {.UseShellExecute = False, .WorkingDirectory = certs})
+            p.WaitForExit()
+        End Using
+        Serve(25, """" & Path.Combine(BinDir, "MailHost.py") & """", """" & certs & "/cert.pem""", """" & certs & "/key.pem""")
+    End Sub
+
+    <Fact>
+    Public Sub MailIsSentOverTlsByBothMailScreens()
+        Dim m = Menu()
+        ServeMail()
+        m.mnuBackupEmailToCompany.PerformClick()
+        Click(DefaultInstance(Of frmBackupEmail)(), "cmdSend")
+        Dim f = DefaultInstance(Of frmEmailSend)()
+        f.Show()
+        SetText(f, "txtTo", "ca@example.test")
+        Click(f, "cmdSend")
+        Assert.Equal({"Send Email successfully.", "Email send successfully."}, Seen)
+        Dim mail = Output()
+        Assert.Contains("AUTH backup@backupdesk.example over TLS", mail)
+        Assert.Contains("To: ca@example.test", mail)
     End Sub
 End Class
