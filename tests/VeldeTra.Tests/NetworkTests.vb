@@ -366,4 +366,42 @@ Public Class NetworkTests
         Assert.Contains("AUTH backup@backupdesk.example over TLS", mail)
         Assert.Contains("To: ca@example.test", mail)
     End Sub
+
+    <Fact>
+    Public Sub SmsPasswordWithAHashReachesTheGatewayWhole()
+        Dim m = Menu()
+        m.mnuSMSMaster.PerformClick()
+        Dim s = DefaultInstance(Of frmSMSMaster)()
+        Find(Of ComboBox)(s, "cboPages").Text = "SMS Panel"
+        SetText(s, "txtUName", "star")
+        SetText(s, "txtPass", "ravi#2026")
+        Click(s, "cmdSave")
+        ' The gateway the setting names, recording the password of each request.
+        Dim passwords As New List(Of String)
+        Dim gateway As New Net.HttpListener
+        gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
+        gateway.Start()
+        Threading.Tasks.Task.Run(
+            Sub()
+                Try
+                    While True
+                        Dim c = gateway.GetContext()
+                        SyncLock passwords : passwords.Add(c.Request.Url.AbsolutePath & " " & c.Request.QueryString("pass")) : End SyncLock
+                        c.Response.Close()
+                    End While
+                Catch ex As Exception
+                End Try
+            End Sub)
+        Try
+            m.mnuSMSPanel.PerformClick()
+            Dim p = DefaultInstance(Of frmSMSPanel)()
+            SetText(p, "txtMobileNo", "9000000001")
+            SetText(p, "txtMessage", "Diwali offer")
+            Click(p, "cmdSend")
+            Click(p, "cmdBalance")
+        Finally
+            gateway.Close()
+        End Try
+        Assert.Equal({"/blank/sms/user/urlsms.php ravi#2026", "/sms/user/balance_check.php ravi#2026"}, passwords)
+    End Sub
 End Class
