@@ -404,4 +404,20 @@ Public Class NetworkTests
         End Try
         Assert.Equal({"/blank/sms/user/urlsms.php ravi#2026", "/sms/user/balance_check.php ravi#2026"}, passwords)
     End Sub
+
+    <Fact>
+    Public Sub VideoDownloaderSavesTheTypedAddressInTheProgramFolder()
+        FreshCompany()
+        Dim site = Path.Combine(BinDir, "MediaSite")
+        Directory.CreateDirectory(Path.Combine(site, "Video"))
+        File.WriteAllText(Path.Combine(site, "Video", "clip.mp4"), "clip")
+        File.Delete(Path.Combine(BinDir, "video.mp4"))
+        ServeTls(site)
+
+        Dim f As New YoutubeVideoDownloader
+        f.Show()
+        SetText(f, "TextBox1", "https://media.example/Video/clip.mp4")
+        Click(f, "cmdYoutubeDownload")
+        Assert.Equal("clip", File.ReadAllText(Path.Combine(BinDir, "video.mp4")))
+    End Sub
 End Class
