@@ -425,11 +425,16 @@ Public Class frmVatReports
         Try
             Dim aCryReport As New CrySVAT001()
             Dim myReportForm As New frmReport()
-            ' Bills are ordered by InvNo, then date. The purchase reports order by PurNo.
+            ' Bills are ordered by InvNo, then date, those of tblSalesMaster before those of tblSalesMaster2. The
+            ' purchase reports order by PurNo.
             strQuery1 = "SELECT * FROM tblCompany, tblSalesMaster where  Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " #  " & Where & "  order by InvNo,Dated"
             strQuery2 = "SELECT * FROM tblCompany"
             Dim CrDs = New System.Data.DataSet()
             report1 = New OleDb.OleDbDataAdapter(strQuery1, conSoft)
+            report1.Fill(CrDs, "QrySalesMaster")
+            report1.Dispose()
+            ' The bills of tblSalesMaster2 follow in the same table, as the grid and the total take both tables.
+            report1 = New OleDb.OleDbDataAdapter("SELECT * FROM tblCompany, tblSalesMaster2 where  Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " #  " & Where & "  order by InvNo,Dated", conSoft)
             report1.Fill(CrDs, "QrySalesMaster")
             report1.Dispose()
             report2 = New OleDb.OleDbDataAdapter(strQuery2, conSoft)
@@ -476,6 +481,10 @@ Public Class frmVatReports
             strQuery2 = "SELECT * FROM tblCompany"
             Dim CrDs = New System.Data.DataSet()
             report1 = New OleDb.OleDbDataAdapter(strQuery1, conSoft)
+            report1.Fill(CrDs, "QrySalesMaster")
+            report1.Dispose()
+            ' The bills of tblSalesMaster2 follow in the same table, as the grid and the total take both tables.
+            report1 = New OleDb.OleDbDataAdapter("SELECT * FROM tblCompany, tblSalesMaster2 where  Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " #  " & Where & "  order by InvNo,Dated", conSoft)
             report1.Fill(CrDs, "QrySalesMaster")
             report1.Dispose()
             report2 = New OleDb.OleDbDataAdapter(strQuery2, conSoft)

@@ -455,4 +455,25 @@ Public Class GSTTests
         Assert.Equal(118D, CDec(rows.Single(Function(r) r("T1").ToString = "MOHAN LAL")("C3")))
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub VATReportBillWiseAndSinglePartyPrintTheBillsOfBothSalesTables()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        Sale("T001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 500, table:="2")
+        Dim f = Open(Of frmVatReports)()
+        Find(Of ComboBox)(f, "cboDetailsFrom").Text = "All"
+        For Each category In {"Bill Wise", "Single Party Vat Form"}
+            Find(Of ComboBox)(f, "cboCategory").Text = category
+            Find(Of ComboBox)(f, "cboAcName").Text = "ASHA ENTERPRISES"
+            Click(f, "cmdGo")
+            Click(f, "cmdPrint")
+            Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+            Dim rows = CType(CType(Find(Of TabPage)(viewer, "QrySalesMaster").Controls(0), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)()
+            Assert.Equal({"S001", "T001"}, rows.Select(Function(r) r("InvNo").ToString))
+            Assert.Equal("1770.00", f.Controls.Find("lblPayable", True)(0).Text)
+        Next
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
