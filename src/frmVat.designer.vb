@@ -259,7 +259,7 @@ Partial Class frmVat
         Me.dtpDate2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtpDate2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDate2.Location = New System.Drawing.Point(600, 26)
-        Me.dtpDate2.MaxDate = New Date(2021, 3, 31, 0, 0, 0, 0)
+        Me.dtpDate2.MaxDate = New Date(2040, 3, 31, 0, 0, 0, 0)
         Me.dtpDate2.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
         Me.dtpDate2.Name = "dtpDate2"
         Me.dtpDate2.Size = New System.Drawing.Size(105, 20)
@@ -272,7 +272,7 @@ Partial Class frmVat
         Me.DtpDate1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DtpDate1.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DtpDate1.Location = New System.Drawing.Point(490, 26)
-        Me.DtpDate1.MaxDate = New Date(2021, 3, 31, 0, 0, 0, 0)
+        Me.DtpDate1.MaxDate = New Date(2040, 3, 31, 0, 0, 0, 0)
         Me.DtpDate1.MinDate = New Date(2009, 4, 1, 0, 0, 0, 0)
         Me.DtpDate1.Name = "DtpDate1"
         Me.DtpDate1.Size = New System.Drawing.Size(100, 20)
