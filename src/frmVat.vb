@@ -266,9 +266,9 @@ Public Class frmVat
             Dim dsreporting As DataSet
             Dim frmreportUNL As New frmReport
 
-            ' The cross join repeats every VAT row once for each row in tblCompany. Month1 is
-            ' text, so rows sort by month abbreviation and not in calendar order.
-            Me.strQuery = "SELECT * FROM tblCompany, tblVatInOut order by Month1,Dated"
+            ' The cross join repeats every VAT row once for each row in tblCompany. Rows run by
+            ' date, so the months come in calendar order and a month of two years stays apart.
+            Me.strQuery = "SELECT * FROM tblCompany, tblVatInOut order by Dated"
             Me.strQuery1 = "SELECT * FROM tblCompany"
 
             dsreporting = New DataSet()

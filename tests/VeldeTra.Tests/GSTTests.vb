@@ -476,4 +476,23 @@ Public Class GSTTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub VATInOutReportRunsInCalendarOrderWithTheYearsApart()
+        Company()
+        For Each bill In {"S1|15-Apr-2026", "S2|10-Jan-2027", "S3|20-Apr-2027"}
+            Dim b = bill.Split("|"c)
+            getSQLResult("Insert into tblSalesMaster(InvNo,Dated,VatOnAmt12,VatAmt12,PaybleAmount) values('" & b(0) & "','" & b(1) & "',100,5,105)", False)
+        Next
+        Dim f As New frmVat
+        f.Show()
+        SetDate(f, "DtpDate1", New Date(2026, 4, 1))
+        SetDate(f, "dtpDate2", New Date(2027, 4, 30))
+        Click(f, "cmdGo")
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Dim rows = CType(CType(Find(Of TabPage)(viewer, "QryVatInOut").Controls(0), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)()
+        Assert.Equal({"Apr 2026", "Jan 2027", "Apr 2027"}, rows.Select(Function(r) r("Month1").ToString & " " & CDate(r("Dated")).Year))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
