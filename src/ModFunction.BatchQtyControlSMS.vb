@@ -393,7 +393,7 @@ Partial Module ModFunction
         End If
     End Sub
     Public Sub SendSMSToMobile()
-        URL = My.Settings.SMSGateway & "/blank/sms/user/urlsms.php?username=" & Uri.EscapeDataString(SMSUserName) & "&pass=" & Uri.EscapeDataString(SMSPassword) & "&senderid=" & SMSHeader & "&dest_mobileno=" & SMSMobileNo & "&message=" & SMSMessage & "&dltentityid=" & SMSEntitityId & "&tmid=" & SMSTeleMarketerId & "&dltheaderid=" & SMSHeaderId & "&dlttempid=" & SMSTempId & "&response=Y"
+        URL = My.Settings.SMSGateway & "/blank/sms/user/urlsms.php?username=" & Uri.EscapeDataString(SMSUserName & "") & "&pass=" & Uri.EscapeDataString(SMSPassword & "") & "&senderid=" & SMSHeader & "&dest_mobileno=" & SMSMobileNo & "&message=" & SMSMessage & "&dltentityid=" & SMSEntitityId & "&tmid=" & SMSTeleMarketerId & "&dltheaderid=" & SMSHeaderId & "&dlttempid=" & SMSTempId & "&response=Y"
         Using client As New System.Net.WebClient
             Dim stream As System.IO.Stream = client.OpenRead(URL)
             Dim sread As New System.IO.StreamReader(stream)

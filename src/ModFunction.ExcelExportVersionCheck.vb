@@ -128,7 +128,7 @@ Partial Module ModFunction
             SMSPassword = mytable.Rows(0)("Pass").ToString
         End If
 
-        URL = My.Settings.SMSGateway & "/sms/user/balance_check.php?username=" & Uri.EscapeDataString(SMSUserName) & "&pass=" & Uri.EscapeDataString(SMSPassword)
+        URL = My.Settings.SMSGateway & "/sms/user/balance_check.php?username=" & Uri.EscapeDataString(SMSUserName & "") & "&pass=" & Uri.EscapeDataString(SMSPassword & "")
         Using webclient As New System.Net.WebClient
             Using reader As System.IO.Stream = webclient.OpenRead(URL)
                 Dim streamreader As System.IO.StreamReader
