@@ -102,8 +102,8 @@ Partial Public Class frmCreditNote
 
     End Sub
     ''' <summary>
-    ''' All slots are reset first so that a rate with no lines shows 0.00. Only five rates are
-    ''' queried, and GSTTotal is not summed here.
+    ''' All slots are reset first so that a rate with no lines shows 0.00. Only six rates are
+    ''' queried, 0 and 3 sharing the first slot, and GSTTotal is not summed here.
     ''' </summary>
     Private Sub GSTDescription()
         GST1 = "0.00"
@@ -144,9 +144,9 @@ Partial Public Class frmCreditNote
 
         ' The rate is matched as exact text, so a line stored as '5' instead of '5.00' falls into
         ' no slot.
-        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblCreditNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='0.00' ", False)
+        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblCreditNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and (VAT='0.00' or VAT='3.00') ", False)
 
-        'Tax 0.00%
+        'Tax 0.00% and 3.00%
         GST1 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         ' The older columns carry GST here: CSTValue holds IGST, ExiceValue holds CGST and
         ' SurchargeValue holds SGST.

@@ -131,8 +131,8 @@ Partial Public Class frmDebitNote
         GSTTotal6 = "0.00"
         GSTTotal = "0.00"
 
-        '0
-        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblDebitNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='0.00' ", False)
+        '0 and 3
+        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblDebitNoteDetails where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and (VAT='0.00' or VAT='3.00') ", False)
         GST1 = Format(CDec(Val(mytable.Rows(0).Item(0).ToString)), "0.00")
         IGST1 = Format(CDec(Val(mytable.Rows(0).Item(1).ToString)), "0.00")
         CGST1 = Format(CDec(Val(mytable.Rows(0).Item(2).ToString)), "0.00")

@@ -152,8 +152,8 @@ Partial Public Class frmSales3
 
         ' Under GST the CST, excise and surcharge value columns are read as IGST, CGST and SGST.
         ' The VAT column is matched as exact text, so a rate stored as "5" instead of "5.00" falls
-        ' outside every slab.
-        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails3 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and VAT='0.00' ", False)
+        ' outside every slab. The first slab takes '0.00' and '3.00' together.
+        mytable = getSQLResult("Select Sum(VATOn),Sum(CSTValue),Sum(ExiceValue),Sum(SurchargeValue) from tblSalesDetails3 where InvNo='" & Replace(txtInvNo.Text, "'", "''") & "'  and (VAT='0.00' or VAT='3.00') ", False)
         GST1 = Format(CDec(Val(mytable.Rows(0)(0).ToString)), "0.00")
         IGST1 = Format(CDec(Val(mytable.Rows(0)(1).ToString)), "0.00")
         CGST1 = Format(CDec(Val(mytable.Rows(0)(2).ToString)), "0.00")
