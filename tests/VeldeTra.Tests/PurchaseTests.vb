@@ -591,10 +591,8 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
-    Public Sub LineAtThreePercentGstIsInTheGstTotalsOfSales3AndBothNotes()
+    Public Sub LineAtThreePercentGstIsInTheGstTotalsOfBothNotes()
         Notes()
-        SInvMode = "CREDIT" : SalesPrefix = "" : Mode = "Professional" : NegativeSales = "True" : NegativeSalesAlert = "False" : GoInLoss = "True" : GoInLossAlert = "False"
-        Sales = "True" : SalesNew = "True" : SalesUpdate = "True" : SalesDelete = "True" : SalesPrint = "True" : SalesSearch = "True"
         getSQLResult("Update tblProductMaster set GST='3' where ProductId='P0000001'", False)
         ' 2 at 15 on a credit note and 2 at 10 on a debit note, within the state: half the 3% central, half state.
         Note(New frmCreditNote, "SHYAM STORES")
@@ -603,25 +601,6 @@ Public Class PurchaseTests
         Note(New frmDebitNote, "RAM SUPPLIERS")
         Assert.Equal(0.3D, CDec(Scalar("Select CGSTTotal from tblDebitNoteMaster")))
         Assert.Equal(0.3D, CDec(Scalar("Select SGSTTotal from tblDebitNoteMaster")))
-        ' Sales - 3 keeps its New button hidden: F11 in the code box starts a new invoice.
-        Dim f = DefaultInstance(Of frmSales3)()
-        f.Show()
-        Press(f, "txtCode_KeyDown", Keys.F11)
-        Raise(f, "cboAccountName_GotFocus")
-        SetText(f, "cboAccountName", "SHYAM STORES")
-        Raise(f, "cboAccountName_SelectedIndexChanged")
-        SetText(f, "cboMode", "CREDIT")
-        Raise(f, "cboProductName_GotFocus")
-        SetText(f, "cboProductName", "PARACETAMOL")
-        Raise(f, "cboProductName_SelectedIndexChanged")
-        SetText(f, "cboBatchNo1", "A1")
-        SetText(f, "txtMrp", "20")
-        SetText(f, "txtRate", "15")
-        SetText(f, "txtQty", "10")
-        Click(f, "cmdOk")
-        Assert.Equal("3.00", CStr(Scalar("Select VAT from tblSalesDetails3")))
-        Assert.Equal(2.25D, CDec(Scalar("Select CGSTTotal from tblSalesMaster3")))
-        Assert.Equal(2.25D, CDec(Scalar("Select SGSTTotal from tblSalesMaster3")))
         Assert.Empty(Seen)
         CloseAll()
     End Sub

@@ -1178,18 +1178,20 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Public Sub Sales2LineAtThreePercentGstIsInTheInvoiceGstTotalsOnBothSales2Screens()
-        For Each jewellery In {False, True}
+    Public Sub LineAtThreePercentGstIsInTheInvoiceGstTotalsOnBothSales2ScreensAndSales3()
+        Dim screens As Func(Of Form)() = {Function() DefaultInstance(Of frmSales2)(), Function() DefaultInstance(Of frmSales2Jewelry)(), Function() DefaultInstance(Of frmSales3)()}
+        For Each screen In screens
             Company()
             GeneralEntry("Group", "Medicine")
             getSQLResult("Update tblProductMaster set GST='3' where ProductId='P0000001'", False)
-            Dim f = NewInvoiceOn(If(jewellery, CType(DefaultInstance(Of frmSales2Jewelry)(), Form), DefaultInstance(Of frmSales2)()))
-            If jewellery Then SetText(f, "cboGroupp", "Medicine")
+            Dim f = NewInvoiceOn(screen())
+            If TypeOf f Is frmSales2Jewelry Then SetText(f, "cboGroupp", "Medicine")
             Line(f, "PARACETAMOL", "A1", "15", "10")
             ' 150 at 3% within the state: 2.25 central and 2.25 state tax.
-            Assert.Equal("3.00", CStr(Scalar("Select VAT from tblSalesDetails2")))
-            Assert.Equal(2.25D, CDec(Scalar("Select CGSTTotal from tblSalesMaster2")))
-            Assert.Equal(2.25D, CDec(Scalar("Select SGSTTotal from tblSalesMaster2")))
+            Dim tables = If(TypeOf f Is frmSales3, "3", "2")
+            Assert.Equal("3.00", CStr(Scalar("Select VAT from tblSalesDetails" & tables)))
+            Assert.Equal(2.25D, CDec(Scalar("Select CGSTTotal from tblSalesMaster" & tables)))
+            Assert.Equal(2.25D, CDec(Scalar("Select SGSTTotal from tblSalesMaster" & tables)))
             Assert.Empty(Seen)
             CloseAll()
         Next
