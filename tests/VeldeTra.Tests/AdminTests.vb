@@ -688,19 +688,9 @@ Public Class AdminTests
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,ContactNo1) values('A0000002','SHYAM STORES','Sundry Debtors','9000000001')", False)
         getSQLResult("Insert into tblAccountMaster(AccountNo,AccountName,Groupp,ContactNo1) values('A0000003','RAM AGENCY','Sundry Creditors','9000000002')", False)
         Dim sent As New List(Of String)
-        Dim gateway As New Net.HttpListener
-        gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
-        gateway.Start()
-        Threading.Tasks.Task.Run(
-            Sub()
-                Try
-                    While True
-                        Dim c = gateway.GetContext()
-                        SyncLock sent : sent.Add(Uri.UnescapeDataString(c.Request.Url.Query)) : End SyncLock
-                        c.Response.Close()
-                    End While
-                Catch ex As Exception
-                End Try
+        Dim gateway = GatewayHere(
+            Sub(r)
+                SyncLock sent : sent.Add(Uri.UnescapeDataString(r.Url.Query)) : End SyncLock
             End Sub)
         m.mnuSMSPanel.PerformClick()
         Dim p = Open(Of frmSMSPanel)()

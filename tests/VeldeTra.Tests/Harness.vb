@@ -58,6 +58,26 @@ Public Module Harness
         Return t.Rows(0)(0)
     End Function
 
+    ''' <summary>The SMS gateway the setting names, on this machine, until it is closed: each request goes to record, if given, and
+    ''' is answered empty.</summary>
+    Public Function GatewayHere(Optional record As Action(Of Net.HttpListenerRequest) = Nothing) As Net.HttpListener
+        Dim gateway As New Net.HttpListener
+        gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
+        gateway.Start()
+        Threading.Tasks.Task.Run(
+            Sub()
+                Try
+                    While True
+                        Dim c = gateway.GetContext()
+                        If record IsNot Nothing Then record(c.Request)
+                        c.Response.Close()
+                    End While
+                Catch ex As Exception
+                End Try
+            End Sub)
+        Return gateway
+    End Function
+
     ''' <summary>An entry of General Master (an HSN code, a godown, a labour category...) made as the user makes it: New, its group, its name and values, Save.</summary>
     Public Sub GeneralEntry(group As String, name As String, Optional c1 As String = "", Optional c2 As String = "")
         ' The name is kept as typed, whatever text case an earlier test's Control Room left loaded.

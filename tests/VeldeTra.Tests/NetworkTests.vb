@@ -72,16 +72,21 @@ Public Class NetworkTests
         Return Printed.ToString()
     End Function
 
-    ''' <summary>Serves the folder over HTTPS on 443 (MediaHost.py) as the media host and the update and download hosts, with a
-    ''' certificate for those names made here once and trusted by Mono for the user the tests run as; its subject is its own,
-    ''' as cert-sync drops an earlier certificate of the same subject.</summary>
-    Private Sub ServeTls(site As String)
-        Dim certs = Directory.CreateDirectory(Path.Combine(BinDir, "HostsCert")).FullName
-        Using p = Process.Start(New ProcessStartInfo("/bin/sh", "-c ""[ -f cert.pem ] || openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=media.example/O=" & Guid.NewGuid().ToString("N") &
-                                                     " -addext subjectAltName=DNS:media.example,DNS:updates.example,DNS:downloads.example,DNS:erp-updates.example,DNS:software-portal.example" &
+    ''' <summary>The folder (under the tests' folder) of a certificate for the names, made there once by openssl and trusted by Mono
+    ''' for the user the tests run as; its subject is its own, as cert-sync drops an earlier certificate of the same subject.</summary>
+    Private Shared Function TrustedCertificate(folder As String, ParamArray names As String()) As String
+        Dim certs = Directory.CreateDirectory(Path.Combine(BinDir, folder)).FullName
+        Using p = Process.Start(New ProcessStartInfo("/bin/sh", "-c ""[ -f cert.pem ] || openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=" & names(0) & "/O=" & Guid.NewGuid().ToString("N") &
+                                                     " -addext subjectAltName=" & String.Join(",", names.Select(Function(n) "DNS:" & n)) &
                                                      " -keyout key.pem -out cert.pem 2>/dev/null; cert-sync --user cert.pem >/dev/null""") With {.UseShellExecute = False, .WorkingDirectory = certs})
             p.WaitForExit()
         End Using
+        Return certs
+    End Function
+
+    ''' <summary>Serves the folder over HTTPS on 443 (MediaHost.py) as the media host and the update and download hosts.</summary>
+    Private Sub ServeTls(site As String)
+        Dim certs = TrustedCertificate("HostsCert", "media.example", "updates.example", "downloads.example", "erp-updates.example", "software-portal.example")
         Serve(443, """" & Path.Combine(BinDir, "MediaHost.py") & """", """" & certs & "/cert.pem""", """" & certs & "/key.pem""", """" & site & """")
     End Sub
 
@@ -155,18 +160,7 @@ Public Class NetworkTests
         Directory.CreateDirectory(Path.Combine(root, "httpdocs", "Backup"))
         Serve(21, "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u FTP_USER -P FTP_PASSWORD -d """ & root & """")
         ' The SMS gateway the setting names, for the message that follows the upload.
-        Dim gateway As New Net.HttpListener
-        gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
-        gateway.Start()
-        Threading.Tasks.Task.Run(
-            Sub()
-                Try
-                    While True
-                        gateway.GetContext().Response.Close()
-                    End While
-                Catch ex As Exception
-                End Try
-            End Sub)
+        Dim gateway = GatewayHere()
         Try
             m.mnuBackupOnline.PerformClick()
             Dim f = DefaultInstance(Of frmBackupOnline)()
@@ -339,15 +333,9 @@ Public Class NetworkTests
         Assert.Equal({"Before"}, getSQLResult("Select To1 from tblLetter", False).Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString))
     End Sub
 
-    ''' <summary>The mail hosts on port 25 (MailHost.py) with STARTTLS, which they require before the login and the message, and a certificate
-    ''' for both names made here once and trusted by Mono, its subject its own as for ServeTls.</summary>
+    ''' <summary>The mail hosts on port 25 (MailHost.py) with STARTTLS, which they require before the login and the message.</summary>
     Private Sub ServeMail()
-        Dim certs = Directory.CreateDirectory(Path.Combine(BinDir, "MailCert")).FullName
-        Using p = Process.Start(New ProcessStartInfo("/bin/sh", "-c ""[ -f cert.pem ] || openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=webmail.backupdesk.example/O=" & Guid.NewGuid().ToString("N") &
-                                                     " -addext subjectAltName=DNS:webmail.backupdesk.example,DNS:webmail.mailhost.example" &
-                                                     " -keyout key.pem -out cert.pem 2>/dev/null; cert-sync --user cert.pem >/dev/null""") With {.UseShellExecute = False, .WorkingDirectory = certs})
-            p.WaitForExit()
-        End Using
+        Dim certs = TrustedCertificate("MailCert", "webmail.backupdesk.example", "webmail.mailhost.example")
         Serve(25, """" & Path.Combine(BinDir, "MailHost.py") & """", """" & certs & "/cert.pem""", """" & certs & "/key.pem""")
     End Sub
 
@@ -378,19 +366,9 @@ Public Class NetworkTests
         Click(s, "cmdSave")
         ' The gateway the setting names, recording the password of each request.
         Dim passwords As New List(Of String)
-        Dim gateway As New Net.HttpListener
-        gateway.Prefixes.Add(Global.VeldeTra.My.MySettings.Default.SMSGateway & "/")
-        gateway.Start()
-        Threading.Tasks.Task.Run(
-            Sub()
-                Try
-                    While True
-                        Dim c = gateway.GetContext()
-                        SyncLock passwords : passwords.Add(c.Request.Url.AbsolutePath & " " & c.Request.QueryString("pass")) : End SyncLock
-                        c.Response.Close()
-                    End While
-                Catch ex As Exception
-                End Try
+        Dim gateway = GatewayHere(
+            Sub(r)
+                SyncLock passwords : passwords.Add(r.Url.AbsolutePath & " " & r.QueryString("pass")) : End SyncLock
             End Sub)
         Try
             m.mnuSMSPanel.PerformClick()
