@@ -42,10 +42,10 @@ Public Class GSTTests
         Return f
     End Function
 
-    ''' <summary>The rows a screen's print handed to the newest report window.</summary>
-    Private Shared Function ReportRows() As DataRowCollection
+    ''' <summary>The rows of one table that a screen's print handed to the newest report window.</summary>
+    Private Shared Function ReportRows(Optional table As String = "QryReports") As DataRowCollection
         Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
-        Return CType(CType(Find(Of TabPage)(viewer, "QryReports").Controls(0), DataGridView).DataSource, DataTable).Rows
+        Return CType(CType(Find(Of TabPage)(viewer, table).Controls(0), DataGridView).DataSource, DataTable).Rows
     End Function
 
     ''' <summary>A company of Bihar (state code 10), its main menu dated this year, with the HSN master and three parties of the shipped states.</summary>
@@ -468,8 +468,7 @@ Public Class GSTTests
             Find(Of ComboBox)(f, "cboAcName").Text = "ASHA ENTERPRISES"
             Click(f, "cmdGo")
             Click(f, "cmdPrint")
-            Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
-            Dim rows = CType(CType(Find(Of TabPage)(viewer, "QrySalesMaster").Controls(0), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)()
+            Dim rows = ReportRows("QrySalesMaster").Cast(Of DataRow)()
             Assert.Equal({"S001", "T001"}, rows.Select(Function(r) r("InvNo").ToString))
             Assert.Equal("1770.00", f.Controls.Find("lblPayable", True)(0).Text)
         Next
@@ -489,8 +488,7 @@ Public Class GSTTests
         SetDate(f, "DtpDate1", New Date(2026, 4, 1))
         SetDate(f, "dtpDate2", New Date(2027, 4, 30))
         Click(f, "cmdGo")
-        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
-        Dim rows = CType(CType(Find(Of TabPage)(viewer, "QryVatInOut").Controls(0), DataGridView).DataSource, DataTable).Rows.Cast(Of DataRow)()
+        Dim rows = ReportRows("QryVatInOut").Cast(Of DataRow)()
         Assert.Equal({"Apr 2026", "Jan 2027", "Apr 2027"}, rows.Select(Function(r) r("Month1").ToString & " " & CDate(r("Dated")).Year))
         Assert.Empty(Seen)
         CloseAll()
