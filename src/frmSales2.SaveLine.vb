@@ -16,7 +16,7 @@ Partial Public Class frmSales2
                 cboVat.Text = Format(CDec(Val(cboVat.Text)), "0.00")
             End If
 
-            If cboDetailsFrom.Text = "Pack Slip" Then
+            If cboDetailsFrom.Text = "Packing Slip" Then
                 PackMark = "#"
             Else
                 PackMark = ""

@@ -191,7 +191,7 @@ Partial Public Class frmSales3
         Try
             ' In GST mode the rate is stored with two decimals, so "5" is saved as "5.00".
             If GST = "True" Then cboVat.Text = Format(CDec(Val(cboVat.Text)), "0.00")
-            If cboDetailsFrom.Text = "Pack Slip" Then
+            If cboDetailsFrom.Text = "Packing Slip" Then
                 PackMark = "#"
             Else
                 PackMark = ""

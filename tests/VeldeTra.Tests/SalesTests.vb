@@ -1211,4 +1211,21 @@ Public Class SalesTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub PackingSlipLineIsSavedWithItsPackMarkOnTheThreeSalesScreens()
+        Dim screens As Func(Of Form)() = {Function() DefaultInstance(Of frmSales1)(), Function() DefaultInstance(Of frmSales2)(), Function() DefaultInstance(Of frmSales3)()}
+        For Each screen In screens
+            Company()
+            getSQLResult("Update tblGroupMaster set Status='Show' where Name='Packing Slip' and Groupp='Sales'", False)
+            SDF = "Packing Slip"
+            Dim f = NewInvoiceOn(screen())
+            Line(f, "PARACETAMOL", "A1", "15", "10")
+            Dim tables = If(TypeOf f Is frmSales3, "3", If(TypeOf f Is frmSales2, "2", ""))
+            Assert.Equal("Packing Slip", CStr(Scalar("Select DetailsFrom from tblSalesDetails" & tables)))
+            Assert.Equal("#", CStr(Scalar("Select PackMark from tblSalesDetails" & tables)))
+            Assert.Empty(Seen)
+            CloseAll()
+        Next
+    End Sub
 End Class
