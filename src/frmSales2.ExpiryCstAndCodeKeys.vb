@@ -67,10 +67,13 @@ Partial Public Class frmSales2
     Private Sub txtCst_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCst.KeyDown
         If e.KeyCode = Keys.Enter Then
 
-            ' Only empty text is skipped. Any other text goes through CDec, which raises an
-            ' exception for input that does not convert as a number in the current culture, and
-            ' focus then does not move.
+            ' Only empty text is skipped. Text that is not a number is selected for correction
+            ' and focus stays in the box.
             If txtCst.Text <> "" Then
+                If Not IsNumeric(txtCst.Text) Then
+                    txtCst.SelectAll()
+                    Exit Sub
+                End If
                 ' The amount is rewritten with two decimals before focus moves or the line is
                 ' confirmed, so cmdOk_Click reads the formatted text. For example, "7.5" becomes
                 ' "7.50" and "12" becomes "12.00".
@@ -138,6 +141,10 @@ Partial Public Class frmSales2
             ' This is the same two-decimal rewrite as for CST, and it has to run before
             ' cmdOk_Click reads the field.
             If txtExice.Text <> "" Then
+                If Not IsNumeric(txtExice.Text) Then
+                    txtExice.SelectAll()
+                    Exit Sub
+                End If
                 txtExice.Text = Format(CDec(txtExice.Text), "0.00")
             End If
 
@@ -202,6 +209,10 @@ Partial Public Class frmSales2
             ' Surcharge is the last field, so its formatting has to happen before the confirmation
             ' on the next step.
             If txtSurcharge.Text <> "" Then
+                If Not IsNumeric(txtSurcharge.Text) Then
+                    txtSurcharge.SelectAll()
+                    Exit Sub
+                End If
                 txtSurcharge.Text = Format(CDec(txtSurcharge.Text), "0.00")
             End If
 

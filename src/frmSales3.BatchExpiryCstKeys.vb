@@ -173,9 +173,13 @@ Partial Public Class frmSales3
     Private Sub txtCst_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtCst.KeyDown
         If e.KeyCode = Keys.Enter Then
             If txtCst.Text <> "" Then
-                ' CDec reads the text in the current culture and throws on text that is not a
-                ' number, so only blank text skips formatting. For example, "7" becomes "7.00" and
+                ' Only blank text skips formatting, and text that is not a number is selected for
+                ' correction with focus left in the box. For example, "7" becomes "7.00" and
                 ' "7.456" becomes "7.46".
+                If Not IsNumeric(txtCst.Text) Then
+                    txtCst.SelectAll()
+                    Exit Sub
+                End If
                 txtCst.Text = Format(CDec(txtCst.Text), "0.00")
             End If
             ' After CST only excise and surcharge remain ahead. Changing the forward order means
@@ -237,7 +241,11 @@ Partial Public Class frmSales3
         If e.KeyCode = Keys.Enter Then
             If txtExice.Text <> "" Then
                 ' This formats excise to two decimals like CST does, so "3" becomes "3.00".
-                ' Non-numeric text throws.
+                ' Non-numeric text is selected and focus stays in the box.
+                If Not IsNumeric(txtExice.Text) Then
+                    txtExice.SelectAll()
+                    Exit Sub
+                End If
                 txtExice.Text = Format(CDec(txtExice.Text), "0.00")
             End If
             If txtSurcharge.Visible = True And SalesStopSurcharge = "True" Then
@@ -296,6 +304,10 @@ Partial Public Class frmSales3
         If e.KeyCode = Keys.Enter Then
             If txtSurcharge.Text <> "" Then
                 ' Surcharge is the last field, so after formatting, Enter always commits the item.
+                If Not IsNumeric(txtSurcharge.Text) Then
+                    txtSurcharge.SelectAll()
+                    Exit Sub
+                End If
                 txtSurcharge.Text = Format(CDec(txtSurcharge.Text), "0.00")
             End If
             cmdOk_Click(Me, e)

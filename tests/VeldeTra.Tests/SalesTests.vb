@@ -1228,4 +1228,21 @@ Public Class SalesTests
             CloseAll()
         Next
     End Sub
+
+    <Fact>
+    Public Sub TaxTypedAsLettersStaysInItsBoxOnEnterOnSales2AndSales3()
+        Dim screens As Func(Of Form)() = {Function() DefaultInstance(Of frmSales2)(), Function() DefaultInstance(Of frmSales3)()}
+        For Each screen In screens
+            Company()
+            Dim f = NewInvoiceOn(screen())
+            For Each box In {"txtCst", "txtExice", "txtSurcharge"}
+                SetText(f, box, "abc")
+                Press(f, box & "_KeyDown", Keys.Enter)
+                Assert.Equal("abc", GetText(f, box))
+                SetText(f, box, "0.00")
+            Next
+            Assert.Empty(Seen)
+            CloseAll()
+        Next
+    End Sub
 End Class
