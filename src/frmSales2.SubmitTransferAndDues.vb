@@ -52,8 +52,8 @@ Partial Public Class frmSales2
         Try
             Dim AutoCodeInvNoNew As String
             AutoCodeInvNoNew = AutoCodeInvNo()
-            strQuery = "Update  tblDuesMaster set InvoiceNo=?  where  InvoiceNo=?  and Dated=#" & DtpDate.Text & "# and DetailsFrom='Sales'"
-            getSQLResult(strQuery, False, AutoCodeInvNoNew, txtSearch.Text)
+            strQuery = "Update  tblDuesMaster set InvNo=?  where  InvNo=?  and FYear=? and Dated=#" & DtpDate.Text & "# and DF='Sales'"
+            getSQLResult(strQuery, False, AutoCodeInvNoNew, txtSearch.Text, FYear)
             strQuery = "update tblSalesMaster2 set DetailsFrom=?,InvNo=? where InvNo=?  "
             getSQLResult(strQuery, False, DetailsFromSales, AutoCodeInvNoNew, txtSearch.Text)
         Catch ex As Exception

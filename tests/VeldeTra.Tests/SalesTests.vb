@@ -1245,4 +1245,20 @@ Public Class SalesTests
             CloseAll()
         Next
     End Sub
+
+    <Fact>
+    Public Sub Sales2InvoiceMovedToAnotherSeriesTakesItsDuesWithIt()
+        Company()
+        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
+        Line(f, "PARACETAMOL", "A1", "15", "10")
+        Dim inv = GetText(f, "txtInvNo")
+        SetText(f, "txtSearch", inv)
+        SetText(f, "cboDetailsFrom", "Challan")
+        Run(f, "TransferToSalesMaster")
+        Assert.Equal("Challan", CStr(Scalar("Select DetailsFrom from tblSalesMaster2 where InvNo='C00001'")))
+        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where DF='Sales' and InvNo='C00001'")))
+        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='" & inv & "'")))
+        Assert.Empty(Seen)
+        CloseAll()
+    End Sub
 End Class
