@@ -62,7 +62,7 @@ Partial Public Class frmPurchase
             If GST = "True" Then
                 cboVat.Text = Format(CDec(Val(cboVat.Text)), "0.00")
             End If
-            If cboDF.Text = "Pack Slip" Then
+            If cboDF.Text = "Packing Slip" Then
                 PackMark = "#"
             Else
                 PackMark = ""

@@ -41,7 +41,7 @@ Partial Public Class frmPurchase
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "N" & txtSearch.Text
                 End If
-            ElseIf cboDF.Text = "Pack Slip" Then
+            ElseIf cboDF.Text = "Packing Slip" Then
                 If var <> "S" AndAlso IsNumeric(txtSearch.Text) Then
                     txtSearch.Text = Format(CInt(txtSearch.Text), "00000")
                     txtSearch.Text = "S" & txtSearch.Text

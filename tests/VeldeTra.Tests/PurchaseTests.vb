@@ -265,6 +265,20 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub PackingSlipPurchaseLineIsSavedWithItsPackMarkAndFoundByItsNumber()
+        Company()
+        getSQLResult("Update tblGroupMaster set Status='Show' where Name='Packing Slip' and Groupp='Purchase'", False)
+        PDF = "Packing Slip"
+        Dim f = Bill()
+        Assert.Equal("S00001", Find(Of TextBox)(f, "txtPurNo").Text)
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblPurchaseDetails where PurNo='S00001' and PackMark='#'")))
+        SetText(f, "txtSearch", "1")
+        Click(f, "cmdSearch")
+        Assert.Equal("S00001", Find(Of TextBox)(f, "txtSearch").Text)
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub PurchaseBillIsDeletedWithItsBatchesAndDues()
         Company()
         Dim f = Bill()
