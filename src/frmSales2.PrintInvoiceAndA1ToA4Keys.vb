@@ -234,15 +234,14 @@ Partial Public Class frmSales2
                     frmRpt.CRV1.ReportSource = R101
                 End If
             ElseIf cboDetailsFrom.Text = "Challan" Or cboDetailsFrom.Text = "Challan." Then
-                ' The first match wins. "106" therefore always selects R7, and an unmatched
-                ' code uses R1.
+                ' Each code selects its own layout, and an unmatched code uses R1.
                 If PrintNo = "209" Then
                     R9.Database.Tables(0).SetDataSource(myDataSet)
                     frmRpt.CRV1.ReportSource = R9
                 ElseIf PrintNo = "108" Then
                     R8.Database.Tables(0).SetDataSource(myDataSet)
                     frmRpt.CRV1.ReportSource = R8
-                ElseIf PrintNo = "106" Then
+                ElseIf PrintNo = "107" Then
                     R7.Database.Tables(0).SetDataSource(myDataSet)
                     frmRpt.CRV1.ReportSource = R7
                 ElseIf PrintNo = "106" Then

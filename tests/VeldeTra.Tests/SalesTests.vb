@@ -1122,6 +1122,31 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub ChallanPrintedInLayout107Or106GetsThatLayoutOnBothSales2Screens()
+        Dim screens As Func(Of Form)() = {Function() DefaultInstance(Of frmSales2Jewelry)(), Function() DefaultInstance(Of frmSales2)()}
+        For Each screen In screens
+            Company()
+            SDF = "Challan"
+            GeneralEntry("Group", "Medicine")
+            getSQLResult("Insert into tblPrintingMaster(Pages,Sections,FormatNo,FormatNo2) values('Sales-2','Challan','106','107')", False)
+            Dim f = NewInvoiceOn(screen())
+            If TypeOf f Is frmSales2Jewelry Then SetText(f, "cboGroupp", "Medicine")
+            Line(f, "PARACETAMOL", "A1", "15", "10")
+            Assert.Equal("Challan", CStr(Scalar("Select DetailsFrom from tblSalesMaster2")))
+            ' The format asked for at the prompt picks the layout: 107 its own, 106 the one that 101 to 105 share.
+            Inputs.Enqueue("107")
+            Click(f, "cmdPreview")
+            Assert.IsType(Of CryGC_107)(Application.OpenForms.OfType(Of frmReport)().Last().CRV1.ReportSource)
+            Inputs.Enqueue("106")
+            Click(f, "cmdPreview")
+            Assert.IsType(Of CryGC_101)(Application.OpenForms.OfType(Of frmReport)().Last().CRV1.ReportSource)
+            Assert.Equal("Y", CStr(Scalar("Select Print from tblSalesMaster2")))
+            Assert.Equal({"InputBox: Please enter Print Format No 106, 107", "InputBox: Please enter Print Format No 106, 107"}, Seen.ToArray())
+            CloseAll()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub DataTransferMovesTwoInvoicesWithTheirLinesAndTotalsIntoSales3()
         Company()
         Invoice()
