@@ -213,8 +213,9 @@ Partial Public Class frmCreditNote
         ' shares ExiceOn's base and adds only to the value.
         VatOn = Val(CstOn) + Val(ExiceOn)
         VatValue = Val(CstValue) + Val(ExiceValue) + Val(SurchargeValue)
-        ' Only the 0, 5, 12, 18 and 28 slabs are totalled. Any other rate lands in no bucket.
-        If Val(cboVat.Text) = 0 Then
+        ' Only the 0, 5, 12, 18 and 28 slabs are totalled, 3 sharing the first as in the note's
+        ' GST groups. Any other rate lands in no bucket.
+        If Val(cboVat.Text) = 0 Or Val(cboVat.Text) = 3 Then
             VatOn1 = VatOn : VatValue1 = VatValue
         ElseIf Val(cboVat.Text) = 5 Then
             VatOn2 = VatOn : VatValue2 = VatValue

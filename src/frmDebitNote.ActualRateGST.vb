@@ -242,9 +242,9 @@ Partial Public Class frmDebitNote
         VatOn = Val(CstOn) + Val(ExiceOn)
         VatValue = Val(CstValue) + Val(ExiceValue) + Val(SurchargeValue)
 
-        ' Only the 0, 5, 12, 18 and 28 slabs are bucketed. Any other rate leaves every breakup
-        ' bucket at zero.
-        If Val(cboVat.Text) = "0" Then
+        ' Only the 0, 5, 12, 18 and 28 slabs are bucketed, 3 sharing the first as in the note's
+        ' GST groups. Any other rate leaves every breakup bucket at zero.
+        If Val(cboVat.Text) = "0" Or Val(cboVat.Text) = "3" Then
             VatOn1 = VatOn
             VatValue1 = VatValue
         ElseIf Val(cboVat.Text) = "5" Then

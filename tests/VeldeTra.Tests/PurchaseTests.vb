@@ -612,9 +612,14 @@ Public Class PurchaseTests
         Note(New frmCreditNote, "SHYAM STORES")
         Assert.Equal(0.45D, CDec(Scalar("Select CGSTTotal from tblCreditNoteMaster")))
         Assert.Equal(0.45D, CDec(Scalar("Select SGSTTotal from tblCreditNoteMaster")))
+        ' The line's per-rate slab takes it too, the first one, as the GST groups do.
+        Assert.Equal(30D, CDec(Scalar("Select VatOnAmt1 from tblCreditNoteMaster")))
+        Assert.Equal(0.9D, CDec(Scalar("Select VatAmt1 from tblCreditNoteMaster")))
         Note(New frmDebitNote, "RAM SUPPLIERS")
         Assert.Equal(0.3D, CDec(Scalar("Select CGSTTotal from tblDebitNoteMaster")))
         Assert.Equal(0.3D, CDec(Scalar("Select SGSTTotal from tblDebitNoteMaster")))
+        Assert.Equal(20D, CDec(Scalar("Select VatOnAmt1 from tblDebitNoteMaster")))
+        Assert.Equal(0.6D, CDec(Scalar("Select VatAmt1 from tblDebitNoteMaster")))
         Assert.Empty(Seen)
         CloseAll()
     End Sub
