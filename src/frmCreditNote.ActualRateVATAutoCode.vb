@@ -269,8 +269,9 @@ Partial Public Class frmCreditNote
         Return var
     End Function
     ''' <summary>
-    ''' Credit note numbers are one prefix letter followed by five digits, "I" for Invoice and "C"
-    ''' for Challan. The number after the letter is raised by 1, e.g. I00042 gives I00043.
+    ''' Credit note numbers are one prefix letter followed by five digits, "I" for Invoice, "C"
+    ''' for Challan and "N" for Net Sales. The number after the letter is raised by 1, e.g.
+    ''' I00042 gives I00043.
     ''' </summary>
     Private Function AutoCodeInvNo() As String
         mytable = getSQLResult("Select max(InvNo) from tblCreditNoteMaster  where DetailsFrom= '" & Replace(cboDetailsFrom.Text, "'", "''") & "'  ", False)
@@ -280,6 +281,8 @@ Partial Public Class frmCreditNote
                 var = "I00001"
             ElseIf cboDetailsFrom.Text = "Challan" Then
                 var = "C00001"
+            ElseIf cboDetailsFrom.Text = "Net Sales" Then
+                var = "N00001"
             End If
         Else
             Dim x As String

@@ -262,12 +262,14 @@ Partial Public Class frmDebitNote
         var = CStr(mytable.Rows(0)(0).ToString())
         Dim s, p As String
         If var = "" Then
-            ' The first number depends on the source: Invoice starts at I00001 and Challan at
-            ' C00001.
+            ' The first number depends on the source: Invoice starts at I00001, Challan at
+            ' C00001 and Net Sales at N00001.
             If cboDetailsFrom.Text = "Invoice" Then
                 var = "I00001"
             ElseIf cboDetailsFrom.Text = "Challan" Then
                 var = "C00001"
+            ElseIf cboDetailsFrom.Text = "Net Sales" Then
+                var = "N00001"
             End If
         Else
             s = Mid(var, 2, var.Length)
