@@ -47,8 +47,8 @@ Public Class frmLetter
             ' by the LetterNo on screen.
             If flagInsert = True Then
                 ' AutoCode runs again here, so the number is taken from the table at save time,
-                ' not when New was pressed. When rows exist, it also replaces txtRefNo with the
-                ' prefix form.
+                ' not when New was pressed. When rows exist and txtRefNo is empty, it also fills
+                ' in the prefix form; a typed reference is kept.
                 AutoCode()
                 ' Dated is stored as the picker's text in dd-MMM-yy form, such as 05-Jan-10, and
                 ' loadindividual reads it back as text.
@@ -94,7 +94,7 @@ Public Class frmLetter
             Var1 = Mid(var, 2, var.Length)
             var = CDbl(Var1) + 1
             txtLetterNo.Text = "L" + Format(CInt(var), "00000")
-            txtRefNo.Text = LetterHeadPrefix & Val(var)
+            If txtRefNo.Text = "" Then txtRefNo.Text = LetterHeadPrefix & Val(var)
         End If
     End Function
     ''' <summary>

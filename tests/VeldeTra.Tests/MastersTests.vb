@@ -950,4 +950,23 @@ Public Class MastersTests
         Assert.Equal("B0000001 15|B0000002 50", String.Join("|", labels.Cast(Of DataRow)().Select(Function(r) r(0).ToString & " " & Val(r(1).ToString))))
         CloseAll()
     End Sub
+
+    ''' <summary>A reference typed for a new letter is the one saved while earlier letters exist; the prefix form is only offered.</summary>
+    <Fact>
+    Public Sub TypedReferenceOfANewLetterIsKept()
+        Company()
+        LetterHeadNew = "True" : LetterHeadPrefix = "ST/"
+        Dim f As New frmLetter
+        f.Show()
+        Click(f, "cmdNew")
+        SetText(f, "txtTo", "The Manager")
+        Click(f, "cmdSave")
+        Click(f, "cmdNew")
+        Assert.Equal("ST/2", TextOf(f, "txtRefNo"))
+        SetText(f, "txtRefNo", "ST/2026/18")
+        SetText(f, "txtTo", "The Bank")
+        Click(f, "cmdSave")
+        Assert.Equal("ST/2026/18", Scalar("Select RefNo from tblLetter where LetterNo='L00002'"))
+        CloseAll()
+    End Sub
 End Class
