@@ -52,11 +52,12 @@ Public Class frmInterest
             AccountNo = ""
         End If
 
+        ' The firm name is stored before fillLedger2, which prints the report from tblCompany.
+        getSQLResultReports("Update tblCompany set FirmName='" & FirmName.Replace("'", "''") & "'", False)
         ' Opening must run before fillLedger2. Its opening row has to be in tblReports before
         ' Total sums the products and before Interest stamps the summary onto every row.
         Opening()
         fillLedger2()
-        getSQLResultReports("Update tblCompany set FirmName='" & FirmName.Replace("'", "''") & "'", False)
 
     End Sub
     Private Sub Opening()

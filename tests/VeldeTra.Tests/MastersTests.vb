@@ -969,4 +969,24 @@ Public Class MastersTests
         Assert.Equal("ST/2026/18", Scalar("Select RefNo from tblLetter where LetterNo='L00002'"))
         CloseAll()
     End Sub
+
+    ''' <summary>The interest report that Go prints carries the current firm's name, not the one another firm's report left.</summary>
+    <Fact>
+    Public Sub InterestReportCarriesTheCurrentFirmName()
+        Company()
+        FirmName = "TEST FIRM"
+        getSQLResultReports("Update tblCompany set FirmName='OTHER FIRM'", False)
+        Account("A0000001", "RAM TRADERS", "Sundry Debtors")
+        getSQLResult("Insert into tblDuesMaster(DuesId,AccountNo,InvNo,Dated,Debit,DrDays,DrProduct,Credit,CrDays,CrProduct) values('D1','A0000001','1','" & Day & "','1000','10','10000','0','0','0')", False)
+        Dim f As New frmInterest
+        f.Show()
+        SetText(f, "txtInterest", "12")
+        SetText(f, "txtGDays", "30")
+        SetText(f, "cboAcName", "RAM TRADERS")
+        Click(f, "cmdGo")
+        Dim viewer = Find(Of CrystalReportViewer)(Application.OpenForms.OfType(Of frmReport)().Last(), "CRV1")
+        Dim rows = CType(CType(Find(Of TabPage)(viewer, "QryReports").Controls(0), DataGridView).DataSource, DataTable).Rows
+        Assert.Equal("TEST FIRM", rows(0)("FirmName").ToString)
+        CloseAll()
+    End Sub
 End Class
