@@ -297,8 +297,8 @@ Public Class Form5ValradorPromotional
 
                             ' The row is inserted only when isidexistSQLPromotional does not
                             ' return True for Phone1. Phone2 to Phone4 and the other columns are
-                            ' not compared. An empty Phone1 is still looked up, as Phone1 = ''.
-                            If Not isidexistSQLPromotional("select count(Name) from tblPromotional01 where  Phone1 = '" & SqlText(Phone1) & "' ") = True Then
+                            ' not compared. An empty Phone1 is not looked up, so such rows are kept.
+                            If Phone1 = "" OrElse Not isidexistSQLPromotional("select count(Name) from tblPromotional01 where  Phone1 = '" & SqlText(Phone1) & "' ") = True Then
 
                                 Dim WA1 As String
                                 Dim WA2 As String
@@ -478,8 +478,9 @@ Public Class Form5ValradorPromotional
                             ' Each listed number marks at most one column. Phone1 is tried first,
                             ' then Phone2, Phone3 and Phone4, and the first column that matches
                             ' gets its flag. The Update changes every row holding that number in
-                            ' that column.
-                            If isidexistSQLPromotional("select count(Phone1) from tblPromotional01 where  Phone1 = '" & SqlText(Phone1) & "' ") = True Then
+                            ' that column. An empty cell is no number and marks nothing.
+                            If Phone1 = "" Then
+                            ElseIf isidexistSQLPromotional("select count(Phone1) from tblPromotional01 where  Phone1 = '" & SqlText(Phone1) & "' ") = True Then
                                 getSQLResultWithSQLPromotional("Update tblPromotional01 set WA1='Y' where Phone1='" & SqlText(Phone1) & "'", False)
                             ElseIf isidexistSQLPromotional("select count(Phone2) from tblPromotional01 where  Phone2 = '" & SqlText(Phone1) & "' ") = True Then
                                 getSQLResultWithSQLPromotional("Update tblPromotional01 set WA2='Y' where Phone2='" & SqlText(Phone1) & "'", False)

@@ -219,4 +219,42 @@ Public Class SqlServerTests
         VersionCheck()
         Assert.Single(Seen)
     End Sub
+
+    ''' <summary>Contacts without a first phone are all imported, and a blank line of the WhatsApp list marks none of them.</summary>
+    <Fact>
+    Public Sub ContactsWithoutAFirstPhoneAreAllImported()
+        ' Contacts in the import's layout (Category 1, Name 3, Phone1 14, Landline1 18), then the
+        ' WhatsApp list: one number a row in column 1, with a blank line.
+        Dim book = Path.Combine(BinDir, "Contacts.xlsx"), list = Path.Combine(BinDir, "WhatsApp.xlsx")
+        Dim xl As New Microsoft.Office.Interop.Excel.Application
+        Dim wb = xl.Workbooks.Add()
+        Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Worksheets(1)
+        ws.Name = "Sheet1"
+        ws.Cells(1, 1).Value = "Category"
+        ws.Cells(2, 1).Value = "school" : ws.Cells(2, 3).Value = "Asha Devi" : ws.Cells(2, 18).Value = "0612-2345678"
+        ws.Cells(3, 1).Value = "shop" : ws.Cells(3, 3).Value = "Mohan Lal" : ws.Cells(3, 18).Value = "0631-2223334"
+        ws.Cells(4, 1).Value = "clinic" : ws.Cells(4, 3).Value = "Ravi Kumar" : ws.Cells(4, 14).Value = "9876543210"
+        wb.SaveAs(book)
+        wb.Close()
+        wb = xl.Workbooks.Add()
+        ws = wb.Worksheets(1)
+        ws.Name = "Sheet1"
+        ws.Cells(1, 1).Value = "WhatsApp"
+        ws.Cells(3, 1).Value = "9876543210"
+        wb.SaveAs(list)
+        wb.Close()
+        xl.Quit()
+
+        Dim f As New Form5ValradorPromotional
+        f.Show()
+        For Each import In {({book, "getXlFile"}), ({list, "getXlFileWhatsApp"})}
+            GetType(Form5ValradorPromotional).GetField("strDestination", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, import(0))
+            SetText(f, "txtExcelSheetName", "Sheet1")
+            GetType(Form5ValradorPromotional).GetMethod(import(1), BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+        Next
+
+        Dim got = PromoRows("select Name,Phone1,P1,WA1 from tblPromotional01 order by Id")
+        Assert.Equal({"Asha Devi||N|", "Mohan Lal||N|", "Ravi Kumar|919876543210|Y|Y"}, got.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray())
+        Assert.Empty(Seen)
+    End Sub
 End Class
