@@ -260,8 +260,9 @@ Partial Public Class frmPurchase
         VatOn = Val(CstOn) + Val(ExiceOn)
         VatValue = Val(CstValue) + Val(ExiceValue) + Val(SurchargeValue)
 
-        ' Only 0, 5, 12, 18 and 28 have buckets. Any other rate leaves all five at zero.
-        If Val(cboVat.Text) = "0" Then
+        ' Only 0, 5, 12, 18 and 28 have buckets, 3 sharing the first as in the bill's GST groups.
+        ' Any other rate leaves all five at zero.
+        If Val(cboVat.Text) = "0" Or Val(cboVat.Text) = "3" Then
             VatOn1 = VatOn
             VatValue1 = VatValue
         ElseIf Val(cboVat.Text) = "5" Then

@@ -232,8 +232,9 @@ Partial Public Class frmSales2
         VatOn = Val(CstOn) + Val(ExiceOn)
         VatValue = Val(CstValue) + Val(ExiceValue) + Val(SurchargeValue)
 
-        ' Only the 0, 5, 12, 18 and 28 slabs get a bucket. Any other rate fills none of them.
-        If Val(cboVat.Text) = "0" Then
+        ' Only the 0, 5, 12, 18 and 28 slabs get a bucket, 3 sharing the first as in the invoice's
+        ' GST groups. Any other rate fills none of them.
+        If Val(cboVat.Text) = "0" Or Val(cboVat.Text) = "3" Then
             VatOn1 = VatOn
             VatValue1 = VatValue
         ElseIf Val(cboVat.Text) = "5" Then

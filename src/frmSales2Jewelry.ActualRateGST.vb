@@ -225,9 +225,9 @@ Partial Public Class frmSales2Jewelry
         ' shares ExiceOn's base.
         VatOn = Val(CstOn) + Val(ExiceOn)
         VatValue = Val(CstValue) + Val(ExiceValue) + Val(SurchargeValue)
-        ' Only the 0, 5, 12, 18 and 28 slabs are bucketed; any other rate stays in VatValue but in
-        ' no slab.
-        If Val(cboVat.Text) = ("0") Then
+        ' Only the 0, 5, 12, 18 and 28 slabs are bucketed, 3 sharing the first as in the invoice's
+        ' GST groups; any other rate stays in VatValue but in no slab.
+        If Val(cboVat.Text) = ("0") Or Val(cboVat.Text) = ("3") Then
             VatOn1 = VatOn
             VatValue1 = VatValue
         ElseIf Val(cboVat.Text) = ("5") Then

@@ -283,8 +283,9 @@ Partial Public Class frmSales3
         ' while all tax values are summed.
         VatOn = Val(CstOn) + Val(ExiceOn)
         VatValue = Val(CstValue) + Val(ExiceValue) + Val(SurchargeValue)
-        ' Only the 0, 5, 12, 18 and 28 slabs are bucketed, and any other rate fills none.
-        If Val(cboVat.Text) = "0" Then
+        ' Only the 0, 5, 12, 18 and 28 slabs are bucketed, 3 sharing the first as in the invoice's
+        ' GST groups, and any other rate fills none.
+        If Val(cboVat.Text) = "0" Or Val(cboVat.Text) = "3" Then
             VatOn1 = Diff
             VatValue1 = VatValue
         ElseIf Val(cboVat.Text) = "5" Then

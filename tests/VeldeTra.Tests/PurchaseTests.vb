@@ -140,6 +140,17 @@ Public Class PurchaseTests
     End Sub
 
     <Fact>
+    Public Sub PurchaseLineAtThreePercentGstIsInTheFirstSlab()
+        Company()
+        getSQLResult("Update tblProductMaster set GST='3' where ProductId='P0000001'", False)
+        Bill()
+        ' 100 at 3%: 1.50 central and 1.50 state tax.
+        Assert.Equal(100D, CDec(Scalar("Select VatOnAmt1 from tblPurchaseMaster where PurNo='I00001'")))
+        Assert.Equal(3D, CDec(Scalar("Select VatAmt1 from tblPurchaseMaster where PurNo='I00001'")))
+        CloseAll()
+    End Sub
+
+    <Fact>
     Public Sub VatPurchaseLineIsAmountedAtItsRate()
         Company()
         GST = "False" : SchemeDisc = ""

@@ -1217,6 +1217,8 @@ Public Class SalesTests
             Assert.Equal("3.00", CStr(Scalar("Select VAT from tblSalesDetails" & tables)))
             Assert.Equal(2.25D, CDec(Scalar("Select CGSTTotal from tblSalesMaster" & tables)))
             Assert.Equal(2.25D, CDec(Scalar("Select SGSTTotal from tblSalesMaster" & tables)))
+            Assert.Equal(150D, CDec(Scalar("Select VatOnAmt1 from tblSalesMaster" & tables)))
+            Assert.Equal(4.5D, CDec(Scalar("Select VatAmt1 from tblSalesMaster" & tables)))
             Assert.Empty(Seen)
             CloseAll()
         Next
