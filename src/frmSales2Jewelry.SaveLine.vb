@@ -15,7 +15,7 @@ Partial Public Class frmSales2Jewelry
                 cboVat.Text = Format(CDec(Val(cboVat.Text)), "0.00")
             End If
 
-            If cboDetailsFrom.Text = "Pack Slip" Then
+            If cboDetailsFrom.Text = "Packing Slip" Then
                 PackMark = "#"
             Else
                 PackMark = ""

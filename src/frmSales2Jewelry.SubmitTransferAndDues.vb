@@ -60,8 +60,8 @@ Partial Public Class frmSales2Jewelry
             NewInvNo = AutoCodeInvNo()
             'Updating tblDues
 
-            strQuery = "Update  tblDuesMaster set InvoiceNo=?  where  InvoiceNo=?  and Dated=#" & DtpDate.Text & "# and DetailsFrom='Sales'"
-            getSQLResult(strQuery, False, NewInvNo, txtSearch.Text)
+            strQuery = "Update  tblDuesMaster set InvNo=?  where  InvNo=?  and FYear=? and Dated=#" & DtpDate.Text & "# and DF='Sales'"
+            getSQLResult(strQuery, False, NewInvNo, txtSearch.Text, FYear)
             strQuery = "update tblSalesMaster2 set DetailsFrom=?,InvNo=? where InvNo=?  "
             getSQLResult(strQuery, False, DetailsFromSales, NewInvNo, txtSearch.Text)
         Catch ex As Exception

@@ -1240,15 +1240,17 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Public Sub PackingSlipLineIsSavedWithItsPackMarkOnTheThreeSalesScreens()
-        Dim screens As Func(Of Form)() = {Function() DefaultInstance(Of frmSales1)(), Function() DefaultInstance(Of frmSales2)(), Function() DefaultInstance(Of frmSales3)()}
+    Public Sub PackingSlipLineIsSavedWithItsPackMarkOnTheFourSalesScreens()
+        Dim screens As Func(Of Form)() = {Function() DefaultInstance(Of frmSales1)(), Function() DefaultInstance(Of frmSales2)(), Function() DefaultInstance(Of frmSales2Jewelry)(), Function() DefaultInstance(Of frmSales3)()}
         For Each screen In screens
             Company()
             getSQLResult("Update tblGroupMaster set Status='Show' where Name='Packing Slip' and Groupp='Sales'", False)
             SDF = "Packing Slip"
+            GeneralEntry("Group", "Medicine")
             Dim f = NewInvoiceOn(screen())
+            If TypeOf f Is frmSales2Jewelry Then SetText(f, "cboGroupp", "Medicine")
             Line(f, "PARACETAMOL", "A1", "15", "10")
-            Dim tables = If(TypeOf f Is frmSales3, "3", If(TypeOf f Is frmSales2, "2", ""))
+            Dim tables = If(TypeOf f Is frmSales3, "3", If(TypeOf f Is frmSales1, "", "2"))
             Assert.Equal("Packing Slip", CStr(Scalar("Select DetailsFrom from tblSalesDetails" & tables)))
             Assert.Equal("#", CStr(Scalar("Select PackMark from tblSalesDetails" & tables)))
             Assert.Empty(Seen)
@@ -1274,18 +1276,23 @@ Public Class SalesTests
     End Sub
 
     <Fact>
-    Public Sub Sales2InvoiceMovedToAnotherSeriesTakesItsDuesWithIt()
-        Company()
-        Dim f = NewInvoiceOn(DefaultInstance(Of frmSales2)())
-        Line(f, "PARACETAMOL", "A1", "15", "10")
-        Dim inv = GetText(f, "txtInvNo")
-        SetText(f, "txtSearch", inv)
-        SetText(f, "cboDetailsFrom", "Challan")
-        Run(f, "TransferToSalesMaster")
-        Assert.Equal("Challan", CStr(Scalar("Select DetailsFrom from tblSalesMaster2 where InvNo='C00001'")))
-        Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where DF='Sales' and InvNo='C00001'")))
-        Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='" & inv & "'")))
-        Assert.Empty(Seen)
-        CloseAll()
+    Public Sub Sales2InvoiceMovedToAnotherSeriesTakesItsDuesWithItOnBothSales2Screens()
+        Dim screens As Func(Of Form)() = {Function() DefaultInstance(Of frmSales2)(), Function() DefaultInstance(Of frmSales2Jewelry)()}
+        For Each screen In screens
+            Company()
+            GeneralEntry("Group", "Medicine")
+            Dim f = NewInvoiceOn(screen())
+            If TypeOf f Is frmSales2Jewelry Then SetText(f, "cboGroupp", "Medicine")
+            Line(f, "PARACETAMOL", "A1", "15", "10")
+            Dim inv = GetText(f, "txtInvNo")
+            SetText(f, "txtSearch", inv)
+            SetText(f, "cboDetailsFrom", "Challan")
+            Run(f, "TransferToSalesMaster")
+            Assert.Equal("Challan", CStr(Scalar("Select DetailsFrom from tblSalesMaster2 where InvNo='C00001'")))
+            Assert.Equal(1, CInt(Scalar("Select count(*) from tblDuesMaster where DF='Sales' and InvNo='C00001'")))
+            Assert.Equal(0, CInt(Scalar("Select count(*) from tblDuesMaster where InvNo='" & inv & "'")))
+            Assert.Empty(Seen)
+            CloseAll()
+        Next
     End Sub
 End Class
