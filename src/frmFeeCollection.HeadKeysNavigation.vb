@@ -555,10 +555,10 @@ Partial Public Class frmFeeCollection
 
     ''' <summary>
     ''' Photo1 is read through a positional "?" placeholder. OLE DB ignores the parameter name and
-    ''' binds by order. The return value of Read is not checked, so an AdmNo with no admission row,
-    ''' or a NULL photo, raises an exception at GetBytes. GetBytes with a Nothing buffer returns the
-    ''' stored length. ReDim takes an upper bound, so the array is one byte longer than the data,
-    ''' and that last byte stays zero after the image bytes.
+    ''' binds by order. An AdmNo with no admission row, or a NULL photo, hides the picture and reads
+    ''' nothing more. GetBytes with a Nothing buffer returns the stored length. ReDim takes an upper
+    ''' bound, so the array is one byte longer than the data, and that last byte stays zero after
+    ''' the image bytes.
     ''' </summary>
     Private Sub cmdPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPhoto.Click
         dbSqlCommand = New OleDbCommand
@@ -569,7 +569,7 @@ Partial Public Class frmFeeCollection
         ' Open DataReader.
         Dim dbDataReader As OleDbDataReader = dbSqlCommand.ExecuteReader()
         ' Read first row.
-        dbDataReader.Read()
+        If Not dbDataReader.Read() OrElse dbDataReader.IsDBNull(0) Then PictureBox11.Visible = False : dbDataReader.Close() : Exit Sub
 
         ' Create buffer.
         Dim bytArray() As Byte
@@ -579,6 +579,7 @@ Partial Public Class frmFeeCollection
         ReDim bytArray(CInt(lngNumBytes))
         ' Fill byte array.
         dbDataReader.GetBytes(0, 0, bytArray, 0, CInt(lngNumBytes))
+        dbDataReader.Close()
 
         ' Create memory stream.
         Dim dbMemoryStream As IO.MemoryStream = New IO.MemoryStream(bytArray)
