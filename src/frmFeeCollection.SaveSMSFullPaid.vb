@@ -168,8 +168,8 @@ Partial Public Class frmFeeCollection
                 If flagInsert = True Then
                     ' This must run before the insert. It adds the charge from tblFeeStatus only
                     ' when no receipt exists yet for this AdmNo, and the new row would otherwise
-                    ' be counted.
-                    ServiceChargePrev()
+                    ' be counted. A Free Candidate is not charged it, so the "0.00" above stays.
+                    If StudentStatus <> "Free Candidate" Then ServiceChargePrev()
                     ' The entry number is fetched again just before the insert, so txtEntryNo can
                     ' change from what was on screen if another receipt was saved meanwhile.
                     AutoCode()

@@ -642,4 +642,33 @@ Public Class SchoolTests
         Assert.Equal(0, CDbl(Scalar("Select ServiceCharge from tblFeeCollection where AdmissionStatus='Old Admission'")))
         m.Close()
     End Sub
+
+    ''' <summary>A free candidate at the fee counter: Photo with no photo stored shows none, and the first receipt carries no service charge, not even one kept on the student's fee status.</summary>
+    <Fact>
+    Public Sub FreeCandidateFirstReceiptHasNoServiceChargeAndPhotoWithoutOneShowsNone()
+        Dim m = OpenSchoolMenu()
+        Menu(m, "mnuAdmission")
+        Dim a = Child(Of frmAdmissionMaster)(m)
+        Press(a, "cmdNew")
+        Find(Of TextBox)(a, "txtName").Text = "ASHA KUMARI"
+        Find(Of ComboBox)(a, "cboClass").Text = "I"
+        Find(Of ComboBox)(a, "cboSection").Text = "A"
+        Find(Of ComboBox)(a, "cboStatus").Text = "Free Candidate"
+        Press(a, "cmdSave")
+        Dim adm = Find(Of TextBox)(a, "txtAdmNo").Text
+        getSQLResult("Update tblFeeStatus set ServiceCharge='25' where AdmNo=?", False, adm)
+        Menu(m, "mnuFeeCollection")
+        Dim f = Child(Of frmFeeCollection)(m)
+        Press(f, "cmdNew")
+        Find(Of TextBox)(f, "txtSl1").Text = "1"
+        Find(Of TextBox)(f, "txtAdmNo").Text = adm
+        Enter(f, "txtAdmNo_KeyDown", "txtAdmNo")
+        Assert.Contains("This is Free Candidate.", Seen)
+        Press(f, "cmdPhoto")
+        Assert.False(Find(Of PictureBox)(f, "PictureBox11").Visible)
+        Find(Of ComboBox)(f, "cboPrev").Text = "No"
+        Press(f, "cmdSave")
+        Assert.Equal(0, CDbl(Scalar("Select ServiceCharge from tblFeeCollection where AdmNo='" & adm & "'")))
+        m.Close()
+    End Sub
 End Class
