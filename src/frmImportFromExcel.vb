@@ -62,8 +62,8 @@ Public Class frmImportFromExcel
             ' This overrides the designer default "Marks", so the template must keep its data on
             ' Sheet1.
             txtExcelSheetName.Text = "Sheet1"
-            getXlFile()
-            MsgBox("Success!", , )
+            ' Success is reported only when every row went in; an error has already been shown.
+            If getXlFile() Then MsgBox("Success!", , )
         End If
     End Sub
 
@@ -75,7 +75,7 @@ Public Class frmImportFromExcel
         Return Replace(value, "'", "''")
     End Function
 
-    Private Sub getXlFile()
+    Private Function getXlFile() As Boolean
         Try
             Dim i_Row As Integer
             Dim Arr(100) As String
@@ -209,6 +209,7 @@ Public Class frmImportFromExcel
                         oExcelWorkbook.Close()
                         oExcelApplication.Quit()
                         KillExcelProcess()
+                        Return True
                     End If
 
                 End If
@@ -219,7 +220,7 @@ Public Class frmImportFromExcel
             KillExcelProcess()
             MsgBox(Err.Description, , )
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Ends the processes named EXCEL that were not running before the import started, so the

@@ -671,4 +671,46 @@ Public Class SchoolTests
         Assert.Equal(0, CDbl(Scalar("Select ServiceCharge from tblFeeCollection where AdmNo='" & adm & "'")))
         m.Close()
     End Sub
+
+    ''' <summary>Import from Excel: a sheet with a bad admission number shows the error and not "Success!"; the sheet put right imports with "Success!".</summary>
+    <Fact>
+    Public Sub AdmissionImportWithABadRowIsNotReportedAsSuccess()
+        Dim m = OpenSchoolMenu()
+        Menu(m, "mnuImportFromExcel")
+        Dim x = Child(Of frmImportFromExcel)(m)
+        Directory.CreateDirectory(Path.Combine(AppPath, "Export"))
+        Try
+            Press(x, "cmdDownloadExcel")
+        Catch ex As ComponentModel.Win32Exception
+            ' Process.Start finds no program for .xlsx files on this machine; the file is written.
+        End Try
+        ' The file is chosen in the Open dialog, as the user types its name there.
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(w) w.Modal AndAlso w.Text = "Open")
+                               If d Is Nothing Then Return
+                               d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text <> "Excel Office").Text = ExcelFileName
+                               d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                           End Sub
+        t.Start()
+        For Each admNo In {"B12", "26"}
+            Dim xl As New Microsoft.Office.Interop.Excel.Application
+            Dim wb = xl.Workbooks.Open(ExcelFileName)
+            Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Worksheets("Sheet1")
+            ws.Cells(2, 5).Value = "25" : ws.Cells(2, 8).Value = "ASHA KUMARI"
+            ws.Cells(3, 5).Value = admNo : ws.Cells(3, 8).Value = "VIJAY KUMAR"
+            wb.Save() : wb.Close() : xl.Quit()
+            Seen.Clear()
+            Press(x, "cmdImport")
+            If admNo = "B12" Then
+                Assert.Contains("Conversion from string ""B12"" to type 'Integer' is not valid.", Seen)
+                Assert.DoesNotContain("Success!", Seen)
+            Else
+                Assert.Equal({"Success!"}, Seen)
+            End If
+        Next
+        t.Stop()
+        Assert.Equal(2, CInt(Scalar("Select count(*) from tblAdmission")))
+        m.Close()
+    End Sub
 End Class
