@@ -270,7 +270,7 @@ Partial Public Class MDIForm2
             ' Header fields whose names match a line-item variable declared above get a 1 suffix
             ' (DetailsFrom1, InvNo1, Dated1, Station1 and others). VB does not allow two locals
             ' with the same name in one procedure.
-            Dim UIdNew, UNameNew, UNameUpdate, UNameDelete, ValidOn, DetailsFrom1, Series, InvNo1, InvNo2, Dated1, DueDate, InvMode, PermitNo, LrNo, LrDate, Transport, Cases, Billingon, CreditAllow, CreditLimit, LockingDays, Station1, SalesMan1, A1, A2, A3, A4, A5, AccountNo1, AccountName1, Address, City1, Items, Remarks, Total, CstOnAmt, CstAmt, SurchargeOnAmt, SurchargeAmt, ExiceOnAmt, ExiceAmt, VatOnAmt, VatAmt, CustomerDisc, DiscOnAmt, DiscAmt, SplDiscOnAmt, SplDiscAmt, LessAny, LessAmt, AddAny, AddAmt, RoundOff, ProfitAmount, PayableAmount, InWords, VatOnAmt1, VatAmt1, VatOnAmt2, VatAmt2, VatOnAmt3, VatAmt3, VatOnAmt4, VatAmt4, VatOnAmt5, VatAmt5, [Type], CurrBal, DL, Tin, Time1, VATDescription, InvCategory, InvType, InvStatus, DealerType, State, StateCode1, CessOnAmt, CessAmt, SchemeAmt, ReturnType, TotalCB, TotalQty, Cess2OnAmt, Cess2Amt, GST1, GST2, GST3, GST4, GST5, GST6, IGST1, IGST2, IGST3, IGST4, IGST5, IGST6, IGSTTotal, CGST1, CGST2, CGST3, CGST4, CGST5, CGST6, CGSTTotal, SGST1, SGST2, SGST3, SGST4, SGST5, SGST6, SGSTTotal, GSTTotal1, GSTTotal2, GSTTotal3, GSTTotal4, GSTTotal5, GSTTotal6, GSTTotal, TCS, RSA, Registration, Loyalti, Exchange, Shield, Taflon, Remodling, PaidAccessories, FreeAccessories, DONo, DODate, DOStatus, Hypothecation, FinanceAmount, DOAmount, DOPercentage, DOCommission, DOPayout, PolicyNo, PolicyDate, Insurance, Premium, OD, InsuranceCommission, V1, V2, V3, V4, V5, V6, V7, V8, V9, V10 As String
+            Dim UIdNew, UNameNew, UNameUpdate, UNameDelete, ValidOn, DetailsFrom1, Series, InvNo1, InvNo2, Dated1, DueDate, InvMode, PermitNo, LrNo, LrDate, Transport, Cases, Billingon, CreditAllow, CreditLimit, LockingDays, Station1, SalesMan1, A1, A2, A3, A4, A5, AccountNo1, AccountName1, Address, City1, Items, Remarks, Total, CstOnAmt, CstAmt, SurchargeOnAmt, SurchargeAmt, ExiceOnAmt, ExiceAmt, VatOnAmt, VatAmt, CustomerDisc, DiscOnAmt, DiscAmt, SplDiscOnAmt, SplDiscAmt, LessAny, LessAmt, AddAny, AddAmt, RoundOff, ProfitAmount, PayableAmount, InWords, VatOnAmt1, VatAmt1, VatOnAmt2, VatAmt2, VatOnAmt3, VatAmt3, VatOnAmt4, VatAmt4, VatOnAmt5, VatAmt5, [Type], CurrBal, DL, Tin, Time1, VATDescription, InvCategory, InvType, InvStatus, DealerType, State, StateCode1, CessOnAmt, CessAmt, SchemeAmt, ReturnType, TotalCB, TotalQty, Cess2OnAmt, Cess2Amt, GST1, GST2, GST3, GST4, GST5, GST6, IGST1, IGST2, IGST3, IGST4, IGST5, IGST6, IGSTTotal, CGST1, CGST2, CGST3, CGST4, CGST5, CGST6, CGSTTotal, SGST1, SGST2, SGST3, SGST4, SGST5, SGST6, SGSTTotal, GSTTotal1, GSTTotal2, GSTTotal3, GSTTotal4, GSTTotal5, GSTTotal6, GSTTotal, Branch, TCS, RSA, Registration, Loyalti, Exchange, Shield, Taflon, Remodling, PaidAccessories, FreeAccessories, DONo, DODate, DOStatus, Hypothecation, FinanceAmount, DOAmount, DOPercentage, DOCommission, DOPayout, PolicyNo, PolicyDate, Insurance, Premium, OD, InsuranceCommission, V1, V2, V3, V4, V5, V6, V7, V8, V9, V10 As String
             ' Headers are read in SLNO order and only after all line items are copied, so the
             ' archive receives an invoice's lines before its header.
             strQuery = "Select UIdNew,UNameNew,UNameUpdate,UNameDelete,DetailsFrom,Series,InvNo,InvNo2,Dated,DueDate,InvMode,PermitNo,LrNo,LrDate,Transport,Cases,Billingon,CreditAllow,CreditLimit,LockingDays ,Station,SalesMan,A1,A2,A3,A4,A5,AccountNo,AccountName,Address,City,Items,Remarks,Total,CstOnAmt,CstAmt,SurchargeOnAmt,SurchargeAmt,ExiceOnAmt,ExiceAmt,VatOnAmt,VatAmt,CustomerDisc,DiscOnAmt,DiscAmt,SplDiscOnAmt,SplDiscAmt,LessAny,LessAmt,AddAny,AddAmt,RoundOff,ProfitAmount,PayableAmount," & _
@@ -414,6 +414,7 @@ Partial Public Class MDIForm2
                 GSTTotal5 = Format(CDec(Val(mytable.Rows(i).Item("GSTTotal5").ToString)), "0.00")
                 GSTTotal6 = Format(CDec(Val(mytable.Rows(i).Item("GSTTotal6").ToString)), "0.00")
                 GSTTotal = Format(CDec(Val(mytable.Rows(i).Item("GSTTotal").ToString)), "0.00")
+                Branch = mytable.Rows(i).Item("Branch").ToString
                 TCS = Format(CDec(Val(mytable.Rows(i).Item("TCS").ToString)), "0.00")
                 RSA = Format(CDec(Val(mytable.Rows(i).Item("RSA").ToString)), "0.00")
                 Registration = Format(CDec(Val(mytable.Rows(i).Item("Registration").ToString)), "0.00")
@@ -594,7 +595,8 @@ Partial Public Class MDIForm2
                              GSTTotal4 & "','" & _
                              GSTTotal5 & "','" & _
                              GSTTotal6 & "','" & _
-                             GSTTotal & "','','" & _
+                             GSTTotal & "','" & _
+                             SqlText(Branch) & "','" & _
                              TCS & "','" & _
                              RSA & "','" & _
                              Registration & "' ,'" & _

@@ -269,7 +269,7 @@ Public Class AdminTests
     <Fact>
     Public Sub DataTransferMovesTheSalesIntoSales3AfterABackup()
         Dim m = Menu()
-        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,DetailsFrom,SLNO,DeleteMode) values('T00001',#05-May-2026#,'SHYAM','Tax Invoice',1,'N')", False)
+        getSQLResult("Insert into tblSalesMaster(InvNo,Dated,AccountName,DetailsFrom,SLNO,DeleteMode,Branch) values('T00001',#05-May-2026#,'SHYAM','Tax Invoice',1,'N','Commercial')", False)
         getSQLResult("Insert into tblSalesDetails(InvNo,Dated,AccountName,DetailsFrom,ProductName,Qty,Rate,Amount,DeleteMode) values('T00001',#05-May-2026#,'SHYAM','Tax Invoice','PARACETAMOL','10','15','150','N')", False)
         m.mnuDataTransfer.PerformClick()
         Assert.Contains("Transfer Sales data ?", Seen)
@@ -277,6 +277,7 @@ Public Class AdminTests
         Assert.Equal(0, getSQLResult("Select * from tblSalesMaster", False).Rows.Count)
         Assert.Equal(0, getSQLResult("Select * from tblSalesDetails", False).Rows.Count)
         Assert.Equal("SHYAM", Scalar("Select AccountName from tblSalesMaster3 where InvNo='T00001'").ToString)
+        Assert.Equal("Commercial", Scalar("Select Branch from tblSalesMaster3 where InvNo='T00001'").ToString)
         Assert.Equal("PARACETAMOL", Scalar("Select ProductName from tblSalesDetails3 where InvNo='T00001'").ToString)
     End Sub
 
