@@ -301,15 +301,17 @@ Partial Public Class MDIForm
             Catch
                 MsgBox("Plese set the Secondary backup drive from Control Room.")
             End Try
-            Backup()
-            BackupDelete()
-            BackupSubmit()
+            If Backup() Then
+                BackupDelete()
+                BackupSubmit()
+            End If
         Catch
             MsgBox("Plese set the drive for backup from Control Room.")
         End Try
     End Sub
 
-    Private Sub Backup()
+    ''' <summary>True once the copy into DBLocation\BackUp is made: old backups are pruned and the new one recorded only then.</summary>
+    Private Function Backup() As Boolean
         Try
             Dim MyPath As String = DBLocation & dbname & ".Accdb"
             Dim StrDateTime As DateTime = Now
@@ -319,12 +321,13 @@ Partial Public Class MDIForm
             Dim FolderPath2 As String = Backup2 + ":\MyDBFolder\BackUp\" & dbname & " " & MyDate & ".Accdb"
             BackupName = dbname & " " & MyDate
             FileCopy(MyPath, FolderPath)
+            Backup = True
             FileCopy(MyPath, FolderPath1)
             FileCopy(MyPath, FolderPath2)
         Catch
             MsgBox("Plese set the drive for backup from Control Room.")
         End Try
-    End Sub
+    End Function
 
     Private Sub BackupDelete()
         Try

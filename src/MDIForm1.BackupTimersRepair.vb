@@ -105,9 +105,8 @@ Partial Public Class MDIForm1
             adpSLMax = New OleDbDataAdapter(cmdSLMax)
             adpSLMax.Fill(dstSLMax)
             ' The query runs again through ExecuteScalar. On an empty tblBackup the result is
-            ' DBNull, so "" is returned and the Integer conversion on the next line throws into
-            ' the catch, so no backup is taken.
-            strSLMax = IIf(IsDBNull(cmdSLMax.ExecuteScalar()), "", cmdSLMax.ExecuteScalar())
+            ' DBNull, so "0" is returned: no row has that serial, and the first backup is taken.
+            strSLMax = IIf(IsDBNull(cmdSLMax.ExecuteScalar()), "0", cmdSLMax.ExecuteScalar())
             Sl = strSLMax
             loadindividualLastBackup("Select * from tblBackup where Sl=" & Sl & " ")
 

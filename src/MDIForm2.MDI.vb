@@ -25,7 +25,7 @@ Partial Public Class MDIForm2
             Dim cmd As New OleDbCommand(strQuery, conSoft)
             adp = New OleDbDataAdapter(cmd)
             adp.Fill(dt)
-            Dim strBackupSl As String = IIf(IsDBNull(cmd.ExecuteScalar()), "", cmd.ExecuteScalar())
+            Dim strBackupSl As String = IIf(IsDBNull(cmd.ExecuteScalar()), "0", cmd.ExecuteScalar())
             Sl = CInt(strBackupSl)
 
             ' Only the first row returned is read, as Sl is the highest serial.
@@ -35,9 +35,10 @@ Partial Public Class MDIForm2
             ' If no tblBackup row was found, LastBackup keeps whatever value it had before this
             ' call.
             If LastBackup < cTime Then
-                Backup()
-                BackupDelete()
-                BackupSubmit()
+                If Backup() Then
+                    BackupDelete()
+                    BackupSubmit()
+                End If
             Else
                 Exit Sub
             End If
@@ -229,16 +230,18 @@ Partial Public Class MDIForm2
             Catch
                 MsgBox("Plese set the Secondary backup drive from Control Room.")
             End Try
-            Backup()
             ' BackupDelete runs before BackupSubmit, so it counts only the older rows and never
             ' the new one. Backup must come first because it sets BackupName for BackupSubmit.
-            BackupDelete()
-            BackupSubmit()
+            If Backup() Then
+                BackupDelete()
+                BackupSubmit()
+            End If
         Catch
             MsgBox("Plese set the drive for backup from Control Room.")
         End Try
     End Sub
-    Private Sub Backup()
+    ''' <summary>True once the copy into DBLocation\BackUp is made: old backups are pruned and the new one recorded only then.</summary>
+    Private Function Backup() As Boolean
         Try
             Dim MyPath As String = DBLocation & dbname & ".Accdb"
             Dim StrDateTime As DateTime = Now
@@ -252,7 +255,7 @@ Partial Public Class MDIForm2
             ' Hyphens are used in the time because a colon is not allowed in a file name.
             Dim MyDate = Format(StrDateTime, "dd-MMM-yy hh-mm-ss")
             FolderPath = DBLocation & "\BackUp\" & dbname & " " & MyDate & ".Accdb"
-            ' The stored name has no folder and no extension, whichever copy below fails. BackupDelete
+            ' The stored name has no folder and no extension, whichever drive copy fails. BackupDelete
             ' adds both back for each of the three folders, so the two must build the same names.
             BackupName = dbname & " " & MyDate
             FolderPath1 = Backup1 + ":\MyDBFolder\BackUp\" & dbname & " " & MyDate & ".Accdb"
@@ -262,12 +265,13 @@ Partial Public Class MDIForm2
             ' All three copies share one Try, so if one copy fails, the copies after it are
             ' skipped.
             FileCopy(MyPath, FolderPath)
+            Backup = True
             FileCopy(MyPath, FolderPath1)
             FileCopy(MyPath, FolderPath2)
         Catch
             MsgBox("Plese set the drive for backup from Control Room.")
         End Try
-    End Sub
+    End Function
     Private Sub mnuRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRestore.Click
         CloseAllToolStripMenuItem_Click(Me, e)
         frmRestore.MdiParent = Me

@@ -842,4 +842,26 @@ Public Class AdminTests
         Assert.Equal("PARACETAMOL", Scalar("Select ProductName from tblSalesDetails3 where InvNo='T00001'").ToString)
         old.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub AutomaticBackupStartsOnAnEmptyListAndRecordsOnlyACopyMade()
+        Dim m = Menu()
+        LastBackup = Nothing
+        ' No backup yet, nor its BackUp folder: no copy is made, so none is recorded.
+        Run(m, "AutomaticBackup")
+        Assert.Equal(0, getSQLResult("select * from tblBackup", False).Rows.Count)
+        Directory.CreateDirectory(BackupFolder())
+        Run(m, "AutomaticBackup")
+        Assert.True(File.Exists(Path.Combine(BackupFolder(), Scalar("select BackupName from tblBackup").ToString & ".Accdb")))
+        ' The older menu's, on an empty list too, with its three folders there.
+        getSQLResult("delete from tblBackup", False)
+        LastBackup = Nothing
+        For Each d In {Path.Combine(BinDir, "BackUp"), Path.GetFullPath("C:\MyDBFolder\BackUp"), Path.GetFullPath("D:\MyDBFolder\BackUp")}
+            Directory.CreateDirectory(d)
+        Next
+        Dim old As New MDIForm1
+        Run(old, "AutomaticBackup")
+        Assert.Equal(1, getSQLResult("select * from tblBackup", False).Rows.Count)
+        old.Dispose()
+    End Sub
 End Class
