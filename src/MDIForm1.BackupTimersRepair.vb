@@ -535,10 +535,10 @@ Partial Public Class MDIForm1
             Dim engine As New JRO.JetEngine
             Dim sourceconn As String
             Dim destconn As String
-            destconn = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
+            destconn = "Provider=Microsoft.ACE.OLEDB.12.0;" & _
                 "Jet OLEDB:Database Password='<db-password>';" & _
-                "Data Source=" & Application.StartupPath & "\" & dbname & ".mdb"
-            sourceconn = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
+                "Data Source=" & DBLocation & dbname & ".Accdb"
+            sourceconn = "Provider=Microsoft.ACE.OLEDB.12.0;" & _
                "Jet OLEDB:Database Password='<db-password>';" & _
                "Data Source=" & Application.StartupPath & "\Backup\WelreTro.mdb"
 
@@ -556,7 +556,7 @@ Partial Public Class MDIForm1
             Dim file As String
             Dim file1 As String
             file = Application.StartupPath & "\Backup\WelreTro.mdb"
-            file1 = Application.StartupPath & "\" & dbname & ".mdb"
+            file1 = DBLocation & dbname & ".Accdb"
 
             FileCopy(file, file1)
 

@@ -864,4 +864,24 @@ Public Class AdminTests
         Assert.Equal(1, getSQLResult("select * from tblBackup", False).Rows.Count)
         old.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub OlderMenuRepairCompactsTheCompanyDatabase()
+        Dim m = Menu()
+        getSQLResult("Insert into tblLetter(RefNo,To1,DeleteMode) values('L1','Kept','N')", False)
+        For i = 1 To 100
+            getSQLResult("Insert into tblLetter(RefNo,To1) values('X" & i & "','" & New String("x"c, 4000) & "')", False)
+        Next
+        getSQLResult("Delete from tblLetter where RefNo<>'L1'", False)
+        Dim db = DBLocation & dbname & ".Accdb"
+        Dim size = New FileInfo(db).Length
+        ' Its scratch copy goes into the program's Backup folder.
+        Directory.CreateDirectory(Path.Combine(BinDir, "Backup"))
+        Dim old As New MDIForm1
+        Run(old, "Repair")
+        Assert.Contains("Repair successfully.", Seen)
+        Assert.True(New FileInfo(db).Length < size)
+        Assert.Equal("Kept", Scalar("Select To1 from tblLetter").ToString)
+        old.Dispose()
+    End Sub
 End Class
