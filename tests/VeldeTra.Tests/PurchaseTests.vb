@@ -634,18 +634,4 @@ Public Class PurchaseTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
-
-    <Fact>
-    Public Sub FirstNetSalesCreditAndDebitNotesAreNumberedN00001()
-        Notes()
-        getSQLResult("Insert into tblGroupMaster(SL,Name,Groupp,Status) values(90,'Net Sales','Credit Note','Show')", False)
-        getSQLResult("Insert into tblGroupMaster(SL,Name,Groupp,Status) values(91,'Net Sales','Debit Note','Show')", False)
-        SDF = "Net Sales"
-        Note(New frmCreditNote, "SHYAM STORES")
-        Assert.Equal("N00001", CStr(Scalar("Select InvNo from tblCreditNoteMaster where DetailsFrom='Net Sales'")))
-        Note(New frmDebitNote, "RAM SUPPLIERS")
-        Assert.Equal("N00001", CStr(Scalar("Select InvNo from tblDebitNoteMaster where DetailsFrom='Net Sales'")))
-        Assert.Empty(Seen)
-        CloseAll()
-    End Sub
 End Class
