@@ -686,12 +686,13 @@ Public Class SchoolTests
         End Try
         ' The file is chosen in the Open dialog, in the Export folder, as the user types its name there.
         Dim dialog = CType(x.GetType().GetProperty("OpenFileDialog1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(x), OpenFileDialog)
-        dialog.InitialDirectory = Path.GetDirectoryName(ExcelFileName.Replace("\", "/"))
+        Dim file = ExcelFileName.Replace("\", "/")
+        dialog.InitialDirectory = Path.GetDirectoryName(file)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(w) w.Modal AndAlso w.Text = "Open")
                                If d Is Nothing Then Return
-                               d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text <> "Excel Office").Text = Path.GetFileName(ExcelFileName.Replace("\", "/"))
+                               d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text <> "Excel Office").Text = Path.GetFileName(file)
                                d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                            End Sub
         t.Start()
