@@ -168,12 +168,7 @@ Partial Module ModFunction
         destinationFolder = shObj.NameSpace(outputFolder)
         sourceFile = shObj.NameSpace(inputZip)
         destinationFolder.CopyHere(sourceFile.Items, 4)
-        ' The shell copies on its own, so wait until each item is there and no longer written.
-        For Each item As Object In sourceFile.Items
-            Do Until frmDownload.IsExtracted(IO.Path.Combine(outputFolder, IO.Path.GetFileName(item.Path)))
-                Threading.Thread.Sleep(100)
-            Loop
-        Next
+        frmDownload.WaitExtracted(sourceFile.Items, outputFolder)
 
     End Sub
     Private Sub PasteFiles()

@@ -193,9 +193,12 @@ Public Class frmDownload
         System.IO.Directory.CreateDirectory(outputFolder)
         Dim zipItems As Object = shObj.NameSpace(inputZip).Items
         shObj.NameSpace(outputFolder).CopyHere(zipItems, 4)
+        WaitExtracted(zipItems, outputFolder)
+    End Sub
+    ''' <summary>The shell copies on its own, so this waits until each zip item is in folder and no longer written.</summary>
+    Friend Shared Sub WaitExtracted(ByVal zipItems As Object, ByVal folder As String)
         For Each zipItem As Object In zipItems
-            Dim target As String = IO.Path.Combine(outputFolder, IO.Path.GetFileName(zipItem.Path))
-            Do Until IsExtracted(target)
+            Do Until IsExtracted(IO.Path.Combine(folder, IO.Path.GetFileName(zipItem.Path)))
                 Threading.Thread.Sleep(100)
             Loop
         Next

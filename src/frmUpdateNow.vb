@@ -75,12 +75,7 @@ Public Class frmUpdateNow
         'copy the files
         '(4) Do not display a progress dialog box.
         objdest.CopyHere(items.Items, 4)
-        ' The shell copies on its own, so wait until each item is there and no longer written.
-        For Each item As Object In items.Items
-            Do Until frmDownload.IsExtracted(IO.Path.Combine(outputFolder, IO.Path.GetFileName(item.Path)))
-                Threading.Thread.Sleep(100)
-            Loop
-        Next
+        frmDownload.WaitExtracted(items.Items, outputFolder)
 
     End Sub
 
