@@ -1214,9 +1214,9 @@ Public Class SalesTests
             Line(f, "PARACETAMOL", "A1", "15", "10")
             ' 150 at 3% within the state: 2.25 central and 2.25 state tax.
             Dim tables = If(TypeOf f Is frmSales3, "3", "2")
-            ' The first line's save already holds the line's 1% cess and the party's state (the jewellery screen keeps no state).
+            ' The first line's save already holds the line's 1% cess and the party's state.
             Assert.Equal(1.5D, CDec(Scalar("Select CessAmt from tblSalesMaster" & tables)))
-            If Not TypeOf f Is frmSales2Jewelry Then Assert.Equal("Bihar", CStr(Scalar("Select State from tblSalesMaster" & tables)))
+            Assert.Equal("Bihar", CStr(Scalar("Select State from tblSalesMaster" & tables)))
             Assert.Equal("3.00", CStr(Scalar("Select VAT from tblSalesDetails" & tables)))
             Assert.Equal(2.25D, CDec(Scalar("Select CGSTTotal from tblSalesMaster" & tables)))
             Assert.Equal(2.25D, CDec(Scalar("Select SGSTTotal from tblSalesMaster" & tables)))
