@@ -213,15 +213,15 @@ Public Class frmGSTR1_2022
     Private Sub ExcelSheetexemp()
         Try
 
-            Call FillSales_HsnUnitWiseNew()
-            strQuery = "Select  T1 as [HSN],T2 as[Description],T3 as [UQC],T4 as [Total Quantity],C1 as [Total Value],T5 as [Rate],C2 as [Taxable Value],C3 as [Integrated Tax Amount],C4 as [Central Tax Amount],C5 as [State/UT Tax Amount],C6 as [Cess Amount] from tblReports order by T1,T3"
+            Call FillSales_exemp()
+            strQuery = "Select  T1 as [Description],C1 as [Nil Rated Supplies],C2 as [Exempted],C3 as [Non-GST Supplies] from tblReports order by SL"
             mytable = getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
             excel = New Excel.ApplicationClass
             excel.Workbooks.Open(GSTR1GovtExcelName)
 
             workbook = excel.ActiveWorkbook
-            sheet = workbook.Worksheets("hsn")
+            sheet = workbook.Worksheets("exemp")
             r = sheet.UsedRange
             array = r.Value(Microsoft.Office.Interop.Excel.XlRangeValueDataType.xlRangeValueDefault)
             Dim uppr, uppc As Integer

@@ -191,12 +191,13 @@ Partial Public Class frmGSTR1_2025
         End Try
     End Sub
     ''' <summary>
-    ''' Copies the first four grid columns of the b2b HSN report into the sheet named "hsn".
+    ''' Fills the "exemp" sheet with the four rows of FillSales_exemp, in the order it inserted them:
+    ''' description, nil-rated, exempted and non-GST values.
     ''' </summary>
     Private Sub ExcelSheetexemp()
         Try
-            FillSales_HsnUnitWiseNew_b2b()
-            strQuery = "Select  T1 as [HSN],T2 as[Description],T3 as [UQC],T4 as [Total Quantity],C1 as [Total Value],T5 as [Rate],C2 as [Taxable Value],C3 as [Integrated Tax Amount],C4 as [Central Tax Amount],C5 as [State/UT Tax Amount],C6 as [Cess Amount] from tblReports order by T1,T3"
+            FillSales_exemp()
+            strQuery = "Select  T1 as [Description],C1 as [Nil Rated Supplies],C2 as [Exempted],C3 as [Non-GST Supplies] from tblReports order by SL"
             mytable = getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
             excel = New Microsoft.Office.Interop.Excel.Application
@@ -204,7 +205,7 @@ Partial Public Class frmGSTR1_2025
             excel.Workbooks.Open(GSTR1GovtExcelName)
             workbook = excel.ActiveWorkbook
 
-            sheet = workbook.Worksheets("hsn")
+            sheet = workbook.Worksheets("exemp")
             r = sheet.UsedRange
             array = r.Value(Microsoft.Office.Interop.Excel.XlRangeValueDataType.xlRangeValueDefault)
 

@@ -493,4 +493,25 @@ Public Class GSTTests
         Assert.Empty(Seen)
         CloseAll()
     End Sub
+
+    <Fact>
+    Public Sub GSTR1ExempFillsTheExempSheetAndLeavesTheHSNSheet()
+        Company()
+        Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 300)
+        getSQLResult("Update tblSalesDetails set VAT='0.00'", False)
+        Dim f = Reports()
+        Tick(f, "chkGSTR1")
+        For Each go In {"cmdGo", "cmdDownloadGSTR1_2022"}
+            Click(f, go)
+            Dim gstr1 As Form = If(go = "cmdGo", DefaultInstance(Of frmGSTR1_2025)(), DefaultInstance(Of frmGSTR1_2022)())
+            Dim hsn = Cells(Queued(), "hsn")(5, 3)
+            ' cmdexemp is hidden and the form has closed itself, so its Click is raised directly.
+            GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of Button)(gstr1, "cmdexemp"), {EventArgs.Empty})
+            Dim exemp = Cells(Queued(), "exemp")
+            Assert.Equal("Intra-State supplies to registered persons", exemp(6, 1))
+            Assert.Equal(300D, CDec(exemp(6, 2)))
+            Assert.Equal(hsn, Cells(Queued(), "hsn")(5, 3))
+        Next
+        CloseAll()
+    End Sub
 End Class
