@@ -23,6 +23,8 @@ Public Class frmGSTR1_2022
     Dim GSTIN As String
     Dim InvNo As String
     Dim Dated As String
+    Dim BillNo As String
+    Dim BillDate As String
     Dim StateCode As String
     Dim StateAndStateCode As String
     Dim Value As String
@@ -262,7 +264,7 @@ Public Class frmGSTR1_2022
         Try
 
             Call FillSales_cdnur()
-            strQuery = "Select  T1 as [UR Type],T2 as [Note/Refund Voucher Number],T3 as [Note/Refund Voucher date],T4 as [Document Type],T2 as [Invoice/Advance Receipt Number],T3 as [Invoice/Advance Receipt Date],T5 as [Reason for Issuing document],T6 as [Place of Supply],C1 as [Note/Refund Voucher Value],C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount],T7 as [Pre GST]  from tblReports order by D1,T2,SL"
+            strQuery = "Select  T1 as [UR Type],T2 as [Note/Refund Voucher Number],T3 as [Note/Refund Voucher date],T4 as [Document Type],T8 as [Invoice/Advance Receipt Number],T9 as [Invoice/Advance Receipt Date],T5 as [Reason for Issuing document],T6 as [Place of Supply],C1 as [Note/Refund Voucher Value],C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount],T7 as [Pre GST]  from tblReports order by D1,T2,SL"
             mytable = getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
             excel = New Excel.ApplicationClass
@@ -802,12 +804,15 @@ Public Class frmGSTR1_2022
         Try
             getSQLResultReports("Delete from tblReports", False)
             Where = " and DetailsFrom ='Invoice'"
-            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,SplDiscAmt from tblCreditNoteMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN='' " & Where
+            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,SplDiscAmt,BillNo,BillDate from tblCreditNoteMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN='' " & Where
             mytable2 = getSQLResult(strQuery, False)
             For i = 0 To mytable2.Rows.Count - 1
                 GSTIN = mytable2.Rows(i).Item(0).ToString
                 InvNo = mytable2.Rows(i).Item(1).ToString
                 Dated = Format(CDate(mytable2.Rows(i).Item(2).ToString), "dd-MMM-yy")
+                ' BillNo and BillDate are the invoice the note's Adjust set it against (empty when it
+                ' has none); the Adjust saves BillDate as dd-MMM-yy text.
+                BillNo = mytable2.Rows(i).Item(8).ToString : BillDate = mytable2.Rows(i).Item(9).ToString
                 StateAndStateCode = mytable2.Rows(i).Item(4).ToString & "-" & mytable2.Rows(i).Item(3).ToString
                 ' Note value is VatOnAmt plus VatAmt minus SplDiscAmt, e.g. 1000 + 50 - 0 =
                 ' 1050.00.
@@ -838,19 +843,23 @@ Public Class frmGSTR1_2022
                         ' rows of both types. GSTIN is reused for the type, since the TIN read
                         ' above is always empty under this query.
                         If Val(TaxableValue) >= "250000" Then GSTIN = "B2CL" Else : GSTIN = "B2CS"
-                        ' T3 and D1 both get the note date. T5 carries the fixed reason text.
-                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1) values('" & GSTIN & "','" & SqlText(InvNo) & "','" & Dated & "','C','Sales Return','" & SqlText(StateAndStateCode) & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "')"
+                        ' T3 and D1 both get the note date. T5 carries the fixed reason text, T8 and
+                        ' T9 the adjusted invoice.
+                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1,T8,T9) values('" & GSTIN & "','" & SqlText(InvNo) & "','" & Dated & "','C','Sales Return','" & SqlText(StateAndStateCode) & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "','" & SqlText(BillNo) & "','" & SqlText(BillDate) & "')"
                         getSQLResultReports(strQuery, False)
                     End If
 
                 Next
             Next
-            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,SplDiscAmt from tblDebitNoteMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN='' " & Where
+            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,SplDiscAmt,BillNo,BillDate from tblDebitNoteMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN='' " & Where
             mytable2 = getSQLResult(strQuery, False)
             For i = 0 To mytable2.Rows.Count - 1
                 GSTIN = mytable2.Rows(i).Item(0).ToString
                 InvNo = mytable2.Rows(i).Item(1).ToString
                 Dated = Format(CDate(mytable2.Rows(i).Item(2).ToString), "dd-MMM-yy")
+                ' The debit note keeps BillDate as a date, so it is written in the same form as Dated.
+                BillNo = mytable2.Rows(i).Item(8).ToString : BillDate = mytable2.Rows(i).Item(9).ToString
+                If BillDate <> "" Then BillDate = Format(CDate(BillDate), "dd-MMM-yy")
                 StateAndStateCode = mytable2.Rows(i).Item(4).ToString & "-" & mytable2.Rows(i).Item(3).ToString
                 InvValue = Format(CDec(Val(mytable2.Rows(i).Item(5).ToString) + Val(mytable2.Rows(i).Item(6).ToString) - Val(mytable2.Rows(i).Item(7).ToString)), "0.00")
 
@@ -874,7 +883,7 @@ Public Class frmGSTR1_2022
                     End If
                     If Val(TaxableValue) <> "0" Or Val(CessAmt) <> "0" Then
                         If Val(TaxableValue) >= "250000" Then GSTIN = "B2CL" Else : GSTIN = "B2CS"
-                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1) values('" & GSTIN & "','" & SqlText(InvNo) & "','" & Dated & "','D','Purchase Return','" & SqlText(StateAndStateCode) & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "')"
+                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1,T8,T9) values('" & GSTIN & "','" & SqlText(InvNo) & "','" & Dated & "','D','Purchase Return','" & SqlText(StateAndStateCode) & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "','" & SqlText(BillNo) & "','" & BillDate & "')"
                         getSQLResultReports(strQuery, False)
                     End If
                 Next

@@ -245,9 +245,8 @@ Partial Public Class frmGSTR1_2025
     Private Sub ExcelSheetcdnur()
         Try
             FillSales_cdnur()
-            ' T2 and T3 each appear twice under different headings. That puts the same values in
-            ' both the note columns and the invoice columns.
-            strQuery = "Select  T1 as [UR Type],T2 as [Note/Refund Voucher Number],T3 as [Note/Refund Voucher date],T4 as [Document Type],T2 as [Invoice/Advance Receipt Number],T3 as [Invoice/Advance Receipt Date],T5 as [Reason for Issuing document],T6 as [Place of Supply],C1 as [Note/Refund Voucher Value],C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount],T7 as [Pre GST]  from tblReports order by D1,T2,SL"
+            ' The invoice columns take T8 and T9, the invoice each note was adjusted against.
+            strQuery = "Select  T1 as [UR Type],T2 as [Note/Refund Voucher Number],T3 as [Note/Refund Voucher date],T4 as [Document Type],T8 as [Invoice/Advance Receipt Number],T9 as [Invoice/Advance Receipt Date],T5 as [Reason for Issuing document],T6 as [Place of Supply],C1 as [Note/Refund Voucher Value],C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount],T7 as [Pre GST]  from tblReports order by D1,T2,SL"
             mytable = getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
             excel = New Microsoft.Office.Interop.Excel.Application

@@ -13,10 +13,13 @@ Partial Public Class frmGSTR1_2025
             Where = " and DetailsFrom ='Invoice'"
             ' Only notes without a TIN are taken, that is, notes to unregistered buyers. Both ends
             ' of the date range are included.
-            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,SplDiscAmt from tblCreditNoteMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN='' " & Where
+            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,SplDiscAmt,BillNo,BillDate from tblCreditNoteMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN='' " & Where
             mytable2 = getSQLResult(strQuery, False)
             For i = 0 To mytable2.Rows.Count - 1
                 GSTIN = mytable2.Rows(i).Item(0).ToString() : InvNo = mytable2.Rows(i).Item(1).ToString() : Dated = Format(CDate(mytable2.Rows(i).Item(2).ToString()), "dd-MMM-yy")
+                ' BillNo and BillDate are the invoice the note's Adjust set it against (empty when it
+                ' has none); the Adjust saves BillDate as dd-MMM-yy text.
+                BillNo = mytable2.Rows(i).Item(8).ToString() : BillDate = mytable2.Rows(i).Item(9).ToString()
                 StateAndStateCode = mytable2.Rows(i).Item(4).ToString + "-" + mytable2.Rows(i).Item(3).ToString
                 ' Invoice value is VatOnAmt plus VatAmt less SplDiscAmt. For example, 1000 + 180 -
                 ' 20 gives 1160.00, repeated on each rate row of the note.
@@ -62,16 +65,19 @@ Partial Public Class frmGSTR1_2025
                         Else : GSTIN = "B2CS"
                         End If
                         ' T4 is 'C' for credit notes and 'D' for debit notes. Otherwise the column
-                        ' layout is the same in both loops.
-                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1) values('" & GSTIN & "','" & InvNo.Replace("'", "''") & "','" & Dated & "','C','Sales Return','" & StateAndStateCode.Replace("'", "''") & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "')"
+                        ' layout is the same in both loops; T8 and T9 hold the adjusted invoice.
+                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1,T8,T9) values('" & GSTIN & "','" & InvNo.Replace("'", "''") & "','" & Dated & "','C','Sales Return','" & StateAndStateCode.Replace("'", "''") & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "','" & BillNo.Replace("'", "''") & "','" & BillDate.Replace("'", "''") & "')"
                         getSQLResultReports(strQuery, False)
                     End If
                 Next
             Next
-            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,SplDiscAmt from tblDebitNoteMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN='' " & Where
+            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,SplDiscAmt,BillNo,BillDate from tblDebitNoteMaster where Dated >=  #" & DtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN='' " & Where
             mytable2 = getSQLResult(strQuery, False)
             For i = 0 To mytable2.Rows.Count - 1
                 GSTIN = mytable2.Rows(i).Item(0).ToString() : InvNo = mytable2.Rows(i).Item(1).ToString() : Dated = Format(CDate(mytable2.Rows(i).Item(2).ToString()), "dd-MMM-yy")
+                ' The debit note keeps BillDate as a date, so it is written in the same form as Dated.
+                BillNo = mytable2.Rows(i).Item(8).ToString() : BillDate = mytable2.Rows(i).Item(9).ToString()
+                If BillDate <> "" Then BillDate = Format(CDate(BillDate), "dd-MMM-yy")
                 StateAndStateCode = mytable2.Rows(i).Item(4).ToString + "-" + mytable2.Rows(i).Item(3).ToString
                 InvValue = Format(CDec(Val(mytable2.Rows(i).Item(5).ToString) + Val(mytable2.Rows(i).Item(6).ToString) - Val(mytable2.Rows(i).Item(7).ToString)), "0.00")
                 GST = "0"
@@ -102,7 +108,7 @@ Partial Public Class frmGSTR1_2025
                         If Val(TaxableValue) >= 250000 Then : GSTIN = "B2CL"
                         Else : GSTIN = "B2CS"
                         End If
-                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1) values('" & GSTIN & "','" & InvNo.Replace("'", "''") & "','" & Dated & "','D','Purchase Return','" & StateAndStateCode.Replace("'", "''") & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "')"
+                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1,T8,T9) values('" & GSTIN & "','" & InvNo.Replace("'", "''") & "','" & Dated & "','D','Purchase Return','" & StateAndStateCode.Replace("'", "''") & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "','" & BillNo.Replace("'", "''") & "','" & BillDate & "')"
                         getSQLResultReports(strQuery, False)
                     End If
                 Next

@@ -19,6 +19,8 @@ Partial Public Class frmGSTR1_2025
     Private GSTIN As String
     Private InvNo As String
     Private Dated As String
+    Private BillNo As String
+    Private BillDate As String
     Private StateCode As String
     Private StateAndStateCode As String
     Private Value As String

@@ -88,9 +88,9 @@ Public Class GSTTests
         getSQLResult("Insert into tblPurchaseDetails(PurNo,InvNo,Dated,DF,AccountNo,HSNCode,Category,ProductName,Qty,VAT,VATOn,CstOn,CSTValue,ExiceOn,ExiceValue,SurchargeOn,SurchargeValue,CessValue,Cess2Value) values('" & purNo & "','" & invNo & "','" & Day & "','Invoice','P001','8471','GENERAL','LAPTOP',2,'18.00'," & taxable & ",0,0," & taxable & "," & half & "," & taxable & "," & half & ",0,0)", False)
     End Sub
 
-    ''' <summary>A sales return (credit note) at 18% from an unregistered buyer of another state.</summary>
+    ''' <summary>A sales return (credit note) at 18% from an unregistered buyer of another state, adjusted against his invoice S002 of the day before as the note's Adjust stores it.</summary>
     Private Shared Sub CreditNote(invNo As String, taxable As Double)
-        getSQLResult("Insert into tblCreditNoteMaster(InvNo,Dated,DetailsFrom,AccountNo,AccountName,TIN,State,StateCode,Total,VatOnAmt,VatAmt,SplDiscAmt) values('" & invNo & "','" & Day & "','Invoice','P002','MOHAN LAL','','Uttar Pradesh','09'," & taxable & "," & taxable & "," & (taxable * 0.18) & ",0)", False)
+        getSQLResult("Insert into tblCreditNoteMaster(InvNo,Dated,DetailsFrom,AccountNo,AccountName,TIN,State,StateCode,Total,VatOnAmt,VatAmt,SplDiscAmt,Adjust,AdjustType,BillNo,BillDate) values('" & invNo & "','" & Day & "','Invoice','P002','MOHAN LAL','','Uttar Pradesh','09'," & taxable & "," & taxable & "," & (taxable * 0.18) & ",0,'Y','Adjust in Inv','S002','" & Format(Today.AddDays(-1), "dd-MMM-yy") & "')", False)
         getSQLResult("Insert into tblCreditNoteDetails(InvNo,Dated,DetailsFrom,AccountNo,HSNCode,Qty,VAT,VATOn,Amount,CstOn,CSTValue,SplDiscValue,CessValue,Cess2Value) values('" & invNo & "','" & Day & "','Invoice','P002','8471',1,'18.00'," & taxable & "," & taxable & "," & taxable & "," & (taxable * 0.18) & ",0,0,0)", False)
     End Sub
 
@@ -373,6 +373,8 @@ Public Class GSTTests
         Assert.Equal("B2CS", cdnur(5, 1))
         Assert.Equal("CN1", cdnur(5, 2))
         Assert.Equal("C", cdnur(5, 4))
+        Assert.Equal("S002", cdnur(5, 5))
+        Assert.Equal(Format(Today.AddDays(-1), "dd-MMM-yy"), cdnur(5, 6))
         Assert.Equal(236D, CDec(cdnur(5, 9)))
         Assert.Equal(500D, CDec(Cells(GSTR1GovtExcelName, "b2cs")(5, 5)))
         CloseAll()
@@ -388,6 +390,8 @@ Public Class GSTTests
 
         Dim cdnur = Cells(Queued(), "cdnur")
         Assert.Equal("CN1", cdnur(5, 2))
+        Assert.Equal("S002", cdnur(5, 5))
+        Assert.Equal(Format(Today.AddDays(-1), "dd-MMM-yy"), cdnur(5, 6))
         Assert.Equal(18D, CDec(cdnur(5, 10)))
         Assert.Equal(200D, CDec(cdnur(5, 11)))
         Assert.Equal("N", cdnur(5, 13))
