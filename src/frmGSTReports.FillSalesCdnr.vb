@@ -17,7 +17,7 @@ Partial Public Class frmGSTReports
             End If
             ' Both dates are inclusive. The TIN<>'' condition keeps only parties with a
             ' registration number.
-            strQuery = "select TIN,InvNo,Dated,State,StateCode,Total,VatAmt,AccountName,SplDiscAmt from tblCreditNoteMaster where Dated >=  #" & dtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN<>'' " & Where
+            strQuery = "select TIN,InvNo,Dated,State,StateCode,Total,VatAmt,AccountName,SplDiscAmt,BillNo,BillDate from tblCreditNoteMaster where Dated >=  #" & dtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN<>'' " & Where
             mytable2 = getSQLResult(strQuery, False)
             For i = 0 To mytable2.Rows.Count - 1
                 GSTIN = mytable2.Rows(i).Item(0).ToString
@@ -25,6 +25,9 @@ Partial Public Class frmGSTReports
                 ' The date is converted with CDate under the current culture and then written as
                 ' text in dd-MMM-yy form.
                 Dated = Format(CDate(mytable2.Rows(i).Item(2).ToString), "dd-MMM-yy")
+                ' BillNo and BillDate are the invoice the note's Adjust set it against (empty when it
+                ' has none); the Adjust saves BillDate as dd-MMM-yy text.
+                BillNo = mytable2.Rows(i).Item(9).ToString : BillDate = mytable2.Rows(i).Item(10).ToString
                 StateAndStateCode = mytable2.Rows(i).Item(4).ToString & "-" & mytable2.Rows(i).Item(3).ToString
                 ' The note value is Total + VatAmt - SplDiscAmt. For example, 1000 + 180 - 50
                 ' gives 1130.00. Val turns an empty field into 0.
@@ -61,17 +64,20 @@ Partial Public Class frmGSTReports
                     If Val(TaxableValue) <> "0" Or Val(CessAmt) <> "0" Then
                         ' T4 holds the note type ('C' here). C1 holds the note value, C2 the rate,
                         ' C3 the taxable value, C4 the cess and D1 the date.
-                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1) values('" & Replace(GSTIN, "'", "''") & "','" & Replace(InvNo, "'", "''") & "','" & Dated & "','C','" & Replace(AccountName, "'", "''") & "','" & Replace(StateAndStateCode, "'", "''") & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "')"
+                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1,T8,T9) values('" & Replace(GSTIN, "'", "''") & "','" & Replace(InvNo, "'", "''") & "','" & Dated & "','C','" & Replace(AccountName, "'", "''") & "','" & Replace(StateAndStateCode, "'", "''") & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "','" & Replace(BillNo, "'", "''") & "','" & BillDate & "')"
                         getSQLResultReports(strQuery, False)
                     End If
                 Next
             Next
-            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,AccountName,SplDiscAmt from tblDebitNoteMaster where Dated >=  #" & dtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN<>'' " & Where
+            strQuery = "select TIN,InvNo,Dated,State,StateCode,VatOnAmt,VatAmt,AccountName,SplDiscAmt,BillNo,BillDate from tblDebitNoteMaster where Dated >=  #" & dtpDate1.Text & "#   and Dated <=#  " & dtpDate2.Text & " # and TIN<>'' " & Where
             mytable2 = getSQLResult(strQuery, False)
             For i = 0 To mytable2.Rows.Count - 1
                 GSTIN = mytable2.Rows(i).Item(0).ToString
                 InvNo = mytable2.Rows(i).Item(1).ToString
                 Dated = Format(CDate(mytable2.Rows(i).Item(2).ToString), "dd-MMM-yy")
+                ' The debit note keeps BillDate as a date, so it is written in the same form as Dated.
+                BillNo = mytable2.Rows(i).Item(9).ToString : BillDate = mytable2.Rows(i).Item(10).ToString
+                If BillDate <> "" Then BillDate = Format(CDate(BillDate), "dd-MMM-yy")
                 StateAndStateCode = mytable2.Rows(i).Item(4).ToString & "-" & mytable2.Rows(i).Item(3).ToString
                 InvValue = Format(CDec(Val(mytable2.Rows(i).Item(5).ToString) + Val(mytable2.Rows(i).Item(6).ToString) - Val(mytable2.Rows(i).Item(8).ToString)), "0.00")
                 AccountName = mytable2.Rows(i).Item(7).ToString
@@ -96,7 +102,7 @@ Partial Public Class frmGSTReports
                     ZeroTaxableValue = Format(CDec(Val(mytable.Rows(0).Item(3).ToString) - Val(mytable.Rows(0).Item(4).ToString)), "0.00")
                     If Val(GST) = "0" Then TaxableValue = ZeroTaxableValue
                     If Val(TaxableValue) <> "0" Or Val(CessAmt) <> "0" Then
-                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1) values('" & Replace(GSTIN, "'", "''") & "','" & Replace(InvNo, "'", "''") & "','" & Dated & "','D','" & Replace(AccountName, "'", "''") & "','" & Replace(StateAndStateCode, "'", "''") & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "')"
+                        strQuery = "Insert into tblReports(T1,T2,T3,T4,T5,T6,T7,C1,C2,C3,C4,D1,T8,T9) values('" & Replace(GSTIN, "'", "''") & "','" & Replace(InvNo, "'", "''") & "','" & Dated & "','D','" & Replace(AccountName, "'", "''") & "','" & Replace(StateAndStateCode, "'", "''") & "','N','" & InvValue & "','" & GST & "','" & TaxableValue & "','" & CessAmt & "','" & Dated & "','" & Replace(BillNo, "'", "''") & "','" & BillDate & "')"
                         getSQLResultReports(strQuery, False)
                     End If
                 Next

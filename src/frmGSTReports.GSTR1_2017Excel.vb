@@ -230,9 +230,9 @@ Partial Public Class frmGSTReports
 
             xlSht = xlWB.Sheets("cdnr")
             FillSales_cdnr()
-            ' T2 and T3 fill both the invoice and the note columns. Rows are sorted
-            ' by D1, then number, then SL.
-            ModFunction.strQuery = "Select  T1 as [GSTIN/UIN of Recipient],T5 as[Receiver Name],T2 as [Invoice/Advance Receipt Number],T3 as [Invoice/Advance Receipt Date],T2 as [Note/Refund Voucher Number],T3 as [Note/Refund Voucher date],T4 as [Document Type],T6 as [Place of Supply],C1 as [Note/Refund Voucher Value],C5 as [App% of Tax Rate],C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount],T7 as [Pre GST]  from tblReports order by D1,T2,SL"
+            ' The invoice columns take T8 and T9, the invoice each note was adjusted against. Rows
+            ' are sorted by D1, then number, then SL.
+            ModFunction.strQuery = "Select  T1 as [GSTIN/UIN of Recipient],T5 as[Receiver Name],T8 as [Invoice/Advance Receipt Number],T9 as [Invoice/Advance Receipt Date],T2 as [Note/Refund Voucher Number],T3 as [Note/Refund Voucher date],T4 as [Document Type],T6 as [Place of Supply],C1 as [Note/Refund Voucher Value],C5 as [App% of Tax Rate],C2 as [Rate],C3 as [Taxable Value],C4 as [Cess Amount],T7 as [Pre GST]  from tblReports order by D1,T2,SL"
             ModFunction.mytable = ModFunction.getSQLResultReports(strQuery, False)
             DataGridView1.DataSource = mytable
             For i = 1 To DataGridView1.Columns.Count

@@ -410,7 +410,7 @@ Partial Public Class frmGSTReports
     ''' <summary>
     ''' Amounts and rates are held as String, so they need converting before any arithmetic.
     ''' </summary>
-    Dim AccountNo, AccountName, Address, TIN, Vaton14, Vaton5, VATAmt5, VATAmt14, Payable, TaxFree, GSTIN, InvNo, Dated, StateCode, StateAndStateCode, Value, HSNCode, InvValue, TaxableValue, ZeroTaxableValue As String
+    Dim AccountNo, AccountName, Address, TIN, Vaton14, Vaton5, VATAmt5, VATAmt14, Payable, TaxFree, GSTIN, InvNo, Dated, BillNo, BillDate, StateCode, StateAndStateCode, Value, HSNCode, InvValue, TaxableValue, ZeroTaxableValue As String
     Dim IGSTRate, IGSTOn, IGSTAmt, CGSTRate, CGSTOn, CGSTAmt, SGSTRate, SGSTOn, SGSTAmt, CessOn, CessAmt, VATValue, Category, GST, PurNo, VatOn, PayableAmount As String
     Dim FileNameGSTR1Sour, FileNameGSTR2Sour, FileNameGSTR3BSour As String
     Dim FileNameGSTR1, FileNameGSTR2, FileNameGSTR3B, FileName, GSTR1SheetName As String

@@ -184,6 +184,8 @@ Public Class GSTTests
     Public Sub GSTR1Of2017GivesSectionsWithoutRowsTheirHeadings()
         Company()
         Sale("S001", "P001", "ASHA ENTERPRISES", "10ABCDE1234F1Z5", "Bihar", "10", 1000)
+        CreditNote("CN1", 200)
+        getSQLResult("Update tblCreditNoteMaster set AccountNo='P001',TIN='10ABCDE1234F1Z5'", False)
         Dim f = Reports()
         Tick(f, "chkOldGSTR1_2017")
         Tick(f, "chkGSTR1")
@@ -193,6 +195,10 @@ Public Class GSTTests
         Dim cdnur = Cells(Queued(), "cdnur")
         Assert.Equal("UR Type", cdnur(1, 1))
         Assert.Equal("", cdnur(2, 1))
+        ' A registered buyer's note gives the invoice it was adjusted against, then its own number.
+        Dim cdnr = Cells(Queued(), "cdnr")
+        Assert.Equal("S002", cdnr(2, 3))
+        Assert.Equal("CN1", cdnr(2, 5))
         CloseAll()
     End Sub
 
